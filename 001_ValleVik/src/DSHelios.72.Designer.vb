@@ -1,0 +1,7 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DSHelios
+    Inherits Global.System.Data.DataSet
+    
+End Class

@@ -1,0 +1,51 @@
+Partial Class FrmMenu
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents MenuPanel As System.Windows.Forms.Panel
+    Friend WithEvents HLEGrupos As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEUsuarios As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEContas As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEUnidadesConfig As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEUnidadesLista As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox19 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLETrocarUsuario As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEAtualizar As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEMotoristasCadastro As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEMotoristasLista As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEVeiculosCadastro As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEVeiculosLista As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox31 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLERanking As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLERotas As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox32 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox33 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEReferencias As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox34 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLELogisticaDistancia As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox35 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLELogisticaPerfilVelocidade As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox36 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLELogisticaTempoParada As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLELogisticaPercurso As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLERotasControle As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLECronogramaLogistico As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLECronogramaRelatorios As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLECronogramaEstatistica As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEAtribEquipamentos As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox52 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmMenu
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents HLETelemetriaClassificacao As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox56 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLETelemetriaComparativo As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox55 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLETelemetriaPeso As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox54 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLETelemetria As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox29 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl11 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl19 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox38 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents GroupControl15 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl18 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents GroupControl17 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox49 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox57 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox48 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEListaAlertas As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents HLEListaPosicoes As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEAtribuicoes As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox46 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEMonitoramentoRegiao As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEListaComandos As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEPersonalizacao As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox45 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox25 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEListaEventos As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox20 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox44 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEListaMensagens As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEMonitoramento As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEVideo As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEMensagens As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLEComandos As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEEventos As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents HLERastreamento As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox26 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEAlertas As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents PictureBox27 As System.Windows.Forms.PictureBox
+    Friend WithEvents HLEReplay As DevExpress.XtraEditors.HyperLinkEdit
+End Class

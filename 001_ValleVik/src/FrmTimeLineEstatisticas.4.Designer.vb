@@ -1,0 +1,4 @@
+Partial Class FrmTimeLineEstatisticas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

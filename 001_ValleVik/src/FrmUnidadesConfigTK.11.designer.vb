@@ -1,0 +1,53 @@
+Partial Class FrmUnidadesConfigTK
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents NavBarItemTRKOdometro As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroupLog As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItemLOGModo As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemLOGQtde As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemLOGModoEnvio As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemLOGEventos As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemLOGCmd As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroupRegras As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItemREGConfigurar As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemREGLogistica As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroupSisOp As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItemSISUnidVeloc As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemSISFuso As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemSISCmdEspec As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroupTerminal As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItemTRMDestino As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroupUSB As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItemUSBEspera As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemUSBEventos As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroupVoz As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItemVOZOrigem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItemVOZNumeros As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents TP_START As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents TP_ID_Modelo As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel18 As CustomPanel
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents BtnIDModelo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LblIDModelo As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TP_ID_Firmware As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel17 As CustomPanel
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents BtnIDFirmware As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LblIDFirmware As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TP_ID_Protocolo As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel19 As CustomPanel
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents BtnIDProtocolo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LblIDProtocolo As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TP_ID_Numero As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel21 As CustomPanel
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents BtnIDSetNumero As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TxtIDNumero As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BtnIDGetNumero As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,63 @@
+Partial Class FrmUnidadesConfigTK
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents NudInpPortaPanico As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BtnInpGetPortaPanico As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnInpSetPortaPanico As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents TP_INP_IntervaloPanico As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel27 As CustomPanel
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents NudInpIntervaloPanico As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BtnInpGetIntervaloPanico As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnInpSetIntervaloPanico As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents TP_INP_EstadoPanico As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel24 As CustomPanel
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents RadInpEstadoPanicoOff As System.Windows.Forms.RadioButton
+    Friend WithEvents RadInpEstadoPanicoOn As System.Windows.Forms.RadioButton
+    Friend WithEvents BtnInpGetEstadoPanico As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnInpSetEstadoPanico As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents TP_SER_Deteccao As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel33 As CustomPanel
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents RadSerModoFluxo As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSerModoDTR As System.Windows.Forms.RadioButton
+    Friend WithEvents BtnSerGetDeteccao As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnSerSetDeteccao As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents TP_SER_Espera As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel34 As CustomPanel
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents BtnSerGetEspera As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnSerSetEspera As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NudSerEspera As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents TP_SER_Eventos As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ChkSerVelocidade As System.Windows.Forms.CheckBox
+    Friend WithEvents CustomPanel35 As CustomPanel
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents ChkSerEnergia As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkSerGPRS As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkSerAtuadores As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkSerSensores As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkSerFirmware As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkSerPanico As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkSerRastreamento As System.Windows.Forms.CheckBox
+    Friend WithEvents BtnSerGetEventos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnSerSetEventos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents TP_SER_Taxa As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel36 As CustomPanel
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents CboSerTaxa As System.Windows.Forms.ComboBox
+    Friend WithEvents BtnSerGetTaxa As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnSerSetTaxa As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents TP_EN_Modo As DevExpress.XtraTab.XtraTabPage
+
+End Class

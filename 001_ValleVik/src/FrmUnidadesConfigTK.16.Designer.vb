@@ -1,0 +1,64 @@
+Partial Class FrmUnidadesConfigTK
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents TxtGprsSIM1APN2 As System.Windows.Forms.TextBox
+    Friend WithEvents BtnGprsSetConexaoSIM1APN2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsGetConexaoSIM1APN2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel4 As CustomPanel
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents TP_GPRS_Protocolo As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel72 As CustomPanel
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsSetProtocolo2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsGetProtocolo2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RadGprsProtUdp2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadGprsProtTcp2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel71 As CustomPanel
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsSetProtocolo1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsGetProtocolo1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RadGprsProtUdp1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadGprsProtTcp1 As System.Windows.Forms.RadioButton
+    Friend WithEvents CustomPanel8 As CustomPanel
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents TP_GPRS_Sincronismo As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel11 As CustomPanel
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsGetSincronismo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsSetSincronismo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents NudGprsSincronismo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadGprsSincExtendido As System.Windows.Forms.RadioButton
+    Friend WithEvents RadGprsSincCompactado As System.Windows.Forms.RadioButton
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents TP_GPRS_Servidor1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents ChkGprsHabilitarDNS1 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtGprsIPServidor1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents TxtGprsNomeDNS1 As System.Windows.Forms.TextBox
+    Friend WithEvents CustomPanel10 As CustomPanel
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsGetServidor1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsSetServidor1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NudGprsPortaServidor1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents TP_GPRS_Espera As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel6 As CustomPanel
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsGetEspera As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsSetEspera As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NudGprsEspera As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents TP_GPRS_Qualidade As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel9 As CustomPanel
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+
+End Class

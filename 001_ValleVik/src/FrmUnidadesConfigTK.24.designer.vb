@@ -1,0 +1,57 @@
+Partial Class FrmUnidadesConfigTK
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents BtnTrkGetKmPorEvento As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnTrkGetOdometro As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnTrkGetOdomPar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnTrkSetOdomPar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnTrkSetKmPorEvento As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnTrkSetZerarOdometro2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnTrkSetOdometro As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ChkTrkTacRed As System.Windows.Forms.CheckBox
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents SpinTrkKmEvt As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents SpinTrkPulsosTacRed As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents SpinTrkPulsosTac As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents SpinTrkSensorTacRed As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents SpinTrkSensorTac As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents RadTrkOdomModoTac As System.Windows.Forms.RadioButton
+    Friend WithEvents RadTrkOdomModoGPS As System.Windows.Forms.RadioButton
+    Friend WithEvents RadTrkOdomModoServ As System.Windows.Forms.RadioButton
+    Friend WithEvents CustomPanel52 As ValleVik.CustomPanel
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents TP_INP_Disparo As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CboINPDisparo4 As System.Windows.Forms.ComboBox
+    Friend WithEvents CboINPDisparo3 As System.Windows.Forms.ComboBox
+    Friend WithEvents CboINPDisparo2 As System.Windows.Forms.ComboBox
+    Friend WithEvents CboINPDisparo1 As System.Windows.Forms.ComboBox
+    Friend WithEvents CustomPanel57 As ValleVik.CustomPanel
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents BtnINPGetDisparo4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnINPSetDisparo1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnINPGetDisparo1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnINPSetDisparo4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnINPGetDisparo3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnINPSetDisparo3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnINPGetDisparo2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnINPSetDisparo2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents TP_INP_Pulsos As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TxtINPPulsos4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtINPPulsos3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtINPPulsos2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtINPPulsos1 As System.Windows.Forms.TextBox
+    Friend WithEvents CustomPanel58 As ValleVik.CustomPanel
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents BtnINPGetPulsos4 As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,63 @@
+Partial Class FrmUnidadesConfigTK
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents TxtGprsNomeDNS2 As System.Windows.Forms.TextBox
+    Friend WithEvents CustomPanel68 As CustomPanel
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsGetServidor2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsSetServidor2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NudGprsPortaServidor2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents TP_GPRS_Servidor_DNS As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TxtGprsIPDNS2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtGprsIPDNS1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel69 As CustomPanel
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsGetDNS As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsSetDNS As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TP_GPRS_Atualizacao As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents ChkGprsHabilitarDNSAtualizacao As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtGprsIPServidorAtualizacao As System.Windows.Forms.TextBox
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents TxtGprsNomeDNSAtualizacao As System.Windows.Forms.TextBox
+    Friend WithEvents CustomPanel73 As CustomPanel
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsGetServidorAtualizacao As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnGprsSetServidorAtualizacao As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NudGprsPortaServidorAtualizacao As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents TP_GPRS_APN As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel74 As CustomPanel
+    Friend WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents LblGprsAPN As System.Windows.Forms.Label
+    Friend WithEvents BtnGprsGetAPN As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents TP_EN_Distancia As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CustomPanel75 As CustomPanel
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents BtnEnGetDistancia As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnEnSetDistancia As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NudEnDistancia As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents TP_EN_Tensao As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents BtnEnGetTensaoBackup As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LblEnTensaoBackup As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel76 As CustomPanel
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents LblEnTensaoPrincipal As System.Windows.Forms.Label
+    Friend WithEvents BtnEnGetTensaoPrincipal As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents TP_EN_Alarmes As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents NudEnTensaoMax As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents CustomPanel77 As CustomPanel
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents BtnEnGetAlarmes As DevExpress.XtraEditors.SimpleButton
+
+End Class

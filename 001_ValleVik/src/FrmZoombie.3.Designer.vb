@@ -1,0 +1,4 @@
+Partial Class FrmZoombie
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,10 @@
+Option Strict Off
+Option Explicit On
+
+Namespace HeliosWCF
+Partial Public Class HeliosServiceClient
+    Inherits System.ServiceModel.ClientBase(Of ValleVik.HeliosWCF.IHeliosService)
+    Implements ValleVik.HeliosWCF.IHeliosService
+
+End Class
+End Namespace

@@ -1,0 +1,13 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace HeliosWCF
+    
+    Partial Public Class HeliosServiceClient
+        Inherits System.ServiceModel.ClientBase(Of ValleVik.HeliosWCF.IHeliosService)
+        Implements ValleVik.HeliosWCF.IHeliosService
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,4 @@
+Partial Class RptCronogramaEstatisticaMes
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class RptCronogramaEstatisticaRota
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
