@@ -12,8 +12,6 @@ Partial Public Class DataClass
 
 #Region "Global"
 
-    'WebService Global
-    Public Overridable Property HWS As HeliosServiceClient
 
 #End Region
 

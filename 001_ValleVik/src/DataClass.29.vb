@@ -288,7 +288,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetTrackingAttributions()
+                        Return GetTrackingAttributionsByRepository(RepositoryID)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & rInfo.ID.ToString & vbNewLine & _

@@ -118,7 +118,7 @@ Partial Public Class DataClass
     Public Function SetUnitEventProfile(ByVal EventID As Integer, ByVal UnitID As String, ByVal SeverityID As Integer, ByVal EventLabel As String) As Boolean
         Try
             HandleConnection(0)
-            Dim rInfo As ReturnInfo = HWS.hwsSetUnitEventProfile(SClass.SessionID, EventID, UnitID, SeverityID, EventLabel)
+            Dim rInfo As ReturnInfo = HWS.hwsSetUnitEventProfile(SClass.SessionID, UnitID, EventID, SeverityID, EventLabel)
 
             LastMsg = Date.Now
 

@@ -25,11 +25,27 @@ Partial Public Class DataClass
         Telemetria = 17
         Video = 18
     End Enum
+    ' Reply codes of ReturnInfo.ID under the names the DataClass pieces read them by: 0 success,
+    ' 10 session to sign in again.
+    Public Enum ReturnID
+        OK = 0
+        ExpiredSession = 10
+    End Enum
+    Public Enum ReturnCode
+        Success = 0
+        ReAuthenticate = 10
+    End Enum
+    Public Class Tables
+        Public Enum ErrorsReturn
+            NoError = 0
+            DatabaseConnectionProblems = 10
+        End Enum
+    End Class
 #End Region
 #Region "Delegates"
     Public Delegate Sub NewAlertReceivedEventHandler(ByVal ds As DSAlerts)
-    Public Delegate Sub NewCommandReceivedEventHandler(ByVal dr As DSRenneren.CommandsRow)
-    Public Delegate Sub NewEventReceivedEventHandler(ByVal dr As DSRenneren.EventsRow)
+    Public Delegate Sub NewCommandReceivedEventHandler(ByVal dr As DSHelios.CommandsRow)
+    Public Delegate Sub NewEventReceivedEventHandler(ByVal dr As DSHelios.EventsRow)
     Public Delegate Sub ReconnectedEventHandler()
     Public Delegate Sub ReconnectingEventHandler(ByVal msg As String)
     Public Delegate Sub ShowSystemPanelEventHandler(ByVal value As String)

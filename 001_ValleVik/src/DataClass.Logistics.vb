@@ -357,6 +357,7 @@ Partial Public Class DataClass
     Dim ri As ReturnInfo
     Try
       HandleConnection()
+      ri = HWS.hwsNewScheduleHeader(SClass.SessionID, TypeID, RepositoryID, Route, ScheduleDate)
 
       Select Case ri.ID
         Case 0
@@ -367,6 +368,7 @@ Partial Public Class DataClass
         Case 10
           RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
           If ReAuthenticate() Then
+            Return NewScheduleHeader(TypeID, RepositoryID, Route, ScheduleDate)
           End If
         Case Else
           MessageBox.Show(String.Format("Erro#: {0}{1}Descrição: {2}", ri.ID, vbCrLf, ri.Description), "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -3,7 +3,7 @@ Partial Public Class HeliosServiceClient
     Inherits System.ServiceModel.ClientBase(Of ValleVik.HeliosWCF.IHeliosService)
     Implements ValleVik.HeliosWCF.IHeliosService
 
-    Public Sub hwsGetCommandStatusAsync(ByVal SessionID As String, ByVal MsgID As String, ByVal userState As Object)
+    Public Overloads Sub hwsGetCommandStatusAsync(ByVal SessionID As String, ByVal MsgID As String, ByVal userState As Object)
         ' The three delegates are created on the first asynchronous call and then reused by every
         ' later call on this instance. Each one is only ever set to the same method, so repeating
         ' the assignment changes nothing.

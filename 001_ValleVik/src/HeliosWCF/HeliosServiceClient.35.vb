@@ -208,6 +208,20 @@ Namespace HeliosWCF
             Return MyBase.Channel.EndhwsNewSchedule(result)
         End Function
 
+        Public Function hwsNewScheduleHeader(ByVal SessionID As String, ByVal TypeID As String, ByVal RepositoryID As String, ByVal Route As String, ByVal ScheduleDate As String) As ReturnInfo Implements IHeliosService.hwsNewScheduleHeader
+            Return MyBase.Channel.hwsNewScheduleHeader(SessionID, TypeID, RepositoryID, Route, ScheduleDate)
+        End Function
+
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+        Public Function BeginhwsNewScheduleHeader(ByVal SessionID As String, ByVal TypeID As String, ByVal RepositoryID As String, ByVal Route As String, ByVal ScheduleDate As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsNewScheduleHeader
+            Return MyBase.Channel.BeginhwsNewScheduleHeader(SessionID, TypeID, RepositoryID, Route, ScheduleDate, callback, asyncState)
+        End Function
+
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+        Public Function EndhwsNewScheduleHeader(ByVal result As System.IAsyncResult) As ReturnInfo Implements IHeliosService.EndhwsNewScheduleHeader
+            Return MyBase.Channel.EndhwsNewScheduleHeader(result)
+        End Function
+
         ''' <summary>
         ''' All seven values are unpacked by position, and all are String. Swapping two entries
         ''' here, or in the array built by hwsNewScheduleAsync, still compiles and casts cleanly but

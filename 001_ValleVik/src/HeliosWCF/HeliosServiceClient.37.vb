@@ -14,7 +14,7 @@ Namespace HeliosWCF
         ''' pair over the channel, and an event-based call built on ClientBase.InvokeAsync with
         ''' three cached delegates.
         ''' </summary>
-        Public Sub hwsDelReferenceAsync(ByVal SessionID As String, ByVal ReferenceID As String, ByVal userState As Object)
+        Public Overloads Sub hwsDelReferenceAsync(ByVal SessionID As String, ByVal ReferenceID As String, ByVal userState As Object)
             ' The three delegates are created on the first call and kept in fields. Later calls
             ' reuse them instead of allocating new ones.
             If (Me.onBeginhwsDelReferenceDelegate Is Nothing) Then

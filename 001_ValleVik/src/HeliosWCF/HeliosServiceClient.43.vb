@@ -12,7 +12,7 @@ Namespace HeliosWCF
         ''' userState is returned unchanged in hwsSetCountryCompleted's args, which lets a handler
         ''' pair each reply with the call that started it.
         ''' </summary>
-        Public Sub hwsSetCountryAsync(ByVal SessionID As String, ByVal CountryID As String, ByVal Country As String, ByVal CountryCode As String, ByVal userState As Object)
+        Public Overloads Sub hwsSetCountryAsync(ByVal SessionID As String, ByVal CountryID As String, ByVal Country As String, ByVal CountryCode As String, ByVal userState As Object)
             ' Each delegate is created on first use and then kept for the life of this client, so
             ' later calls reuse it instead of allocating a new one. The check takes no lock; if
             ' two threads race, each assigns an equivalent delegate and behaviour does not change.
@@ -512,7 +512,7 @@ Namespace HeliosWCF
         ''' This passes Nothing as userState, so a handler cannot pair a reply with one of several
         ''' pending reverse geocoding calls.
         ''' </summary>
-        Public Sub hwsGISReverseGeocodingAsync(ByVal SessionID As String, ByVal Geolang As String, ByVal Latitude As String, ByVal Longitude As String)
+        Public Overloads Sub hwsGISReverseGeocodingAsync(ByVal SessionID As String, ByVal Geolang As String, ByVal Latitude As String, ByVal Longitude As String)
             Me.hwsGISReverseGeocodingAsync(SessionID, Geolang, Latitude, Longitude, Nothing)
         End Sub
         

@@ -8,7 +8,7 @@ Namespace HeliosWCF
         Inherits System.ServiceModel.ClientBase(Of ValleVik.HeliosWCF.IHeliosService)
         Implements ValleVik.HeliosWCF.IHeliosService
         
-        Public Overloads Sub hwsGISReverseGeocodingAsync(ByVal SessionID As String, ByVal Geolang As String, ByVal Latitude As String, ByVal Longitude As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGISReverseGeocodingAsync
+        Public Overloads Sub hwsGISReverseGeocodingAsync(ByVal SessionID As String, ByVal Geolang As String, ByVal Latitude As String, ByVal Longitude As String, ByVal userState As Object)
             ' Same lazy delegate caching as in hwsGISReverseRankingAsync. Each operation keeps its
             ' own three delegate fields, so caching for one operation does not affect another.
             If (Me.onBeginhwsGISReverseGeocodingDelegate Is Nothing) Then
@@ -105,11 +105,11 @@ Namespace HeliosWCF
         ''' this operation apart. Use the overload with a distinct userState when more than one
         ''' request may be outstanding.
         ''' </summary>
-        Public Overloads Sub hwsGISReverseRankingAsync(ByVal SessionID As String, ByVal Latitude As String, ByVal Longitude As String, ByVal TransportMode As String) Implements ValleVik.HeliosWCF.IHeliosService.hwsGISReverseRankingAsync
+        Public Overloads Sub hwsGISReverseRankingAsync(ByVal SessionID As String, ByVal Latitude As String, ByVal Longitude As String, ByVal TransportMode As String)
             Me.hwsGISReverseRankingAsync(SessionID, Latitude, Longitude, TransportMode, CType(Nothing,Object))
         End Sub
         
-        Public Overloads Sub hwsGISReverseRankingAsync(ByVal SessionID As String, ByVal Latitude As String, ByVal Longitude As String, ByVal TransportMode As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGISReverseRankingAsync
+        Public Overloads Sub hwsGISReverseRankingAsync(ByVal SessionID As String, ByVal Latitude As String, ByVal Longitude As String, ByVal TransportMode As String, ByVal userState As Object)
             ' The three delegates are created on first use and cached on this instance, so
             ' repeated calls reuse them. If two threads arrive here at once, each may assign an
             ' equivalent delegate, and whichever assignment comes last is kept.
@@ -185,11 +185,11 @@ Namespace HeliosWCF
         ''' Passes Nothing as userState, so overlapping routing requests cannot be told apart in the
         ''' handler.
         ''' </summary>
-        Public Overloads Sub hwsGISRoutingAsync(ByVal SessionID As String, ByVal StartPoint As String, ByVal EndPoint As String, ByVal TransportMode As String, ByVal Toll As String) Implements ValleVik.HeliosWCF.IHeliosService.hwsGISRoutingAsync
+        Public Overloads Sub hwsGISRoutingAsync(ByVal SessionID As String, ByVal StartPoint As String, ByVal EndPoint As String, ByVal TransportMode As String, ByVal Toll As String)
             Me.hwsGISRoutingAsync(SessionID, StartPoint, EndPoint, TransportMode, Toll, CType(Nothing,Object))
         End Sub
         
-        Public Overloads Sub hwsGISRoutingAsync(ByVal SessionID As String, ByVal StartPoint As String, ByVal EndPoint As String, ByVal TransportMode As String, ByVal Toll As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGISRoutingAsync
+        Public Overloads Sub hwsGISRoutingAsync(ByVal SessionID As String, ByVal StartPoint As String, ByVal EndPoint As String, ByVal TransportMode As String, ByVal Toll As String, ByVal userState As Object)
             If (Me.onBeginhwsGISRoutingDelegate Is Nothing) Then
                 Me.onBeginhwsGISRoutingDelegate = AddressOf Me.OnBeginhwsGISRouting
             End If
@@ -249,11 +249,11 @@ Namespace HeliosWCF
         ''' Passes Nothing as userState, so concurrent repository listings look identical to the
         ''' handler.
         ''' </summary>
-        Public Overloads Sub hwsGetAllRepositoriesAsync(ByVal SessionID As String) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllRepositoriesAsync
+        Public Overloads Sub hwsGetAllRepositoriesAsync(ByVal SessionID As String)
             Me.hwsGetAllRepositoriesAsync(SessionID, CType(Nothing,Object))
         End Sub
         
-        Public Overloads Sub hwsGetAllRepositoriesAsync(ByVal SessionID As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllRepositoriesAsync
+        Public Overloads Sub hwsGetAllRepositoriesAsync(ByVal SessionID As String, ByVal userState As Object)
             If (Me.onBeginhwsGetAllRepositoriesDelegate Is Nothing) Then
                 Me.onBeginhwsGetAllRepositoriesDelegate = AddressOf Me.OnBeginhwsGetAllRepositories
             End If
@@ -302,11 +302,11 @@ Namespace HeliosWCF
             End If
         End Sub
         
-        Public Overloads Sub hwsGetAllRepositoriesTypesAsync(ByVal SessionID As String) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllRepositoriesTypesAsync
+        Public Overloads Sub hwsGetAllRepositoriesTypesAsync(ByVal SessionID As String)
             Me.hwsGetAllRepositoriesTypesAsync(SessionID, CType(Nothing,Object))
         End Sub
         
-        Public Overloads Sub hwsGetAllRepositoriesTypesAsync(ByVal SessionID As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllRepositoriesTypesAsync
+        Public Overloads Sub hwsGetAllRepositoriesTypesAsync(ByVal SessionID As String, ByVal userState As Object)
             If (Me.onBeginhwsGetAllRepositoriesTypesDelegate Is Nothing) Then
                 Me.onBeginhwsGetAllRepositoriesTypesDelegate = AddressOf Me.OnBeginhwsGetAllRepositoriesTypes
             End If
@@ -354,11 +354,11 @@ Namespace HeliosWCF
             End If
         End Sub
         
-        Public Overloads Sub hwsGetAllUnitsAsync(ByVal SessionID As String) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllUnitsAsync
+        Public Overloads Sub hwsGetAllUnitsAsync(ByVal SessionID As String)
             Me.hwsGetAllUnitsAsync(SessionID, CType(Nothing,Object))
         End Sub
         
-        Public Overloads Sub hwsGetAllUnitsAsync(ByVal SessionID As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllUnitsAsync
+        Public Overloads Sub hwsGetAllUnitsAsync(ByVal SessionID As String, ByVal userState As Object)
             If (Me.onBeginhwsGetAllUnitsDelegate Is Nothing) Then
                 Me.onBeginhwsGetAllUnitsDelegate = AddressOf Me.OnBeginhwsGetAllUnits
             End If
@@ -406,11 +406,11 @@ Namespace HeliosWCF
             End If
         End Sub
         
-        Public Overloads Sub hwsGetAllUnitsReportAsync(ByVal SessionID As String) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllUnitsReportAsync
+        Public Overloads Sub hwsGetAllUnitsReportAsync(ByVal SessionID As String)
             Me.hwsGetAllUnitsReportAsync(SessionID, CType(Nothing,Object))
         End Sub
         
-        Public Overloads Sub hwsGetAllUnitsReportAsync(ByVal SessionID As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllUnitsReportAsync
+        Public Overloads Sub hwsGetAllUnitsReportAsync(ByVal SessionID As String, ByVal userState As Object)
             If (Me.onBeginhwsGetAllUnitsReportDelegate Is Nothing) Then
                 Me.onBeginhwsGetAllUnitsReportDelegate = AddressOf Me.OnBeginhwsGetAllUnitsReport
             End If
@@ -464,11 +464,11 @@ Namespace HeliosWCF
             End If
         End Sub
         
-        Public Overloads Sub hwsGetAllRepositoriesByAccountAsync(ByVal SessionID As String, ByVal AccountID As String) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllRepositoriesByAccountAsync
+        Public Overloads Sub hwsGetAllRepositoriesByAccountAsync(ByVal SessionID As String, ByVal AccountID As String)
             Me.hwsGetAllRepositoriesByAccountAsync(SessionID, AccountID, CType(Nothing,Object))
         End Sub
         
-        Public Overloads Sub hwsGetAllRepositoriesByAccountAsync(ByVal SessionID As String, ByVal AccountID As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetAllRepositoriesByAccountAsync
+        Public Overloads Sub hwsGetAllRepositoriesByAccountAsync(ByVal SessionID As String, ByVal AccountID As String, ByVal userState As Object)
             If (Me.onBeginhwsGetAllRepositoriesByAccountDelegate Is Nothing) Then
                 Me.onBeginhwsGetAllRepositoriesByAccountDelegate = AddressOf Me.OnBeginhwsGetAllRepositoriesByAccount
             End If
@@ -522,11 +522,11 @@ Namespace HeliosWCF
             End If
         End Sub
         
-        Public Overloads Sub hwsGetRepositoryAsync(ByVal SessionID As String, ByVal RID As String) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetRepositoryAsync
+        Public Overloads Sub hwsGetRepositoryAsync(ByVal SessionID As String, ByVal RID As String)
             Me.hwsGetRepositoryAsync(SessionID, RID, CType(Nothing,Object))
         End Sub
         
-        Public Overloads Sub hwsGetRepositoryAsync(ByVal SessionID As String, ByVal RID As String, ByVal userState As Object) Implements ValleVik.HeliosWCF.IHeliosService.hwsGetRepositoryAsync
+        Public Overloads Sub hwsGetRepositoryAsync(ByVal SessionID As String, ByVal RID As String, ByVal userState As Object)
             If (Me.onBeginhwsGetRepositoryDelegate Is Nothing) Then
                 Me.onBeginhwsGetRepositoryDelegate = AddressOf Me.OnBeginhwsGetRepository
             End If

@@ -2,11 +2,11 @@ Option Strict On
 Option Explicit On
 
 
-Namespace RennerenWCF
+Namespace HeliosWCF
     
-    Partial Public Class RennerenServiceClient
-        Inherits System.ServiceModel.ClientBase(Of ValleVik.RennerenWCF.IRennerenService)
-        Implements ValleVik.RennerenWCF.IRennerenService
+    Partial Public Class HeliosServiceClient
+        Inherits System.ServiceModel.ClientBase(Of ValleVik.HeliosWCF.IHeliosService)
+        Implements ValleVik.HeliosWCF.IHeliosService
         
         ''' <summary>
         ''' Begin half of the asynchronous pattern for the rule call. It is hidden from the default
@@ -14,7 +14,7 @@ Namespace RennerenWCF
         ''' IAsyncResult to EndhwsSetRule exactly once to collect the reply or the exception.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginhwsSetRule(ByVal SessionID As String, ByVal RuleID As String, ByVal Rule As String, ByVal Status As String, ByVal MainPower As String, ByVal GPRS As String, ByVal InputMask As String, ByVal InputControl As String, ByVal ReferenceID As String, ByVal ZoneControl As String, ByVal MinSpeed As String, ByVal MaxSpeed As String, ByVal Tolerance As String, ByVal ScheduleControl As String, ByVal DaysOfWeek As String, ByVal StartTime As String, ByVal EndTime As String, ByVal ActionMask As String, ByVal TimeInterval As String, ByVal OutputMask As String, ByVal Output1State As String, ByVal Output1ActiveTime As String, ByVal Output1InactiveTime As String, ByVal Output1ToggleTimes As String, ByVal Output2State As String, ByVal Output2ActiveTime As String, ByVal Output2InactiveTime As String, ByVal Output2ToggleTimes As String, ByVal Output3State As String, ByVal Output3ActiveTime As String, ByVal Output3InactiveTime As String, ByVal Output3ToggleTimes As String, ByVal Output4State As String, ByVal Output4ActiveTime As String, ByVal Output4InactiveTime As String, ByVal Output4ToggleTimes As String, ByVal VoiceCall As String, ByVal SMS As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IRennerenService.BeginhwsSetRule
+        Public Function BeginhwsSetRule(ByVal SessionID As String, ByVal RuleID As String, ByVal Rule As String, ByVal Status As String, ByVal MainPower As String, ByVal GPRS As String, ByVal InputMask As String, ByVal InputControl As String, ByVal ReferenceID As String, ByVal ZoneControl As String, ByVal MinSpeed As String, ByVal MaxSpeed As String, ByVal Tolerance As String, ByVal ScheduleControl As String, ByVal DaysOfWeek As String, ByVal StartTime As String, ByVal EndTime As String, ByVal ActionMask As String, ByVal TimeInterval As String, ByVal OutputMask As String, ByVal Output1State As String, ByVal Output1ActiveTime As String, ByVal Output1InactiveTime As String, ByVal Output1ToggleTimes As String, ByVal Output2State As String, ByVal Output2ActiveTime As String, ByVal Output2InactiveTime As String, ByVal Output2ToggleTimes As String, ByVal Output3State As String, ByVal Output3ActiveTime As String, ByVal Output3InactiveTime As String, ByVal Output3ToggleTimes As String, ByVal Output4State As String, ByVal Output4ActiveTime As String, ByVal Output4InactiveTime As String, ByVal Output4ToggleTimes As String, ByVal VoiceCall As String, ByVal SMS As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsSetRule
             ' The 38 rule values go to the service by position. Their order here must match the
             ' service contract, or values land in the wrong fields on the server.
             Return MyBase.Channel.BeginhwsSetRule(SessionID, RuleID, Rule, Status, MainPower, GPRS, InputMask, InputControl, ReferenceID, ZoneControl, MinSpeed, MaxSpeed, Tolerance, ScheduleControl, DaysOfWeek, StartTime, EndTime, ActionMask, TimeInterval, OutputMask, Output1State, Output1ActiveTime, Output1InactiveTime, Output1ToggleTimes, Output2State, Output2ActiveTime, Output2InactiveTime, Output2ToggleTimes, Output3State, Output3ActiveTime, Output3InactiveTime, Output3ToggleTimes, Output4State, Output4ActiveTime, Output4InactiveTime, Output4ToggleTimes, VoiceCall, SMS, callback, asyncState)
@@ -25,7 +25,7 @@ Namespace RennerenWCF
         ''' from the call is thrown here, not from the Begin method.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndhwsSetRule(ByVal result As System.IAsyncResult) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.EndhwsSetRule
+        Public Function EndhwsSetRule(ByVal result As System.IAsyncResult) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.EndhwsSetRule
             Return MyBase.Channel.EndhwsSetRule(result)
         End Function
         
@@ -88,7 +88,7 @@ Namespace RennerenWCF
         Private Function OnEndhwsSetRule(ByVal result As System.IAsyncResult) As Object()
             ' An exception thrown by EndhwsSetRule here is caught by InvokeAsync and reported as
             ' e.Error in the completion event rather than thrown to the caller.
-            Dim retVal As ValleVik.RennerenWCF.ReturnInfo = Me.EndhwsSetRule(result)
+            Dim retVal As ValleVik.HeliosWCF.ReturnInfo = Me.EndhwsSetRule(result)
             Return New Object() {retVal}
         End Function
         
@@ -102,7 +102,7 @@ Namespace RennerenWCF
             ' hwsSetRuleCompletedEvent is the field behind the hwsSetRuleCompleted event. With no
             ' handler attached, no event args are built and the result is dropped.
             If (Not (Me.hwsSetRuleCompletedEvent) Is Nothing) Then
-                Dim e As System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs)
+                Dim e As System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs)
                 ' Results, Error, Cancelled and UserState are passed on unchanged. When the call
                 ' failed, Error is set and there is no usable result, so handlers should check
                 ' Error first.
@@ -144,7 +144,7 @@ Namespace RennerenWCF
         ''' Synchronous call. It blocks the calling thread until the service replies or the
         ''' binding's timeout expires, and on the UI thread it freezes the form for that long.
         ''' </summary>
-        Public Function hwsDelSystemFence(ByVal SessionID As String, ByVal FenceID As String) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.hwsDelSystemFence
+        Public Function hwsDelSystemFence(ByVal SessionID As String, ByVal FenceID As String) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.hwsDelSystemFence
             Return MyBase.Channel.hwsDelSystemFence(SessionID, FenceID)
         End Function
         
@@ -153,7 +153,7 @@ Namespace RennerenWCF
         ''' on the returned IAsyncResult.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginhwsDelSystemFence(ByVal SessionID As String, ByVal FenceID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IRennerenService.BeginhwsDelSystemFence
+        Public Function BeginhwsDelSystemFence(ByVal SessionID As String, ByVal FenceID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsDelSystemFence
             Return MyBase.Channel.BeginhwsDelSystemFence(SessionID, FenceID, callback, asyncState)
         End Function
         
@@ -161,7 +161,7 @@ Namespace RennerenWCF
         ''' Rethrows any fault or communication error from the call begun by BeginhwsDelSystemFence.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndhwsDelSystemFence(ByVal result As System.IAsyncResult) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.EndhwsDelSystemFence
+        Public Function EndhwsDelSystemFence(ByVal result As System.IAsyncResult) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.EndhwsDelSystemFence
             Return MyBase.Channel.EndhwsDelSystemFence(result)
         End Function
         
@@ -179,7 +179,7 @@ Namespace RennerenWCF
         ''' Wraps the single result as element 0 of the array that becomes e.Results.
         ''' </summary>
         Private Function OnEndhwsDelSystemFence(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As ValleVik.RennerenWCF.ReturnInfo = Me.EndhwsDelSystemFence(result)
+            Dim retVal As ValleVik.HeliosWCF.ReturnInfo = Me.EndhwsDelSystemFence(result)
             Return New Object() {retVal}
         End Function
         
@@ -189,7 +189,7 @@ Namespace RennerenWCF
         ''' </summary>
         Private Sub OnhwsDelSystemFenceCompleted(ByVal state As Object)
             If (Not (Me.hwsDelSystemFenceCompletedEvent) Is Nothing) Then
-                Dim e As System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs)
+                Dim e As System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs)
                 RaiseEvent hwsDelSystemFenceCompleted(Me, New hwsDelSystemFenceCompletedEventArgs(e.Results, e.Error, e.Cancelled, e.UserState))
             End If
         End Sub
@@ -222,7 +222,7 @@ Namespace RennerenWCF
         ''' Synchronous removal of a fence assignment. It blocks like the other synchronous calls,
         ''' and the three values go to the service in this order.
         ''' </summary>
-        Public Function hwsDelSystemFenceAttribution(ByVal SessionID As String, ByVal FenceID As String, ByVal RepositoryID As String) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.hwsDelSystemFenceAttribution
+        Public Function hwsDelSystemFenceAttribution(ByVal SessionID As String, ByVal FenceID As String, ByVal RepositoryID As String) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.hwsDelSystemFenceAttribution
             Return MyBase.Channel.hwsDelSystemFenceAttribution(SessionID, FenceID, RepositoryID)
         End Function
         
@@ -231,7 +231,7 @@ Namespace RennerenWCF
         ''' EndhwsDelSystemFenceAttribution.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginhwsDelSystemFenceAttribution(ByVal SessionID As String, ByVal FenceID As String, ByVal RepositoryID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IRennerenService.BeginhwsDelSystemFenceAttribution
+        Public Function BeginhwsDelSystemFenceAttribution(ByVal SessionID As String, ByVal FenceID As String, ByVal RepositoryID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsDelSystemFenceAttribution
             Return MyBase.Channel.BeginhwsDelSystemFenceAttribution(SessionID, FenceID, RepositoryID, callback, asyncState)
         End Function
         
@@ -239,7 +239,7 @@ Namespace RennerenWCF
         ''' Throws here if the call begun by BeginhwsDelSystemFenceAttribution failed.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndhwsDelSystemFenceAttribution(ByVal result As System.IAsyncResult) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.EndhwsDelSystemFenceAttribution
+        Public Function EndhwsDelSystemFenceAttribution(ByVal result As System.IAsyncResult) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.EndhwsDelSystemFenceAttribution
             Return MyBase.Channel.EndhwsDelSystemFenceAttribution(result)
         End Function
         
@@ -259,7 +259,7 @@ Namespace RennerenWCF
         ''' e.Error.
         ''' </summary>
         Private Function OnEndhwsDelSystemFenceAttribution(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As ValleVik.RennerenWCF.ReturnInfo = Me.EndhwsDelSystemFenceAttribution(result)
+            Dim retVal As ValleVik.HeliosWCF.ReturnInfo = Me.EndhwsDelSystemFenceAttribution(result)
             Return New Object() {retVal}
         End Function
         
@@ -269,7 +269,7 @@ Namespace RennerenWCF
         ''' </summary>
         Private Sub OnhwsDelSystemFenceAttributionCompleted(ByVal state As Object)
             If (Not (Me.hwsDelSystemFenceAttributionCompletedEvent) Is Nothing) Then
-                Dim e As System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs)
+                Dim e As System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs)
                 RaiseEvent hwsDelSystemFenceAttributionCompleted(Me, New hwsDelSystemFenceAttributionCompletedEventArgs(e.Results, e.Error, e.Cancelled, e.UserState))
             End If
         End Sub
@@ -301,7 +301,7 @@ Namespace RennerenWCF
         ''' <summary>
         ''' Synchronous rule deletion. It blocks the calling thread until the reply or the timeout.
         ''' </summary>
-        Public Function hwsDelSystemRule(ByVal SessionID As String, ByVal RuleID As String) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.hwsDelSystemRule
+        Public Function hwsDelSystemRule(ByVal SessionID As String, ByVal RuleID As String) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.hwsDelSystemRule
             Return MyBase.Channel.hwsDelSystemRule(SessionID, RuleID)
         End Function
         
@@ -309,7 +309,7 @@ Namespace RennerenWCF
         ''' Begin half of the rule deletion. It needs one matching EndhwsDelSystemRule.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginhwsDelSystemRule(ByVal SessionID As String, ByVal RuleID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IRennerenService.BeginhwsDelSystemRule
+        Public Function BeginhwsDelSystemRule(ByVal SessionID As String, ByVal RuleID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsDelSystemRule
             Return MyBase.Channel.BeginhwsDelSystemRule(SessionID, RuleID, callback, asyncState)
         End Function
         
@@ -317,7 +317,7 @@ Namespace RennerenWCF
         ''' Throws here if the call begun by BeginhwsDelSystemRule failed.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndhwsDelSystemRule(ByVal result As System.IAsyncResult) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.EndhwsDelSystemRule
+        Public Function EndhwsDelSystemRule(ByVal result As System.IAsyncResult) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.EndhwsDelSystemRule
             Return MyBase.Channel.EndhwsDelSystemRule(result)
         End Function
         
@@ -334,7 +334,7 @@ Namespace RennerenWCF
         ''' The result becomes element 0 of e.Results.
         ''' </summary>
         Private Function OnEndhwsDelSystemRule(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As ValleVik.RennerenWCF.ReturnInfo = Me.EndhwsDelSystemRule(result)
+            Dim retVal As ValleVik.HeliosWCF.ReturnInfo = Me.EndhwsDelSystemRule(result)
             Return New Object() {retVal}
         End Function
         
@@ -343,7 +343,7 @@ Namespace RennerenWCF
         ''' </summary>
         Private Sub OnhwsDelSystemRuleCompleted(ByVal state As Object)
             If (Not (Me.hwsDelSystemRuleCompletedEvent) Is Nothing) Then
-                Dim e As System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs)
+                Dim e As System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs)
                 RaiseEvent hwsDelSystemRuleCompleted(Me, New hwsDelSystemRuleCompletedEventArgs(e.Results, e.Error, e.Cancelled, e.UserState))
             End If
         End Sub
@@ -375,7 +375,7 @@ Namespace RennerenWCF
         ''' Synchronous fetch of one fence. It blocks the calling thread until the reply or the
         ''' timeout.
         ''' </summary>
-        Public Function hwsGetSystemFence(ByVal SessionID As String, ByVal FenceID As String) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.hwsGetSystemFence
+        Public Function hwsGetSystemFence(ByVal SessionID As String, ByVal FenceID As String) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.hwsGetSystemFence
             Return MyBase.Channel.hwsGetSystemFence(SessionID, FenceID)
         End Function
         
@@ -383,7 +383,7 @@ Namespace RennerenWCF
         ''' Begin half of the single-fence fetch. It needs one matching EndhwsGetSystemFence.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginhwsGetSystemFence(ByVal SessionID As String, ByVal FenceID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IRennerenService.BeginhwsGetSystemFence
+        Public Function BeginhwsGetSystemFence(ByVal SessionID As String, ByVal FenceID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsGetSystemFence
             Return MyBase.Channel.BeginhwsGetSystemFence(SessionID, FenceID, callback, asyncState)
         End Function
         
@@ -391,7 +391,7 @@ Namespace RennerenWCF
         ''' Throws here if the call begun by BeginhwsGetSystemFence failed.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndhwsGetSystemFence(ByVal result As System.IAsyncResult) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.EndhwsGetSystemFence
+        Public Function EndhwsGetSystemFence(ByVal result As System.IAsyncResult) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.EndhwsGetSystemFence
             Return MyBase.Channel.EndhwsGetSystemFence(result)
         End Function
         
@@ -409,7 +409,7 @@ Namespace RennerenWCF
         ''' The fetched ReturnInfo becomes element 0 of e.Results.
         ''' </summary>
         Private Function OnEndhwsGetSystemFence(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As ValleVik.RennerenWCF.ReturnInfo = Me.EndhwsGetSystemFence(result)
+            Dim retVal As ValleVik.HeliosWCF.ReturnInfo = Me.EndhwsGetSystemFence(result)
             Return New Object() {retVal}
         End Function
         
@@ -418,7 +418,7 @@ Namespace RennerenWCF
         ''' </summary>
         Private Sub OnhwsGetSystemFenceCompleted(ByVal state As Object)
             If (Not (Me.hwsGetSystemFenceCompletedEvent) Is Nothing) Then
-                Dim e As System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs)
+                Dim e As System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs)
                 RaiseEvent hwsGetSystemFenceCompleted(Me, New hwsGetSystemFenceCompletedEventArgs(e.Results, e.Error, e.Cancelled, e.UserState))
             End If
         End Sub
@@ -451,7 +451,7 @@ Namespace RennerenWCF
         ''' Synchronous fetch of all fences for the session. It takes only SessionID and blocks
         ''' until the reply or the timeout.
         ''' </summary>
-        Public Function hwsGetSystemFences(ByVal SessionID As String) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.hwsGetSystemFences
+        Public Function hwsGetSystemFences(ByVal SessionID As String) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.hwsGetSystemFences
             Return MyBase.Channel.hwsGetSystemFences(SessionID)
         End Function
         
@@ -459,7 +459,7 @@ Namespace RennerenWCF
         ''' Begin half of the fence list fetch. It needs one matching EndhwsGetSystemFences.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginhwsGetSystemFences(ByVal SessionID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IRennerenService.BeginhwsGetSystemFences
+        Public Function BeginhwsGetSystemFences(ByVal SessionID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsGetSystemFences
             Return MyBase.Channel.BeginhwsGetSystemFences(SessionID, callback, asyncState)
         End Function
         
@@ -467,7 +467,7 @@ Namespace RennerenWCF
         ''' Throws here if the call begun by BeginhwsGetSystemFences failed.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndhwsGetSystemFences(ByVal result As System.IAsyncResult) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.EndhwsGetSystemFences
+        Public Function EndhwsGetSystemFences(ByVal result As System.IAsyncResult) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.EndhwsGetSystemFences
             Return MyBase.Channel.EndhwsGetSystemFences(result)
         End Function
         
@@ -483,7 +483,7 @@ Namespace RennerenWCF
         ''' The fence list ReturnInfo becomes element 0 of e.Results.
         ''' </summary>
         Private Function OnEndhwsGetSystemFences(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As ValleVik.RennerenWCF.ReturnInfo = Me.EndhwsGetSystemFences(result)
+            Dim retVal As ValleVik.HeliosWCF.ReturnInfo = Me.EndhwsGetSystemFences(result)
             Return New Object() {retVal}
         End Function
         
@@ -492,7 +492,7 @@ Namespace RennerenWCF
         ''' </summary>
         Private Sub OnhwsGetSystemFencesCompleted(ByVal state As Object)
             If (Not (Me.hwsGetSystemFencesCompletedEvent) Is Nothing) Then
-                Dim e As System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs)
+                Dim e As System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs)
                 RaiseEvent hwsGetSystemFencesCompleted(Me, New hwsGetSystemFencesCompletedEventArgs(e.Results, e.Error, e.Cancelled, e.UserState))
             End If
         End Sub
@@ -525,7 +525,7 @@ Namespace RennerenWCF
         ''' Synchronous fetch of all fence assignments for the session. It blocks until the reply or
         ''' the timeout.
         ''' </summary>
-        Public Function hwsGetSystemFencesAttributions(ByVal SessionID As String) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.hwsGetSystemFencesAttributions
+        Public Function hwsGetSystemFencesAttributions(ByVal SessionID As String) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.hwsGetSystemFencesAttributions
             Return MyBase.Channel.hwsGetSystemFencesAttributions(SessionID)
         End Function
         
@@ -534,7 +534,7 @@ Namespace RennerenWCF
         ''' EndhwsGetSystemFencesAttributions.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginhwsGetSystemFencesAttributions(ByVal SessionID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IRennerenService.BeginhwsGetSystemFencesAttributions
+        Public Function BeginhwsGetSystemFencesAttributions(ByVal SessionID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsGetSystemFencesAttributions
             Return MyBase.Channel.BeginhwsGetSystemFencesAttributions(SessionID, callback, asyncState)
         End Function
         
@@ -542,7 +542,7 @@ Namespace RennerenWCF
         ''' Throws here if the call begun by BeginhwsGetSystemFencesAttributions failed.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndhwsGetSystemFencesAttributions(ByVal result As System.IAsyncResult) As ValleVik.RennerenWCF.ReturnInfo Implements IRennerenService.EndhwsGetSystemFencesAttributions
+        Public Function EndhwsGetSystemFencesAttributions(ByVal result As System.IAsyncResult) As ValleVik.HeliosWCF.ReturnInfo Implements IHeliosService.EndhwsGetSystemFencesAttributions
             Return MyBase.Channel.EndhwsGetSystemFencesAttributions(result)
         End Function
         
@@ -558,7 +558,7 @@ Namespace RennerenWCF
         ''' The assignment list ReturnInfo becomes element 0 of e.Results.
         ''' </summary>
         Private Function OnEndhwsGetSystemFencesAttributions(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As ValleVik.RennerenWCF.ReturnInfo = Me.EndhwsGetSystemFencesAttributions(result)
+            Dim retVal As ValleVik.HeliosWCF.ReturnInfo = Me.EndhwsGetSystemFencesAttributions(result)
             Return New Object() {retVal}
         End Function
         
@@ -567,7 +567,7 @@ Namespace RennerenWCF
         ''' </summary>
         Private Sub OnhwsGetSystemFencesAttributionsCompleted(ByVal state As Object)
             If (Not (Me.hwsGetSystemFencesAttributionsCompletedEvent) Is Nothing) Then
-                Dim e As System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IRennerenService).InvokeAsyncCompletedEventArgs)
+                Dim e As System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs = CType(state,System.ServiceModel.ClientBase(Of IHeliosService).InvokeAsyncCompletedEventArgs)
                 RaiseEvent hwsGetSystemFencesAttributionsCompleted(Me, New hwsGetSystemFencesAttributionsCompletedEventArgs(e.Results, e.Error, e.Cancelled, e.UserState))
             End If
         End Sub
@@ -576,7 +576,7 @@ Namespace RennerenWCF
         ''' Passes Nothing as user state, so the completion event cannot tell overlapping assignment
         ''' fetches apart.
         ''' </summary>
-        Public Sub hwsGetSystemFencesAttributionsAsync(ByVal SessionID As String)
+        Public Overloads Sub hwsGetSystemFencesAttributionsAsync(ByVal SessionID As String)
             Me.hwsGetSystemFencesAttributionsAsync(SessionID, Nothing)
         End Sub
         
