@@ -1,33 +1,11 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class DSRenneren
+Partial Public Class DSHelios
     Inherits Global.System.Data.DataSet
     
     Partial Public Class UnitParametersDataTable
         Inherits Global.System.Data.TypedTableBase(Of UnitParametersRow)
-        
-        Private columnParID As Global.System.Data.DataColumn
-        
-        Private columnParameter As Global.System.Data.DataColumn
-        
-        Private columnParType As Global.System.Data.DataColumn
-        
-        Private columnParDefault As Global.System.Data.DataColumn
-        
-        Private columnParVisible As Global.System.Data.DataColumn
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event UnitParametersRowChanging As UnitParametersRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event UnitParametersRowChanged As UnitParametersRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event UnitParametersRowDeleting As UnitParametersRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event UnitParametersRowDeleted As UnitParametersRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -165,7 +143,7 @@ Partial Public Class DSRenneren
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As DSRenneren = New DSRenneren()
+            Dim ds As DSHelios = New DSHelios()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -234,20 +212,6 @@ Partial Public Class DSRenneren
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class ParamsReportDataTable
         Inherits Global.System.Data.TypedTableBase(Of ParamsReportRow)
-        
-        Private columnMsgID As Global.System.Data.DataColumn
-        
-        Private columnEventID As Global.System.Data.DataColumn
-        
-        Private _column_Event_ As Global.System.Data.DataColumn
-        
-        Private columnGPSDate As Global.System.Data.DataColumn
-        
-        Private columnLatitude As Global.System.Data.DataColumn
-        
-        Private columnLongitude As Global.System.Data.DataColumn
-        
-        Private columnAddress As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -356,18 +320,6 @@ Partial Public Class DSRenneren
                 Return CType(Me.Rows(index),ParamsReportRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event ParamsReportRowChanging As ParamsReportRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event ParamsReportRowChanged As ParamsReportRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event ParamsReportRowDeleting As ParamsReportRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event ParamsReportRowDeleted As ParamsReportRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -1,4 +1,4 @@
-Partial Public Class DSRenneren
+Partial Public Class DSHelios
     Inherits Global.System.Data.DataSet
     
     Partial Public Class SchedulesReferenceReportDataTable
@@ -133,7 +133,7 @@ Partial Public Class DSRenneren
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As DSRenneren = New DSRenneren()
+            Dim ds As DSHelios = New DSHelios()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)

@@ -482,7 +482,7 @@ Partial Public Class DSHelios
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddLogisticsScheduleDelaysRow(ByVal row As LogisticsScheduleDelaysRow)
+        Public Overloads Sub AddLogisticsScheduleDelaysRow(ByVal row As LogisticsScheduleDelaysRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -22,7 +22,7 @@ Partial Class FrmTelemetriaHistorico
         Me.BtnListaMotoristas = New DevExpress.XtraEditors.SimpleButton()
         Me.GridControlMot = New DevExpress.XtraGrid.GridControl()
         Me.DriverBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DSRenneren = New Renneren.DSRenneren()
+        Me.DSRenneren = New ValleVik.DSHelios()
         Me.GridViewM = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colDriverID = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colDriver = New DevExpress.XtraGrid.Columns.GridColumn()

@@ -84,7 +84,7 @@ Partial Class FrmUnidadesConfigHM
         Me.BtnHodCalculo = New DevExpress.XtraEditors.SimpleButton()
         Me.RadHodCalcServidor = New System.Windows.Forms.RadioButton()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.DSRenneren = New ValleVik.DSRenneren()
+        Me.DSRenneren = New ValleVik.DSHelios()
         Me.BWorker = New System.ComponentModel.BackgroundWorker()
         CType(Me.TabCtrlConfig, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabCtrlConfig.SuspendLayout()
@@ -845,7 +845,7 @@ Partial Class FrmUnidadesConfigHM
     Friend WithEvents TabCtrlConfig As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents TabPageServidor As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents TabPageRastreamento As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents DSRenneren As ValleVik.DSRenneren
+    Friend WithEvents DSRenneren As ValleVik.DSHelios
     Friend WithEvents BWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents BtnGetServidor As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BtnSetServidor As DevExpress.XtraEditors.SimpleButton

@@ -4,12 +4,12 @@ Public Class FrmUnidadesConfigHM
 
     Private rvs As DataClass.NewItemStruct
 
-    Private dtu As DSRenneren.UnitConfigDataTable
-    Private dru As DSRenneren.UnitConfigRow
+    Private dtu As DSHelios.UnitConfigDataTable
+    Private dru As DSHelios.UnitConfigRow
 
 
-    Private dti As DSRenneren.UnitDevicesDataTable
-    Private dri As DSRenneren.UnitDevicesRow
+    Private dti As DSHelios.UnitDevicesDataTable
+    Private dri As DSHelios.UnitDevicesRow
 
     Private Par1 As String = String.Empty
     Private Par2 As String = String.Empty
@@ -23,14 +23,14 @@ Public Class FrmUnidadesConfigHM
 #End Region
 
 #Region "Delegates"
-    Public Delegate Sub UpdateInterfaceCallBack(ByVal dr As DSRenneren.EventsRow)
+    Public Delegate Sub UpdateInterfaceCallBack(ByVal dr As DSHelios.EventsRow)
 #End Region
 
 #Region "Background Worker Threads"
 
     Private Tasks As Queue
-    Private dt As DSRenneren.EventsDataTable
-    Private dr As DSRenneren.EventsRow
+    Private dt As DSHelios.EventsDataTable
+    Private dr As DSHelios.EventsRow
     Private MeClosing As Boolean = False
 #End Region
 
@@ -186,7 +186,7 @@ Public Class FrmUnidadesConfigHM
 #End Region
 
 #Region "Worker Thread"
-    Private Sub OnEventReceived(ByVal dr As DSRenneren.EventsRow)
+    Private Sub OnEventReceived(ByVal dr As DSHelios.EventsRow)
         Try
             ' Null rows are dropped so the worker never dequeues Nothing.
             If Not dr Is Nothing Then
@@ -244,7 +244,7 @@ Public Class FrmUnidadesConfigHM
         End If
     End Sub
 
-    Private Sub UpdateInterface(ByVal dr As DSRenneren.EventsRow)
+    Private Sub UpdateInterface(ByVal dr As DSHelios.EventsRow)
         Try
 
             If dr.UnitID = Me.UnitID Then
