@@ -141,7 +141,7 @@ Partial Public Class DataClass
                         dr.Registration = ddr.Item("Registration")
                         dr.Status = ddr.Item("Status")
                         dr.StatusID = CInt(ddr.Item("StatusID"))
-                        dr.ZipCode = ddr.Item("")
+                        dr.ZipCode = ddr.Item("ZipCode")
 
                         'Se o IdCountry não for vazio
                         If Not IsDBNull(ddr.Item("CountryID")) Then

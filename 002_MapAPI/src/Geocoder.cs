@@ -24,6 +24,15 @@ namespace MapAPI
             MapLink = 2
         }
 
+        /// <summary>
+        /// Status texts of GeocoderResponse and ReverseGeocoderResponse.
+        /// </summary>
+        public static class StatusCode
+        {
+            public const string OK = "OK";
+            public const string ERROR = "ERROR";
+        }
+
         public static Providers Provider
         {
             get

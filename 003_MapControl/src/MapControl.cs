@@ -105,14 +105,31 @@ namespace MapControl
             Main = 1,
             Circle = 2,
             Polygon = 3,
-            Route = 4
+            Route = 4,
+            Map = 5,
+            Satellite = 6,
+            Normal = 7,
+            PublicTransportation = 8
         }
 
         public enum ZoomControl
         {
             None = 1,
             Small = 2,
-            Large = 3
+            Large = 3,
+            FullControl = 4,
+            Button = 8,
+            LargeSmallPlusMinus = 16,
+            ZoomBottom = 32,
+            ZoomPanel = 64
+        }
+
+        /// <summary>
+        /// Marker colour sets of addMarker/moveMarker (ColorSet): stGPS is the plain position marker.
+        /// </summary>
+        public enum MarkerStatus
+        {
+            stGPS = 0
         }
 
         public void StartMap(MapProfile Profile, ZoomControl Zoom)
@@ -120,8 +137,9 @@ namespace MapControl
             try
             {
                 object[] oNewZoom = new object[2];
-                // Each case sends the enum's own numeric value. A value outside the enum leaves
-                // that slot null.
+                // The first four profiles send their own numeric value; the map kinds (Map,
+                // Satellite, Normal) draw the Main profile and PublicTransportation the Route one.
+                // A value outside the enum leaves that slot null.
                 switch (Profile)
                 {
                     case MapProfile.Main:
@@ -134,7 +152,13 @@ namespace MapControl
                         oNewZoom[0] = 3;
                         break;
                     case MapProfile.Route:
+                    case MapProfile.PublicTransportation:
                         oNewZoom[0] = 4;
+                        break;
+                    case MapProfile.Map:
+                    case MapProfile.Satellite:
+                    case MapProfile.Normal:
+                        oNewZoom[0] = 1;
                         break;
                 }
 
@@ -144,9 +168,15 @@ namespace MapControl
                         oNewZoom[1] = 1;
                         break;
                     case ZoomControl.Small:
+                    case ZoomControl.Button:
                         oNewZoom[1] = 2;
                         break;
                     case ZoomControl.Large:
+                    case ZoomControl.FullControl:
+                    case ZoomControl.LargeSmallPlusMinus:
+                    case ZoomControl.ZoomBottom:
+                    case ZoomControl.ZoomPanel:
+                    case ZoomControl.ZoomBottom | ZoomControl.ZoomPanel:
                         oNewZoom[1] = 3;
                         break;
                 }
