@@ -812,6 +812,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             var g = Grid;
             if (g == null || rowHandle < 0 || rowHandle >= g.Rows.Count) return;
             int lines = expand ? DetailLines(rowHandle).Count : 0;
+            g.Rows[rowHandle].DefaultCellStyle.Padding = new Padding(0, 0, 0, g.RowTemplate.Height * lines);
             g.Rows[rowHandle].Height = g.RowTemplate.Height * (1 + lines);
         }
 
@@ -820,10 +821,17 @@ namespace DevExpress.XtraGrid.Views.Grid
             var lines = new List<string>();
             var row = GetDataRow(rowHandle);
             if (row == null) return lines;
+            // The detail rows are shown through the grid's other view (its level view) when it has one.
+            var detail = GridControl?.ViewCollection.OfType<ColumnView>().FirstOrDefault(v => v != this && v.Columns.Count > 0);
             foreach (DataRelation rel in row.Table.ChildRelations)
                 foreach (var child in row.GetChildRows(rel))
-                    lines.Add(string.Join("  |  ", child.Table.Columns.Cast<DataColumn>()
-                        .Where(dc => !rel.ChildColumns.Contains(dc)).Select(dc => Convert.ToString(child[dc]))));
+                {
+                    var cols = detail?.GetVisibleColumns().Where(c => child.Table.Columns.Contains(c.FieldName)).ToList();
+                    lines.Add(cols != null && cols.Count > 0
+                        ? string.Join("  |  ", cols.Select(c => c.GetDisplayText(child[c.FieldName])))
+                        : string.Join("  |  ", child.Table.Columns.Cast<DataColumn>()
+                            .Where(dc => !rel.ChildColumns.Contains(dc)).Select(dc => Convert.ToString(child[dc]))));
+                }
             return lines;
         }
 

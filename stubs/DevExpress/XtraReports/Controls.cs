@@ -186,9 +186,11 @@ namespace DevExpress.XtraReports.UI
         }
     }
 
-    public class XRTable : XRControl
+    public class XRTable : XRControl, ISupportInitialize
     {
         public XRTable() { Rows = new XRTableRowCollection(this); }
+        public void BeginInit() { }
+        public void EndInit() { }
         public XRTableRowCollection Rows { get; }
     }
 

@@ -382,9 +382,25 @@ namespace DevExpress.XtraReports.UI
                 c.Text = StandInData.FormatValue(l.Summary.GetResult(), b?.FormatString);
                 return;
             }
-            if (b == null || contexts.Count == 0) return;
-            c.Text = StandInData.FormatValue(ValueForPath(b.DataMember), b.FormatString);
+            if (contexts.Count == 0) return;
+            if (b != null) { c.Text = StandInData.FormatValue(ValueForPath(b.DataMember), b.FormatString); return; }
+            // A text with [Field] or [Field!format] in it shows the current row's values there.
+            if (!templates.TryGetValue(c, out var template))
+            {
+                template = c.Text != null && FieldPattern.IsMatch(c.Text) ? c.Text : null;
+                templates[c] = template;
+            }
+            if (template == null) return;
+            c.Text = FieldPattern.Replace(template, m =>
+            {
+                var v = ValueForPath(m.Groups[1].Value);
+                return StandInData.FormatValue(v, m.Groups[2].Success ? m.Groups[2].Value : null);
+            });
         }
+
+        static readonly System.Text.RegularExpressions.Regex FieldPattern =
+            new System.Text.RegularExpressions.Regex(@"\[([A-Za-z_][\w.]*)(?:!([^\]]*))?\]");
+        readonly Dictionary<XRControl, string> templates = new Dictionary<XRControl, string>();
 
         RectangleF ToDoc(RectangleF r) => new RectangleF(r.X * 100f / dpi, r.Y * 100f / dpi, r.Width * 100f / dpi, r.Height * 100f / dpi);
 
@@ -522,7 +538,6 @@ namespace DevExpress.XtraReports.UI
                     case PageInfo.DateTime: return string.IsNullOrEmpty(format) ? now.ToString() : string.Format(format, now);
                     case PageInfo.Number: return string.IsNullOrEmpty(format) ? page.ToString() : string.Format(format, page);
                     case PageInfo.NumberOfTotal: return string.IsNullOrEmpty(format) ? page + " / " + count : string.Format(format, page, count);
-                    case PageInfo.UserName: return Environment.UserName;
                     default: return "";
                 }
             }

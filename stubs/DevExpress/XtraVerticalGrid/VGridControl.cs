@@ -1,6 +1,7 @@
 // Stand-in for the DevExpress WinForms suite (not the real library), written from 001_ValleVik's
 // callers: a vertical grid. Category rows head their editor rows; each editor row shows its caption
 // and its value, which the user edits in place (through the row's repository item when it has one).
+// With a DataSource, a row with a FieldName shows and edits that field of the current record.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -16,10 +17,28 @@ namespace DevExpress.XtraVerticalGrid.Rows
     public class RowProperties
     {
         internal Action Changed;
-        string caption = "";
+        internal BaseRow Row;
+        string caption = "", fieldName = "";
         object value;
         public string Caption { get => caption; set { caption = value ?? ""; Changed?.Invoke(); } }
-        public object Value { get => value; set { this.value = value; Changed?.Invoke(); } }
+        public string FieldName { get => fieldName; set { fieldName = value ?? ""; Changed?.Invoke(); } }
+
+        /// <summary>The row's value: the field of the grid's current record when bound, else its own.</summary>
+        public object Value
+        {
+            get
+            {
+                var g = Row?.Grid;
+                return g != null && g.IsBound && fieldName.Length > 0 ? g.GetFieldValue(fieldName) : value;
+            }
+            set
+            {
+                var g = Row?.Grid;
+                if (g != null && g.IsBound && fieldName.Length > 0) g.SetFieldValue(fieldName, value);
+                else this.value = value;
+                Changed?.Invoke();
+            }
+        }
         public RepositoryItem RowEdit { get; set; }
         public UnboundColumnType UnboundType { get; set; }
     }
@@ -30,8 +49,10 @@ namespace DevExpress.XtraVerticalGrid.Rows
         public BaseRow()
         {
             ChildRows = new VGridRows(this);
+            Properties.Row = this;
             Properties.Changed = () => Grid?.UpdateRow(this);
         }
+        public string Name { get; set; } = "";
         public RowProperties Properties { get; } = new RowProperties();
         public VGridRows ChildRows { get; }
         internal VGridControl Grid => Owner?.Grid;
@@ -52,6 +73,7 @@ namespace DevExpress.XtraVerticalGrid.Rows
         internal VGridRows(BaseRow parent) { this.parent = parent; }
         internal VGridRows(VGridControl grid) { OwnerGrid = grid; }
         internal VGridControl Grid => OwnerGrid ?? parent?.Grid;
+        public void AddRange(BaseRow[] rows) { if (rows != null) foreach (var r in rows) Add(r); }
         protected override void InsertItem(int index, BaseRow item)
         {
             base.InsertItem(index, item);
@@ -99,6 +121,38 @@ namespace DevExpress.XtraVerticalGrid
         public void EndInit() { if (initLevel > 0) initLevel--; RefreshRows(); }
 
         public VGridRows Rows { get; }
+
+        object dataSource;
+        BindingSource source;
+
+        /// <summary>The records shown; the rows show the current one (the list's position).</summary>
+        public object DataSource
+        {
+            get => dataSource;
+            set
+            {
+                if (source != null) { source.PositionChanged -= OnRecord; source.ListChanged -= OnRecord; }
+                dataSource = value;
+                source = value == null ? null : value as BindingSource ?? new BindingSource(value, "");
+                if (source != null) { source.PositionChanged += OnRecord; source.ListChanged += OnRecord; }
+                RefreshRows();
+            }
+        }
+
+        internal bool IsBound => source != null;
+        object Current => source != null && source.Count > 0 && source.Position >= 0 ? source[source.Position] : null;
+        internal object GetFieldValue(string field) => StandInData.GetValue(Current, field);
+        internal void SetFieldValue(string field, object value) => StandInData.SetValue(Current, field, value);
+        void OnRecord(object sender, EventArgs e) { foreach (var r in AllRows(Rows)) UpdateRow(r); }
+
+        static IEnumerable<BaseRow> AllRows(VGridRows rows)
+        {
+            foreach (var r in rows)
+            {
+                yield return r;
+                foreach (var c in AllRows(r.ChildRows)) yield return c;
+            }
+        }
 
         internal void RefreshRows()
         {
@@ -168,7 +222,7 @@ namespace DevExpress.XtraVerticalGrid
         {
             if (editor != ed) return;
             editor = null;
-            if (post) r.Properties.Value = ed.EditValue;
+            if (post) try { r.Properties.Value = ed.EditValue; } catch (Exception) { UpdateRow(r); }
             table.Controls.Remove(ed);
             ed.Dispose();
         }
@@ -187,7 +241,8 @@ namespace DevExpress.XtraVerticalGrid
                 else if (r.Properties.UnboundType == UnboundColumnType.Boolean) v = Convert.ToBoolean(text);
             }
             catch (Exception) { v = r.Properties.Value; }
-            r.Properties.Value = v;
+            try { r.Properties.Value = v; }
+            catch (Exception) { UpdateRow(r); }
         }
     }
 }
