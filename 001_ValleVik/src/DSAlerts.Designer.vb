@@ -1231,7 +1231,7 @@ Partial Public Class DSAlerts
             MyBase.Columns.Add(Me.columnUserID)
             Me.columnUser = New Global.System.Data.DataColumn("User", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUser)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNoteID, Me.columnMsgID}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnMsgID, Me.columnNoteID}, true))
             Me.columnNoteID.AllowDBNull = false
             Me._column_Date_.Caption = "Date"
             Me.columnMsgID.AllowDBNull = false
@@ -1241,6 +1241,12 @@ Partial Public Class DSAlerts
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function NewEventNoteRow() As EventNoteRow
             Return CType(Me.NewRow,EventNoteRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByMsgIDNoteID(ByVal MsgID As Integer, ByVal NoteID As Integer) As EventNoteRow
+            Return CType(Me.Rows.Find(New Object() {MsgID, NoteID}),EventNoteRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -9,7 +9,7 @@ Public Class FrmAbastecimentoRegistro
 
         Try
             DateEdit.Properties.EditMask = My.Resources.Resource.DateTimeFormatExt
-            DateEdit.EditValue = Now
+            If LblID.Text = "" Then DateEdit.EditValue = Now
         Catch ex As Exception
 
         End Try
@@ -68,10 +68,6 @@ Public Class FrmAbastecimentoRegistro
 
     End Sub
 
-    ''' <summary>
-    ''' Load sets the date to Now when the form is first shown, so a date loaded here before showing
-    ''' is replaced by the current time.
-    ''' </summary>
     Public Sub LoadData(ByVal id As Integer)
 
         Try

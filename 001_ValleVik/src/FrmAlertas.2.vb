@@ -6,7 +6,7 @@ Partial Public Class FrmAlertas
 
 #Region "Eventos"
 
-    Private Sub FrmAlertas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmAlertas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             AddHandler MapCtrl.MapLoaded, AddressOf MapLoaded 'Evento que lida com o estado do mapa
 
@@ -20,7 +20,7 @@ Partial Public Class FrmAlertas
     ''' Both lists are loaded before subscribing, so event notifications only arrive once dta and
     ''' dta2 are filled.
     ''' </summary>
-    Private Sub FrmEventos_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmEventos_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             ' Lets the form finish painting before the blocking server calls.
             Application.DoEvents()
@@ -39,7 +39,7 @@ Partial Public Class FrmAlertas
     ''' Hides the host alert panel and detaches from the data class and the map before the form goes
     ''' away.
     ''' </summary>
-    Private Sub FrmEventos_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmEventos_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
 
             RaiseEvent HideAlertPanel()
@@ -50,6 +50,7 @@ Partial Public Class FrmAlertas
             End If
 
             RemoveHandler DClass.NewEventReceived, AddressOf OnEventReceived 'Evento para receber eventos via Streaming do WCF
+            RemoveHandler DClass.NewAlertReceived, AddressOf OnAlertReceived
 
             ' The map is cleared and unsubscribed only if it finished loading.
             If MapCtrl.Loaded Then
@@ -684,8 +685,8 @@ Partial Public Class FrmAlertas
         Dim lstAlertsSelected As New ArrayList()
         Try
 
-            For Each dre In dta
-                If dre.Selected = True Then lstAlertsSelected.Add(dre.MsgID)
+            For Each dr As DSHelios.AlertsRow In dta
+                If dr.Selected = True Then lstAlertsSelected.Add(dr.MsgID)
             Next
 
             For Each MsgID In lstAlertsSelected

@@ -56,8 +56,8 @@ Partial Public Class FrmAlertas
     ''' Typed as Object, so member calls through it are late-bound and checked only at run time.
     ''' Option Strict On would reject such calls at compile time.
     ''' </summary>
-    Dim obj As Object
-    Dim obj2 As Object
+    Dim obj As New Object
+    Dim obj2 As New Object
     ''' <summary>
     ''' Nothing until a status window is created and assigned. Any call through it must handle the
     ''' unassigned case.

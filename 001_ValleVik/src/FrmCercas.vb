@@ -534,6 +534,8 @@ Public Class FrmCercas
                 fPDRList = New FrmPDRList
                 fPDRList.Show()
             End If
+            RemoveHandler fPDRList.NewPDR, AddressOf NewPDR
+            RemoveHandler fPDRList.ClosePDR, AddressOf ClosePDR
             AddHandler fPDRList.NewPDR, AddressOf NewPDR
             AddHandler fPDRList.ClosePDR, AddressOf ClosePDR
         Catch ex As Exception

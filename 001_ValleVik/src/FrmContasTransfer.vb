@@ -76,7 +76,7 @@ Public Class FrmContasTransfer
         End Try
     End Sub
 
-    Private Sub LVUnidades2_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub LVUnidades2_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles LVUnidades2.ColumnClick
         Try
             Dim lw As ListView = CType(sender, ListView)
 

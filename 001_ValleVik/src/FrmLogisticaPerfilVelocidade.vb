@@ -175,7 +175,7 @@ Public Class FrmLogisticaPerfilVelocidade
                 Case "Sair"
                     Me.Close()
                 Case "Imprimir"
-                    ChartControl1.ShowPrintPreview()
+                    ShowReport()
             End Select
         Catch ex As Exception
             If bShowError Then
@@ -188,7 +188,7 @@ Public Class FrmLogisticaPerfilVelocidade
 
     Private Sub mItemPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mItemPrintPreview.Click
         Try
-            ChartControl1.ShowPrintPreview()
+            ShowReport()
         Catch ex As Exception
         End Try
     End Sub
@@ -200,6 +200,20 @@ Public Class FrmLogisticaPerfilVelocidade
             ChartControl1.Print()
         Catch ex As Exception
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Previews the speed-profile report: the chart, drawn into BMP, under the chart title and the
+    ''' unit.
+    ''' </summary>
+    Private Sub ShowReport()
+        BMP = New Bitmap(ChartControl1.Width, ChartControl1.Height)
+        ChartControl1.DrawToBitmap(BMP, New Rectangle(0, 0, BMP.Width, BMP.Height))
+        Dim rpt As New RptLogisticaPerfilVelocidade
+        rpt.lblTitle.Text = ChartControl1.Titles(0).Text
+        rpt.lblUnidade.Text = Repository
+        rpt.XrPGrafico.Image = BMP
+        rpt.ShowPreview()
     End Sub
 
 #End Region

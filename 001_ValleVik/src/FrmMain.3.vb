@@ -43,6 +43,7 @@ Partial Public Class FrmMain
             ' Connection events are subscribed only after the login returns, so reconnect messages
             ' raised during login never reach this form.
             AddHandler ModMain.ShowSystemPanel, AddressOf Me.ShowSystemPanel
+            AddHandler DClass.ShowSystemPanel, AddressOf Me.ShowSystemPanel
             AddHandler MClass.Reconnecting, AddressOf Me.Reconnecting
             AddHandler MClass.MsgConnected, AddressOf Me.HideProgressWindow
             AddHandler DClass.Reconnecting, AddressOf Me.Reconnecting

@@ -315,6 +315,10 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
+    Private Sub TimerDateTime_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerDateTime.Tick
+        ShowDateTimePanel(Format(Date.Now, My.Resources.Resource.DateTimeFormatExt))
+    End Sub
+
 #End Region
 
 #Region " Form Request "

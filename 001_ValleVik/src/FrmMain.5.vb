@@ -71,9 +71,7 @@ Partial Public Class FrmMain
             If Not FindWindow(fUsuarios) Then
                 fUsuarios = New FrmUsuarios
                 ShowFormInControl(fUsuarios)
-                ' A handler added with a lambda cannot be detached later by writing RemoveHandler
-                ' with the same lambda, because each lambda is a separate delegate instance.
-                AddHandler fUsuarios.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+                AddHandler fUsuarios.ShowWindowPanel, AddressOf ShowWindowPanel
             End If
         Catch ex As Exception
 
@@ -88,7 +86,7 @@ Partial Public Class FrmMain
             If Not FindWindow(fGrupos) Then
                 fGrupos = New FrmUsuariosGrupos
                 ShowFormInControl(fGrupos)
-                AddHandler fGrupos.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+                AddHandler fGrupos.ShowWindowPanel, AddressOf ShowWindowPanel
             End If
         Catch ex As Exception
 
@@ -103,7 +101,7 @@ Partial Public Class FrmMain
             If Not FindWindow(fUsuariosLog) Then
                 fUsuariosLog = New FrmUsuariosLog
                 ShowFormInControl(fUsuariosLog)
-                AddHandler fUsuariosLog.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+                AddHandler fUsuariosLog.ShowWindowPanel, AddressOf ShowWindowPanel
             End If
         Catch ex As Exception
 
@@ -125,7 +123,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fUnidLista) Then
             fUnidLista = New FrmListaUnidades
             ShowFormInControl(fUnidLista)
-            AddHandler fUnidLista.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fUnidLista.ShowWindowPanel, AddressOf ShowWindowPanel
             ' These events route to other Open methods, and each one checks its own right (405,
             ' 406, 402, 706). A user holding only 401 sees the list, but those actions do nothing.
             AddHandler fUnidLista.NewHardware, AddressOf OpenUnidadesCadastrar
@@ -142,7 +140,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fUnidConfig) Then
             fUnidConfig = New FrmUnidadesConfig
             ShowFormInControl(fUnidConfig)
-            AddHandler fUnidConfig.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fUnidConfig.ShowWindowPanel, AddressOf ShowWindowPanel
             ' Rule requests from the configuration window go through OpenRegras, which checks
             ' right 403 on its own.
             AddHandler fUnidConfig.ShowRuleWindow, AddressOf OpenRegras
@@ -176,7 +174,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fAtribEquip) Then
             fAtribEquip = New FrmAtribEquipamentos
             ShowFormInControl(fAtribEquip)
-            AddHandler fAtribEquip.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fAtribEquip.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -187,7 +185,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fRegras) Then
             fRegras = New FrmUnidadesRegras
             ShowFormInControl(fRegras)
-            AddHandler fRegras.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fRegras.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -206,7 +204,7 @@ Partial Public Class FrmMain
             ' current tab and handlers.
             fVeiculos.MyTab = 0
             ShowFormInControl(fVeiculos)
-            AddHandler fVeiculos.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fVeiculos.ShowWindowPanel, AddressOf ShowWindowPanel
             AddHandler fVeiculos.ShowAccountWindow, Sub() OpenContas()
         End If
     End Sub
@@ -219,7 +217,7 @@ Partial Public Class FrmMain
             fVeiculos = New FrmVeiculos
             fVeiculos.MyTab = 1
             ShowFormInControl(fVeiculos)
-            AddHandler fVeiculos.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fVeiculos.ShowWindowPanel, AddressOf ShowWindowPanel
             AddHandler fVeiculos.ShowAccountWindow, Sub() OpenContas()
             ' Only this entry point wires ShowDriver. A vehicle window first opened through
             ' OpenVeiculosTab0 never raises a driver request to this form.
@@ -253,7 +251,7 @@ Partial Public Class FrmMain
             If Not FindWindow(fContas) Then
                 fContas = New FrmContas
                 ShowFormInControl(fContas)
-                AddHandler fContas.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+                AddHandler fContas.ShowWindowPanel, AddressOf ShowWindowPanel
             End If
         Catch ex As Exception
 
@@ -271,7 +269,7 @@ Partial Public Class FrmMain
             fMotoristas = New FrmMotoristas
             fMotoristas.MyTab = 0
             ShowFormInControl(fMotoristas)
-            AddHandler fMotoristas.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fMotoristas.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -283,7 +281,7 @@ Partial Public Class FrmMain
             fMotoristas = New FrmMotoristas
             fMotoristas.MyTab = 1
             ShowFormInControl(fMotoristas)
-            AddHandler fMotoristas.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fMotoristas.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -299,7 +297,7 @@ Partial Public Class FrmMain
             ' already open, the requested driver is ignored. GetData runs after ShowFormInControl,
             ' so the form is already placed before its data loads.
             fMotoristas.GetData(DriverID)
-            AddHandler fMotoristas.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fMotoristas.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -314,7 +312,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fAbastecimento) Then
             fAbastecimento = New FrmAbastecimento
             ShowFormInControl(fAbastecimento)
-            AddHandler fAbastecimento.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fAbastecimento.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -325,7 +323,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fConsumo) Then
             fConsumo = New FrmConsumo
             ShowFormInControl(fConsumo)
-            AddHandler fConsumo.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fConsumo.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -340,7 +338,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fAlertas) Then
             fAlertas = New FrmAlertas
             ShowFormInControl(fAlertas)
-            AddHandler fAlertas.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fAlertas.ShowWindowPanel, AddressOf ShowWindowPanel
             ' The alert panel and its sound are driven by the alert window's events. They are
             ' connected only when the alert window is created here.
             AddHandler fAlertas.ShowAlertPanel, AddressOf ShowAlertPanel
@@ -356,7 +354,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fComandos) Then
             fComandos = New FrmComandos
             ShowFormInControl(fComandos)
-            AddHandler fComandos.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fComandos.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -367,7 +365,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fEventos) Then
             fEventos = New FrmEventos
             ShowFormInControl(fEventos)
-            AddHandler fEventos.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fEventos.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -378,7 +376,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fEventosRegiao) Then
             fEventosRegiao = New FrmEventosRegiao
             ShowFormInControl(fEventosRegiao)
-            AddHandler fEventosRegiao.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fEventosRegiao.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -389,7 +387,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fQuilometragem) Then
             fQuilometragem = New FrmQuilometragem
             ShowFormInControl(fQuilometragem)
-            AddHandler fQuilometragem.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fQuilometragem.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -400,7 +398,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fMensagens) Then
             fMensagens = New FrmMensagens
             ShowFormInControl(fMensagens)
-            AddHandler fMensagens.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fMensagens.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -417,7 +415,7 @@ Partial Public Class FrmMain
         ' one.
         fMonitoramento = New FrmMonitoramento
         ShowFormInControl(fMonitoramento)
-        AddHandler fMonitoramento.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+        AddHandler fMonitoramento.ShowWindowPanel, AddressOf ShowWindowPanel
         AddHandler fMonitoramento.ShowRankingWindow, Sub(UnitID As String) OpenRanking(UnitID)
         AddHandler fMonitoramento.ShowTrackingWindow, Sub(UnitID As String) OpenRastreamento(UnitID)
         ' AddressOf picks the OpenPDR overload whose parameters match the NewReference event's
@@ -434,7 +432,7 @@ Partial Public Class FrmMain
         End If
         fMonitoramentoRegiao = New FrmMonitoramentoRegiao
         ShowFormInControl(fMonitoramentoRegiao)
-        AddHandler fMonitoramentoRegiao.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+        AddHandler fMonitoramentoRegiao.ShowWindowPanel, AddressOf ShowWindowPanel
         AddHandler fMonitoramentoRegiao.ShowRankingWindow, Sub(UnitID As String) OpenRanking(UnitID)
         AddHandler fMonitoramentoRegiao.ShowTrackingWindow, Sub(UnitID As String) OpenRastreamento(UnitID)
     End Sub
@@ -449,7 +447,7 @@ Partial Public Class FrmMain
         End If
         fRastreamento = New FrmRastreamento
         ShowFormInControl(fRastreamento)
-        AddHandler fRastreamento.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+        AddHandler fRastreamento.ShowWindowPanel, AddressOf ShowWindowPanel
     End Sub
 
 
@@ -459,7 +457,7 @@ Partial Public Class FrmMain
         End If
         fRastreamento = New FrmRastreamento
         ShowFormInControl(fRastreamento)
-        AddHandler fRastreamento.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+        AddHandler fRastreamento.ShowWindowPanel, AddressOf ShowWindowPanel
         ' SetUnit runs after ShowFormInControl, on the newly created instance only.
         fRastreamento.SetUnit(UnitID)
     End Sub
@@ -470,7 +468,7 @@ Partial Public Class FrmMain
         End If
         fRastreamento = New FrmRastreamento
         ShowFormInControl(fRastreamento)
-        AddHandler fRastreamento.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+        AddHandler fRastreamento.ShowWindowPanel, AddressOf ShowWindowPanel
         ' The route is applied to the new instance after it has been placed.
         fRastreamento.SetTracking(UnitID, RouteID)
     End Sub
@@ -482,7 +480,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fAtribMonit) Then
             fAtribMonit = New FrmAtribMonitoramento
             ShowFormInControl(fAtribMonit)
-            AddHandler fAtribMonit.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fAtribMonit.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -493,7 +491,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fUnidPersonalizar) Then
             fUnidPersonalizar = New FrmUnidadesPersonalizar
             ShowFormInControl(fUnidPersonalizar)
-            AddHandler fUnidPersonalizar.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fUnidPersonalizar.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -506,7 +504,7 @@ Partial Public Class FrmMain
         End If
         fReplay = New FrmReplay
         ShowFormInControl(fReplay)
-        AddHandler fReplay.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+        AddHandler fReplay.ShowWindowPanel, AddressOf ShowWindowPanel
     End Sub
 
     Private Sub OpenVideo()
@@ -515,7 +513,7 @@ Partial Public Class FrmMain
         End If
         fVideo = New FrmVideo
         ShowFormInControl(fVideo)
-        AddHandler fVideo.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+        AddHandler fVideo.ShowWindowPanel, AddressOf ShowWindowPanel
     End Sub
 
     Private Sub OpenReplay(ByVal UnitID As String, ByVal HasRoute As Boolean, ByVal RouteID As Integer)
@@ -524,7 +522,7 @@ Partial Public Class FrmMain
         End If
         fReplay = New FrmReplay()
         ShowFormInControl(fReplay)
-        AddHandler fReplay.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+        AddHandler fReplay.ShowWindowPanel, AddressOf ShowWindowPanel
         ' StartParameters runs after the window is shown; both replay overloads share right 708.
         fReplay.StartParameters(UnitID, HasRoute, RouteID)
     End Sub
@@ -540,7 +538,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fListaAlertas) Then
             fListaAlertas = New FrmListaAlertas
             ShowFormInControl(fListaAlertas)
-            AddHandler fListaAlertas.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fListaAlertas.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -551,7 +549,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fListaComandos) Then
             fListaComandos = New FrmListaComandos
             ShowFormInControl(fListaComandos)
-            AddHandler fListaComandos.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fListaComandos.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -562,7 +560,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fListaEventos) Then
             fListaEventos = New FrmListaEventos
             ShowFormInControl(fListaEventos)
-            AddHandler fListaEventos.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fListaEventos.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -573,7 +571,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fListaPosicoes) Then
             fListaPosicoes = New FrmListaPosicoes
             ShowFormInControl(fListaPosicoes)
-            AddHandler fListaPosicoes.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fListaPosicoes.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -584,7 +582,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fListaMensagens) Then
             fListaMensagens = New FrmListaMensagens
             ShowFormInControl(fListaMensagens)
-            AddHandler fListaMensagens.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fListaMensagens.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -596,7 +594,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fListaParametros) Then
             fListaParametros = New FrmListaParametros
             ShowFormInControl(fListaParametros)
-            AddHandler fListaParametros.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fListaParametros.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -614,7 +612,7 @@ Partial Public Class FrmMain
             ' The tab is set before ShowFormInControl and only when the window is newly created.
             fPDR.MyTab = 0
             ShowFormInControl(fPDR)
-            AddHandler fPDR.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fPDR.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -629,7 +627,7 @@ Partial Public Class FrmMain
             ' is already open, lat and lon are dropped and nothing is shown. Unlike the
             ' parameterless overload, MyTab is left at its default here.
             fPDR.NewReference(lat, lon)
-            AddHandler fPDR.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fPDR.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 
@@ -642,7 +640,7 @@ Partial Public Class FrmMain
         If Not FindWindow(fRotas) Then
             fRotas = New FrmRotas
             ShowFormInControl(fRotas)
-            AddHandler fRotas.ShowWindowPanel, Sub(c As Control, Caption As String) ShowWindowPanel(c, Caption)
+            AddHandler fRotas.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
     End Sub
 #End Region

@@ -204,6 +204,7 @@ Partial Public Class FrmMain
                 ' No ShowWindowPanel handler is attached, so this screen cannot drive the progress
                 ' panel.
                 ShowFormInControl(fCercas)
+                AddHandler fCercas.ShowAccountWindow, Sub() OpenContas()
             End If
         End If
     End Sub

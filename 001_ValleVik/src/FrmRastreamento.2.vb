@@ -371,7 +371,7 @@ Partial Public Class FrmRastreamento
                     MapCtrl.RemoveReferenceMarkers(CType(refType, Integer))
                 Case True
                     For Each dr In DClass.GetReferencesByType(CType(refType, Integer)).Rows
-                        MapCtrl.AddReferenceMarker(CType(dr.ReferenceID, Integer), dr.Reference, CType(dr.TypeID, Integer), dr.Type, CType(dr.Icon, Integer), CType(dr.AreaType, Integer), CType(dr.Latitude, Single), CType(dr.Longitude, Single), dr.Radius, dr.Polygon, CInt(IIf(IsDBNull(dr.RiskID), 1, dr.RiskID)))
+                        MapCtrl.AddReferenceMarker(CType(dr.ReferenceID, Integer), dr.Reference, CType(dr.TypeID, Integer), dr.Type, CType(dr.Icon, Integer), dr.AreaType, CType(dr.Latitude, Single), CType(dr.Longitude, Single), dr.Radius, dr.Polygon, CInt(IIf(IsDBNull(dr.RiskID), 1, dr.RiskID)))
                     Next
             End Select
         Catch ex As System.Exception

@@ -57,15 +57,20 @@ Partial Public Class FrmRastreamento
     Private RouteID As Integer
     Private focusedRowHandle As Integer
     Private focusedRotHandle As Integer
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
 #Region "Handles"
-    Private Sub FrmRastreamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmRastreamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         FormLoad()
 
     End Sub
 
-    Private Sub FrmRastreamento_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmRastreamento_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         FormClosing()
 

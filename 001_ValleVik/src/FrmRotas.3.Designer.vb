@@ -61,5 +61,5 @@ Partial Class FrmRotas
     Friend WithEvents GridBandChegada As DevExpress.XtraGrid.Views.BandedGrid.GridBand
     Friend WithEvents GridBandDeslocamento As DevExpress.XtraGrid.Views.BandedGrid.GridBand
 
-    Public Event ShowWindowPanel As ShowWindowPanelEventHandler
+    Public Event ShowWindowPanel(ByVal value As String)
 End Class

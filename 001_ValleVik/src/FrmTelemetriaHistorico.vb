@@ -18,7 +18,7 @@ Partial Public Class FrmTelemetriaHistorico
     ''' This field has the same name as its type, so any DSRenneren that is not qualified as a type
     ''' inside this class refers to this instance.
     ''' </summary>
-    Friend WithEvents DSRenneren As ValleVik.DSRenneren
+    Friend WithEvents DSRenneren As ValleVik.DSHelios
     Friend WithEvents colField17 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
     Friend WithEvents colField18 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
     Friend WithEvents colField19 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
@@ -81,8 +81,8 @@ Partial Public Class FrmTelemetriaHistorico
     ''' Typed tables from DSRenneren. They hold nothing until assigned, so code reading them must not
     ''' run before they are filled.
     ''' </summary>
-    Dim dtm As DSRenneren.DriverDataTable
-    Dim dtt As DSRenneren.TelemetryDataTable
+    Dim dtm As DSHelios.DriverDataTable
+    Dim dtt As DSHelios.TelemetryDataTable
 
     ''' <summary>
     ''' Starts at 0 and keeps that value until it is assigned.
@@ -107,10 +107,7 @@ Partial Public Class FrmTelemetriaHistorico
     Dim Brush1 As New SolidBrush(Color.FromArgb(20, Color.Green))
     Dim Brush2 As New SolidBrush(Color.FromArgb(20, Color.Red))
 
-    ''' <summary>
-    ''' Private, so only this class can raise or handle it.
-    ''' </summary>
-    Private Event ShowWindowPanel As ShowWindowPanelEventHandler
+    Public Event ShowWindowPanel As ShowWindowPanelEventHandler
 
     Private fStatusWnd As FrmStatusWnd
 

@@ -251,6 +251,13 @@ Partial Public Class FrmTimeLine
 #Region "Métodos de Comando"
     Private Sub Novo()
         Try
+            ' On the stops tab, Novo adds a stop to the schedule shown there.
+            If XtraTabControlMain.SelectedTabPage Is XtraTabPageDetail Then
+                Dim frmPDR As New FrmTimeLineNewPDR
+                frmPDR.SetNew(Me)
+                frmPDR.ShowDialog(Me)
+                Exit Sub
+            End If
             Dim frmSW As New FrmTimeLineNewWzd
             ' The handler is attached only while the wizard dialog is open. On completion it
             ' selects the created day and reloads it.

@@ -101,7 +101,7 @@ Partial Public Class FrmTimeLine
 #End Region
 
 #Region " Events Handles "
-    Private obj As Object
+    Private obj As New Object
     Private fStatusWnd As FrmStatusWnd
 #End Region
 

@@ -18,7 +18,7 @@ Partial Public Class FrmTimeLineEstatisticas
     ''' 2034, 21 entries) and the month list. Any error is swallowed, so the lists may stay partly
     ''' filled.
     ''' </summary>
-    Private Sub FrmTimeLineRota_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FrmTimeLineRota_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         Try
             ' Handles pending messages so the form finishes drawing before the lists are filled.

@@ -424,8 +424,8 @@ Public Class FrmTimeLineNewPDR
                                         ' sequences are consecutive.
                                         For i As Integer = frm.DSTimeLine.ScheduleItem.DefaultView.Count - 1 To SequenceID - 2 Step -1
                                             frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("SequenceID") = Convert.ToInt32(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("SequenceID")) + 1
-                                            frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime") = Convert.ToInt32(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime")) + difft
-                                            frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime") = Convert.ToInt32(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime")) + difft
+                                            frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime") = Convert.ToDateTime(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime")).AddMinutes(difft)
+                                            frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime") = Convert.ToDateTime(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime")).AddMinutes(difft)
                                             ' These edits change only the local DataSet.
                                             ' AcceptChanges after each row marks that row
                                             ' unchanged.
@@ -459,8 +459,8 @@ Public Class FrmTimeLineNewPDR
                                             difft = DateDiff(DateInterval.Minute, nexttick, prevticks)
                                             For i As Integer = frm.DSTimeLine.ScheduleItem.DefaultView.Count - 1 To SequenceID - 2 Step -1
                                                 frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("SequenceID") = Convert.ToInt32(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("SequenceID")) + 1
-                                                frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime") = Convert.ToInt32(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime")) + difft
-                                                frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime") = Convert.ToInt32(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime")) + difft
+                                                frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime") = Convert.ToDateTime(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime")).AddMinutes(difft)
+                                                frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime") = Convert.ToDateTime(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime")).AddMinutes(difft)
                                                 frm.DSTimeLine.ScheduleItem.AcceptChanges()
                                             Next
                                         End If

@@ -26,6 +26,20 @@ Partial Public Class FrmUnidadesConfigTK
     End Sub
 
     ''' <summary>
+    ''' Public entry point, as in the sibling config forms: clears the tabs, keeps UnID in UnitID,
+    ''' which every command and the reply filter use, and lists the unit's cameras.
+    ''' </summary>
+    Public Sub GetUnitConfig(ByVal UnID As String)
+        Try
+            ClearUnitSettings()
+            UnitID = UnID
+            GetUnitCameras(UnitID)
+        Catch ex As Exception
+            If ModMain.bShowError = True Then MessageBox.Show(Me, ex.ToString, "GetUnitConfig", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Adds one LVCameras row per camera of the unit, with ID, Name and Url as columns. Rows are
     ''' appended, never replaced. The list is emptied only by ClearUnitSettings, so call that first
     ''' or the cameras appear twice.

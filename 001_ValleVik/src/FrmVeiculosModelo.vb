@@ -406,6 +406,9 @@ Public Class FrmVeiculosModelo
                     lvi.SubItems.Add(MyStr)
                     LVModelos.Items.Add(lvi)
                     MessageBox.Show(Me, My.Resources.Resource.msgRecorded, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+
+                    '// EVENTO
+                    RaiseEvent ModelChanged()
                 End If
             Else
                 MyBrandID = CType(CboMarcas.SelectedItem, BasicClass).ID
@@ -419,6 +422,9 @@ Public Class FrmVeiculosModelo
                     LVModelos.SelectedItems(0).SubItems(1).Text = MyStr
 
                     MessageBox.Show(Me, My.Resources.Resource.msgRecorded, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+
+                    '// EVENTO
+                    RaiseEvent ModelChanged()
                 End If
             End If
         Catch ex As Exception
@@ -443,6 +449,9 @@ Public Class FrmVeiculosModelo
                 ' cleared.
                 LimpaModelo()
                 MessageBox.Show(Me, My.Resources.Resource.FrmCadMensagens_Excluir_rv1, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+                '// EVENTO
+                RaiseEvent ModelChanged()
             End If
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -171,39 +171,39 @@ Partial Public Class FrmVideo
         GetRepositories()
     End Sub
 
-    Private Sub BtnLimparLista_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnLimparLista_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnLimparLista.Click
         ClearEvents()
     End Sub
 
-    Private Sub BtnPlayCam1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnPlayCam1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPlayCam1.Click
         CAM1.Play()
     End Sub
 
-    Private Sub BtnStopCam1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnStopCam1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnStopCam1.Click
         CAM1.Stop()
     End Sub
 
-    Private Sub BtnPlayCam2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnPlayCam2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPlayCam2.Click
         CAM2.Play()
     End Sub
 
-    Private Sub BtnStopCam2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnStopCam2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnStopCam2.Click
         CAM2.Stop()
     End Sub
 
-    Private Sub BtnPlayCam3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnPlayCam3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPlayCam3.Click
         CAM3.Play()
     End Sub
 
-    Private Sub BtnStopCam3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnStopCam3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnStopCam3.Click
         CAM3.Stop()
     End Sub
 
-    Private Sub BtnPlayCam4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnPlayCam4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPlayCam4.Click
         CAM4.Play()
     End Sub
 
-    Private Sub BtnStopCam4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnStopCam4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnStopCam4.Click
         CAM4.Stop()
     End Sub
 
@@ -254,6 +254,7 @@ Partial Public Class FrmVideo
             dte = New DSHelios.EventsDataTable
             EventsBindingSource.DataSource = dte
             AddHandler DClass.NewEventReceived, AddressOf OnEventReceived
+            AddHandler DClass.Reconnected, AddressOf Reconnected
 
             Application.DoEvents()
         Catch ex As Exception
@@ -271,6 +272,7 @@ Partial Public Class FrmVideo
             ' Detaching lets the event source stop calling into a closed form. The map handler is
             ' removed for the same reason.
             RemoveHandler DClass.NewEventReceived, AddressOf OnEventReceived
+            RemoveHandler DClass.Reconnected, AddressOf Reconnected
             RemoveHandler MapCtrl.MapLoaded, AddressOf MapLoaded
             ' CancelAsync only asks the worker to stop; closing goes on without waiting for it.
             If BWorker.IsBusy Then BWorker.CancelAsync()

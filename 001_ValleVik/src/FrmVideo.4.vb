@@ -122,7 +122,7 @@ Partial Public Class FrmVideo
                 Catch
                 End Try
                 proc = New Process
-                proc.StartInfo.FileName = "mplayer "
+                proc.StartInfo.FileName = "mplayer"
                 proc.StartInfo.UseShellExecute = False
                 ' Needed by SendCommand, together with -slave, so pause and stop can be sent after
                 ' start.
@@ -290,19 +290,19 @@ Partial Public Class FrmVideo
 #End Region
 
 #Region "NVR General"
-    Private Sub BtnUpCam2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnUpCam2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnUpCam2.Click
         Try
             ToCam1(CAM2)
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub BtnUpCam3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnUpCam3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnUpCam3.Click
         Try
             ToCam1(CAM3)
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub BtnUpCam4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnUpCam4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnUpCam4.Click
         Try
             ToCam1(CAM4)
         Catch ex As Exception

@@ -210,12 +210,8 @@ Partial Class FrmVideo
 
     End Sub
 
-    Private Delegate Sub GetCamerasDelegate(ByVal RepositoryID As Integer)
-    Private Delegate Sub GetCommandsDelegate(ByVal RepositoryID As Integer)
-    Private Delegate Sub GetParamsStateDelegate(ByVal RepositoryID As Integer)
     Private Delegate Sub GetRepositoriesDelegate()
     Private Delegate Sub HideProgressWindowDelegate()
-    Private Delegate Sub ReconnectedDelegate()
     Private Delegate Sub ShowProgressWindowDelegate(ByVal Caption As String, ByVal Description As String)
     Public Delegate Sub ShowWindowPanelEventHandler(ByVal value As String)
 

@@ -42,3 +42,21 @@ Public Enum CornerCurveMode
     BottomRight_TopRight_BottomLeft = 14
     All = 15
 End Enum
+
+''' <summary>
+''' Commands sent to the units by code (DataClass.NewCommand's CmdID).
+''' </summary>
+Public Enum CommandID
+    SetOdometer = 522
+    ResetTripOdometer = 523
+End Enum
+
+Public Enum EnumTimeLineStatus
+    None = 0
+End Enum
+
+Namespace HeliosApi
+    Public Enum CommandType
+        DelEmbeddedRoute = 1520
+    End Enum
+End Namespace

@@ -25,10 +25,10 @@ Public Class FrmSenha
 
     Private Sub frmSenha_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' Reads from the FrmUsuarios default instance, so its code and user fields must be
-            ' filled before this dialog loads.
-            lblCodUsr.Text = FrmUsuarios.txtCod.Text
-            lblUsuario.Text = FrmUsuarios.txtUsr.Text
+            ' Reads from the users window the main window opened (fUsuarios), so its code and
+            ' user fields must be filled before this dialog loads.
+            lblCodUsr.Text = fUsuarios.txtCod.Text
+            lblUsuario.Text = fUsuarios.txtUsr.Text
             txtSenha1.Text = ""
             txtSenha2.Text = ""
             txtSenha1.Focus()

@@ -503,5 +503,599 @@ Namespace My.Resources
                 Return ResourceManager.GetString("Xml_select", resourceCulture)
             End Get
         End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Erro na comunicação com o servidor (Web Service)..
+        '''</summary>
+        Friend ReadOnly Property webservices_exception As String
+            Get
+                Return ResourceManager.GetString("webservices_exception", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Atenção.
+        '''</summary>
+        Friend ReadOnly Property msgBoxCaption As String
+            Get
+                Return ResourceManager.GetString("msgBoxCaption", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Registro gravado com sucesso..
+        '''</summary>
+        Friend ReadOnly Property msgRecorded As String
+            Get
+                Return ResourceManager.GetString("msgRecorded", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to dd/MM/yyyy.
+        '''</summary>
+        Friend ReadOnly Property DateFormat2 As String
+            Get
+                Return ResourceManager.GetString("DateFormat2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to dd/MM/yyyy HH:mm:ss.
+        '''</summary>
+        Friend ReadOnly Property DateTimeFormat As String
+            Get
+                Return ResourceManager.GetString("DateTimeFormat", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to {0:dd/MM/yyyy HH:mm:ss}.
+        '''</summary>
+        Friend ReadOnly Property RptDateTimeFormat As String
+            Get
+                Return ResourceManager.GetString("RptDateTimeFormat", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Página {0} de {1}.
+        '''</summary>
+        Friend ReadOnly Property RptPageNumbers As String
+            Get
+                Return ResourceManager.GetString("RptPageNumbers", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Carregando os dados do relatório....
+        '''</summary>
+        Friend ReadOnly Property frmHistorico_relatorio_dados As String
+            Get
+                Return ResourceManager.GetString("frmHistorico_relatorio_dados", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Confirma a alteração?.
+        '''</summary>
+        Friend ReadOnly Property confirma_alteracao As String
+            Get
+                Return ResourceManager.GetString("confirma_alteracao", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Confirma a exclusão?.
+        '''</summary>
+        Friend ReadOnly Property confirma_exclusao As String
+            Get
+                Return ResourceManager.GetString("confirma_exclusao", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Confirma a inclusão?.
+        '''</summary>
+        Friend ReadOnly Property confirma_inclusao As String
+            Get
+                Return ResourceManager.GetString("confirma_inclusao", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Deseja realmente fechar o programa?.
+        '''</summary>
+        Friend ReadOnly Property fechar_confirma As String
+            Get
+                Return ResourceManager.GetString("fechar_confirma", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Acesso negado: você não tem permissão para esta operação..
+        '''</summary>
+        Friend ReadOnly Property acesso_negado As String
+            Get
+                Return ResourceManager.GetString("acesso_negado", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Parâmetros inválidos. Preencha todos os campos..
+        '''</summary>
+        Friend ReadOnly Property parametro As String
+            Get
+                Return ResourceManager.GetString("parametro", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to &lt;Condição&gt;.
+        '''</summary>
+        Friend ReadOnly Property condition As String
+            Get
+                Return ResourceManager.GetString("condition", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Igual a.
+        '''</summary>
+        Friend ReadOnly Property equal As String
+            Get
+                Return ResourceManager.GetString("equal", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Contém.
+        '''</summary>
+        Friend ReadOnly Property contains As String
+            Get
+                Return ResourceManager.GetString("contains", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to &lt;Selecione o campo&gt;.
+        '''</summary>
+        Friend ReadOnly Property search As String
+            Get
+                Return ResourceManager.GetString("search", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione o campo da pesquisa..
+        '''</summary>
+        Friend ReadOnly Property search_field As String
+            Get
+                Return ResourceManager.GetString("search_field", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Código.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_search_id As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_search_id", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Rota.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_search_route As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_search_route", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to A pé.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_cbotransmode1 As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_cbotransmode1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Carro.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_cbotransmode2 As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_cbotransmode2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Caminhão.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_cbotransmode3 As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_cbotransmode3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Ônibus.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_cbotransmode4 As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_cbotransmode4", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Evitar pedágio.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_cboPedagio1 As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_cboPedagio1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Com pedágio.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_cboPedagio2 As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_cboPedagio2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Não foi possível alterar a rota..
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_editar_erro As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_editar_erro", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Confirma a exclusão da rota?.
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_excluir_confirma As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_excluir_confirma", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Esta rota ainda não foi gravada; não há o que excluir..
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_excluir_nodata As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_excluir_nodata", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Não foi possível excluir a rota..
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_excluir_rv1 As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_excluir_rv1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Recuperando as rotas....
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_fStatus_recovering As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_fStatus_recovering", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Gravando o ponto {0} da rota....
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_fStatus_routeitem As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_fStatus_routeitem", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Gravando a rota .
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_fStatus_saving As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_fStatus_saving", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Não foi possível gravar a rota..
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_gravar_erro As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_gravar_erro", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Informe o nome da rota..
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_gravar_req_name As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_gravar_req_name", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Já existe uma rota com este nome (código {0})..
+        '''</summary>
+        Friend ReadOnly Property frmRoteiros_gravar_rv1 As String
+            Get
+                Return ResourceManager.GetString("frmRoteiros_gravar_rv1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Informe o domínio e o endereço do servidor..
+        '''</summary>
+        Friend ReadOnly Property frmProxy_HostAddress As String
+            Get
+                Return ResourceManager.GetString("frmProxy_HostAddress", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Endereço IP do proxy inválido..
+        '''</summary>
+        Friend ReadOnly Property frmProxy_ip As String
+            Get
+                Return ResourceManager.GetString("frmProxy_ip", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Confirma a exclusão do item selecionado?.
+        '''</summary>
+        Friend ReadOnly Property FrmCadMensagens_excluir_req As String
+            Get
+                Return ResourceManager.GetString("FrmCadMensagens_excluir_req", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione um item na lista..
+        '''</summary>
+        Friend ReadOnly Property FrmCadMensagens_selecionar As String
+            Get
+                Return ResourceManager.GetString("FrmCadMensagens_selecionar", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Não foi possível excluir o item: ele está em uso..
+        '''</summary>
+        Friend ReadOnly Property FrmCadMensagens_Excluir_rv1 As String
+            Get
+                Return ResourceManager.GetString("FrmCadMensagens_Excluir_rv1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione um ponto de referência na lista..
+        '''</summary>
+        Friend ReadOnly Property frmPDIList_selectitem As String
+            Get
+                Return ResourceManager.GetString("frmPDIList_selectitem", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione um endereço na lista..
+        '''</summary>
+        Friend ReadOnly Property frmPDIFind_selectitem As String
+            Get
+                Return ResourceManager.GetString("frmPDIFind_selectitem", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Informe a rua ou a cidade do endereço..
+        '''</summary>
+        Friend ReadOnly Property frmpdifind_endereco As String
+            Get
+                Return ResourceManager.GetString("frmpdifind_endereco", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Esta cerca ainda não foi gravada; não há o que excluir..
+        '''</summary>
+        Friend ReadOnly Property frmPDI_excluir_novo As String
+            Get
+                Return ResourceManager.GetString("frmPDI_excluir_novo", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione uma rota..
+        '''</summary>
+        Friend ReadOnly Property frmRotaObc_select_route As String
+            Get
+                Return ResourceManager.GetString("frmRotaObc_select_route", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione uma unidade..
+        '''</summary>
+        Friend ReadOnly Property frmRotaObc_select_unit As String
+            Get
+                Return ResourceManager.GetString("frmRotaObc_select_unit", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione uma rota na lista..
+        '''</summary>
+        Friend ReadOnly Property frmRotaObc_selectitem_right As String
+            Get
+                Return ResourceManager.GetString("frmRotaObc_selectitem_right", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to O nome do grupo deve ter ao menos 3 caracteres..
+        '''</summary>
+        Friend ReadOnly Property frmContas_gravar_contas_req_conta As String
+            Get
+                Return ResourceManager.GetString("frmContas_gravar_contas_req_conta", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Confirma a exclusão do grupo?.
+        '''</summary>
+        Friend ReadOnly Property frmContas_excluir_contas_req As String
+            Get
+                Return ResourceManager.GetString("frmContas_excluir_contas_req", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Grupo excluído com sucesso..
+        '''</summary>
+        Friend ReadOnly Property frmContas_excluir_contas As String
+            Get
+                Return ResourceManager.GetString("frmContas_excluir_contas", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione um grupo na lista..
+        '''</summary>
+        Friend ReadOnly Property frmContas_excluir_contas_select As String
+            Get
+                Return ResourceManager.GetString("frmContas_excluir_contas_select", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Informe a marca..
+        '''</summary>
+        Friend ReadOnly Property frmvcl_marca_req As String
+            Get
+                Return ResourceManager.GetString("frmvcl_marca_req", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Informe o modelo..
+        '''</summary>
+        Friend ReadOnly Property frmvcl_modelo_req As String
+            Get
+                Return ResourceManager.GetString("frmvcl_modelo_req", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione ao menos uma condição..
+        '''</summary>
+        Friend ReadOnly Property frmObcConfig_btnRptSave_req_condition As String
+            Get
+                Return ResourceManager.GetString("frmObcConfig_btnRptSave_req_condition", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to O horário final deve ser posterior ao inicial..
+        '''</summary>
+        Friend ReadOnly Property frmObcConfig_btnRptSave_req_schedule As String
+            Get
+                Return ResourceManager.GetString("frmObcConfig_btnRptSave_req_schedule", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione ao menos um dia da semana..
+        '''</summary>
+        Friend ReadOnly Property frmObcConfig_btnRptSave_req_week As String
+            Get
+                Return ResourceManager.GetString("frmObcConfig_btnRptSave_req_week", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione ao menos uma ação..
+        '''</summary>
+        Friend ReadOnly Property frmObcConfig_btnRptSave_req_action As String
+            Get
+                Return ResourceManager.GetString("frmObcConfig_btnRptSave_req_action", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione ao menos uma cerca..
+        '''</summary>
+        Friend ReadOnly Property FrmRegraCerca_atribuir As String
+            Get
+                Return ResourceManager.GetString("FrmRegraCerca_atribuir", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione ao menos uma unidade..
+        '''</summary>
+        Friend ReadOnly Property frmGrupo_incluir_req2 As String
+            Get
+                Return ResourceManager.GetString("frmGrupo_incluir_req2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Selecione ao menos um item atribuído para remover..
+        '''</summary>
+        Friend ReadOnly Property frmGrupo_remover_req1 As String
+            Get
+                Return ResourceManager.GetString("frmGrupo_remover_req1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Confirma a remoção dos itens selecionados?.
+        '''</summary>
+        Friend ReadOnly Property frmGrupo_remover_req2 As String
+            Get
+                Return ResourceManager.GetString("frmGrupo_remover_req2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Digite a nova senha nos dois campos..
+        '''</summary>
+        Friend ReadOnly Property frmSenha_req_type As String
+            Get
+                Return ResourceManager.GetString("frmSenha_req_type", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to As senhas digitadas não conferem..
+        '''</summary>
+        Friend ReadOnly Property frmSenha_req_equal As String
+            Get
+                Return ResourceManager.GetString("frmSenha_req_equal", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to A senha deve ter ao menos 6 caracteres..
+        '''</summary>
+        Friend ReadOnly Property frmSenha_req_length As String
+            Get
+                Return ResourceManager.GetString("frmSenha_req_length", resourceCulture)
+            End Get
+        End Property
     End Module
 End Namespace
