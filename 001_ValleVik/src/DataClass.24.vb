@@ -24,6 +24,7 @@ Partial Public Class DataClass
         Try
             'Controla a conexão
             HandleConnection()
+            rInfo = HWS.hwsNewScheduleItem(SClass.SessionID, ScheduleID, SequenceID, ReferenceID, ArrivalTime, DepartureTime, Distance)
             ' The time is taken before the result is checked, so it changes whatever the outcome.
             LastMsg = Date.Now
 

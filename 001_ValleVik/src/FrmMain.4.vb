@@ -31,11 +31,15 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub MarcasDeVeiculosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarcasDeVeiculosToolStripMenuItem.Click
-
+        Using frm As New FrmVeiculosModelo With {.MyTab = 0}
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub ModelosDeVeiculosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModelosDeVeiculosToolStripMenuItem.Click
-
+        Using frm As New FrmVeiculosModelo With {.MyTab = 1}
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub CoresDeVeiculosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CoresDeVeiculosToolStripMenuItem.Click

@@ -222,6 +222,20 @@ Namespace HeliosWCF
             Return MyBase.Channel.EndhwsNewScheduleHeader(result)
         End Function
 
+        Public Function hwsNewScheduleItem(ByVal SessionID As String, ByVal ScheduleID As String, ByVal Sequence As String, ByVal ReferenceID As String, ByVal ArrivalTime As String, ByVal DepartureTime As String, ByVal Distance As String) As ReturnInfo Implements IHeliosService.hwsNewScheduleItem
+            Return MyBase.Channel.hwsNewScheduleItem(SessionID, ScheduleID, Sequence, ReferenceID, ArrivalTime, DepartureTime, Distance)
+        End Function
+
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+        Public Function BeginhwsNewScheduleItem(ByVal SessionID As String, ByVal ScheduleID As String, ByVal Sequence As String, ByVal ReferenceID As String, ByVal ArrivalTime As String, ByVal DepartureTime As String, ByVal Distance As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements IHeliosService.BeginhwsNewScheduleItem
+            Return MyBase.Channel.BeginhwsNewScheduleItem(SessionID, ScheduleID, Sequence, ReferenceID, ArrivalTime, DepartureTime, Distance, callback, asyncState)
+        End Function
+
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+        Public Function EndhwsNewScheduleItem(ByVal result As System.IAsyncResult) As ReturnInfo Implements IHeliosService.EndhwsNewScheduleItem
+            Return MyBase.Channel.EndhwsNewScheduleItem(result)
+        End Function
+
         ''' <summary>
         ''' All seven values are unpacked by position, and all are String. Swapping two entries
         ''' here, or in the array built by hwsNewScheduleAsync, still compiles and casts cleanly but

@@ -833,6 +833,11 @@ Namespace HeliosWCF
         <System.ServiceModel.OperationContractAttribute(AsyncPattern:=True)>  _
         Function BeginhwsNewScheduleHeader(ByVal SessionID As String, ByVal TypeID As String, ByVal RepositoryID As String, ByVal Route As String, ByVal ScheduleDate As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Function EndhwsNewScheduleHeader(ByVal result As System.IAsyncResult) As ReturnInfo
+        <System.ServiceModel.OperationContractAttribute()>  _
+        Function hwsNewScheduleItem(ByVal SessionID As String, ByVal ScheduleID As String, ByVal Sequence As String, ByVal ReferenceID As String, ByVal ArrivalTime As String, ByVal DepartureTime As String, ByVal Distance As String) As ReturnInfo
+        <System.ServiceModel.OperationContractAttribute(AsyncPattern:=True)>  _
+        Function BeginhwsNewScheduleItem(ByVal SessionID As String, ByVal ScheduleID As String, ByVal Sequence As String, ByVal ReferenceID As String, ByVal ArrivalTime As String, ByVal DepartureTime As String, ByVal Distance As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Function EndhwsNewScheduleItem(ByVal result As System.IAsyncResult) As ReturnInfo
 
         <System.ServiceModel.OperationContractAttribute()>  _
         Function hwsGetSchedulesArrivalDelayReasons(ByVal SessionID As String) As ReturnInfo
