@@ -17,6 +17,8 @@ Partial Public Class DSAlerts
     
     Private tableEventNote As EventNoteDataTable
     
+    Private relationEvents_EventNote As Global.System.Data.DataRelation
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -206,6 +208,7 @@ Partial Public Class DSAlerts
                 Me.tableEventNote.InitVars
             End If
         End If
+        Me.relationEvents_EventNote = Me.Relations("Events_EventNote")
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -220,6 +223,8 @@ Partial Public Class DSAlerts
         MyBase.Tables.Add(Me.tableEvents)
         Me.tableEventNote = New EventNoteDataTable()
         MyBase.Tables.Add(Me.tableEventNote)
+        Me.relationEvents_EventNote = New Global.System.Data.DataRelation("Events_EventNote", New Global.System.Data.DataColumn() {Me.tableEvents.MsgIDColumn}, New Global.System.Data.DataColumn() {Me.tableEventNote.MsgIDColumn}, false)
+        Me.Relations.Add(Me.relationEvents_EventNote)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
