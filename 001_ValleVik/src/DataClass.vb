@@ -114,6 +114,7 @@ Partial Public Class DataClass
             _httpBind.MaxReceivedMessageSize = Integer.MaxValue
             _httpBind.ReaderQuotas.MaxNameTableCharCount = Integer.MaxValue
             HWS = New HeliosWCF.HeliosServiceClient(_httpBind, _httpAddr)
+            HWS.Endpoint.Behaviors.Add(New HeliosWCF.NoSyncContextBehavior)
             If SClass.Proxy Then
                 _httpBind.Security.Mode = BasicHttpSecurityMode.TransportCredentialOnly
                 _httpBind.Security.Transport.ProxyCredentialType = HttpProxyCredentialType.Basic
