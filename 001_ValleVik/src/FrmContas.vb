@@ -104,7 +104,7 @@ Public Class FrmContas
         Dim frm As New FrmContasTransfer
         AddHandler frm.AddUnit, Sub(AccountID As Integer, UnitID As String, Unit As String) UnitsChanged(AccountID)
         AddHandler frm.RemoveUnit, Sub(AccountID As Integer, UnitID As String) UnitsChanged(AccountID)
-        frm.ShowDialog(Me)
+        frm.ShowDialog()
     End Sub
 
     Private Sub UnitsChanged(ByVal AccountID As Integer)

@@ -110,7 +110,8 @@ Public Class FrmUsuarios
     End Sub
 
     ''' <summary>
-    ''' Opens the password dialog for the user shown; FrmSenha reads txtCod and txtUsr.
+    ''' Opens the password dialog for the user shown; FrmSenha reads txtCod and txtUsr. It is shown
+    ''' modeless because it disposes itself while closing, which a modal loop does not survive.
     ''' </summary>
     Private Sub BtnSenha_Click(sender As Object, e As EventArgs) Handles BtnSenha.Click
         If Not IsNumeric(txtCod.Text) Then
@@ -118,7 +119,7 @@ Public Class FrmUsuarios
             Exit Sub
         End If
         Dim frm As New FrmSenha
-        frm.ShowDialog(Me)
+        frm.Show()
     End Sub
 
     Private Sub BtnAdicionar_Click(sender As Object, e As EventArgs) Handles BtnAdicionar.Click
