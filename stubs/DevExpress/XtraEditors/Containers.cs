@@ -312,6 +312,15 @@ namespace DevExpress.XtraEditors
             ApplyPosition();
         }
 
+        // The designer sizes this control while its layout is suspended and then places the panels'
+        // anchored children, so the inner split follows the size at once.
+        protected override void OnSizeChanged(EventArgs e)
+        {
+            split.Size = ClientSize;
+            ApplyPosition();
+            base.OnSizeChanged(e);
+        }
+
         public SplitPanelVisibility PanelVisibility
         {
             get => split.Panel1Collapsed ? SplitPanelVisibility.Panel2 : split.Panel2Collapsed ? SplitPanelVisibility.Panel1 : SplitPanelVisibility.Both;

@@ -128,9 +128,10 @@ namespace DevExpress.XtraEditors
         public BorderStyles BorderStyle { get => properties.BorderStyle; set => properties.BorderStyle = value; }
 
         public virtual string EditText => properties.GetDisplayText(editValue);
+        // Mono's Control constructor reads Text before Properties and the inner control exist.
         public override string Text
         {
-            get => inner != null ? inner.Text : properties.GetDisplayText(editValue);
+            get => inner != null ? inner.Text : properties?.GetDisplayText(editValue);
             set => EditValue = value;
         }
 
@@ -211,7 +212,7 @@ namespace DevExpress.XtraEditors
             }
         }
 
-        public override string Text { get => inner.Text; set { if (inner is TextBox) inner.Text = value ?? ""; else base.Text = value; } }
+        public override string Text { get => inner?.Text; set { if (inner is TextBox) inner.Text = value ?? ""; else base.Text = value; } }
         public int SelectionStart { get => (inner as TextBoxBase)?.SelectionStart ?? 0; set { if (inner is TextBoxBase t) t.SelectionStart = value; } }
         public int SelectionLength { get => (inner as TextBoxBase)?.SelectionLength ?? 0; set { if (inner is TextBoxBase t) t.SelectionLength = value; } }
         public void Select(int start, int length) { if (inner is TextBoxBase t) t.Select(start, length); }
@@ -463,9 +464,9 @@ namespace DevExpress.XtraEditors
         {
             get
             {
-                var f = Properties.DisplayFormat.FormatString;
-                if (string.IsNullOrEmpty(f)) f = Properties.EditFormat.FormatString;
-                if (string.IsNullOrEmpty(f)) f = Properties.Mask.EditMask;
+                var f = base.Properties.DisplayFormat.FormatString;
+                if (string.IsNullOrEmpty(f)) f = base.Properties.EditFormat.FormatString;
+                if (string.IsNullOrEmpty(f)) f = base.Properties.Mask.EditMask;
                 if (string.IsNullOrEmpty(f)) return DefaultFormat;
                 if (f.Length == 1)
                 {
@@ -490,7 +491,7 @@ namespace DevExpress.XtraEditors
 
         protected override void ApplyProperties()
         {
-            if (Picker != null) Picker.Enabled = !Properties.ReadOnly;
+            if (Picker != null) Picker.Enabled = !base.Properties.ReadOnly;
             base.ApplyProperties();
         }
 
@@ -620,7 +621,7 @@ namespace DevExpress.XtraEditors
             get { var v = EditValue; if (v == null) return 0; try { return Convert.ToDecimal(v); } catch (Exception) { return 0; } }
             set => EditValue = value;
         }
-        public override string Text { get => Spin.Text; set => EditValue = string.IsNullOrEmpty(value) ? 0m : (object)Convert.ToDecimal(value); }
+        public override string Text { get => Spin?.Text; set => EditValue = string.IsNullOrEmpty(value) ? 0m : (object)Convert.ToDecimal(value); }
     }
 
     /// <summary>A check box editor: Checked, CheckState, EditValue (ValueChecked/ValueUnchecked).</summary>
@@ -695,7 +696,7 @@ namespace DevExpress.XtraEditors
             set => EditValue = value ? Properties.ValueChecked : Properties.ValueUnchecked;
         }
 
-        public override string Text { get => Properties.Caption; set => Properties.Caption = value; }
+        public override string Text { get => Properties?.Caption; set => Properties.Caption = value; }
         protected override Size DefaultSize => new Size(75, 19);
     }
 
@@ -807,7 +808,7 @@ namespace DevExpress.XtraEditors
             Link.Text = s;
         }
 
-        public override string Text { get => Link.Text; set => EditValue = value; }
+        public override string Text { get => Link?.Text; set => EditValue = value; }
     }
 
     /// <summary>A slider on a TrackBar; EditValue/Value is its position.</summary>

@@ -130,7 +130,10 @@ namespace DevExpress.XtraGrid
             {
                 object src = dataSource;
                 if (src is DataSet ds && ds.Tables.Count > 0) src = ds.Tables[0];
+                string rowFilter = (src as DataView)?.RowFilter;
                 next = new BindingSource(src, "");
+                // A new BindingSource clears a DataView's own RowFilter: it stays as the source's filter.
+                if (!string.IsNullOrEmpty(rowFilter)) next.Filter = rowFilter;
             }
             if (old != null && old != next)
             {

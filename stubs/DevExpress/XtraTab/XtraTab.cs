@@ -87,7 +87,7 @@ namespace DevExpress.XtraTab
             {
                 p.Owner = this;
                 if (!allPages.Contains(p)) allPages.Add(p);
-                if (lastSelected == null) lastSelected = SelectedTabPage;
+                if (lastSelected == null) lastSelected = SelectedTabPage ?? (p.PageVisible ? p : null);
                 if (!p.PageVisible && hiding == 0) BeginInvokeSafe(() => UpdatePageVisibility(p));
             }
         }
@@ -137,7 +137,7 @@ namespace DevExpress.XtraTab
         }
 
         public void BeginInit() { }
-        public void EndInit() { foreach (var p in allPages.ToArray()) if (!p.PageVisible) UpdatePageVisibility(p); lastSelected = SelectedTabPage; }
+        public void EndInit() { foreach (var p in allPages.ToArray()) if (!p.PageVisible) UpdatePageVisibility(p); lastSelected = SelectedTabPage ?? lastSelected; }
     }
 }
 
