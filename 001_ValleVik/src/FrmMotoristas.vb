@@ -181,7 +181,7 @@ Public Class FrmMotoristas
         TxtID.Text = CStr(drv.DriverID)
         TxtMotorista.Text = Campo(drv, "Driver")
         TxtEndereco.Text = Campo(drv, "Address")
-        TxtBairro.Text = Campo(drv, "Region")
+        TxtBairro.Text = Campo(drv, "[Region]")
         TxtCEP.Text = Campo(drv, "ZIP")
         TxtFone.Text = Campo(drv, "Phone")
         TxtEMail.Text = Campo(drv, "EMail")
