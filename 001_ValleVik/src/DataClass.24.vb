@@ -199,6 +199,9 @@ Partial Public Class DataClass
             strStartDate = StartDate.ToString("yyyyMMdd")
             strEndDate = EndDate.ToString("yyyyMMdd")
 
+            'Executa o acesso
+            rInfo = HWS.hwsDelSchedulesByRepository(SClass.SessionID, RepositoryID, strStartDate, strEndDate)
+
             'Analiza o resultado do acesso
             Select Case CInt(rInfo.ID)
                 'Espera os erros possíveis

@@ -244,7 +244,7 @@ Partial Public Class DataClass
   ''' The dates are passed to the service as strings, unchanged, and their format is not checked
   ''' here.
   ''' </summary>
-  Function GetSpeedLimits(ByVal UnitID As Integer, ByVal DateTimeStart As String, ByVal DateTimeEnd As String) As DSHelios.SpeedLimitsDataTable
+  Function GetSpeedLimits(ByVal UnitID As String, ByVal DateTimeStart As String, ByVal DateTimeEnd As String) As DSHelios.SpeedLimitsDataTable
     Try
       HandleConnection()
       Dim ri = HWS.hwsGetSpeedLimits(SClass.SessionID, UnitID, DateTimeStart, DateTimeEnd)

@@ -320,6 +320,9 @@ Public Class FrmCercas
                                 RadGerenciado.Checked = True
                         End Select
                         GetPDR(.ReferenceID)
+                        ' The condition as Gravar writes it: 1 inside the reference area, 2 outside.
+                        RadDentro.Checked = (.Operator = 1)
+                        RadFora.Checked = (.Operator = 2)
                         If .HasWeekdays Then
                             RadDiaApenas.Checked = True
                             ' The Weekdays string holds one character per day, index 0 Sunday

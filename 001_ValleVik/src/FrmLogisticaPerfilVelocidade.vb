@@ -108,9 +108,9 @@ Public Class FrmLogisticaPerfilVelocidade
             ' This lets the new title paint before the queries block the form's thread.
             Application.DoEvents()
             ShowProgressWindow("Aguarde", "Obtendo parâmetros...")
-            ' Limits are queried by the unit, which must parse as an integer, while the profile
-            ' below is queried by the repository.
-            dtl = DClass.GetSpeedLimits(CInt(UnitID), DateIni, DateEnd)
+            ' Limits are queried by the unit, while the profile below is queried by the
+            ' repository.
+            dtl = DClass.GetSpeedLimits(UnitID, DateIni, DateEnd)
             ' The limit fields are set only when exactly one row comes back; otherwise they keep
             ' the values from the previous run, or zero before any run.
             If dtl.Rows.Count = 1 Then

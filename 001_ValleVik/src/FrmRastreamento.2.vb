@@ -9,8 +9,8 @@ Partial Public Class FrmRastreamento
     ''' <summary>
     ''' Route points of the selected unit, drawn as one polyline.
     ''' </summary>
-    Private LatLngList As List(Of Global.MapControl.LatLng)
-    Private obj As Object
+    Private LatLngList As New List(Of Global.MapControl.LatLng)
+    Private obj As New Object
     Private fPDRType As FrmPDRType
 
     Private Sub MapLoaded()
@@ -256,7 +256,7 @@ Partial Public Class FrmRastreamento
                     row = CType(Me.ViewUnidCmd.GetDataRow(index), DSHelios.RepositoryCommandsRow)
                     ' Only the row's CmdID and UnitID carry data. Every other parameter is an
                     ' empty string.
-                    nis = DClass.NewCommand(CInt(row.CmdID), CInt(row.UnitID), "", "", "", "", "", "", "", "", "", "", "")
+                    nis = DClass.NewCommand(CInt(row.CmdID), row.UnitID, "", "", "", "", "", "", "", "", "", "", "")
 
                 End If
             End If
@@ -292,8 +292,7 @@ Partial Public Class FrmRastreamento
     End Sub
 
     Private Sub BWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWorker.DoWork
-        ' The worker runs its whole drain under obj. A SyncLock on Nothing throws, and that
-        ' exception escapes the per-row Try, so it reaches RunWorkerCompleted as e.Error.
+        ' The worker runs its whole drain under obj.
         SyncLock obj
 
             While Tasks.Count > 0 And Not e.Cancel

@@ -206,7 +206,7 @@ Partial Public Class FrmRastreamento
 
                     Dim response As ReverseGeocoderResponse = Await Geocoder.ReverseGeocode(drTr.Latitude, drTr.Longitude)
 
-                    If response.Status = "OK" Then
+                    If response IsNot Nothing AndAlso response.Status = "OK" Then
                         Address = response.Address.FullAddress
                     End If
 
@@ -379,7 +379,7 @@ Partial Public Class FrmRastreamento
 
                         Dim response As ReverseGeocoderResponse = Await Geocoder.ReverseGeocode(drEv.Latitude, drEv.Longitude)
 
-                        If response.Status = "OK" Then
+                        If response IsNot Nothing AndAlso response.Status = "OK" Then
                             Address = response.Address.FullAddress
                         End If
 

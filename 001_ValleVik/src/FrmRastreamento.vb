@@ -55,8 +55,8 @@ Partial Public Class FrmRastreamento
     Private dte As DSHelios.EventsDataTable
     Private RepositoryID As Integer
     Private RouteID As Integer
-    Private focusedRowHandle As Integer
-    Private focusedRotHandle As Integer
+    Private focusedRowHandle As Integer = Integer.MinValue
+    Private focusedRotHandle As Integer = Integer.MinValue
     Private components As System.ComponentModel.IContainer
 
     Public Sub New()

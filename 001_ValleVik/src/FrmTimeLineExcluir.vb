@@ -79,7 +79,7 @@ Public Class FrmTimeLineExcluir
 
             If Me.ChkUnidade.Checked Then
 
-                If Me.GridLookUpEditRepositories.EditValue IsNot Nothing AndAlso Me.GridLookUpEditRepositories.EditValue <> String.Empty Then
+                If Me.GridLookUpEditRepositories.EditValue IsNot Nothing AndAlso CStr(Me.GridLookUpEditRepositories.EditValue) <> String.Empty Then
 
                     RepositoryID = CInt(Me.GridLookUpEditRepositories.EditValue)
 

@@ -472,6 +472,15 @@ Public Class FrmTimeLineRptWizard
 
                 'carregar dados
                 Me.DSTimeLine.Clear()
+                ' The period's schedules, of the chosen route only.
+                Me.DSTimeLine = ModMain.DClass.GetSchedulesByInterval(dataInicio, dataFim)
+                For Each sch As DSTimeLine.ScheduleRow In Me.DSTimeLine.Schedule.Where(Function(x) x.IsRouteIDNull OrElse x.RouteID <> rotaID).ToList
+                    For Each it As DataRow In sch.GetChildRows("Detalhes")
+                        it.Delete()
+                    Next
+                    sch.Delete()
+                Next
+                Me.DSTimeLine.AcceptChanges()
 
                 Dim RealCP As Integer = 0   'Realizada Certa no Prazo
                 Dim RealCA As Integer = 0   'Realizada Certa Atrasada

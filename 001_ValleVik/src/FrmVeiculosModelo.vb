@@ -41,8 +41,7 @@ Public Class FrmVeiculosModelo
                     tbbNovo.Enabled = False
                     Cursor.Current = Cursors.WaitCursor
 
-                    ' Unlike Gravar and Excluir, Novo follows MyTab, which changes only on a click
-                    ' on the tab control, not on the selected page.
+                    ' Novo follows MyTab, which follows the selected page.
                     Select Case MyTab
                         Case 0
                             LimpaMarca()
@@ -89,7 +88,7 @@ Public Class FrmVeiculosModelo
         End Try
     End Sub
 
-    Private Sub TabControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl.Click
+    Private Sub TabControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl.Click, TabControl.SelectedPageChanged
         MyTab = TabControl.SelectedTabPageIndex
     End Sub
 

@@ -147,7 +147,7 @@ Partial Class FrmVideo
 
                             ' The event's own address stays unless the geocoder answers OK with a
                             ' non-empty address.
-                            If response.Status = "OK" Then
+                            If response IsNot Nothing AndAlso response.Status = "OK" Then
 
                                 address = response.Address.FullAddress
 

@@ -64,8 +64,15 @@ Public Module HeliosReports
                     pars.RemoveAt(pars.Count - 1)
                 End While
                 Dim atTime = If(P_(p, "Schedule").Trim() = "", DateTime.Now, HeliosStore.ParseDate(P_(p, "Schedule")))
-                Return Answer(spec, {Row("MsgID", QueueCommand(sess, P_(p, "UnitID"), CInt(HeliosStore.Conv(P_(p, "CmdID"), GetType(Integer))), atTime, String.Join(";", pars)))})
-            Case "hwsNewSchedule" : Return NewSchedule(spec, p)
+                Dim msg = QueueCommand(sess, P_(p, "UnitID"), CInt(HeliosStore.Conv(P_(p, "CmdID"), GetType(Integer))), atTime, String.Join(";", pars))
+                ' 1520 takes a route out of the unit (its parameter is the route).
+                If P_(p, "CmdID").Trim() = "1520" Then
+                    For Each r In S.Table("EmbeddedRoute").Rows.Cast(Of DataRow)().Where(Function(x) String.Equals(CStr(x("UnitID")), P_(p, "UnitID").Trim(), StringComparison.OrdinalIgnoreCase) AndAlso CStr(x("RouteID")) = P_(p, "Par1").Trim()).ToList()
+                        r.Delete()
+                    Next
+                End If
+                Return Answer(spec, {Row("MsgID", msg)})
+            Case "hwsNewSchedule" : Return NewSchedule(spec, p, sess)
             Case "hwsNewSystemRule" : Return NewSystemRule(spec, p)
             Case "hwsNewUnit" : Return NewUnit(spec, p)
             Case "hwsGetEventsByCoordinates"
@@ -184,7 +191,7 @@ Public Module HeliosReports
 
     ' One schedule per day of StartDate..EndDate whose weekday is set in WeekDays (bit 128 Sunday ...
     ' bit 2 Saturday), each with the route's items at their planned times.
-    Private Function NewSchedule(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String)) As DataSet
+    Private Function NewSchedule(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession) As DataSet
         Dim routeID = CInt(HeliosStore.Conv(P_(p, "RouteID"), GetType(Integer)))
         Dim route = S.Table("Route").Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r("RouteID")) = routeID)
         If route Is Nothing Then Throw New HeliosError(4, "Rota não encontrada: " & P_(p, "RouteID"))
@@ -207,6 +214,12 @@ Public Module HeliosReports
             day = day.AddDays(1)
         End While
         If firstID < 0 Then Throw New HeliosError(6, "Nenhum dia do período corresponde aos dias da semana escolhidos.")
+        ' The route goes into the units of the vehicle (embedded routes).
+        For Each u In S.Table("Unit").Rows.Cast(Of DataRow)().Where(Function(x) x("RepositoryID").ToString() = P_(p, "RepositoryID").Trim()).ToList()
+            If Not S.Table("EmbeddedRoute").Rows.Cast(Of DataRow)().Any(Function(x) CStr(x("UnitID")) = CStr(u("UnitID")) AndAlso CInt(x("RouteID")) = routeID) Then
+                S.Table("EmbeddedRoute").Rows.Add(u("UnitID"), routeID, DateTime.Now, If(sess Is Nothing, CObj(DBNull.Value), sess.UserID))
+            End If
+        Next
         Return Answer(spec, {Row("ScheduleID", firstID)})
     End Function
 

@@ -78,6 +78,9 @@ Module Program
 
         Dim res = ctx.Response
         res.ContentType = "text/xml; charset=utf-8"
+        ' One call per connection: Mono's listener drops idle kept-alive connections that the
+        ' client may still reuse, and that call would then hang until the client's timeout.
+        res.KeepAlive = False
         Dim ms As New MemoryStream()
         Using w = XmlWriter.Create(ms, New XmlWriterSettings With {.Encoding = New UTF8Encoding(False)})
             w.WriteStartElement("s", "Envelope", "http://schemas.xmlsoap.org/soap/envelope/")
