@@ -21,7 +21,11 @@ Public Class FrmComandos
 
 #Region "Form"
 
-    Private Sub FrmComandos_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    ''' <summary>
+    ''' Loaded once shown, when the unit grid has its focused row, so the commands listed are the
+    ''' focused unit's.
+    ''' </summary>
+    Private Sub FrmComandos_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         Try
             DateAgendamento.Properties.EditMask = My.Resources.Resource.DateTimeFormatExt
             DateAgendamento.EditValue = Now
@@ -30,7 +34,7 @@ Public Class FrmComandos
             GetCommandsQueue()
             AddHandler DClass.NewCommandReceived, AddressOf OnCommandReceived
         Catch ex As Exception
-            If bShowError Then MessageBox.Show(Me, ex.ToString, "FrmComandos_Load", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If bShowError Then MessageBox.Show(Me, ex.ToString, "FrmComandos_Shown", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
