@@ -16,6 +16,8 @@ Public Class HeliosServerFixture
     Private ReadOnly DataFile As String
 
     Public Sub New()
+        ' The program's saved settings (proxy, domains...) start from their defaults in every class.
+        ValleVik.My.MySettings.Default.Reset()
         Dim l As New TcpListener(IPAddress.Loopback, 0)
         l.Start()
         Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
