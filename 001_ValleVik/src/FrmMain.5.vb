@@ -337,13 +337,14 @@ Partial Public Class FrmMain
         End If
         If Not FindWindow(fAlertas) Then
             fAlertas = New FrmAlertas
-            ShowFormInControl(fAlertas)
             AddHandler fAlertas.ShowWindowPanel, AddressOf ShowWindowPanel
             ' The alert panel and its sound are driven by the alert window's events. They are
-            ' connected only when the alert window is created here.
+            ' connected only when the alert window is created here, and before it is shown: Mono
+            ' raises Shown, which lists the pending alerts, inside Show.
             AddHandler fAlertas.ShowAlertPanel, AddressOf ShowAlertPanel
             AddHandler fAlertas.HideAlertPanel, AddressOf HideAlertPanel
             AddHandler fAlertas.ShowLastAlert, AddressOf ShowLastAlert
+            ShowFormInControl(fAlertas)
         End If
     End Sub
 

@@ -127,8 +127,9 @@ Public Class FrmSettings
 
     Private Sub Sair()
         Try
+            ' Closing ends the modal loop; disposing the dialog inside it (here or in Closing)
+            ' keeps Mono's loop from returning. OpenConfiguracoes makes a new one each time.
             Me.Close()
-            Me.Dispose()
         Catch ex As Exception
 
         End Try
@@ -148,7 +149,6 @@ Public Class FrmSettings
 
     Private Sub frmProxy_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Try
-            Me.Dispose()
         Catch ex As Exception
 
         End Try

@@ -73,6 +73,7 @@ Public Module HeliosReports
                 End If
                 Return Answer(spec, {Row("MsgID", msg)})
             Case "hwsNewSchedule" : Return NewSchedule(spec, p, sess)
+            Case "hwsNewScheduleItem" : Return NewScheduleItem(spec, p)
             Case "hwsNewSystemRule" : Return NewSystemRule(spec, p)
             Case "hwsNewUnit" : Return NewUnit(spec, p)
             Case "hwsGetEventsByCoordinates"
@@ -191,6 +192,28 @@ Public Module HeliosReports
 
     ' One schedule per day of StartDate..EndDate whose weekday is set in WeekDays (bit 128 Sunday ...
     ' bit 2 Saturday), each with the route's items at their planned times.
+    ''' <summary>
+    ''' A stop put into a schedule at a sequence: the stops from that sequence on move one place down.
+    ''' </summary>
+    Private Function NewScheduleItem(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String)) As DataSet
+        Dim sid = CInt(HeliosStore.Conv(P_(p, "ScheduleID"), GetType(Integer)))
+        Dim seq = CInt(HeliosStore.Conv(P_(p, "Sequence"), GetType(Integer)))
+        Dim sitem = S.Table("ScheduleItem")
+        For Each r In sitem.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("ScheduleID")) = sid AndAlso CInt(x("SequenceID")) >= seq).OrderByDescending(Function(x) CInt(x("SequenceID"))).ToList()
+            r("SequenceID") = CInt(r("SequenceID")) + 1
+        Next
+        Dim nr = sitem.NewRow()
+        nr("ScheduleID") = sid
+        nr("SequenceID") = seq
+        nr("ReferenceID") = HeliosStore.Conv(P_(p, "ReferenceID"), sitem.Columns("ReferenceID").DataType)
+        nr("FixedArrivalTime") = HeliosStore.ParseDate(P_(p, "ArrivalTime"))
+        nr("FixedDepartureTime") = HeliosStore.ParseDate(P_(p, "DepartureTime"))
+        nr("Distance") = HeliosStore.Conv(P_(p, "Distance"), sitem.Columns("Distance").DataType)
+        nr("SequenceStatus") = 0
+        sitem.Rows.Add(nr)
+        Return Answer(spec, {Row("ScheduleID", sid)})
+    End Function
+
     Private Function NewSchedule(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession) As DataSet
         Dim routeID = CInt(HeliosStore.Conv(P_(p, "RouteID"), GetType(Integer)))
         Dim route = S.Table("Route").Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r("RouteID")) = routeID)

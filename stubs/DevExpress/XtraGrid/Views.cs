@@ -138,7 +138,9 @@ namespace DevExpress.XtraGrid.Views.Base
             set
             {
                 if (!Valid(value)) return;
-                Source.Position = value;
+                // Mono's DataGridView can fail to follow the position right after a new data source
+                // (index out of range); the position is set all the same and the cell is moved below.
+                try { Source.Position = value; } catch (ArgumentOutOfRangeException) { }
                 var g = Grid;
                 if (g != null && value < g.Rows.Count && g.CurrentCell != null && g.CurrentCell.RowIndex != value)
                 {
