@@ -1,0 +1,216 @@
+''' <summary>
+''' Alerts (J30), schedules of a day and a new stop in one (J53), a year's statistics (J54), units
+''' nearest to a unit (J51), device rules (J25) and routes (J49), each through its window as the main
+''' window opens it (FrmMain.FormRequest with the menu's key), against the Helios stand-in (and the
+''' MapLink stand-in for the distances).
+''' </summary>
+Public Class AlertsTimeLineRoutesTests
+    Implements IClassFixture(Of HeliosServerFixture)
+    Implements IClassFixture(Of MapLinkServerFixture)
+
+    Public Sub New(ByVal fx As HeliosServerFixture, ByVal ml As MapLinkServerFixture)
+        SignIn(fx)
+    End Sub
+
+    <Fact>
+    Public Sub Alerts_OngoingListed_NoteAdded()
+        Dim ongoing As DSAlerts = ModMain.DClass.GetAlertsOngoing()
+        Assert.True(ongoing.Events.Count > 0)
+        Request("FrmAlertas")
+        Dim frm As FrmAlertas = ModMain.fAlertas
+        WaitFor(Function() frm.GridViewAlerts2.DataRowCount = ongoing.Events.Count, "ongoing alerts")
+
+        frm.GridViewAlerts2.FocusedRowHandle = 0
+        Dim msgID As Integer = CInt(frm.GridViewAlerts2.GetRowCellValue(0, "MsgID"))
+        Click(frm.BtnRegistro)
+        Dim nota As FrmAlertasNota = Application.OpenForms.OfType(Of FrmAlertasNota).Single()
+        nota.TxtRegistro.Text = "Motorista contatado por telefone"
+        Click(nota.BtnGravar)
+        Assert.True(nota.IsDisposed)
+        Assert.Contains(ModMain.DClass.GetAlertsOngoing().EventNote.Cast(Of DSAlerts.EventNoteRow),
+                        Function(n) n.MsgID = msgID AndAlso n.Note = "Motorista contatado por telefone")
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TimeLine_DaySchedulesListed()
+        Dim day As DSTimeLine = ModMain.DClass.GetSchedulesByDate("20250602")
+        Dim expected As Integer = day.Schedule.Count
+        Assert.True(expected > 0, "no schedules on 2 June 2025")
+        Request("FrmTimeLine")
+        Dim frm As FrmTimeLine = ModMain.fTimeLine
+        frm.DateEditDay.EditValue = New Date(2025, 6, 2)
+        WaitFor(Function() frm.GridViewSchedule.DataRowCount = expected AndAlso frm.BtnAtualizar.Enabled, "schedules of 2 June 2025")
+        Assert.Equal("Lista de Cronogramas do dia 02/06/2025", frm.GridViewSchedule.GroupPanelText)
+        ' The by-time view holds every stop of the day (it shows those near the current hour).
+        Assert.Equal(day.ScheduleItem.Count, frm.DSHelios.Schedule2.Count)
+        frm.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Novo on the stops tab of a schedule (31 May 2025, schedule 1) opens the new-stop dialog; a
+    ''' reference saved there between the last two stops is stored and listed with the schedule.
+    ''' </summary>
+    <Fact>
+    Public Sub TimeLine_NewStopAddedToSchedule()
+        Dim day As DSTimeLine = ModMain.DClass.GetSchedulesByDate("20250531")
+        Dim stops As Integer = day.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count
+        Request("FrmTimeLine")
+        Dim frm As FrmTimeLine = ModMain.fTimeLine
+        frm.DateEditDay.EditValue = New Date(2025, 5, 31)
+        WaitFor(Function() frm.GridViewSchedule.DataRowCount = day.Schedule.Count AndAlso frm.BtnAtualizar.Enabled, "schedules of 31 May 2025")
+        Focus(frm.GridViewSchedule, "ScheduleID", 1)
+        frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageDetail
+        Application.DoEvents()
+        Assert.Equal(stops, frm.GridViewScheduleItem.DataRowCount)
+        frm.GridViewScheduleItem.FocusedRowHandle = stops - 1
+
+        Dim reference As String = Nothing
+        Using New Answerer
+            Using New Driver(Of FrmTimeLineNewPDR)(Sub(d)
+                                                       For i As Integer = 1 To d.lstTipo.Items.Count - 1
+                                                           d.lstTipo.SelectedIndex = i
+                                                           Application.DoEvents()
+                                                           If d.lvPDR.Items.Count > 0 Then Exit For
+                                                       Next
+                                                       d.lvPDR.Items(0).Selected = True
+                                                       reference = d.lvPDR.Items(0).SubItems(1).Text
+                                                       Click(d.BtnSelecionar)
+                                                   End Sub)
+                Press(frm.ToolBar1, frm.tbbNovo)
+            End Using
+        End Using
+
+        Dim items = ModMain.DClass.GetSchedulesByDate("20250531").ScheduleItem.Where(Function(r) r.ScheduleID = 1).ToList
+        Assert.Equal(stops + 1, items.Count)
+        Assert.Equal(reference, items.Single(Function(r) r.SequenceID = stops).Reference)
+        Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Statistics_YearCountsByMonth()
+        Dim stats As DSHelios.ScheduleStatYearDataTable = ModMain.DClass.GetSchedulesStatYear(2025)
+        Request("FrmTimeLineEstat")
+        Dim frm As FrmTimeLineEstatisticas = ModMain.fTimeLineStat
+        WaitFor(Function() frm.CboF1Ano.Properties.Items.Count > 0, "year list")
+        frm.CboF1Ano.SelectedIndex = frm.CboF1Ano.Properties.Items.IndexOf(2025)
+        Application.DoEvents()
+        Assert.Equal(CStr(stats.Sum(Function(r) r.QTY)), frm.LblF1Total.Text)
+        Dim june As DSHelios.ScheduleStatYearRow = stats.Single(Function(r) r.MONTH = 6)
+        Assert.Equal(CStr(june.QTY), frm.BtnF1Jun.Text)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Ranking_UnitsNearestToAUnit()
+        Dim grid As DSHelios.TrackingGridDataTable = ModMain.DClass.GetTrackingGrid()
+        Dim placed = grid.Where(Function(r) Not (r.IsLatitudeNull OrElse r.IsLongitudeNull)).ToList
+        Assert.True(placed.Count > 2)
+        Dim unit As DSHelios.TrackingGridRow = placed(0)
+
+        Request("FrmRanking")
+        Dim frm As FrmRanking = ModMain.fRanking
+        Click(frm.BtnAtualizarListaUnidades)
+        Focus(frm.GridViewUnidades, "RepositoryID", unit.RepositoryID)
+        Click(frm.BtnRankUnidade)
+        WaitFor(Function() frm.GridViewRanking.DataRowCount > 0, "ranking")
+
+        Assert.Equal(Math.Min(placed.Count - 1, 10), frm.GridViewRanking.DataRowCount)
+        Dim ranked = Enumerable.Range(0, frm.GridViewRanking.DataRowCount).Select(Function(i) CType(frm.GridViewRanking.GetDataRow(i), DSHelios.RankingRow)).OrderBy(Function(r) r.Rank).ToList
+        Assert.DoesNotContain(ranked, Function(r) r.RepositoryID = unit.RepositoryID)
+        Assert.Equal(Enumerable.Range(1, ranked.Count), ranked.Select(Function(r) r.Rank))
+        Assert.True(ranked.First.Distance <= ranked.Last.Distance)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Rules_CreatedThenDeleted()
+        Request("FrmRegras")
+        Dim frm As FrmUnidadesRegras = ModMain.fRegras
+        Dim id As Integer
+        Using New Answerer
+            Tool(frm.ToolBar1, "Novo")
+            frm.TxtRule.Text = "Regra de teste"
+            frm.ChkMainPower.Checked = True
+            frm.ChkLogging.Checked = True
+            Tool(frm.ToolBar1, "Gravar")
+            id = CInt(frm.LblRuleID.Text)
+            Assert.Equal("Regra de teste", ModMain.DClass.GetRule(id)(0).Rule)
+            Assert.Contains(frm.LVRegras.Items.Cast(Of ListViewItem), Function(i) i.Text = CStr(id))
+
+            frm.LVRegras.Items.Cast(Of ListViewItem).First(Function(i) i.Text = CStr(id)).Selected = True
+            Application.DoEvents()
+            Assert.Equal(CStr(id), frm.LblRuleID.Text)
+            Assert.True(frm.ChkLogging.Checked)
+            Tool(frm.ToolBar1, "Excluir")
+        End Using
+        Assert.Equal(0, ModMain.DClass.GetRule(id).Rows.Count)
+        Assert.DoesNotContain(frm.LVRegras.Items.Cast(Of ListViewItem), Function(i) i.Text = CStr(id))
+        Tool(frm.ToolBar1, "Sair")
+    End Sub
+
+    <Fact>
+    Public Sub Routes_CreatedWithTwoStops()
+        Request("FrmRotas")
+        Dim frm As FrmRotas = ModMain.fRotas
+        Dim picked As New List(Of Integer)
+        Using New Answerer
+            Tool(frm.ToolBar1, "Novo")
+            frm.TxtRota.Text = "Rota de teste"
+            Click(frm.BtnAdicionar)
+            Dim list As FrmPDRList = Application.OpenForms.OfType(Of FrmPDRList).Single()
+            ' The first type that has two reference points (the list starts with an empty entry).
+            For t As Integer = 1 To list.lstTipo.Items.Count - 1
+                list.lstTipo.SelectedIndex = t
+                Application.DoEvents()
+                If list.lvPDR.Items.Count >= 2 Then Exit For
+            Next
+            For i As Integer = 0 To 1
+                list.lvPDR.Items(i).Selected = True
+                picked.Add(CInt(list.lvPDR.Items(i).Text))
+                Click(list.BtnSelecionar)
+            Next
+            Click(list.BtnFechar)
+            Assert.Equal(2, frm.GridViewPontos.DataRowCount)
+
+            Tool(frm.ToolBar1, "Gravar")
+        End Using
+        Dim id As Integer = CInt(frm.LblRotaID.Text)
+        Assert.True(id > 0)
+        Assert.Equal("Rota de teste", ModMain.DClass.GetRoute(id)(0).Route)
+        Assert.Equal(picked, ModMain.DClass.GetRouteItems(id).OrderBy(Function(r) r.Sequence).Select(Function(r) r.ReferenceID))
+        Tool(frm.ToolBar1, "Sair")
+    End Sub
+
+    <Fact>
+    Public Sub Rules_WithoutConditionNotSaved()
+        Request("FrmRegras")
+        Dim frm As FrmUnidadesRegras = ModMain.fRegras
+        Dim before As Integer = ModMain.DClass.GetRules().Count
+        Using a As New Answerer
+            Tool(frm.ToolBar1, "Novo")
+            frm.TxtRule.Text = "Sem condição"
+            frm.ChkLogging.Checked = True
+            Tool(frm.ToolBar1, "Gravar")
+            Assert.Equal(1, a.Count)
+        End Using
+        Assert.Equal("", frm.LblRuleID.Text)
+        Assert.Equal(before, ModMain.DClass.GetRules().Count)
+        Tool(frm.ToolBar1, "Sair")
+    End Sub
+
+    <Fact>
+    Public Sub Routes_WithoutNameNotSaved()
+        Request("FrmRotas")
+        Dim frm As FrmRotas = ModMain.fRotas
+        Using a As New Answerer
+            Tool(frm.ToolBar1, "Novo")
+            Tool(frm.ToolBar1, "Gravar")
+            Assert.Equal(1, a.Count)
+        End Using
+        Assert.Equal("0", frm.LblRotaID.Text)
+        Tool(frm.ToolBar1, "Sair")
+    End Sub
+
+End Class

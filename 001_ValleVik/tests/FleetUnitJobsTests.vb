@@ -1,0 +1,223 @@
+''' <summary>
+''' Fleet and unit jobs through their windows as the main window opens them, against the Helios
+''' stand-in: drivers (J17), vehicles (J18), the unit list (J21), unit configuration (J24) and unit
+''' personalization (J27).
+''' </summary>
+Public Class FleetUnitJobsTests
+    Implements IClassFixture(Of HeliosServerFixture)
+
+    Public Sub New(ByVal fx As HeliosServerFixture)
+        SignIn(fx)
+    End Sub
+
+    ''' <summary>Closes a window the main window keeps, so the next request opens it anew.</summary>
+    Private Shared Sub CloseWindow(ByVal frm As Form)
+        If frm IsNot Nothing AndAlso Not frm.IsDisposed Then frm.Close()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Motoristas_RegistersEditsAndDeletesADriver()
+        CloseWindow(ModMain.fMotoristas)
+        Request("FrmMotoristas<Tab1>")
+        Dim frm As FrmMotoristas = ModMain.fMotoristas
+        Assert.Same(frm.TabRegistro, frm.XtraTabControl1.SelectedTabPage)
+        Dim id As Integer
+        Answer(DialogResult.Yes, Sub()
+                                     frm.TxtMotorista.Text = "Carlos Teste"
+                                     frm.TxtCNH1.Text = "99887766554"
+                                     frm.DateValidade.EditValue = New Date(2030, 4, 5)
+                                     Pick(frm.CboSituacao, "Férias")
+                                     Tool(frm.ToolBar1, "Gravar")
+                                 End Sub)
+        Assert.True(IsNumeric(frm.TxtID.Text))
+        id = CInt(frm.TxtID.Text)
+        Dim drv As DSHelios.DriverRow = ModMain.DClass.GetDriver(id)(0)
+        Assert.Equal("Carlos Teste", drv.Driver)
+        Assert.Equal(New Date(2030, 4, 5), drv.Expires.Date)
+        Assert.Equal("Férias", drv.Status)
+
+        ' Edit: found by name in the list, changed on the register tab.
+        frm.TxtBusca.Text = "Carlos"
+        Click(frm.BtnBuscar)
+        Focus(frm.ViewDrivers, "DriverID", id)
+        Answer(DialogResult.Yes, Sub()
+                                     frm.TxtFone.Text = "(11) 98888-0000"
+                                     Tool(frm.ToolBar1, "Gravar")
+                                 End Sub)
+        Assert.Equal("(11) 98888-0000", ModMain.DClass.GetDriver(id)(0).Phone)
+
+        Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir"))
+        Assert.DoesNotContain(ModMain.DClass.GetDrivers().Cast(Of DSHelios.DriverRow), Function(r) r.DriverID = id)
+    End Sub
+
+    <Fact>
+    Public Sub Motoristas_EmptyNameIsRefused()
+        CloseWindow(ModMain.fMotoristas)
+        Request("FrmMotoristas<Tab1>")
+        Dim frm As FrmMotoristas = ModMain.fMotoristas
+        Dim before As Integer = ModMain.DClass.GetDrivers().Count
+        frm.TxtMotorista.Text = "   "
+        Dim texts As List(Of String) = Boxes(Sub() Tool(frm.ToolBar1, "Gravar"))
+        Assert.Contains(texts, Function(t) t.Contains("Informe o nome do motorista."))
+        Assert.Equal("", frm.TxtID.Text)
+        Assert.Equal(before, ModMain.DClass.GetDrivers().Count)
+    End Sub
+
+    <Fact>
+    Public Sub Veiculos_RegistersEditsAndDeletesAVehicle()
+        CloseWindow(ModMain.fVeiculos)
+        Request("FrmVeiculos<Tab1>")
+        Dim frm As FrmVeiculos = ModMain.fVeiculos
+        Assert.Same(frm.TabRegistro, frm.XtraTabControl1.SelectedTabPage)
+        Answer(DialogResult.Yes, Sub()
+                                     frm.TxtVeiculo.Text = "VAN-13"
+                                     Pick(frm.CboTipo, "Veículo")
+                                     Pick(frm.CboSubTipo, "Utilitário")
+                                     Pick(frm.CboConta, "Transportes Demo")
+                                     frm.TxtPlaca.Text = "QWE1D13"
+                                     frm.CboMarca.SelectedIndex = 1
+                                     frm.CboModelo.SelectedIndex = 1
+                                     Pick(frm.CboMotorista, "Maria Souza")
+                                     Tool(frm.ToolBar1, "Gravar")
+                                 End Sub)
+        Assert.True(IsNumeric(frm.TxtRID.Text))
+        Dim rid As Integer = CInt(frm.TxtRID.Text)
+        Dim v As DSHelios.VehicleRow = ModMain.DClass.GetVehicle(rid)(0)
+        Assert.Equal("VAN-13", v.Repository)
+        Assert.Equal("Utilitário", v.SubType)
+        Assert.Equal("Maria Souza", v.Driver)
+
+        ' Edit: found by plate in the list.
+        frm.TxtBuscaPlaca.Text = "QWE1D13"
+        Click(frm.BtnBuscar)
+        Assert.Equal(1, frm.ViewVehicles.DataRowCount)
+        Focus(frm.ViewVehicles, "RepositoryID", rid)
+        Answer(DialogResult.Yes, Sub()
+                                     frm.TxtChassi.Text = "9BWZZZ377VT004251"
+                                     Tool(frm.ToolBar1, "Gravar")
+                                 End Sub)
+        Assert.Equal("9BWZZZ377VT004251", ModMain.DClass.GetVehicle(rid)(0).Chassis)
+
+        Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir"))
+        Assert.DoesNotContain(ModMain.DClass.GetVehicles().Cast(Of DSHelios.VehicleRow), Function(r) r.RepositoryID = rid)
+    End Sub
+
+    <Fact>
+    Public Sub Veiculos_BrandAddedInBrandsWindow_IsOfferedAtOnce()
+        CloseWindow(ModMain.fVeiculos)
+        Request("FrmVeiculos<Tab1>")
+        Dim frm As FrmVeiculos = ModMain.fVeiculos
+        Modal(Of FrmVeiculosModelo)(Sub() Click(frm.BtnMarcas),
+                                    Sub(m)
+                                        Answer(DialogResult.OK, Sub()
+                                                                    Tool(m.ToolBar, "Novo")
+                                                                    m.TxtMarca.Text = "MARCA13"
+                                                                    Tool(m.ToolBar, "Gravar")
+                                                                End Sub)
+                                        Tool(m.ToolBar, "Sair")
+                                    End Sub)
+        Assert.True(frm.CboMarca.FindStringExact("MARCA13") >= 0)
+    End Sub
+
+    <Fact>
+    Public Sub Veiculos_DriverButton_OpensThatDriver()
+        CloseWindow(ModMain.fMotoristas)
+        CloseWindow(ModMain.fVeiculos)
+        Request("FrmVeiculos<Tab1>")
+        Dim frm As FrmVeiculos = ModMain.fVeiculos
+        Pick(frm.CboMotorista, "Pedro Santos")
+        Click(frm.BtnMotorista)
+        Assert.NotNull(ModMain.fMotoristas)
+        Assert.Equal("Pedro Santos", ModMain.fMotoristas.TxtMotorista.Text)
+        Assert.Same(ModMain.fMotoristas.TabRegistro, ModMain.fMotoristas.XtraTabControl1.SelectedTabPage)
+    End Sub
+
+    <Fact>
+    Public Sub ListaUnidades_ChangesAUnitsStatusAndDeletesAUnit()
+        CloseWindow(ModMain.fUnidLista)
+        Request("FrmListaUnidades")
+        Dim frm As FrmListaUnidades = ModMain.fUnidLista
+        Assert.Contains("ST2002", Column(frm.ViewUnits, "UnitID"))
+        Focus(frm.ViewUnits, "UnitID", "ST2002")
+        frm.CboSituacao.SelectedIndex = 0
+        Answer(DialogResult.OK, Sub() Click(frm.BtnSituacao))
+        Assert.Equal(0, ModMain.DClass.GetUnitsReport().First(Function(r) r.UnitID = "ST2002").UnitStatusID)
+
+        Focus(frm.ViewUnits, "UnitID", "TK1007")
+        Answer(DialogResult.Yes, Sub() Click(frm.BtnExcluir))
+        Assert.DoesNotContain(ModMain.DClass.GetUnitsReport(), Function(r) r.UnitID = "TK1007")
+        Assert.DoesNotContain("TK1007", Column(frm.ViewUnits, "UnitID"))
+        Assert.True(Printed(frm.BtnImprimir))
+    End Sub
+
+    <Fact>
+    Public Sub ListaUnidades_ButtonsOpenTheirWindows()
+        Request("FrmListaUnidades")
+        Dim frm As FrmListaUnidades = ModMain.fUnidLista
+        CloseWindow(ModMain.fUnidConfig)
+        CloseWindow(ModMain.fUnidPersonalizar)
+        Click(frm.BtnConfigurar)
+        Assert.True(ModMain.fUnidConfig IsNot Nothing AndAlso ModMain.fUnidConfig.Visible)
+        Click(frm.BtnPersonalizar)
+        Assert.True(ModMain.fUnidPersonalizar IsNot Nothing AndAlso ModMain.fUnidPersonalizar.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub UnidadesConfig_E3Unit_OpensItsWindowAndSendsACommand()
+        CloseWindow(ModMain.fUnidConfig)
+        Request("FrmUnidadesConfig")
+        Dim frm As FrmUnidadesConfig = ModMain.fUnidConfig
+        Focus(frm.ViewUnits, "UnitID", "E34004")
+        Click(frm.BtnConfigurar)
+        Dim e3 As FrmUnidadesConfigE3 = Application.OpenForms.OfType(Of FrmUnidadesConfigE3).Single()
+        Assert.Same(MainWindow(), e3.MdiParent)
+        Dim before As Integer = CommandsToday(4, 505)
+        Answer(DialogResult.Yes, Sub() Click(e3.BtnRastreamento))
+        Assert.Equal(before + 1, CommandsToday(4, 505))
+        e3.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UnidadesConfig_TKUnit_OpensItsWindowAndSendsACommand()
+        CloseWindow(ModMain.fUnidConfig)
+        Request("FrmUnidadesConfig")
+        Dim frm As FrmUnidadesConfig = ModMain.fUnidConfig
+        Focus(frm.ViewUnits, "UnitID", "TK1001")
+        Click(frm.BtnConfigurar)
+        Dim tk As FrmUnidadesConfigTK = Application.OpenForms.OfType(Of FrmUnidadesConfigTK).Single()
+        Dim before As Integer = CommandsToday(1, 714)
+        Answer(DialogResult.Yes, Sub() Click(tk.BtnGsmGetSIM))
+        Assert.Equal(before + 1, CommandsToday(1, 714))
+        tk.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UnidadesConfig_Regras_OpensTheRulesWindow()
+        CloseWindow(ModMain.fRegras)
+        Request("FrmUnidadesConfig")
+        Click(ModMain.fUnidConfig.BtnRegras)
+        Assert.True(ModMain.fRegras IsNot Nothing AndAlso ModMain.fRegras.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub UnidadesPersonalizar_SavesAUnitsEventProfile()
+        CloseWindow(ModMain.fUnidPersonalizar)
+        Request("FrmUnidadesPersonalizar")
+        Dim frm As FrmUnidadesPersonalizar = ModMain.fUnidPersonalizar
+        frm.cboUnidade.SelectedValue = "TK1001"
+        Application.DoEvents()
+        frm.XtraTabControl1.SelectedTabPage = frm.TabEvt
+        Dim rh As Integer = frm.GridViewEvt.LocateByValue("EventID", 4)
+        Assert.True(rh >= 0)
+        frm.GridViewEvt.SetRowCellValue(rh, frm.colEventLabel, "Pânico acionado")
+        frm.GridViewEvt.SetRowCellValue(rh, frm.colSeverityID, 3)
+        Click(frm.BtnGravarEventos)
+        Dim ev As DSHelios.EventsListRow = ModMain.DClass.GetUnitEventsProfile("TK1001").First(Function(r) r.EventID = 4)
+        Assert.Equal("Pânico acionado", ev.EventLabel)
+        Assert.Equal(3, ev.SeverityID)
+        ' Another unit's profile is untouched.
+        Assert.NotEqual("Pânico acionado", ModMain.DClass.GetUnitEventsProfile("ST2002").First(Function(r) r.EventID = 4).EventLabel)
+    End Sub
+
+End Class
