@@ -459,4 +459,51 @@ Partial Public Class DataClass
         End Try
     End Function
 
+    ''' <summary>
+    ''' Same as GetSchedulesStatMonth for one route: one output row per day of the month with its count.
+    ''' </summary>
+    Function GetSchedulesStatisticsRoute(ByVal RouteID As Integer, ByVal Ano As Integer, ByVal Mes As Integer) As DSHelios.ScheduleStatRouteDataTable
+        Try
+
+            HandleConnection(False)
+
+            Dim retInfo As ReturnInfo = HWS.hwsGetSchedulesStatisticsRoute(SClass.SessionID, CStr(RouteID), CStr(Ano), CStr(Mes))
+            LastMsg = System.DateTime.Now
+            Select Case retInfo.ID
+                Case 0 'SUCCESS
+                    Dim dt As DataTable = retInfo.DataSet.Tables(0)
+                    Dim ScheduleStatRoute As New DSHelios.ScheduleStatRouteDataTable
+                    Dim r As DSHelios.ScheduleStatRouteRow
+                    For Each dr As DataRow In dt.Rows
+                        r = ScheduleStatRoute.NewScheduleStatRouteRow()
+                        r.DAY = CInt(dr("Day"))
+                        r.QTY = CInt(dr("Qty"))
+                        ScheduleStatRoute.Rows.Add(r)
+                    Next
+
+                    Return ScheduleStatRoute
+                Case 10
+                    RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
+                    If ReAuthenticate() = True Then
+                        Return GetSchedulesStatisticsRoute(RouteID, Ano, Mes)
+                    End If
+                Case Else
+                    MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Return Nothing
+            End Select
+        Catch ex As FaultException
+            HandleConnection(True)
+            Return Nothing
+        Catch ex As TimeoutException
+            HandleConnection(True)
+            Return Nothing
+        Catch ex As CommunicationException
+            HandleConnection(True)
+            Return Nothing
+        Catch ex As Exception
+            ShowErrorWindow(My.Resources.Resource.msgBoxCaptionError, My.Resources.Resource.webservices_exception, ex.Message, ex.ToString)
+            Return Nothing
+        End Try
+    End Function
+
 End Class

@@ -235,6 +235,29 @@ Partial Public Class FrmTimeLineEstatisticas
         ImprimirMes()
     End Sub
 
+    Private Sub BtnImprimirRota_Click(sender As Object, e As EventArgs) Handles BtnImprimirRota.Click
+        ImprimirRota()
+    End Sub
+
+    ''' <summary>
+    ''' Page 3 reloads whenever its year, month or focused route changes, as page 2 does for year and month.
+    ''' </summary>
+    Private Sub CboF3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CboF3Ano.SelectedIndexChanged, CboF3Mes.SelectedIndexChanged, BtnF3Atualizar.Click
+        GetRouteStatistics()
+    End Sub
+
+    Private Sub GridViewRoutes_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridViewRoutes.FocusedRowChanged
+        GetRouteStatistics()
+    End Sub
+
+    Private Sub BtnF3Retroceder_Click(sender As Object, e As EventArgs) Handles BtnF3Retroceder.Click
+        If CboF3Mes.SelectedIndex > 0 Then CboF3Mes.SelectedIndex() = CboF3Mes.SelectedIndex - 1
+    End Sub
+
+    Private Sub BtnF3Avancar_Click(sender As Object, e As EventArgs) Handles BtnF3Avancar.Click
+        If CboF3Mes.SelectedIndex < CboF3Mes.Properties.Items.Count - 1 Then CboF3Mes.SelectedIndex() = CboF3Mes.SelectedIndex + 1
+    End Sub
+
     '*
     '* BtnF2D0
     '* 

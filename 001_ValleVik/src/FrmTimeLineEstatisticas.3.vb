@@ -235,6 +235,47 @@ Partial Public Class FrmTimeLineEstatisticas
     End Sub
 
     ''' <summary>
+    ''' Fills page 3's 42-cell day grid (laid out as MontarF2 does page 2's) for the focused route:
+    ''' each button shows that day's count, and LblF3Total shows the month's total.
+    ''' </summary>
+    Private Sub GetRouteStatistics()
+        Try
+            If GridViewRoutes.FocusedRowHandle < 0 OrElse CboF3Ano.SelectedIndex < 0 OrElse CboF3Mes.SelectedIndex < 0 Then Exit Sub
+            Cursor.Current = Cursors.WaitCursor
+            ShowProgressWindow("Aguarde", "Recuperando dados...")
+
+            Dim Ano As Integer = CInt(CboF3Ano.Text)
+            Dim Mes As Integer = CboF3Mes.SelectedIndex + 1
+            Dim PrimeiroDiaSemana As Integer = Weekday(New Date(Ano, Mes, 1), FirstDayOfWeek.Sunday)
+            Dim TotalMes As Integer = 0
+
+            For i As Integer = 0 To 41
+                Dim Dia As Integer = i - PrimeiroDiaSemana + 2
+                Dim Lbl As Control = XtraTabPage3.Controls.Find("LblF3D" & i, True)(0)
+                Dim Btn As Control = XtraTabPage3.Controls.Find("BtnF3D" & i, True)(0)
+                Lbl.Visible = Dia >= 1 AndAlso Dia <= Date.DaysInMonth(Ano, Mes)
+                Btn.Visible = Lbl.Visible
+                Lbl.Text = If(Lbl.Visible, CStr(Dia), "")
+                Btn.Text = ""
+            Next
+
+            Dim oDs As DSHelios.ScheduleStatRouteDataTable
+            oDs = DClass.GetSchedulesStatisticsRoute(CInt(GridViewRoutes.GetFocusedRowCellValue(colRouteID)), Ano, Mes)
+            For Each oDr As DSHelios.ScheduleStatRouteRow In oDs
+                TotalMes += oDr.QTY
+                XtraTabPage3.Controls.Find("BtnF3D" & (oDr.DAY + PrimeiroDiaSemana - 2), True)(0).Text = oDr.QTY
+            Next
+            LblF3Total.Text = TotalMes
+
+        Catch ex As Exception
+
+        Finally
+            HideProgressWindow()
+            Cursor.Current = Cursors.Default
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Blanks the month buttons and the total so stale counts never mix with a new year's data.
     ''' </summary>
     Private Sub LimparF1()

@@ -29,6 +29,7 @@ Partial Public Class FrmTimeLineEstatisticas
                 ' the text, to find a match.
                 CboF1Ano.Properties.Items.Add(ContY)
                 CboF2Ano.Properties.Items.Add(ContY)
+                CboF3Ano.Properties.Items.Add(ContY)
             Next
 
             ' Setting the index raises SelectedIndexChanged, which loads the current year's
@@ -51,6 +52,14 @@ Partial Public Class FrmTimeLineEstatisticas
             ' Month indexes are zero based and callers pass SelectedIndex + 1 as the month number,
             ' so the names must stay in January to December order.
             CboF2Mes.SelectedIndex = Month(Now) - 1
+
+            ' Page 3 takes the same years and months; its first load comes with the month index.
+            GetRoutes()
+            CboF3Ano.SelectedIndex = CboF3Ano.Properties.Items.IndexOf(Year(Now))
+            For Each Item As Object In CboF2Mes.Properties.Items
+                CboF3Mes.Properties.Items.Add(Item)
+            Next
+            CboF3Mes.SelectedIndex = Month(Now) - 1
 
         Catch ex As Exception
         End Try

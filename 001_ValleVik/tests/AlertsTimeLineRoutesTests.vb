@@ -102,6 +102,29 @@ Public Class AlertsTimeLineRoutesTests
         frm.Close()
     End Sub
 
+    ''' <summary>
+    ''' The route page (J54): route 1 in June 2025 shows its seeded schedules per day (1 June 2025 is a
+    ''' Sunday, the first cell) and BtnImprimirRota opens the route report's preview.
+    ''' </summary>
+    <Fact>
+    Public Sub Statistics_RouteCountsByDay_Printed()
+        Request("FrmTimeLineEstat")
+        Dim frm As FrmTimeLineEstatisticas = ModMain.fTimeLineStat
+        WaitFor(Function() frm.CboF3Mes.Properties.Items.Count = 12, "month list")
+        frm.XtraTabCtrl.SelectedTabPageIndex = 2
+        Focus(frm.GridViewRoutes, "RouteID", 1)
+        frm.CboF3Ano.SelectedIndex = frm.CboF3Ano.Properties.Items.IndexOf(2025)
+        frm.CboF3Mes.SelectedIndex = 5
+        Application.DoEvents()
+        Dim june As List(Of DataRow) = Seed("Schedule").Where(Function(r) CInt(r("RouteID")) = 1 AndAlso CDate(r("Date")).Year = 2025 AndAlso CDate(r("Date")).Month = 6).ToList
+        Assert.Equal(3, june.Count)
+        Assert.Equal({"1", "2", "3", "4"}, {frm.LblF3D0.Text, frm.LblF3D1.Text, frm.LblF3D2.Text, frm.LblF3D3.Text})
+        Assert.Equal({"1", "1", "1", ""}, {frm.BtnF3D0.Text, frm.BtnF3D1.Text, frm.BtnF3D2.Text, frm.BtnF3D3.Text})
+        Assert.Equal("3", frm.LblF3Total.Text)
+        Assert.True(Printed(frm.BtnImprimirRota), "route report preview")
+        frm.Close()
+    End Sub
+
     <Fact>
     Public Sub Ranking_UnitsNearestToAUnit()
         Dim grid As DSHelios.TrackingGridDataTable = ModMain.DClass.GetTrackingGrid()

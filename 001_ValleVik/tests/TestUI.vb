@@ -37,14 +37,6 @@ Public Module TestUI
     ''' </summary>
     Public Function MainWindow() As FrmMain
         If Main Is Nothing OrElse Main.IsDisposed Then
-            ' The alert sound is looked up beside the program, which is here the test runner: it
-            ' is put there as the program's build puts it beside the program (under Mono a sound
-            ' file not found ends the process).
-            Dim sound As String = Path.Combine(Application.StartupPath, "sounds", "Alert.wav")
-            If Not File.Exists(sound) Then
-                Directory.CreateDirectory(Path.GetDirectoryName(sound))
-                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sounds", "Alert.wav"), sound)
-            End If
             Main = New FrmMain
             Using New Driver(Of FrmLogin)(Sub(f) f.Close())
                 Main.Show()

@@ -88,7 +88,7 @@ Public Module HeliosReports
                 Return Answer(spec, rows.GroupBy(Function(r) CInt(r.Get("ReferenceID"))).Select(Function(g) Row("ReferenceID", g.Key, "Reference", g.First().Get("Reference"), "Quantity", g.Count())))
             Case "hwsGetSchedulesDelaysStatistics", "hwsGetSchedulesReferenceDelaysStatistics" : Return DelaysStatistics(spec, p, sess)
             Case "hwsGetSchedulesReferencesStatistics", "hwsGetSchedulesReferencesStatistics2" : Return ReferencesStatistics(spec, p, sess)
-            Case "hwsGetSchedulesStatisticsMonth"
+            Case "hwsGetSchedulesStatisticsMonth", "hwsGetSchedulesStatisticsRoute"
                 Dim y = CInt(P_(p, "Year")), m = CInt(P_(p, "Month"))
                 Dim rows = Base(spec, p, sess).Where(Function(r) CDate(r.Get("Date")).Year = y AndAlso CDate(r.Get("Date")).Month = m)
                 Return Answer(spec, rows.GroupBy(Function(r) CDate(r.Get("Date")).Day).OrderBy(Function(g) g.Key).Select(Function(g) Row("Day", g.Key, "Qty", g.Count())))
