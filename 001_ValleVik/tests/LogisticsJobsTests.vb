@@ -10,20 +10,6 @@ Public Class LogisticsJobsTests
         SignIn(fx)
     End Sub
 
-    ''' <summary>Clicks the wizard's Next (or, on its last page, Finish) button.</summary>
-    Private Shared Sub NextPage(ByVal wzd As Control)
-        Dim b As Button = Nothing
-        Dim look As Action(Of Control) = Sub(c)
-                                             For Each x As Control In c.Controls
-                                                 If TypeOf x Is Button AndAlso (x.Text = "Avançar >" OrElse x.Text = "Concluir") Then b = CType(x, Button)
-                                                 look(x)
-                                             Next
-                                         End Sub
-        look(wzd)
-        b.PerformClick()
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function Embedded(ByVal frm As FrmRotasControle) As List(Of String)
         Return Enumerable.Range(0, frm.GridViewRotas.DataRowCount).Select(Function(i) CStr(frm.GridViewRotas.GetRowCellValue(i, "UnitID")) & ":" & CStr(frm.GridViewRotas.GetRowCellValue(i, "RouteID"))).OrderBy(Function(x) x).ToList
     End Function
@@ -286,19 +272,6 @@ Public Class ScheduleReportsTests
 
     Public Sub New(ByVal fx As HeliosServerFixture)
         SignIn(fx)
-    End Sub
-
-    Private Shared Sub NextPage(ByVal wzd As Control)
-        Dim b As Button = Nothing
-        Dim look As Action(Of Control) = Sub(c)
-                                             For Each x As Control In c.Controls
-                                                 If TypeOf x Is Button AndAlso (x.Text = "Avançar >" OrElse x.Text = "Concluir") Then b = CType(x, Button)
-                                                 look(x)
-                                             Next
-                                         End Sub
-        look(wzd)
-        b.PerformClick()
-        Application.DoEvents()
     End Sub
 
     ''' <summary>Runs report "index" of the wizard over the period; choose sets its page; returns the wizard once the preview showed.</summary>

@@ -13,20 +13,6 @@ Public Class ShellTests
         ModMain.SClass.Domains = HeliosServerFixture.Domain & "@" & fx.Host
     End Sub
 
-    ''' <summary>
-    ''' Closes the message boxes a refused sign-in shows, from inside their modal loop.
-    ''' </summary>
-    Private Shared Function MessageBoxCloser() As System.Windows.Forms.Timer
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If f.GetType.Name.Contains("MessageBox") Then f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
     Private Function SignIn(ByVal frm As FrmLogin, ByVal pwd As String) As Boolean
         Dim raised As Boolean = False
         AddHandler frm.NewUser, Sub() raised = True
@@ -57,15 +43,15 @@ Public Class ShellTests
     <Fact>
     Public Sub SignIn_WrongPassword_IsRefusedAndFormStays()
         Dim frm As New FrmLogin
-        Dim closer = MessageBoxCloser()
         Try
-            Assert.False(SignIn(frm, "wrong-" & HeliosServerFixture.Password))
+            Dim signedIn As Boolean = True
+            Assert.NotEmpty(Boxes(Sub() signedIn = SignIn(frm, "wrong-" & HeliosServerFixture.Password)))
+            Assert.False(signedIn)
             Assert.True(frm.Visible)
             Assert.Equal("", ModMain.SClass.SessionID)
             Assert.Equal("", ModMain.SClass.UsrName)
             Assert.Equal("", frm.TxtSenha.Text)
         Finally
-            closer.Dispose()
             ' A session keeps FormClosed from ending the program.
             ModMain.SClass.SessionID = "-"
             frm.Close()

@@ -271,4 +271,18 @@ Public Module TestUI
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Clicks the wizard's Next (or, on its last page, Finish) button.</summary>
+    Public Sub NextPage(ByVal wzd As Control)
+        Dim b As Button = Nothing
+        Dim look As Action(Of Control) = Sub(c)
+                                             For Each x As Control In c.Controls
+                                                 If TypeOf x Is Button AndAlso (x.Text = "Avançar >" OrElse x.Text = "Concluir") Then b = CType(x, Button)
+                                                 look(x)
+                                             Next
+                                         End Sub
+        look(wzd)
+        b.PerformClick()
+        Application.DoEvents()
+    End Sub
+
 End Module
