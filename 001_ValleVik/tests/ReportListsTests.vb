@@ -3,7 +3,7 @@
 ''' through its window as the main window opens it, against the Helios stand-in. The rows expected
 ''' are counted in the stand-in's seed for the same period.
 ''' </summary>
-Public Class Forms15Tests
+Public Class ReportListsTests
     Implements IClassFixture(Of HeliosServerFixture)
 
     Public Sub New(ByVal fx As HeliosServerFixture)
