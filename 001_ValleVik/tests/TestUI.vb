@@ -198,14 +198,18 @@ Public Module TestUI
                                     Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
                                     If f Is Nothing Then Exit Sub
                                     Tm.Stop()
-                                    Ran = True
-                                    Try
-                                        drive(f)
-                                    Catch ex As Exception
-                                        Failure = ex
-                                    Finally
-                                        If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                                    End Try
+                                    ' From the window's own message queue: Mono ends at once a message
+                                    ' box shown inside a timer tick.
+                                    f.BeginInvoke(New Action(Sub()
+                                                                 Ran = True
+                                                                 Try
+                                                                     drive(f)
+                                                                 Catch ex As Exception
+                                                                     Failure = ex
+                                                                 Finally
+                                                                     If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                                                                 End Try
+                                                             End Sub))
                                 End Sub
             Tm.Start()
         End Sub
