@@ -7,9 +7,7 @@ Namespace HeliosWCF
     ''' Under Mono the HTTP channel can post the completion of a request to the caller's
     ''' SynchronizationContext; a call made from the UI thread, which waits for that completion,
     ''' then never returns. This behaviour sends each request with no context on the calling thread
-    ''' and gives the context back afterwards: on the same thread at once when the reply comes, and in
-    ''' any case (a failed call, a reply on another thread) through a post the thread runs once it
-    ''' pumps messages again.
+    ''' and gives the context back afterwards: on the same thread at once, else by posting it back.
     ''' </summary>
     Public Class NoSyncContextBehavior
         Implements IEndpointBehavior, IClientMessageInspector
@@ -21,14 +19,16 @@ Namespace HeliosWCF
         Public Function BeforeSendRequest(ByRef request As System.ServiceModel.Channels.Message, ByVal channel As System.ServiceModel.IClientChannel) As Object Implements IClientMessageInspector.BeforeSendRequest
             Dim ctx As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
             Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
-            If ctx IsNot Nothing Then ctx.Post(Sub(c) Threading.SynchronizationContext.SetSynchronizationContext(CType(c, Threading.SynchronizationContext)), ctx)
             Return New Tuple(Of Threading.SynchronizationContext, Integer)(ctx, Threading.Thread.CurrentThread.ManagedThreadId)
         End Function
 
         Public Sub AfterReceiveReply(ByRef reply As System.ServiceModel.Channels.Message, ByVal correlationState As Object) Implements IClientMessageInspector.AfterReceiveReply
             Dim state = CType(correlationState, Tuple(Of Threading.SynchronizationContext, Integer))
-            If state.Item1 IsNot Nothing AndAlso state.Item2 = Threading.Thread.CurrentThread.ManagedThreadId Then
+            If state.Item1 Is Nothing Then Exit Sub
+            If state.Item2 = Threading.Thread.CurrentThread.ManagedThreadId Then
                 Threading.SynchronizationContext.SetSynchronizationContext(state.Item1)
+            Else
+                state.Item1.Post(Sub(c) Threading.SynchronizationContext.SetSynchronizationContext(CType(c, Threading.SynchronizationContext)), state.Item1)
             End If
         End Sub
 
