@@ -4,8 +4,10 @@
 ''' </summary>
 Public Class TelemetryJobsTests
     Implements IClassFixture(Of HeliosServerFixture)
+    ' The windows look up the address of the position they show.
+    Implements IClassFixture(Of MapLinkServerFixture)
 
-    Public Sub New(ByVal fx As HeliosServerFixture)
+    Public Sub New(ByVal fx As HeliosServerFixture, ByVal ml As MapLinkServerFixture)
         SignIn(fx)
     End Sub
 
