@@ -47,6 +47,7 @@ Public Class HeliosServerFixture
         ' A live feed a test left running would go on polling, into the next class's session.
         If ModMain.MClass IsNot Nothing Then ModMain.MClass.StopUpdateTcp()
         Try
+            CloseAlerts()
             If Not Server.HasExited Then Server.Kill()
             Server.WaitForExit(5000)
             File.Delete(DataFile)

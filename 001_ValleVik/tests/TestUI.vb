@@ -15,6 +15,7 @@ Public Module TestUI
     ''' </summary>
     Public Sub SignIn(ByVal fx As HeliosServerFixture)
         If ModMain.MClass IsNot Nothing Then ModMain.MClass.StopUpdateTcp()
+        CloseAlerts()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If f.IsMdiChild Then Continue For
             f.Dispose()
@@ -29,6 +30,17 @@ Public Module TestUI
         ModMain.SClass.UsrName = HeliosServerFixture.User
         ModMain.SClass.UsrPwd = HeliosServerFixture.Password
         Assert.True(ModMain.DClass.Authenticate(HeliosServerFixture.Domain, HeliosServerFixture.User, HeliosServerFixture.Password))
+    End Sub
+
+    ''' <summary>
+    ''' Closes the alert window as a user does, so the main window stops the alert sound, which
+    ''' otherwise loops on a pool thread (under Mono without a sound card it holds a core) into the
+    ''' next tests and the runner's unload.
+    ''' </summary>
+    Public Sub CloseAlerts()
+        For Each f In Application.OpenForms.OfType(Of FrmAlertas).ToList
+            f.Close()
+        Next
     End Sub
 
     ''' <summary>
