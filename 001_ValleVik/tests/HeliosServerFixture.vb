@@ -44,10 +44,8 @@ Public Class HeliosServerFixture
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' A live feed a test left running would go on polling, into the next class's session.
-        If ModMain.MClass IsNot Nothing Then ModMain.MClass.StopUpdateTcp()
+        LeaveSession()
         Try
-            CloseAlerts()
             If Not Server.HasExited Then Server.Kill()
             Server.WaitForExit(5000)
             File.Delete(DataFile)

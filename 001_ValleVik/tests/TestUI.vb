@@ -14,8 +14,7 @@ Public Module TestUI
     ''' forms hold data of a stand-in that has stopped), so each class starts as the program does.
     ''' </summary>
     Public Sub SignIn(ByVal fx As HeliosServerFixture)
-        If ModMain.MClass IsNot Nothing Then ModMain.MClass.StopUpdateTcp()
-        CloseAlerts()
+        LeaveSession()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If f.IsMdiChild Then Continue For
             f.Dispose()
@@ -33,11 +32,13 @@ Public Module TestUI
     End Sub
 
     ''' <summary>
-    ''' Closes the alert window as a user does, so the main window stops the alert sound, which
-    ''' otherwise loops on a pool thread (under Mono without a sound card it holds a core) into the
-    ''' next tests and the runner's unload.
+    ''' Ends what a session left running: its live feed, which would go on polling into the next
+    ''' session, and its alert sound, stopped by closing the alert window as a user does (it loops on
+    ''' a pool thread, under Mono without a sound card holding a core, into the next tests and the
+    ''' runner's unload).
     ''' </summary>
-    Public Sub CloseAlerts()
+    Public Sub LeaveSession()
+        If ModMain.MClass IsNot Nothing Then ModMain.MClass.StopUpdateTcp()
         For Each f In Application.OpenForms.OfType(Of FrmAlertas).ToList
             f.Close()
         Next
