@@ -119,7 +119,7 @@ Partial Class FrmComandos
         'GridComandos
         '
         Me.GridComandos.Location = New System.Drawing.Point(322, 36)
-        Me.GridComandos.Size = New System.Drawing.Size(410, 250)
+        Me.GridComandos.Size = New System.Drawing.Size(410, 170)
         Me.GridComandos.Name = "GridComandos"
         Me.GridComandos.MainView = Me.ViewComandos
         Me.GridComandos.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ViewComandos})
@@ -155,33 +155,33 @@ Partial Class FrmComandos
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(742, 36)
+        Me.Label3.Location = New System.Drawing.Point(322, 214)
         Me.Label3.Name = "Label3"
         Me.Label3.AutoSize = True
         Me.Label3.Text = "Parâmetros (separados por ;)"
         '
         'TxtParametros
         '
-        Me.TxtParametros.Location = New System.Drawing.Point(742, 56)
-        Me.TxtParametros.Size = New System.Drawing.Size(146, 20)
+        Me.TxtParametros.Location = New System.Drawing.Point(322, 232)
+        Me.TxtParametros.Size = New System.Drawing.Size(200, 20)
         Me.TxtParametros.Name = "TxtParametros"
         '
         'ChkAgendar
         '
-        Me.ChkAgendar.Location = New System.Drawing.Point(742, 86)
+        Me.ChkAgendar.Location = New System.Drawing.Point(532, 212)
         Me.ChkAgendar.Size = New System.Drawing.Size(146, 20)
         Me.ChkAgendar.Name = "ChkAgendar"
         Me.ChkAgendar.Properties.Caption = "Agendar envio"
         '
         'DateAgendamento
         '
-        Me.DateAgendamento.Location = New System.Drawing.Point(742, 110)
+        Me.DateAgendamento.Location = New System.Drawing.Point(532, 232)
         Me.DateAgendamento.Size = New System.Drawing.Size(146, 20)
         Me.DateAgendamento.Name = "DateAgendamento"
         '
         'BtnEnviar
         '
-        Me.BtnEnviar.Location = New System.Drawing.Point(742, 140)
+        Me.BtnEnviar.Location = New System.Drawing.Point(586, 260)
         Me.BtnEnviar.Size = New System.Drawing.Size(146, 26)
         Me.BtnEnviar.Name = "BtnEnviar"
         Me.BtnEnviar.Text = "Enviar Comando"
