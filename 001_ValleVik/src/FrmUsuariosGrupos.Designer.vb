@@ -188,7 +188,7 @@ Partial Class FrmUsuariosGrupos
         Me.GridGroupRights.Location = New System.Drawing.Point(16, 26)
         Me.GridGroupRights.MainView = Me.ViewGroupRights
         Me.GridGroupRights.Name = "GridGroupRights"
-        Me.GridGroupRights.Size = New System.Drawing.Size(420, 180)
+        Me.GridGroupRights.Size = New System.Drawing.Size(400, 150)
         Me.GridGroupRights.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ViewGroupRights})
         Me.ViewGroupRights.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colGRightID, Me.colGRight, Me.colGModule})
         Me.ViewGroupRights.GridControl = Me.GridGroupRights
@@ -213,17 +213,17 @@ Partial Class FrmUsuariosGrupos
         Me.colGModule.Visible = True
         Me.colGModule.VisibleIndex = 2
         Me.colGModule.Width = 120
-        Me.BtnRemover.Location = New System.Drawing.Point(356, 210)
+        Me.BtnRemover.Location = New System.Drawing.Point(336, 180)
         Me.BtnRemover.Name = "BtnRemover"
         Me.BtnRemover.Size = New System.Drawing.Size(80, 23)
         Me.BtnRemover.Text = "Remover"
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(16, 240)
+        Me.Label6.Location = New System.Drawing.Point(16, 210)
         Me.Label6.Text = "Todos os direitos"
-        Me.GridRights.Location = New System.Drawing.Point(16, 258)
+        Me.GridRights.Location = New System.Drawing.Point(16, 228)
         Me.GridRights.MainView = Me.ViewRights
         Me.GridRights.Name = "GridRights"
-        Me.GridRights.Size = New System.Drawing.Size(420, 180)
+        Me.GridRights.Size = New System.Drawing.Size(400, 150)
         Me.GridRights.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ViewRights})
         Me.ViewRights.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colRightID, Me.colRight, Me.colModule})
         Me.ViewRights.GridControl = Me.GridRights
@@ -248,7 +248,7 @@ Partial Class FrmUsuariosGrupos
         Me.colModule.Visible = True
         Me.colModule.VisibleIndex = 2
         Me.colModule.Width = 120
-        Me.BtnAdicionar.Location = New System.Drawing.Point(356, 442)
+        Me.BtnAdicionar.Location = New System.Drawing.Point(336, 382)
         Me.BtnAdicionar.Name = "BtnAdicionar"
         Me.BtnAdicionar.Size = New System.Drawing.Size(80, 23)
         Me.BtnAdicionar.Text = "Adicionar"
