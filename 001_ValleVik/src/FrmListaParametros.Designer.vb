@@ -79,7 +79,7 @@ Partial Class FrmListaParametros
         'GridUnidades
         '
         Me.GridUnidades.Location = New System.Drawing.Point(12, 26)
-        Me.GridUnidades.Size = New System.Drawing.Size(276, 150)
+        Me.GridUnidades.Size = New System.Drawing.Size(276, 110)
         Me.GridUnidades.MainView = Me.ViewUnidades
         Me.GridUnidades.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ViewUnidades})
         Me.GridUnidades.Name = "GridUnidades"
@@ -113,15 +113,15 @@ Partial Class FrmListaParametros
         'ChkEventos
         '
         Me.ChkEventos.EditValue = True
-        Me.ChkEventos.Location = New System.Drawing.Point(10, 184)
+        Me.ChkEventos.Location = New System.Drawing.Point(10, 144)
         Me.ChkEventos.Name = "ChkEventos"
         Me.ChkEventos.Properties.Caption = "Todos os eventos"
         Me.ChkEventos.Size = New System.Drawing.Size(276, 19)
         '
         'GridEventos
         '
-        Me.GridEventos.Location = New System.Drawing.Point(12, 206)
-        Me.GridEventos.Size = New System.Drawing.Size(276, 120)
+        Me.GridEventos.Location = New System.Drawing.Point(12, 166)
+        Me.GridEventos.Size = New System.Drawing.Size(276, 110)
         Me.GridEventos.MainView = Me.ViewEventos
         Me.GridEventos.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ViewEventos})
         Me.GridEventos.Name = "GridEventos"
@@ -146,15 +146,15 @@ Partial Class FrmListaParametros
         'ChkParametros
         '
         Me.ChkParametros.EditValue = True
-        Me.ChkParametros.Location = New System.Drawing.Point(10, 334)
+        Me.ChkParametros.Location = New System.Drawing.Point(10, 284)
         Me.ChkParametros.Name = "ChkParametros"
         Me.ChkParametros.Properties.Caption = "Todos os parâmetros"
         Me.ChkParametros.Size = New System.Drawing.Size(276, 19)
         '
         'GridParametros
         '
-        Me.GridParametros.Location = New System.Drawing.Point(12, 356)
-        Me.GridParametros.Size = New System.Drawing.Size(276, 120)
+        Me.GridParametros.Location = New System.Drawing.Point(12, 306)
+        Me.GridParametros.Size = New System.Drawing.Size(276, 110)
         Me.GridParametros.MainView = Me.ViewParametros
         Me.GridParametros.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ViewParametros})
         Me.GridParametros.Name = "GridParametros"
@@ -178,13 +178,13 @@ Partial Class FrmListaParametros
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(12, 487)
+        Me.LabelControl2.Location = New System.Drawing.Point(12, 427)
         Me.LabelControl2.Name = "LabelControl2"
         Me.LabelControl2.Text = "Início"
         '
         'DateEdit1
         '
-        Me.DateEdit1.Location = New System.Drawing.Point(60, 484)
+        Me.DateEdit1.Location = New System.Drawing.Point(60, 424)
         Me.DateEdit1.Name = "DateEdit1"
         Me.DateEdit1.Properties.DisplayFormat.FormatString = "dd/MM/yy HH:mm:ss"
         Me.DateEdit1.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
@@ -194,13 +194,13 @@ Partial Class FrmListaParametros
         '
         'LabelControl3
         '
-        Me.LabelControl3.Location = New System.Drawing.Point(12, 513)
+        Me.LabelControl3.Location = New System.Drawing.Point(12, 453)
         Me.LabelControl3.Name = "LabelControl3"
         Me.LabelControl3.Text = "Fim"
         '
         'DateEdit2
         '
-        Me.DateEdit2.Location = New System.Drawing.Point(60, 510)
+        Me.DateEdit2.Location = New System.Drawing.Point(60, 450)
         Me.DateEdit2.Name = "DateEdit2"
         Me.DateEdit2.Properties.DisplayFormat.FormatString = "dd/MM/yy HH:mm:ss"
         Me.DateEdit2.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
@@ -210,14 +210,14 @@ Partial Class FrmListaParametros
         '
         'BtnListar
         '
-        Me.BtnListar.Location = New System.Drawing.Point(12, 540)
+        Me.BtnListar.Location = New System.Drawing.Point(12, 480)
         Me.BtnListar.Name = "BtnListar"
         Me.BtnListar.Size = New System.Drawing.Size(90, 23)
         Me.BtnListar.Text = "Listar"
         '
         'BtnImprimir
         '
-        Me.BtnImprimir.Location = New System.Drawing.Point(108, 540)
+        Me.BtnImprimir.Location = New System.Drawing.Point(108, 480)
         Me.BtnImprimir.Name = "BtnImprimir"
         Me.BtnImprimir.Size = New System.Drawing.Size(90, 23)
         Me.BtnImprimir.Text = "Imprimir"
