@@ -414,7 +414,7 @@ Partial Class FrmCercas
         Me.BtnNewAccount.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.BtnNewAccount.Image = Global.ValleVik.My.Resources.Resources.Direita
         Me.BtnNewAccount.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.BtnNewAccount.Location = New System.Drawing.Point(727, 86)
+        Me.BtnNewAccount.Location = New System.Drawing.Point(685, 86)
         Me.BtnNewAccount.Name = "BtnNewAccount"
         Me.BtnNewAccount.Size = New System.Drawing.Size(26, 23)
         Me.BtnNewAccount.TabIndex = 186
@@ -426,7 +426,7 @@ Partial Class FrmCercas
         Me.CboConta.FormattingEnabled = True
         Me.CboConta.Location = New System.Drawing.Point(439, 87)
         Me.CboConta.Name = "CboConta"
-        Me.CboConta.Size = New System.Drawing.Size(282, 21)
+        Me.CboConta.Size = New System.Drawing.Size(240, 21)
         Me.CboConta.TabIndex = 184
         '
         'Label15
@@ -509,7 +509,7 @@ Partial Class FrmCercas
         Me.TxtCerca.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TxtCerca.Location = New System.Drawing.Point(501, 55)
         Me.TxtCerca.Name = "TxtCerca"
-        Me.TxtCerca.Size = New System.Drawing.Size(252, 21)
+        Me.TxtCerca.Size = New System.Drawing.Size(210, 21)
         Me.TxtCerca.TabIndex = 92
         '
         'Panel1
@@ -737,7 +737,7 @@ Partial Class FrmCercas
         Me.BtnPDR.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.BtnPDR.Image = Global.ValleVik.My.Resources.Resources.Direita
         Me.BtnPDR.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.BtnPDR.Location = New System.Drawing.Point(727, 187)
+        Me.BtnPDR.Location = New System.Drawing.Point(685, 187)
         Me.BtnPDR.Name = "BtnPDR"
         Me.BtnPDR.Size = New System.Drawing.Size(26, 23)
         Me.BtnPDR.TabIndex = 167
@@ -759,7 +759,7 @@ Partial Class FrmCercas
         Me.TxtPDR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TxtPDR.Location = New System.Drawing.Point(498, 188)
         Me.TxtPDR.Name = "TxtPDR"
-        Me.TxtPDR.Size = New System.Drawing.Size(223, 21)
+        Me.TxtPDR.Size = New System.Drawing.Size(181, 21)
         Me.TxtPDR.TabIndex = 115
         '
         'ChkEvento
