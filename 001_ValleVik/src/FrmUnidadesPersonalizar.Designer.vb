@@ -86,6 +86,7 @@ Partial Class FrmUnidadesPersonalizar
         'TabCmd
         '
         Me.TabCmd.Text = "  Comandos  "
+        Me.TabCmd.Size = New System.Drawing.Size(752, 483)
         Me.TabCmd.Controls.Add(Me.BtnGravarComandos)
         Me.TabCmd.Controls.Add(Me.GridCtrlCmd)
         Me.TabCmd.Name = "TabCmd"
@@ -93,6 +94,7 @@ Partial Class FrmUnidadesPersonalizar
         'TabEvt
         '
         Me.TabEvt.Text = "  Eventos  "
+        Me.TabEvt.Size = New System.Drawing.Size(752, 483)
         Me.TabEvt.Controls.Add(Me.BtnGravarEventos)
         Me.TabEvt.Controls.Add(Me.GridCtrlEvt)
         Me.TabEvt.Name = "TabEvt"
@@ -100,6 +102,7 @@ Partial Class FrmUnidadesPersonalizar
         'TabPar
         '
         Me.TabPar.Text = "  Parâmetros  "
+        Me.TabPar.Size = New System.Drawing.Size(752, 483)
         Me.TabPar.Controls.Add(Me.BtnGravarParametros)
         Me.TabPar.Controls.Add(Me.GridCtrlPar)
         Me.TabPar.Name = "TabPar"
