@@ -731,7 +731,7 @@ Partial Class FrmUnidadesRegras
         Me.DtpSchedule2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DtpSchedule2.Name = "DtpSchedule2"
         Me.DtpSchedule2.ShowUpDown = True
-        Me.DtpSchedule2.Value = New Date(2004, 8, 2, 10, 59, 46, 234)
+        Me.DtpSchedule2.Value = New Date(2005, 4, 15, 10, 59, 0, 0)
         '
         'DtpSchedule1
         '

@@ -157,6 +157,13 @@ Public Class AlertsTimeLineRoutesTests
             frm.TxtRule.Text = "Regra de teste"
             frm.ChkMainPower.Checked = True
             frm.ChkLogging.Checked = True
+            ' A schedule, Mondays 08:00 to 18:00, set as a user sets it: only the hours and minutes
+            ' the pickers show change, their date parts stay.
+            frm.ChkSchedule.Checked = True
+            frm.ChkScheduleSeg.Checked = True
+            frm.DtpSchedule1.Value = frm.DtpSchedule1.Value.Date.AddHours(8)
+            frm.DtpSchedule2.Value = frm.DtpSchedule2.Value.Date.AddHours(18)
+            Assert.Equal("08:00", frm.DtpSchedule1.Text)
             Tool(frm.ToolBar1, "Gravar")
             id = CInt(frm.LblRuleID.Text)
             Assert.Equal("Regra de teste", ModMain.DClass.GetRule(id)(0).Rule)
@@ -166,6 +173,8 @@ Public Class AlertsTimeLineRoutesTests
             Application.DoEvents()
             Assert.Equal(CStr(id), frm.LblRuleID.Text)
             Assert.True(frm.ChkLogging.Checked)
+            Assert.True(frm.ChkScheduleSeg.Checked)
+            Assert.Equal("18:00", frm.DtpSchedule2.Text)
             Tool(frm.ToolBar1, "Excluir")
         End Using
         Assert.Equal(0, ModMain.DClass.GetRule(id).Rows.Count)
