@@ -13,7 +13,7 @@ Public Class FrmUsuarios
     End Sub
 
     ''' <summary>
-    ''' Status IDs are the combo index plus one (1 Ativo, 2 Inativo), in CboStatus and CboSituacao.
+    ''' Status IDs are 1 Ativo and 0 Inativo (1 minus the combo index), in CboStatus and CboSituacao.
     ''' </summary>
     Private Sub FrmUsuarios_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -62,7 +62,7 @@ Public Class FrmUsuarios
         End If
 
         Dim UserID As Integer
-        Dim StatusID As String = CStr(CboSituacao.SelectedIndex + 1)
+        Dim StatusID As String = CStr(1 - CboSituacao.SelectedIndex)
         Dim AccountID As String = CStr(DirectCast(CboConta.SelectedItem, AccountClass).AccountID)
 
         ' A numeric ID means the loaded user is updated; an empty txtCod, as left by LimpaCampos,
@@ -171,7 +171,7 @@ Public Class FrmUsuarios
         Try
             Cursor.Current = Cursors.WaitCursor
             LimpaCampos()
-            GridUsers.DataSource = DClass.GetUsersByStatus(CboStatus.SelectedIndex + 1)
+            GridUsers.DataSource = DClass.GetUsersByStatus(1 - CboStatus.SelectedIndex)
             Dim rh As Integer = 0
             If FocusID > 0 Then rh = ViewUsers.LocateByValue("UserID", FocusID)
             ' Rebinding keeps the focused handle, which then raises no FocusedRowChanged.
@@ -203,7 +203,7 @@ Public Class FrmUsuarios
             TxtEndereco.Text = u.Address
             TxtEMail.Text = u.EMail
             TxtAnot.Text = u.Note
-            If u.StatusID >= 1 And u.StatusID <= CboSituacao.Items.Count Then CboSituacao.SelectedIndex = u.StatusID - 1
+            If u.StatusID >= 0 And u.StatusID <= 1 Then CboSituacao.SelectedIndex = 1 - u.StatusID
             SelectID(CboConta, u.AccountID)
             ' Each selection fills the next combo through its SelectedIndexChanged.
             If Not u.IsCountryIDNull Then SelectID(CboPais, u.CountryID)

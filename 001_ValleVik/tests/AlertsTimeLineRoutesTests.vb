@@ -203,6 +203,18 @@ Public Class AlertsTimeLineRoutesTests
         Assert.True(id > 0)
         Assert.Equal("Rota de teste", ModMain.DClass.GetRoute(id)(0).Route)
         Assert.Equal(picked, ModMain.DClass.GetRouteItems(id).OrderBy(Function(r) r.Sequence).Select(Function(r) r.ReferenceID))
+
+        ' Seed route 2, opened from the list, shows its stops and is saved unchanged.
+        Dim stops = ModMain.DClass.GetRouteItems(2).OrderBy(Function(r) r.Sequence).Select(Function(r) r.ReferenceID).ToList
+        Using New Answerer
+            frm.CboCampo.SelectedIndex = 1
+            frm.CboParam.Text = "2"
+            Click(frm.BtnListar)
+            Tool(frm.ToolBar1, "Ver")
+            Assert.Equal(stops.Count, frm.GridViewPontos.DataRowCount)
+            Tool(frm.ToolBar1, "Gravar")
+        End Using
+        Assert.Equal(stops, ModMain.DClass.GetRouteItems(2).OrderBy(Function(r) r.Sequence).Select(Function(r) r.ReferenceID))
         Tool(frm.ToolBar1, "Sair")
     End Sub
 

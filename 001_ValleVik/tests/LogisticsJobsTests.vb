@@ -228,11 +228,11 @@ Public Class LogisticsJobsTests
         Dim frm As FrmTimeLineReason = ModMain.fTimeLineReason
         frm.DateEditDay.EditValue = New Date(2025, 6, 1)
         Application.DoEvents()
-        ' Arrived 3 minutes early: any reason becomes the first of the list.
+        ' Arrived 3 minutes early: any reason becomes the first of the list, 0 (no delay).
         FocusStop(frm, 3, 1)
         Choose(frm.RepositoryCboArrival, 2)
-        Assert.Equal("1/0", Reasons(3, 1))
-        ' "Cliente ausente" (3) is refused once the unit has arrived.
+        Assert.Equal("0/0", Reasons(3, 1))
+        ' "Fora de atraso" (3) is refused once the unit has arrived.
         FocusStop(frm, 4, 1)
         Choose(frm.RepositoryCboArrival, 3)
         Assert.StartsWith("2/", Reasons(4, 1))

@@ -173,7 +173,9 @@ Public Class ReferencesLogisticsWeightsTests
         frm.DateEdit2.EditValue = Fim
         Click(frm.BtnListar)
 
-        Dim byUnit = Seeded("Event", "GPSDate").Where(Function(r) CStr(r("MsgSource")) = "UNIT").GroupBy(Function(r) CInt(r("RepositoryID"))).ToList
+        ' Only the units of the session's domain.
+        Dim own = Seed("Unit").Where(Function(u) CInt(u("DomainID")) = ModMain.SClass.DomainID).Select(Function(u) CStr(u("UnitID"))).ToList
+        Dim byUnit = Seeded("Event", "GPSDate").Where(Function(r) CStr(r("MsgSource")) = "UNIT" AndAlso own.Contains(CStr(r("UnitID")))).GroupBy(Function(r) CInt(r("RepositoryID"))).ToList
         Assert.NotEmpty(byUnit)
         Assert.Equal(byUnit.Select(Function(g) g.Key).OrderBy(Function(x) x), Column(frm.ViewLista, "RepositoryID").Select(Function(x) CInt(x)).OrderBy(Function(x) x))
         For Each g In byUnit

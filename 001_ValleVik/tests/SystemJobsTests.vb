@@ -60,6 +60,10 @@ Public Class SystemJobsTests
         Click(frm.BtnListar)
         Assert.Equal(all.Where(Function(r) CInt(r("UserID")) = uid).Select(Function(r) CInt(r("ID"))).OrderBy(Function(x) x),
                      Column(frm.ViewLog, "ID").Select(Function(x) CInt(x)).OrderBy(Function(x) x))
+        ' "Inativos" (the first entry) lists the inactive users.
+        frm.CboUserStatus.SelectedIndex = 0
+        Click(frm.BtnListaUsuarios)
+        Assert.Equal({4}, Column(frm.ViewUsers, "UserID").Select(Function(x) CInt(x)))
 
         frm.ChkListaUsuarios.Checked = False
         Click(frm.BtnAtualizar)

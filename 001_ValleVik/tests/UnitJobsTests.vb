@@ -123,6 +123,14 @@ Public Class UnitJobsTests
         Assert.True(ModMain.DClass.GetAllUnits().Single(Function(r) r.UnitID = "TK1007").IsRepositoryIDNull)
         rh = frm.GridViewAtrib.LocateByValue("UnitID", "TK1007")
         Assert.True(IsDBNull(frm.GridViewAtrib.GetRowCellValue(rh, "RepositoryID")))
+
+        ' With nothing selected (grids filtered to nothing), the service's answer is shown and no unit changes.
+        Dim before = ModMain.DClass.GetAllUnits().Select(Function(r) r.UnitID & "=" & If(r.IsRepositoryIDNull, "", CStr(r.RepositoryID))).ToList
+        frm.GridViewUnit.ActiveFilterString = "UnitID = 'NENHUMA'"
+        Assert.Contains("Erro#: 3", Answer(DialogResult.Yes, Sub() Click(frm.BtnAdicionar)).Last)
+        frm.GridViewAtrib.ActiveFilterString = "UnitID = 'NENHUMA'"
+        Assert.Contains("Erro#: 3", Answer(DialogResult.Yes, Sub() Click(frm.BtnRemover)).Last)
+        Assert.Equal(before, ModMain.DClass.GetAllUnits().Select(Function(r) r.UnitID & "=" & If(r.IsRepositoryIDNull, "", CStr(r.RepositoryID))))
         frm.Close()
     End Sub
 

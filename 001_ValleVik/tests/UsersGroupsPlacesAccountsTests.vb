@@ -58,6 +58,10 @@ Public Class UsersGroupsPlacesAccountsTests
         Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir"))
         Assert.DoesNotContain(id, ModMain.DClass.GetUsersByStatus(1).Select(Function(u) u.UserID))
         Assert.DoesNotContain(id, Column(frm.ViewUsers, "UserID").Select(Function(x) CInt(x)))
+        ' "Inativo" lists the inactive users.
+        frm.CboStatus.SelectedIndex = 1
+        Click(frm.BtnAtualizar)
+        Assert.Equal({4}, Column(frm.ViewUsers, "UserID").Select(Function(x) CInt(x)))
         frm.Close()
     End Sub
 

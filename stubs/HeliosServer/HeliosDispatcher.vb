@@ -7,7 +7,7 @@
 '   Filter  tokens, all must hold:  Col (= the parameter of that name), Col=@Param, Col=$Var, Col=text,
 '           Col~@P (contains), Col>@P, Col>=@P, Col<=@P, Col<@P, Col<>text, Col:@List (one of a list
 '           "4|7" or "4,7"), Col! (not null), Col? (null), ^Col / ^-Col (order). An empty parameter
-'           drops its token. A date given as yyyyMMdd stands for its whole day. $Var: $UsrID, $User,
+'           drops a query's token. A date given as yyyyMMdd stands for its whole day. $Var: $UsrID, $User,
 '           $DomainID, $Now. For a child line the first token is the column that links it to the rows
 '           of the first table.
 '   Joins   for queries, applied in order to every row:  Key>Table[.LookupKey][[Col=text]][(cols)] takes
@@ -439,12 +439,11 @@ Public Class HeliosDispatcher
     End Function
 
     Public Function Update(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession) As DataSet
-        Dim targets = Select_(spec.Table, spec.Filter, "", p, sess)
+        Dim targets = Me.Targets(spec, p, sess)
+        If targets Is Nothing OrElse (targets.Count = 0 AndAlso spec.Kind <> "upsert") Then Throw New HeliosError(3, "Registro não encontrado.")
         If targets.Count = 0 Then
-            If spec.Kind <> "upsert" Then Throw New HeliosError(3, "Registro não encontrado.")
             ' the filter's equalities become columns of the new row
-            Dim eqs = Tokens(spec.Filter).Where(Function(f) Not f.Contains("~") AndAlso Not f.Contains(">") AndAlso Not f.Contains("<")).Select(Function(f) If(f.Contains("="), f, f & "=@" & f))
-            Return Insert(spec, p, sess, String.Join(" ", eqs))
+            Return Insert(spec, p, sess, String.Join(" ", Keys(spec)))
         End If
         Dim keyParams = Tokens(spec.Filter).Select(Function(f) If(f.Contains("@"), f.Substring(f.IndexOf("@") + 1), f)).ToList()
         For Each r In targets
@@ -456,11 +455,24 @@ Public Class HeliosDispatcher
     End Function
 
     Public Function Delete(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession) As DataSet
-        For Each r In Select_(spec.Table, spec.Filter, "", p, sess)
+        Dim targets = Me.Targets(spec, p, sess)
+        If targets Is Nothing OrElse (targets.Count = 0 AndAlso Keys(spec).Count > 0) Then Throw New HeliosError(3, "Registro não encontrado.")
+        For Each r In targets
             Cascade(spec.Joins, r.Src)
             r.Src.Delete()
         Next
         Return Nothing
+    End Function
+
+    ' The equalities of an update's or delete's filter (its key), as Col=@Param or Col=text.
+    Private Shared Function Keys(ByVal spec As OpSpec) As List(Of String)
+        Return Tokens(spec.Filter).Where(Function(f) Not f.Contains("~") AndAlso Not f.Contains(">") AndAlso Not f.Contains("<")).Select(Function(f) If(f.Contains("="), f, f & "=@" & f)).ToList()
+    End Function
+
+    ' The rows an update or delete acts on; Nothing when a value of its key arrives empty.
+    Private Function Targets(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession) As List(Of VRow)
+        If Keys(spec).Any(Function(f) Resolve(f.Substring(f.IndexOf("="c) + 1), p, sess) = "") Then Return Nothing
+        Return Select_(spec.Table, spec.Filter, "", p, sess)
     End Function
 
     Private Sub Cascade(ByVal joins As String, ByVal row As DataRow)
