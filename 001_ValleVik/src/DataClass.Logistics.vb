@@ -67,6 +67,7 @@ Partial Public Class DataClass
               nr.ReferenceID = CType(dr("ReferenceID"), Integer)
               nr.ScheduleID = CType(dr("ScheduleID"), Integer)
               nr.SequenceID = CType(dr("SequenceID"), Integer)
+              nr.Sequence = CType(dr("Sequence"), Integer)
               nr.Latitude = CType(dr("Latitude"), Double)
               nr.Longitude = CType(dr("Longitude"), Double)
               nr.Distance = CType(dr("Distance"), Integer)

@@ -296,6 +296,8 @@ Public Class ScheduleReportsTests
         Dim frm = Run(0)
         Assert.Equal(8, frm.DSTimeLine.Schedule.Count)
         Assert.Equal(26, frm.DSTimeLine.ScheduleItem.Count)
+        ' The Seq column binds each stop's Sequence.
+        Assert.All(frm.DSTimeLine.ScheduleItem, Sub(r) Assert.Equal(r.SequenceID, r.Sequence))
     End Sub
 
     <Fact>
