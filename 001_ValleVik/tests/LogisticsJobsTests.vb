@@ -306,8 +306,33 @@ Public Class ScheduleReportsTests
     End Sub
 
     <Fact>
-    Public Sub EstatisticaAtrasos_Shown()
-        Run(2)
+    Public Sub EstatisticaAtrasos_QuantityAndShareOfEachReason()
+        Request("FrmTimeLineReports")
+        Dim frm As FrmTimeLineRptWizard = ModMain.fTimeLineRpt
+        frm.RadioGroupReports.SelectedIndex = 2
+        frm.MonthCalendar1.SetDate(New Date(2025, 5, 31))
+        frm.MonthCalendar2.SetDate(New Date(2025, 6, 3))
+        NextPage(frm.ReportWizard)
+        NextPage(frm.ReportWizard)
+        ' The texts the open preview prints, in order.
+        Dim pv As Form = Previews().Single
+        Dim texts As New List(Of String)
+        For Each page As [Delegate] In pv.GetType.GetField("doc", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pv).Pages
+            For Each item As [Delegate] In page.Target.items
+                Dim f As FieldInfo = item.Target.GetType.GetField("text")
+                If f IsNot Nothing Then texts.Add(CStr(f.GetValue(item.Target)))
+            Next
+        Next
+        pv.Close()
+        ' Each source's reasons with their quantity and share of the source, then its total.
+        Dim rows = DClass.GetSchedulesDelaysStatistics("20250531", "20250603")
+        Assert.Equal(6, rows.Count)
+        For Each src In rows.Select(Function(r) r.Source).Distinct
+            Dim ofSrc = rows.Where(Function(r) r.Source = src).ToList
+            Dim total As Integer = ofSrc.Sum(Function(r) r.Quantity)
+            Assert.Contains(String.Join("|", {src}.Concat(ofSrc.SelectMany(Function(r) {r.Reason, CStr(r.Quantity), (r.Quantity / total).ToString("0%")}))), String.Join("|", texts))
+            Assert.Equal(CStr(total), texts(texts.IndexOf("Total =", texts.IndexOf(src)) - 1))
+        Next
     End Sub
 
     <Fact>

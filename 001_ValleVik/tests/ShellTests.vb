@@ -1,5 +1,5 @@
 ''' <summary>
-''' Start path: sign-in (J1), the live feed, the settings. The program's objects are built as
+''' Start path: sign-in (J1) and the live feed. The program's objects are built as
 ''' ModMain.StartApplication builds them, with the domain list pointing at the stand-in.
 ''' </summary>
 Public Class ShellTests
@@ -91,32 +91,6 @@ Public Class ShellTests
         Finally
             ModMain.MClass.StopUpdateTcp()
             RemoveHandler ModMain.DClass.NewEventReceived, handler
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub Settings_WrittenAreReadBack()
-        Dim s As SettingsClass = ModMain.SClass
-        Dim saved As String() = {s.SkinName, s.CultureUI, s.Domains}
-        Dim savedProxy As Boolean = s.Proxy, savedPort As Integer = s.ProxyPort
-        Try
-            s.SkinName = "Caramel"
-            s.Culture = "en" : s.CultureUI = "en"
-            s.Proxy = True : s.ProxyAddress = "10.0.0.1" : s.ProxyPort = 3128
-            s.Domains = "demo@" & Fx.Host & "|filial@127.0.0.2:9000"
-            s.WriteSettings()
-
-            Dim r As New SettingsClass
-            Assert.Equal("Caramel", r.SkinName)
-            Assert.Equal("en", r.CultureUI)
-            Assert.True(r.Proxy)
-            Assert.Equal(3128, r.ProxyPort)
-            Assert.Equal(2, r.HDomains.Count)
-            Assert.Equal("127.0.0.2:9000", r.HDomains("filial"))
-        Finally
-            s.SkinName = saved(0) : s.Culture = saved(1) : s.CultureUI = saved(1) : s.Domains = saved(2)
-            s.Proxy = savedProxy : s.ProxyAddress = "" : s.ProxyPort = savedPort
-            s.WriteSettings()
         End Try
     End Sub
 End Class

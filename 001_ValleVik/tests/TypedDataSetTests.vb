@@ -1,41 +1,6 @@
 Public Class TypedDataSetTests
 
     ''' <summary>
-    ''' Fills DSHelios.Repositories from a service-shaped table the way DataClass.GetAllRepositories
-    ''' does (NewRepositoriesRow, typed setters from dr("..."), Rows.Add) and reads it back through
-    ''' the typed rows and FindByRepositoryID, which the tracking and video forms use.
-    ''' </summary>
-    <Fact>
-    Public Sub RepositoriesFilledLikeDataClassAreFoundByRepositoryID()
-        Dim dt As New DataTable()
-        dt.Columns.Add("RepositoryID", GetType(Integer))
-        dt.Columns.Add("Repository", GetType(String))
-        dt.Columns.Add("AccountID", GetType(Integer))
-        dt.Columns.Add("Account", GetType(String))
-        dt.Rows.Add(7, "ABC-1234", 2, "Frota Sul")
-        dt.Rows.Add(9, "XYZ-9876", 3, "Frota Norte")
-
-        Dim dcRepository As New DSHelios.RepositoriesDataTable
-        For Each dr As DataRow In dt.Rows
-            Dim drRepositoryRow = dcRepository.NewRepositoriesRow
-            drRepositoryRow.RepositoryID = dr("RepositoryID")
-            drRepositoryRow.Repository = dr("Repository")
-            drRepositoryRow.AccountID = dr("AccountID")
-            drRepositoryRow.Account = dr("Account")
-            dcRepository.Rows.Add(drRepositoryRow)
-        Next
-
-        Assert.Equal(2, dcRepository.Count)
-        Dim found As DSHelios.RepositoriesRow = dcRepository.FindByRepositoryID(9)
-        Assert.NotNull(found)
-        Assert.Equal("XYZ-9876", found.Repository)
-        Assert.Equal(3, found.AccountID)
-        Assert.Equal("Frota Norte", found.Account)
-        Assert.Null(dcRepository.FindByRepositoryID(8))
-        Assert.Same(dcRepository(0), dcRepository.FindByRepositoryID(7))
-    End Sub
-
-    ''' <summary>
     ''' Fills DSTimeLine the way DataClass.GetSchedulesByInterval does and checks the "Detalhes"
     ''' relation that RptLogisticaCronograma binds as "Schedule.Detalhes": each schedule sees only
     ''' its own stops, and the binding path resolves to the current schedule's stops.

@@ -190,8 +190,6 @@ Public Module HeliosReports
         Next
     End Sub
 
-    ' One schedule per day of StartDate..EndDate whose weekday is set in WeekDays (bit 128 Sunday ...
-    ' bit 2 Saturday), each with the route's items at their planned times.
     ''' <summary>
     ''' A stop put into a schedule at a sequence: the stops from that sequence on move one place down.
     ''' </summary>
@@ -214,6 +212,8 @@ Public Module HeliosReports
         Return Answer(spec, {Row("ScheduleID", sid)})
     End Function
 
+    ' One schedule per day of StartDate..EndDate whose weekday is set in WeekDays (bit 128 Sunday ...
+    ' bit 2 Saturday), each with the route's items at their planned times.
     Private Function NewSchedule(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession) As DataSet
         Dim routeID = CInt(HeliosStore.Conv(P_(p, "RouteID"), GetType(Integer)))
         Dim route = S.Table("Route").Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r("RouteID")) = routeID)

@@ -1,6 +1,5 @@
 ' Service contract of the Helios web service, as the generated HeliosServiceClient implements it.
-' Shared source: the Helios stand-in (stubs/HeliosServer) compiles this file too, so it uses nothing
-' else of the program.
+' The Helios stand-in (stubs/HeliosServer) does not compile this file; it shares only ReturnInfo.vb.
 Namespace HeliosWCF
 
     <System.ServiceModel.ServiceContractAttribute(Namespace:="http://tempuri.org/", Name:="IHeliosService", ConfigurationName:="HeliosWCF.IHeliosService")>  _
