@@ -97,14 +97,13 @@ namespace Microsoft.VisualBasic.PowerPacks
         }
     }
 
-    /// <summary>A transparent control, filling its parent, that draws its shapes.</summary>
+    /// <summary>A transparent control that draws its shapes.</summary>
     public class ShapeContainer : UserControl
     {
         public ShapeContainer()
         {
             SetStyle(ControlStyles.SupportsTransparentBackColor | ControlStyles.ResizeRedraw, true);
             BackColor = Color.Transparent;
-            Dock = DockStyle.Fill;
             Shapes = new ShapeCollection(this);
         }
 

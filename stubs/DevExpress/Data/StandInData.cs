@@ -94,6 +94,7 @@ namespace DevExpress.Data
             if (value is string s && s.Length == 0 && t != typeof(string)) return DBNull.Value;
             if (t.IsEnum) return Enum.ToObject(t, Convert.ToInt32(value));
             if (value is System.Windows.Forms.CheckState cs && t == typeof(bool)) return cs == System.Windows.Forms.CheckState.Checked;
+            if (t == typeof(string)) return Convert.ToString(value);
             return Convert.ChangeType(value, t);
         }
 

@@ -60,6 +60,9 @@ namespace DevExpress.XtraEditors
     {
         public LabelControl()
         {
+            // Mono sizes an auto-sized label to its text's bare height unless it renders text the
+            // compatible way, too low (less its border) for libgdiplus to draw the text at all.
+            UseCompatibleTextRendering = true;
             AutoSize = true;
             Appearance.Changed += (s, e) => ApplyAppearance();
         }
@@ -156,13 +159,14 @@ namespace DevExpress.XtraEditors
         {
             arrowClicked = mevent.Button == MouseButtons.Left && mevent.X >= Width - 18 && !ActAsDropDown;
             base.OnMouseUp(mevent);
-            if (arrowClicked) ShowDropDown();
+            if (arrowClicked) { arrowClicked = false; ShowDropDown(); }
         }
 
-        /// <summary>A click on the arrow part opens the drop-down and raises no Click.</summary>
+        /// <summary>A click on the arrow part opens the drop-down and raises no Click (Mono raises
+        /// the click inside base.OnMouseUp).</summary>
         protected override void OnClick(EventArgs e)
         {
-            if (arrowClicked) { arrowClicked = false; return; }
+            if (arrowClicked) return;
             base.OnClick(e);
             if (ActAsDropDown) ShowDropDown();
         }

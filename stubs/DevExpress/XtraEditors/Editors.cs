@@ -557,7 +557,7 @@ namespace DevExpress.XtraEditors
 
         protected override Control CreateInner()
         {
-            var n = new NumericUpDown { Minimum = decimal.MinValue, Maximum = decimal.MaxValue, DecimalPlaces = 0 };
+            var n = new SpinBox(this) { Minimum = decimal.MinValue, Maximum = decimal.MaxValue, DecimalPlaces = 0 };
             n.ValueChanged += (s, e) => { if (updating == 0) SetValueFromInner(n.Value); };
             return n;
         }
@@ -608,6 +608,20 @@ namespace DevExpress.XtraEditors
             if (d < Spin.Minimum) d = Spin.Minimum;
             if (d > Spin.Maximum) d = Spin.Maximum;
             Spin.Value = d;
+            if (v == null) Spin.Text = "";
+        }
+
+        /// <summary>A NumericUpDown that shows nothing while its editor holds no value, so that
+        /// what is typed into it replaces an empty box.</summary>
+        sealed class SpinBox : NumericUpDown
+        {
+            readonly SpinEdit owner;
+            internal SpinBox(SpinEdit owner) { this.owner = owner; }
+            protected override void UpdateEditText()
+            {
+                if (owner != null && owner.EditValue == null) { ChangingText = true; Text = ""; }
+                else base.UpdateEditText();
+            }
         }
 
         protected override void OnEditValueChanged()

@@ -210,6 +210,33 @@ namespace DevExpress.XtraGrid
                 e.ThrowException = false;
                 base.OnDataError(false, e);
             }
+
+            /// <summary>A click on a row's indicator focuses the row, as a click on its cells does;
+            /// Ctrl+click adds the row to the selection or takes it out (Mono's grid moves the
+            /// focus with a cleared selection first, then toggles the row off).</summary>
+            protected override void OnMouseDown(MouseEventArgs e)
+            {
+                var ht = HitTest(e.X, e.Y);
+                bool inRow = ht.RowIndex >= 0 && (ht.Type == DataGridViewHitTestType.Cell || ht.Type == DataGridViewHitTestType.RowHeader);
+                bool ctrl = inRow && MultiSelect && (ModifierKeys & Keys.Control) != 0;
+                var keep = ctrl ? SelectedRows.Cast<DataGridViewRow>().Where(r => r.Index != ht.RowIndex).ToList() : null;
+                bool add = ctrl && !Rows[ht.RowIndex].Selected;
+                var col = Columns.Cast<DataGridViewColumn>().FirstOrDefault(c => c.Visible);
+                if (inRow && ht.Type == DataGridViewHitTestType.RowHeader && col != null && CurrentCell?.RowIndex != ht.RowIndex)
+                    CurrentCell = Rows[ht.RowIndex].Cells[col.Index];
+                base.OnMouseDown(e);
+                if (!ctrl) return;
+                foreach (var r in keep) r.Selected = true;
+                Rows[ht.RowIndex].Selected = add;
+            }
+
+            /// <summary>A check box clicked puts its new value in the row at once (Mono's grid
+            /// toggles it in the cell's edit and writes it only when the row is left).</summary>
+            protected override void OnMouseClick(MouseEventArgs e)
+            {
+                base.OnMouseClick(e);
+                if (CurrentCell is DataGridViewCheckBoxCell && IsCurrentCellInEditMode) EndEdit();
+            }
         }
     }
 }

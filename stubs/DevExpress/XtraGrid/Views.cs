@@ -599,15 +599,18 @@ namespace DevExpress.XtraGrid.Views.Base
             inplaceEditor = null;
             if (ed == null) return;
             var key = (KeyValuePair<int, GridColumn>)ed.Tag;
-            if (post)
+            try
             {
                 var old = GetRowCellValue(key.Key, key.Value);
                 var now = ed.EditValue;
-                if (!Equals(old, now) && !((old == null || old is DBNull) && (now == null || now is DBNull)))
+                if (post && !Equals(old, now) && !((old == null || old is DBNull) && (now == null || now is DBNull)))
                     SetRowCellValue(key.Key, key.Value, now);
             }
-            ed.Parent?.Controls.Remove(ed);
-            ed.Dispose();
+            finally
+            {
+                ed.Parent?.Controls.Remove(ed);
+                ed.Dispose();
+            }
         }
 
         void OnGridMouseUp(object sender, MouseEventArgs e) => RaiseMouseUp(e);
@@ -814,7 +817,8 @@ namespace DevExpress.XtraGrid.Views.Grid
             var g = Grid;
             if (g == null || rowHandle < 0 || rowHandle >= g.Rows.Count) return;
             int lines = expand ? DetailLines(rowHandle).Count : 0;
-            g.Rows[rowHandle].DefaultCellStyle.Padding = new Padding(0, 0, 0, g.RowTemplate.Height * lines);
+            // Mono's rows share one cell style: the expanded row gets its own.
+            g.Rows[rowHandle].DefaultCellStyle = new DataGridViewCellStyle(g.Rows[rowHandle].DefaultCellStyle) { Padding = new Padding(0, 0, 0, g.RowTemplate.Height * lines) };
             g.Rows[rowHandle].Height = g.RowTemplate.Height * (1 + lines);
         }
 
