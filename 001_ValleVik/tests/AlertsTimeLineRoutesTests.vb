@@ -29,6 +29,13 @@ Public Class AlertsTimeLineRoutesTests
         Assert.True(nota.IsDisposed)
         Assert.Contains(ModMain.DClass.GetAlertsOngoing().EventNote.Cast(Of DSAlerts.EventNoteRow),
                         Function(n) n.MsgID = msgID AndAlso n.Note = "Motorista contatado por telefone")
+
+        ' A pending alert ticked in its box, as the user ticks it, is handled at once.
+        WaitFor(Function() frm.GridViewAlerts.DataRowCount > 0, "pending alerts")
+        Dim ticked As Integer = CInt(frm.GridViewAlerts.GetRowCellValue(0, "MsgID"))
+        ClickCell(frm.GridViewAlerts, 0, "Selected")
+        Click(frm.BtnAtendimento)
+        Assert.Contains(ModMain.DClass.GetAlertsOngoing().Events.Cast(Of DSAlerts.EventsRow), Function(r) r.MsgID = ticked)
         frm.Close()
     End Sub
 
@@ -44,6 +51,17 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal("Lista de Cronogramas do dia 02/06/2025", frm.GridViewSchedule.GroupPanelText)
         ' The by-time view holds every stop of the day (it shows those near the current hour).
         Assert.Equal(day.ScheduleItem.Count, frm.DSHelios.Schedule2.Count)
+
+        ' A delay reason picked in a stop's arrival cell, as the user picks it, is saved.
+        Dim late As DSTimeLine.ScheduleItemRow = day.ScheduleItem.First(Function(r) r.IsRealArrivalTimeNull AndAlso r.ArrivalDelayReasonID = 0)
+        Focus(frm.GridViewSchedule, "ScheduleID", late.ScheduleID)
+        frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageDetail
+        Application.DoEvents()
+        ClickCell(frm.GridViewScheduleItem, frm.GridViewScheduleItem.LocateByValue("SequenceID", late.SequenceID), "ArrivalDelayReason")
+        Dim cbo = GridOf(frm.GridViewScheduleItem).Controls.OfType(Of DevExpress.XtraEditors.ComboBoxEdit).Single()
+        cbo.SelectedIndex = cbo.Properties.Items.Cast(Of ArrivalDelayReasonClass).ToList.FindIndex(Function(x) x.ArrivalDelayReasonID = 2)
+        frm.GridViewScheduleItem.PostEditor()
+        Assert.Equal(2, ModMain.DClass.GetSchedulesByDate("20250602").ScheduleItem.Single(Function(r) r.ScheduleID = late.ScheduleID AndAlso r.SequenceID = late.SequenceID).ArrivalDelayReasonID)
         frm.Close()
     End Sub
 

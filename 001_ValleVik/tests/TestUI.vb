@@ -89,6 +89,27 @@ Public Module TestUI
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Presses and releases the left mouse button on a control at a point, as the user does.</summary>
+    Public Sub Mouse(ByVal c As Control, ByVal x As Integer, ByVal y As Integer)
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(Control).GetMethod(m, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The grid a view lays its rows on.</summary>
+    Public Function GridOf(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView) As DataGridView
+        Return CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(v.GridControl), DataGridView)
+    End Function
+
+    ''' <summary>Clicks a row's cell of the field given, or its indicator when no field is given.</summary>
+    Public Sub ClickCell(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView, ByVal rowHandle As Integer, Optional ByVal field As String = Nothing)
+        Dim g As DataGridView = GridOf(v)
+        Dim col As DataGridViewColumn = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso (field Is Nothing OrElse c.DataPropertyName = field))
+        Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(col.Index, rowHandle, False)
+        Mouse(g, If(field Is Nothing, g.RowHeadersWidth \ 2, r.X + r.Width \ 2), r.Y + r.Height \ 2)
+    End Sub
+
     ''' <summary>Leaves only the rows holding the values selected.</summary>
     Public Sub SelectOnly(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String, ByVal ParamArray values As Object())
         v.ClearSelection()

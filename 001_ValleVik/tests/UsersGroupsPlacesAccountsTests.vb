@@ -159,8 +159,8 @@ Public Class UsersGroupsPlacesAccountsTests
         Dim had As Integer() = ModMain.DClass.GetTrackingAttributionsByUser(user.UserID).Select(Function(r) r.RepositoryID).ToArray
         Dim rep As DSHelios.RepositoriesRow = ModMain.DClass.GetAllRepositories().First(Function(r) Not had.Contains(r.RepositoryID))
 
-        Focus(frm.GridViewUser, "UserID", user.UserID)
-        Focus(frm.GridViewRep, "RepositoryID", rep.RepositoryID)
+        ClickCell(frm.GridViewUser, frm.GridViewUser.LocateByValue("UserID", user.UserID))
+        ClickCell(frm.GridViewRep, frm.GridViewRep.LocateByValue("RepositoryID", rep.RepositoryID))
         Answer(DialogResult.Yes, Sub() Click(frm.BtnAdicionar))
         frm.ChkPorUsuario.Checked = True
         Application.DoEvents()
