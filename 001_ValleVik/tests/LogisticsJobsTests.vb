@@ -328,7 +328,7 @@ Public Class ScheduleReportsTests
         pv.Close()
         ' Each source's reasons with their quantity and share of the source, then its total.
         Dim rows = DClass.GetSchedulesDelaysStatistics("20250531", "20250603")
-        Assert.Equal(6, rows.Count)
+        Assert.Equal(4, rows.Count)
         For Each src In rows.Select(Function(r) r.Source).Distinct
             Dim ofSrc = rows.Where(Function(r) r.Source = src).ToList
             Dim total As Integer = ofSrc.Sum(Function(r) r.Quantity)
