@@ -639,7 +639,7 @@ Partial Class FrmCercas
         '
         Me.ChkTer.AutoSize = True
         Me.ChkTer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ChkTer.Location = New System.Drawing.Point(537, 224)
+        Me.ChkTer.Location = New System.Drawing.Point(531, 224)
         Me.ChkTer.Name = "ChkTer"
         Me.ChkTer.Size = New System.Drawing.Size(37, 17)
         Me.ChkTer.TabIndex = 99
@@ -663,7 +663,7 @@ Partial Class FrmCercas
         '
         Me.ChkQua.AutoSize = True
         Me.ChkQua.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ChkQua.Location = New System.Drawing.Point(576, 224)
+        Me.ChkQua.Location = New System.Drawing.Point(564, 224)
         Me.ChkQua.Name = "ChkQua"
         Me.ChkQua.Size = New System.Drawing.Size(37, 17)
         Me.ChkQua.TabIndex = 100
@@ -683,7 +683,7 @@ Partial Class FrmCercas
         '
         Me.ChkQui.AutoSize = True
         Me.ChkQui.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ChkQui.Location = New System.Drawing.Point(615, 224)
+        Me.ChkQui.Location = New System.Drawing.Point(597, 224)
         Me.ChkQui.Name = "ChkQui"
         Me.ChkQui.Size = New System.Drawing.Size(37, 17)
         Me.ChkQui.TabIndex = 101
@@ -702,7 +702,7 @@ Partial Class FrmCercas
         '
         Me.ChkSex.AutoSize = True
         Me.ChkSex.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ChkSex.Location = New System.Drawing.Point(654, 224)
+        Me.ChkSex.Location = New System.Drawing.Point(630, 224)
         Me.ChkSex.Name = "ChkSex"
         Me.ChkSex.Size = New System.Drawing.Size(37, 17)
         Me.ChkSex.TabIndex = 102
@@ -723,7 +723,7 @@ Partial Class FrmCercas
         '
         Me.ChkSab.AutoSize = True
         Me.ChkSab.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ChkSab.Location = New System.Drawing.Point(693, 224)
+        Me.ChkSab.Location = New System.Drawing.Point(663, 224)
         Me.ChkSab.Name = "ChkSab"
         Me.ChkSab.Size = New System.Drawing.Size(32, 17)
         Me.ChkSab.TabIndex = 103
@@ -747,7 +747,7 @@ Partial Class FrmCercas
         '
         Me.ChkDom.AutoSize = True
         Me.ChkDom.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ChkDom.Location = New System.Drawing.Point(727, 224)
+        Me.ChkDom.Location = New System.Drawing.Point(696, 224)
         Me.ChkDom.Name = "ChkDom"
         Me.ChkDom.Size = New System.Drawing.Size(33, 17)
         Me.ChkDom.TabIndex = 104
