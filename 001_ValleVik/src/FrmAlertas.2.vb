@@ -691,6 +691,8 @@ Partial Public Class FrmAlertas
 
             For Each MsgID In lstAlertsSelected
                 DClass.SetAlertOngoing(CInt(MsgID))
+                ' Raises NewAlertReceived, which moves the alert into the ongoing list.
+                DClass.GetAlert(CInt(MsgID))
                 dra = dta.FindByMsgID(CInt(MsgID))
                 If dra IsNot Nothing Then dra.Delete()
             Next

@@ -43,6 +43,8 @@ Partial Public Class FrmAlertas
 
             For Each n As Integer In t
                 DClass.SetAlertFinalized(n)
+                ' Raises NewAlertReceived, which takes the alert off the ongoing list.
+                DClass.GetAlert(n)
             Next
 
         Catch ex As Exception

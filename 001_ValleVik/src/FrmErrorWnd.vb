@@ -68,7 +68,8 @@ Public Class FrmErrorWnd
 
     Public Sub CloseWnd()
         Try
-            Me.Hide()
+            ' Ends the modal dialog as Hide does on .NET; under Mono, Hide leaves the owner disabled.
+            Me.DialogResult = DialogResult.Cancel
         Catch ex As Exception
         End Try
     End Sub

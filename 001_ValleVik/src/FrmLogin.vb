@@ -1,14 +1,24 @@
 ''' <summary>
 ''' Sign-in: domain (from the domain list of the settings), user and password. A successful
-''' sign-in loads the user's rights, starts the live feed and raises NewUser; a refused one keeps
-''' the form open with the previous user unchanged. Leaving it before the first sign-in ends the
-''' program.
+''' sign-in loads the user's rights, starts the live feed and ends the dialog, which then raises
+''' NewUser; a refused one keeps the form open with the previous user unchanged. Leaving it before
+''' the first sign-in ends the program.
 ''' </summary>
 Public Class FrmLogin
 
     Public Event NewUser()
 
     Private SignedIn As Boolean = False
+
+    ''' <summary>
+    ''' NewUser is raised once the dialog has ended: while it is modal, Mono keeps the previous
+    ''' user's windows disabled and won't close them.
+    ''' </summary>
+    Public Shadows Function ShowDialog(Optional ByVal owner As IWin32Window = Nothing) As DialogResult
+        Dim result As DialogResult = MyBase.ShowDialog(owner)
+        If result = System.Windows.Forms.DialogResult.OK Then RaiseEvent NewUser()
+        Return result
+    End Function
 
     Private Sub FrmLogin_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Try
@@ -67,7 +77,6 @@ Public Class FrmLogin
             If DClass.Authenticate(Dominio, Usuario, Senha) AndAlso DClass.GetUserRights() Then
                 StartUpdate()
                 SignedIn = True
-                RaiseEvent NewUser()
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
                 Exit Sub

@@ -453,8 +453,8 @@ Partial Public Class FrmMain
     Private Sub OpenLogin()
         Try
             fLogin = New FrmLogin()
-            ' The handler is attached before ShowDialog because NewUser is raised while the dialog
-            ' is still modal. It is detached afterwards so the next login dialog does not stack a
+            ' The handler is attached before ShowDialog because NewUser is raised before it
+            ' returns. It is detached afterwards so the next login dialog does not stack a
             ' second subscription.
             AddHandler fLogin.NewUser, AddressOf NewUser
             fLogin.ShowDialog()

@@ -125,7 +125,6 @@ Public Class FrmMensagens
             If DClass.DelMacroTx(CInt(TxtMacroID.Text)) Then
                 GetMacros()
                 Limpar()
-            Else
                 MessageBox.Show(Me, My.Resources.Resource.FrmCadMensagens_Excluir_rv1, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception

@@ -48,6 +48,7 @@ Partial Public Class FrmTelemetriaHistorico
     End Sub
 
     Private Sub BtnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnImprimir.Click
+        GridControlTlm.ShowPrintPreview()
     End Sub
 #End Region
 

@@ -253,9 +253,11 @@ Partial Public Class FrmTimeLineEstatisticas
                 Dim Dia As Integer = i - PrimeiroDiaSemana + 2
                 Dim Lbl As Control = XtraTabPage3.Controls.Find("LblF3D" & i, True)(0)
                 Dim Btn As Control = XtraTabPage3.Controls.Find("BtnF3D" & i, True)(0)
-                Lbl.Visible = Dia >= 1 AndAlso Dia <= Date.DaysInMonth(Ano, Mes)
-                Btn.Visible = Lbl.Visible
-                Lbl.Text = If(Lbl.Visible, CStr(Dia), "")
+                ' Kept apart from Lbl.Visible, which reads False while the page is hidden.
+                Dim DiaDoMes As Boolean = Dia >= 1 AndAlso Dia <= Date.DaysInMonth(Ano, Mes)
+                Lbl.Visible = DiaDoMes
+                Btn.Visible = DiaDoMes
+                Lbl.Text = If(DiaDoMes, CStr(Dia), "")
                 Btn.Text = ""
             Next
 

@@ -141,7 +141,7 @@ Partial Class FrmUnidadesCadastrar
         Me.lstDominio.DisplayMember = "Domain"
         Me.lstDominio.FormattingEnabled = True
         Me.lstDominio.Name = "lstDominio"
-        Me.lstDominio.ValueMember = "Domain"
+        Me.lstDominio.ValueMember = "DomainID"
         '
         'lstEquipamento
         '

@@ -27,13 +27,14 @@ Partial Public Class FrmUnidadesConfigTK
 
     ''' <summary>
     ''' Public entry point, as in the sibling config forms: clears the tabs, keeps UnID in UnitID,
-    ''' which every command and the reply filter use, and lists the unit's cameras.
+    ''' which every command and the reply filter use, and lists the unit's cameras and rules.
     ''' </summary>
     Public Sub GetUnitConfig(ByVal UnID As String)
         Try
             ClearUnitSettings()
             UnitID = UnID
             GetUnitCameras(UnitID)
+            GetUnitRules()
         Catch ex As Exception
             If ModMain.bShowError = True Then MessageBox.Show(Me, ex.ToString, "GetUnitConfig", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -182,13 +182,13 @@ Partial Class FrmUsuarios
         Me.Label3.Text = "Usuário"
         Me.txtUsr.Location = New System.Drawing.Point(116, 44)
         Me.txtUsr.Name = "txtUsr"
-        Me.txtUsr.Properties.MaxLength = 20
+        Me.txtUsr.Properties.MaxLength = 10
         Me.txtUsr.Size = New System.Drawing.Size(200, 20)
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(16, 75)
         Me.Label4.Text = "Nome"
         Me.TxtNome.Location = New System.Drawing.Point(116, 72)
-        Me.TxtNome.MaxLength = 100
+        Me.TxtNome.MaxLength = 80
         Me.TxtNome.Name = "TxtNome"
         Me.TxtNome.Size = New System.Drawing.Size(320, 20)
         Me.Label5.AutoSize = True
@@ -202,7 +202,7 @@ Partial Class FrmUsuarios
         Me.Label6.Location = New System.Drawing.Point(16, 131)
         Me.Label6.Text = "Endereço"
         Me.TxtEndereco.Location = New System.Drawing.Point(116, 128)
-        Me.TxtEndereco.MaxLength = 100
+        Me.TxtEndereco.MaxLength = 80
         Me.TxtEndereco.Name = "TxtEndereco"
         Me.TxtEndereco.Size = New System.Drawing.Size(320, 20)
         Me.Label7.AutoSize = True

@@ -166,14 +166,14 @@ Partial Class FrmUsuariosGrupos
         Me.Label3.Location = New System.Drawing.Point(16, 75)
         Me.Label3.Text = "Descrição"
         Me.TxtDescricao.Location = New System.Drawing.Point(116, 72)
-        Me.TxtDescricao.MaxLength = 250
+        Me.TxtDescricao.MaxLength = 150
         Me.TxtDescricao.Name = "TxtDescricao"
         Me.TxtDescricao.Size = New System.Drawing.Size(320, 20)
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(16, 103)
         Me.Label4.Text = "Tipo"
         Me.TxtTipo.Location = New System.Drawing.Point(116, 100)
-        Me.TxtTipo.MaxLength = 10
+        Me.TxtTipo.MaxLength = 1
         Me.TxtTipo.Name = "TxtTipo"
         Me.TxtTipo.Size = New System.Drawing.Size(60, 20)
         '

@@ -47,6 +47,7 @@ Module ModUpdate
             Dim response As WebResponse = request.GetResponse
             Dim dataStream As Stream = response.GetResponseStream
             root.Load(dataStream)
+            response.Close()
 
             If bArquivo Then
                 If Not VersionTest(strXmlFilePath_Reg, root.ChildNodes(1).ChildNodes(1).Attributes(0).InnerText) Then
@@ -92,8 +93,9 @@ Module ModUpdate
             End If
 
             request = HttpWebRequest.Create(url)
-            Dim size As Double = CType(CType(request, HttpWebRequest).GetResponse(), HttpWebResponse).ContentLength
-            reader = request.GetResponse().GetResponseStream()
+            Dim response As WebResponse = request.GetResponse()
+            Dim size As Double = CType(response, HttpWebResponse).ContentLength
+            reader = response.GetResponseStream()
             writer = File.Create(szTempFileName)
 
             RaiseEvent SetProgressInfo(String.Format("Downloading {0}...", filename), CInt(size / 1000))
@@ -110,6 +112,7 @@ Module ModUpdate
 
             reader.Close()
             writer.Close()
+            response.Close()
 
             If bCancel Then
                 RaiseEvent Cancelled()

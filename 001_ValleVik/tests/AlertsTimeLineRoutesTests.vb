@@ -29,6 +29,15 @@ Public Class AlertsTimeLineRoutesTests
         Assert.True(nota.IsDisposed)
         Assert.Contains(ModMain.DClass.GetAlertsOngoing().EventNote.Cast(Of DSAlerts.EventNoteRow),
                         Function(n) n.MsgID = msgID AndAlso n.Note = "Motorista contatado por telefone")
+
+        ' A started alert moves to the ongoing list, and a finished one leaves it, with no Atualizar.
+        Dim started As Integer = ModMain.DClass.GetAlertsPending().First(Function(a) a.SeverityID = 2).MsgID
+        frm.GridViewAlerts.SetRowCellValue(frm.GridViewAlerts.LocateByValue("MsgID", started), "Selected", True)
+        Click(frm.BtnAtendimento)
+        WaitFor(Function() frm.GridViewAlerts2.LocateByValue("MsgID", started) >= 0, "started alert in the ongoing list")
+        frm.GridViewAlerts2.SetRowCellValue(frm.GridViewAlerts2.LocateByValue("MsgID", started), "Selected", True)
+        Click(frm.BtnFinalizar)
+        WaitFor(Function() frm.GridViewAlerts2.LocateByValue("MsgID", started) < 0, "finished alert off the ongoing list")
         frm.Close()
     End Sub
 
@@ -111,11 +120,13 @@ Public Class AlertsTimeLineRoutesTests
         Request("FrmTimeLineEstat")
         Dim frm As FrmTimeLineEstatisticas = ModMain.fTimeLineStat
         WaitFor(Function() frm.CboF3Mes.Properties.Items.Count = 12, "month list")
-        frm.XtraTabCtrl.SelectedTabPageIndex = 2
+        ' Chosen while the page is still hidden: its first view shows the days.
         Focus(frm.GridViewRoutes, "RouteID", 1)
         frm.CboF3Ano.SelectedIndex = frm.CboF3Ano.Properties.Items.IndexOf(2025)
         frm.CboF3Mes.SelectedIndex = 5
+        frm.XtraTabCtrl.SelectedTabPageIndex = 2
         Application.DoEvents()
+        Assert.True(frm.BtnF3D0.Visible AndAlso frm.LblF3D29.Visible)
         Dim june As List(Of DataRow) = Seed("Schedule").Where(Function(r) CInt(r("RouteID")) = 1 AndAlso CDate(r("Date")).Year = 2025 AndAlso CDate(r("Date")).Month = 6).ToList
         Assert.Equal(3, june.Count)
         Assert.Equal({"1", "2", "3", "4"}, {frm.LblF3D0.Text, frm.LblF3D1.Text, frm.LblF3D2.Text, frm.LblF3D3.Text})

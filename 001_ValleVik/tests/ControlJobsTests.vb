@@ -42,7 +42,7 @@ Public Class ControlJobsTests
                 Assert.Contains("Scania AB", Items(frm.LVMarcas))
 
                 Pick(frm.LVMarcas, "Scania AB")
-                Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir))
+                Assert.Equal("Item excluído.", Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir)).Last)
                 Assert.DoesNotContain(DClass.GetVehiclesBrands, Function(r) r.BrandID = id)
                 Assert.DoesNotContain("Scania AB", Items(frm.LVMarcas))
                 frm.Close()

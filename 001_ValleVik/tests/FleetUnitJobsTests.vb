@@ -186,6 +186,9 @@ Public Class FleetUnitJobsTests
         Focus(frm.ViewUnits, "UnitID", "TK1001")
         Click(frm.BtnConfigurar)
         Dim tk As FrmUnidadesConfigTK = Application.OpenForms.OfType(Of FrmUnidadesConfigTK).Single()
+        ' The unit's rules are listed as the window opens, so Remove, Insert and Status have rows.
+        Assert.NotEqual(0, tk.LVRegrasUnidade.Items.Count)
+        Assert.Equal(ModMain.DClass.GetUnitRules("TK1001").Count, tk.LVRegrasUnidade.Items.Count)
         Dim before As Integer = CommandsToday(1, 714)
         Answer(DialogResult.Yes, Sub() Click(tk.BtnGsmGetSIM))
         Assert.Equal(before + 1, CommandsToday(1, 714))

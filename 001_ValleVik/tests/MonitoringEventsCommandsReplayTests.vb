@@ -198,7 +198,7 @@ Public Class MonitoringEventsCommandsReplayTests
         Answer(DialogResult.Yes, Sub() Press(frm.ToolBar1, frm.tbbGravar))
         Assert.Equal("Parar no posto do km 25", ModMain.DClass.GetMacroTx(id)(0).MacroTx)
 
-        Answer(DialogResult.Yes, Sub() Press(frm.ToolBar1, frm.tbbExcluir))
+        Assert.Equal("Item excluído.", Answer(DialogResult.Yes, Sub() Press(frm.ToolBar1, frm.tbbExcluir)).Last)
         Assert.DoesNotContain(CObj(id), Column(frm.ViewMacros, "MacroTxID"))
         Assert.Equal(0, ModMain.DClass.GetMacroTx(id).Rows.Count)
     End Sub

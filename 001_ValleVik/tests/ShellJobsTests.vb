@@ -152,6 +152,10 @@ Public Class ShellJobsTests
             Assert.Equal(File.ReadAllBytes(package), File.ReadAllBytes(installer))
             Assert.False(File.Exists(Path.Combine(Application.StartupPath, "HeliosUpdate.zip")))
             Assert.Empty(Application.OpenForms.OfType(Of FrmUpdateApp).Where(Function(f) f.Visible))
+            ' Its responses are closed, so the host's connections still serve the Helios calls.
+            Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+            Assert.NotNull(ModMain.DClass.GetSubDomains())
+            Assert.True(sw.Elapsed.TotalSeconds < 10, "Helios call after the update")
         Finally
             RemoveHandler ModUpdate.SetProgressInfo, handler
             File.Delete(installer)
@@ -206,6 +210,7 @@ Public Class ShellJobsTests
 
     <Fact>
     Public Sub ErrorWindow_ShowsTheErrorItsDetailsAndSendsTheReport()
+        Dim main As FrmMain = MainWindow()
         Dim texts As List(Of String) = Nothing
         Dialog(Of FrmErrorWnd)(Sub() ModMain.ShowErrorWindow("Teste J6", "Falha de teste", "Mensagem da falha", "Detalhes da falha"),
                               Sub(f)
@@ -219,11 +224,36 @@ Public Class ShellJobsTests
                               End Sub)
         Assert.Contains("Enviado com sucesso.", Assert.Single(texts))
         Assert.False(ModMain.fErrorWnd.Visible)
+        ' The window below can be used again.
+        Assert.True(main.Enabled)
 
         ' The service keeps the report.
         Dim ds As New DataSet
         ds.ReadXml(Path.Combine(Path.GetTempPath(), "helios-" & Fx.Host.Split(":"c)(1) & ".xml"))
         Assert.Contains(ds.Tables("ExceptionLog").Rows.Cast(Of DataRow), Function(r) CStr(r("Source")) = "Teste J6" AndAlso CStr(r("Message")) = "Mensagem da falha" AndAlso CStr(r("Details")) = "Detalhes da falha")
+    End Sub
+
+    <Fact>
+    Public Sub TrocarUsuario_ClosesThePreviousUsersWindows()
+        Request("FrmDominio")
+        Dim dominio As FrmDominio = ModMain.fDominio
+        Assert.True(dominio.Visible)
+        Try
+            Using New Driver(Of FrmLogin)(Sub(f)
+                                              f.CboDominio.SelectedItem = HeliosServerFixture.Domain
+                                              f.TxtUsuario.Text = "operador"
+                                              f.TxtSenha.Text = "operador"
+                                              Click(f.BtnEntrar)
+                                          End Sub)
+                MainWindow().TrocarUsuarioToolStripMenuItem.PerformClick()
+            End Using
+            Application.DoEvents()
+            Assert.Equal("operador", ModMain.SClass.UsrName)
+            Assert.True(dominio.IsDisposed)
+            Assert.DoesNotContain(MainWindow().MdiChildren, Function(f) TypeOf f Is FrmDominio)
+        Finally
+            SignIn(Fx)
+        End Try
     End Sub
 
     <Fact>

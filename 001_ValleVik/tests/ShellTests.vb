@@ -14,15 +14,13 @@ Public Class ShellTests
     End Sub
 
     Private Function SignIn(ByVal frm As FrmLogin, ByVal pwd As String) As Boolean
-        Dim raised As Boolean = False
-        AddHandler frm.NewUser, Sub() raised = True
         frm.Show()
         frm.CboDominio.SelectedItem = HeliosServerFixture.Domain
         frm.TxtUsuario.Text = HeliosServerFixture.User
         frm.TxtSenha.Text = pwd
         frm.BtnEntrar.PerformClick()
         Application.DoEvents()
-        Return raised
+        Return frm.DialogResult = DialogResult.OK
     End Function
 
     <Fact>

@@ -34,6 +34,7 @@ Public Class TelemetryJobsTests
         Assert.Equal(15, chart.Count)
         Assert.Equal(Convert.ToInt32(rows.Average(Function(r) CInt(r("Field1")))), chart.First(Function(g) g.Key = "Arrancada Forçada").Value)
         Assert.Equal(Convert.ToInt32(rows.Average(Function(r) CInt(r("Field2")))), chart.First(Function(g) g.Key = "Arrancada Brusca").Value)
+        Assert.True(Printed(frm.BtnImprimir), "readings preview")
 
         frm.Close()
     End Sub

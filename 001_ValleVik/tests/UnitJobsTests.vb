@@ -19,7 +19,7 @@ Public Class UnitJobsTests
         Dim frm As FrmUnidadesCadastrar = ModMain.fUnidCadastrar
         Assert.Equal("demo", frm.TxtDominio.Text)
         frm.RadSubdominio.Checked = True
-        frm.lstDominio.SelectedValue = 2
+        frm.lstDominio.SelectedIndex = frm.lstDominio.FindStringExact("demo-sul")
         frm.lstEquipamento.SelectedValue = 3
         frm.cboEstado.SelectedIndex = 0
         frm.txtUnidades.Text = "MXT9001" & vbCrLf & vbCrLf & " MXT9002 " & vbCrLf
@@ -34,6 +34,12 @@ Public Class UnitJobsTests
                          End Sub)
         ' Registered under the sub-domain, not the signed-in domain.
         Assert.DoesNotContain(ModMain.DClass.GetUnitsReport(), Function(r) r.UnitID.StartsWith("MXT900"))
+        Try
+            Assert.True(ModMain.DClass.Authenticate("demo-sul", "gerente", "gerente"))
+            Assert.Equal(2, ModMain.DClass.GetUnitsReport().Where(Function(r) r.UnitID.StartsWith("MXT900")).Count)
+        Finally
+            Assert.True(ModMain.DClass.Authenticate(HeliosServerFixture.Domain, HeliosServerFixture.User, HeliosServerFixture.Password))
+        End Try
         frm.Close()
     End Sub
 

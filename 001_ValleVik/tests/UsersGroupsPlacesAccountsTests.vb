@@ -14,6 +14,9 @@ Public Class UsersGroupsPlacesAccountsTests
         Request("FrmUsuarios")
         Dim frm As FrmUsuarios = ModMain.fUsuarios
         Tool(frm.ToolBar1, "Novo")
+        ' The boxes take what the User columns hold: a longer login emptied the user list.
+        Dim cols As New DSHelios.UserDataTable
+        Assert.Equal({cols.UserColumn.MaxLength, cols.NameColumn.MaxLength, cols.AddressColumn.MaxLength}, {frm.txtUsr.Properties.MaxLength, frm.TxtNome.MaxLength, frm.TxtEndereco.MaxLength})
         frm.txtUsr.Text = "teste12"
         frm.TxtNome.Text = "Usuário de teste"
         frm.CboConta.SelectedIndex = 0
@@ -81,6 +84,9 @@ Public Class UsersGroupsPlacesAccountsTests
         Request("FrmGrupos")
         Dim frm As FrmUsuariosGrupos = ModMain.fGrupos
         Tool(frm.ToolBar1, "Novo")
+        ' The boxes take what the Group columns hold: a longer one emptied the group list.
+        Dim cols As New DSHelios.GroupDataTable
+        Assert.Equal({cols.GroupColumn.MaxLength, cols.DescriptionColumn.MaxLength, cols.TypeColumn.MaxLength}, {frm.TxtGrupo.MaxLength, frm.TxtDescricao.MaxLength, frm.TxtTipo.MaxLength})
         frm.TxtGrupo.Text = "Auditores"
         frm.TxtDescricao.Text = "Somente leitura"
         Answer(DialogResult.OK, Sub() Tool(frm.ToolBar1, "Gravar"))

@@ -874,7 +874,7 @@ Namespace My.Resources
         End Property
 
         '''<summary>
-        '''  Looks up a localized string similar to Não foi possível excluir o item: ele está em uso..
+        '''  Looks up a localized string similar to Item excluído..
         '''</summary>
         Friend ReadOnly Property FrmCadMensagens_Excluir_rv1 As String
             Get
