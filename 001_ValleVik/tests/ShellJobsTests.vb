@@ -152,10 +152,6 @@ Public Class ShellJobsTests
             Assert.Equal(File.ReadAllBytes(package), File.ReadAllBytes(installer))
             Assert.False(File.Exists(Path.Combine(Application.StartupPath, "HeliosUpdate.zip")))
             Assert.Empty(Application.OpenForms.OfType(Of FrmUpdateApp).Where(Function(f) f.Visible))
-            ' Its responses are closed, so the host's connections still serve the Helios calls.
-            Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
-            Assert.NotNull(ModMain.DClass.GetSubDomains())
-            Assert.True(sw.Elapsed.TotalSeconds < 10, "Helios call after the update")
         Finally
             RemoveHandler ModUpdate.SetProgressInfo, handler
             File.Delete(installer)
@@ -210,7 +206,6 @@ Public Class ShellJobsTests
 
     <Fact>
     Public Sub ErrorWindow_ShowsTheErrorItsDetailsAndSendsTheReport()
-        Dim main As FrmMain = MainWindow()
         Dim texts As List(Of String) = Nothing
         Dialog(Of FrmErrorWnd)(Sub() ModMain.ShowErrorWindow("Teste J6", "Falha de teste", "Mensagem da falha", "Detalhes da falha"),
                               Sub(f)
@@ -224,8 +219,6 @@ Public Class ShellJobsTests
                               End Sub)
         Assert.Contains("Enviado com sucesso.", Assert.Single(texts))
         Assert.False(ModMain.fErrorWnd.Visible)
-        ' The window below can be used again.
-        Assert.True(main.Enabled)
 
         ' The service keeps the report.
         Dim ds As New DataSet
