@@ -30,12 +30,16 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Contains(ModMain.DClass.GetAlertsOngoing().EventNote.Cast(Of DSAlerts.EventNoteRow),
                         Function(n) n.MsgID = msgID AndAlso n.Note = "Motorista contatado por telefone")
 
-        ' A pending alert ticked in its box, as the user ticks it, is handled at once.
-        WaitFor(Function() frm.GridViewAlerts.DataRowCount > 0, "pending alerts")
-        Dim ticked As Integer = CInt(frm.GridViewAlerts.GetRowCellValue(0, "MsgID"))
-        ClickCell(frm.GridViewAlerts, 0, "Selected")
+        ' A pending alert ticked in its box, as the user ticks it, moves to the ongoing list at once, and a
+        ' finished one leaves it, with no Atualizar.
+        Dim started As Integer = ModMain.DClass.GetAlertsPending().First(Function(a) a.SeverityID = 2).MsgID
+        WaitFor(Function() frm.GridViewAlerts.LocateByValue("MsgID", started) >= 0, "pending alert listed")
+        ClickCell(frm.GridViewAlerts, frm.GridViewAlerts.LocateByValue("MsgID", started), "Selected")
         Click(frm.BtnAtendimento)
-        Assert.Contains(ModMain.DClass.GetAlertsOngoing().Events.Cast(Of DSAlerts.EventsRow), Function(r) r.MsgID = ticked)
+        WaitFor(Function() frm.GridViewAlerts2.LocateByValue("MsgID", started) >= 0, "started alert in the ongoing list")
+        frm.GridViewAlerts2.SetRowCellValue(frm.GridViewAlerts2.LocateByValue("MsgID", started), "Selected", True)
+        Click(frm.BtnFinalizar)
+        WaitFor(Function() frm.GridViewAlerts2.LocateByValue("MsgID", started) < 0, "finished alert off the ongoing list")
         frm.Close()
     End Sub
 
@@ -129,11 +133,13 @@ Public Class AlertsTimeLineRoutesTests
         Request("FrmTimeLineEstat")
         Dim frm As FrmTimeLineEstatisticas = ModMain.fTimeLineStat
         WaitFor(Function() frm.CboF3Mes.Properties.Items.Count = 12, "month list")
-        frm.XtraTabCtrl.SelectedTabPageIndex = 2
+        ' Chosen while the page is still hidden: its first view shows the days.
         Focus(frm.GridViewRoutes, "RouteID", 1)
         frm.CboF3Ano.SelectedIndex = frm.CboF3Ano.Properties.Items.IndexOf(2025)
         frm.CboF3Mes.SelectedIndex = 5
+        frm.XtraTabCtrl.SelectedTabPageIndex = 2
         Application.DoEvents()
+        Assert.True(frm.BtnF3D0.Visible AndAlso frm.LblF3D29.Visible)
         Dim june As List(Of DataRow) = Seed("Schedule").Where(Function(r) CInt(r("RouteID")) = 1 AndAlso CDate(r("Date")).Year = 2025 AndAlso CDate(r("Date")).Month = 6).ToList
         Assert.Equal(3, june.Count)
         Assert.Equal({"1", "2", "3", "4"}, {frm.LblF3D0.Text, frm.LblF3D1.Text, frm.LblF3D2.Text, frm.LblF3D3.Text})

@@ -227,6 +227,29 @@ Public Class ShellJobsTests
     End Sub
 
     <Fact>
+    Public Sub TrocarUsuario_ClosesThePreviousUsersWindows()
+        Request("FrmDominio")
+        Dim dominio As FrmDominio = ModMain.fDominio
+        Assert.True(dominio.Visible)
+        Try
+            Using New Driver(Of FrmLogin)(Sub(f)
+                                              f.CboDominio.SelectedItem = HeliosServerFixture.Domain
+                                              f.TxtUsuario.Text = "operador"
+                                              f.TxtSenha.Text = "operador"
+                                              Click(f.BtnEntrar)
+                                          End Sub)
+                MainWindow().TrocarUsuarioToolStripMenuItem.PerformClick()
+            End Using
+            Application.DoEvents()
+            Assert.Equal("operador", ModMain.SClass.UsrName)
+            Assert.True(dominio.IsDisposed)
+            Assert.DoesNotContain(MainWindow().MdiChildren, Function(f) TypeOf f Is FrmDominio)
+        Finally
+            SignIn(Fx)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AlertPanel_ShownWhilePendingAlerts_OpensAlerts_HiddenWhenClosed()
         Dim main As FrmMain = MainWindow()
         Assert.False(main.CustomPanelAlertas.Visible)
