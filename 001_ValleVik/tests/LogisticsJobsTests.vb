@@ -276,6 +276,13 @@ Public Class ScheduleReportsTests
 
     ''' <summary>Runs report "index" of the wizard over the period; choose sets its page; returns the wizard once the preview showed.</summary>
     Private Shared Function Run(ByVal index As Integer, Optional ByVal choose As Action(Of FrmTimeLineRptWizard) = Nothing) As FrmTimeLineRptWizard
+        Dim frm As FrmTimeLineRptWizard = Complete(index, choose)
+        Assert.True(PrintedBy(Sub() NextPage(frm.ReportWizard)), "report " & index & " not shown")
+        Return frm
+    End Function
+
+    ''' <summary>Takes the wizard for report "index" over the period to its last page; choose sets its page.</summary>
+    Private Shared Function Complete(ByVal index As Integer, ByVal choose As Action(Of FrmTimeLineRptWizard)) As FrmTimeLineRptWizard
         Request("FrmTimeLineReports")
         Dim frm As FrmTimeLineRptWizard = ModMain.fTimeLineRpt
         frm.RadioGroupReports.SelectedIndex = index
@@ -287,7 +294,6 @@ Public Class ScheduleReportsTests
             NextPage(frm.ReportWizard)
         End If
         Assert.Same(frm.WizardPageCompletion, frm.ReportWizard.SelectedPage)
-        Assert.True(PrintedBy(Sub() NextPage(frm.ReportWizard)), "report " & index & " not shown")
         Return frm
     End Function
 
@@ -309,13 +315,7 @@ Public Class ScheduleReportsTests
 
     <Fact>
     Public Sub EstatisticaAtrasos_QuantityAndShareOfEachReason()
-        Request("FrmTimeLineReports")
-        Dim frm As FrmTimeLineRptWizard = ModMain.fTimeLineRpt
-        frm.RadioGroupReports.SelectedIndex = 2
-        frm.MonthCalendar1.SetDate(New Date(2025, 5, 31))
-        frm.MonthCalendar2.SetDate(New Date(2025, 6, 3))
-        NextPage(frm.ReportWizard)
-        NextPage(frm.ReportWizard)
+        NextPage(Complete(2, Nothing).ReportWizard)
         ' The texts the open preview prints, in order.
         Dim pv As Form = Previews().Single
         Dim texts As New List(Of String)
