@@ -738,7 +738,7 @@ Partial Class FrmAlertas
         'cboItemAlerta
         '
         Me.cboItemAlerta.Name = "cboItemAlerta"
-        Me.cboItemAlerta.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Normal", 1, 2), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Alerta", 2, 1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Crítico", 3, 0)})
+        Me.cboItemAlerta.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Informativo", 1, 2), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Ordinário", 2, 1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Crítico", 3, 0)})
         Me.cboItemAlerta.SmallImages = Me.ImageListStatus
         '
         'cboItemGPS
@@ -1110,7 +1110,7 @@ Partial Class FrmAlertas
         'RepAlerta
         '
         Me.RepAlerta.Name = "RepAlerta"
-        Me.RepAlerta.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Normal", 1, 2), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Alerta", 2, 1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Crítico", 3, 0)})
+        Me.RepAlerta.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Informativo", 1, 2), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Ordinário", 2, 1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Crítico", 3, 0)})
         Me.RepAlerta.SmallImages = Me.ImageListStatus
         '
         'RepIgn

@@ -109,7 +109,7 @@ Partial Class FrmUnidadesPersonalizar
         '
         'ImgCboxSeverity
         '
-        Me.ImgCboxSeverity.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Crítico", 1, 0), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Ordinário", 2, 1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Informativo", 3, 2)})
+        Me.ImgCboxSeverity.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Crítico", 3, 0), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Ordinário", 2, 1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Informativo", 1, 2)})
         '
         'BtnGravarComandos
         '

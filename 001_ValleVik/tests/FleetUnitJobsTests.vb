@@ -219,6 +219,7 @@ Public Class FleetUnitJobsTests
         Dim ev As DSHelios.EventsListRow = ModMain.DClass.GetUnitEventsProfile("TK1001").First(Function(r) r.EventID = 4)
         Assert.Equal("Pânico acionado", ev.EventLabel)
         Assert.Equal(3, ev.SeverityID)
+        Assert.Equal(ev.Severity, frm.ImgCboxSeverity.GetDisplayText(3))
         ' Another unit's profile is untouched.
         Assert.NotEqual("Pânico acionado", ModMain.DClass.GetUnitEventsProfile("ST2002").First(Function(r) r.EventID = 4).EventLabel)
     End Sub
