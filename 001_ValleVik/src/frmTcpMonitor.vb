@@ -3,8 +3,8 @@ Public Class FrmTcpMonitor
     Dim fStatusWnd As FrmStatusWnd
     Private Sub btnStart_Click(sender As Object, e As EventArgs) Handles BtnStart.Click
         Try
-            ' Each click adds another subscription, so clicking Start twice logs every message
-            ' twice until Stop is clicked twice.
+            ' One subscription however often Início is clicked, so Parar or closing ends it.
+            RemoveHandler MClass.TaskEvent, AddressOf OnTask
             AddHandler MClass.TaskEvent, AddressOf OnTask
         Catch ex As Exception
 

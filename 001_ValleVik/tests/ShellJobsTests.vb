@@ -169,6 +169,8 @@ Public Class ShellJobsTests
         Dim frm As FrmTcpMonitor = ModMain.fMonitor
         Assert.NotNull(frm)
         Try
+            ' Início twice still leaves one subscription, which Parar ends.
+            Click(frm.BtnStart)
             Click(frm.BtnStart)
             ModMain.MClass.StartUpdateTcp()
             WaitFor(Function() frm.TxtLog.Text.Contains("IN : "), "monitor lines")
