@@ -61,10 +61,18 @@ Public Class FrmLogin
             Exit Sub
         End If
 
-        ' The previous user stays in force if this sign-in is refused.
+        ' The previous user stays in force if this sign-in is refused, and is back before the error
+        ' window of a failed one shows, so its report and the live feed reach the previous host.
         Dim OldHost As String = SClass.HostAddress
         Dim OldUsr As String = SClass.UsrName
         Dim OldPwd As String = SClass.UsrPwd
+        Dim Restore As EventHandler = Sub()
+                                          SClass.HostAddress = OldHost
+                                          SClass.SetWSUrl()
+                                          SClass.UsrName = OldUsr
+                                          SClass.UsrPwd = OldPwd
+                                      End Sub
+        AddHandler fErrorWnd.VisibleChanged, Restore
         Try
             Me.Cursor = Cursors.WaitCursor
             BtnEntrar.Enabled = False
@@ -84,14 +92,12 @@ Public Class FrmLogin
         Catch ex As Exception
             ShowErrorWindow(My.Resources.Resource.msgBoxCaptionError, My.Resources.Resource.webservices_exception, ex.Message, ex.ToString)
         Finally
+            RemoveHandler fErrorWnd.VisibleChanged, Restore
             Me.Cursor = Cursors.Default
             BtnEntrar.Enabled = True
         End Try
 
-        SClass.HostAddress = OldHost
-        SClass.SetWSUrl()
-        SClass.UsrName = OldUsr
-        SClass.UsrPwd = OldPwd
+        Restore(Me, EventArgs.Empty)
         TxtSenha.Clear()
         TxtSenha.Focus()
     End Sub

@@ -208,24 +208,33 @@ Public Class ShellJobsTests
 
     <Fact>
     Public Sub ErrorWindow_ShowsTheErrorItsDetailsAndSendsTheReport()
+        ' Signing in to a domain whose host is wrong fails; the report goes to the previous host.
+        ModMain.SClass.Domains &= "|errado@" & Fx.Host.Split(":"c)(0) & ":99999"
         Dim texts As List(Of String) = Nothing
-        Dialog(Of FrmErrorWnd)(Sub() ModMain.ShowErrorWindow("Teste J6", "Falha de teste", "Mensagem da falha", "Detalhes da falha"),
-                              Sub(f)
-                                  Assert.Equal("Teste J6", f.Text)
-                                  Assert.Equal("Falha de teste", f.LblDescription.Text)
-                                  Assert.False(f.TxtMessage.Visible)
-                                  Click(f.BtnDetalhes)
-                                  Assert.True(f.TxtMessage.Visible)
-                                  Assert.Equal("Mensagem da falha", f.TxtMessage.Text)
-                                  texts = Boxes(Sub() Click(f.BtnEnviar))
-                              End Sub)
+        Dim shown As String() = Nothing
+        Using frm As New FrmLogin
+            Dialog(Of FrmErrorWnd)(Sub()
+                                       frm.Show()
+                                       frm.CboDominio.SelectedItem = "errado"
+                                       frm.TxtSenha.Text = "errado"
+                                       frm.BtnEntrar.PerformClick()
+                                   End Sub,
+                                  Sub(f)
+                                      Assert.NotEqual("", f.LblDescription.Text)
+                                      Assert.False(f.TxtMessage.Visible)
+                                      Click(f.BtnDetalhes)
+                                      Assert.True(f.TxtMessage.Visible)
+                                      shown = {f.Text, f.TxtMessage.Text}
+                                      texts = Boxes(Sub() Click(f.BtnEnviar))
+                                  End Sub)
+        End Using
         Assert.Contains("Enviado com sucesso.", Assert.Single(texts))
         Assert.False(ModMain.fErrorWnd.Visible)
 
         ' The service keeps the report.
         Dim ds As New DataSet
         ds.ReadXml(Path.Combine(Path.GetTempPath(), "helios-" & Fx.Host.Split(":"c)(1) & ".xml"))
-        Assert.Contains(ds.Tables("ExceptionLog").Rows.Cast(Of DataRow), Function(r) CStr(r("Source")) = "Teste J6" AndAlso CStr(r("Message")) = "Mensagem da falha" AndAlso CStr(r("Details")) = "Detalhes da falha")
+        Assert.Contains(ds.Tables("ExceptionLog").Rows.Cast(Of DataRow), Function(r) CStr(r("Source")) = shown(0) AndAlso CStr(r("Message")) = shown(1) AndAlso shown(1) <> "")
     End Sub
 
     <Fact>
