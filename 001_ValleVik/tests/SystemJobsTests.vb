@@ -60,6 +60,7 @@ Public Class SystemJobsTests
         Click(frm.BtnListar)
         Assert.Equal(all.Where(Function(r) CInt(r("UserID")) = uid).Select(Function(r) CInt(r("ID"))).OrderBy(Function(x) x),
                      Column(frm.ViewLog, "ID").Select(Function(x) CInt(x)).OrderBy(Function(x) x))
+        Assert.True(FirstRowShown(frm.ViewLog))
         ' "Inativos" (the first entry) lists the inactive users.
         frm.CboUserStatus.SelectedIndex = 0
         Click(frm.BtnListaUsuarios)

@@ -102,6 +102,18 @@ Public Module TestUI
         Return CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(v.GridControl), DataGridView)
     End Function
 
+    ''' <summary>
+    ''' Whether a view's header and first row (their left edge) lie within its window's tab, as the
+    ''' main window shows them at its size (its clock, in the status bar, taking its room).
+    ''' </summary>
+    Public Function FirstRowShown(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView) As Boolean
+        WaitFor(Function() MainWindow().DateTimePanel.Text <> "", "the main window's clock")
+        Dim g As DataGridView = GridOf(v)
+        Dim r As Drawing.Rectangle = g.GetRowDisplayRectangle(0, False)
+        Dim tab As Control = g.FindForm.Parent
+        Return Not r.IsEmpty AndAlso tab.RectangleToScreen(tab.ClientRectangle).Contains(g.RectangleToScreen(New Drawing.Rectangle(0, 0, 1, r.Bottom)))
+    End Function
+
     ''' <summary>Clicks a row's cell of the field given, or its indicator when no field is given.</summary>
     Public Sub ClickCell(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView, ByVal rowHandle As Integer, Optional ByVal field As String = Nothing)
         Dim g As DataGridView = GridOf(v)
