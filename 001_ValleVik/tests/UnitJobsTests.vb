@@ -112,6 +112,7 @@ Public Class UnitJobsTests
         Application.DoEvents()
         Assert.Equal(Units().Count, frm.GridViewUnit.DataRowCount)
         Assert.True(frm.GridViewRep.DataRowCount > 0)
+        Assert.True(FirstRowShown(frm.GridViewAtrib))
 
         Focus(frm.GridViewUnit, "UnitID", "TK1007")
         Focus(frm.GridViewRep, "RepositoryID", 6)
