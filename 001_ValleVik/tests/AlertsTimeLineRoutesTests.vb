@@ -97,6 +97,8 @@ Public Class AlertsTimeLineRoutesTests
                                                        Next
                                                        d.lvPDR.Items(0).Selected = True
                                                        reference = d.lvPDR.Items(0).SubItems(1).Text
+                                                       d.DateEditChegada.EditValue = New Date(2025, 5, 31, 9, 40, 0)
+                                                       d.DateEditPartida.EditValue = New Date(2025, 5, 31, 10, 5, 0)
                                                        Click(d.BtnSelecionar)
                                                    End Sub)
                 Press(frm.ToolBar1, frm.tbbNovo)
@@ -105,7 +107,12 @@ Public Class AlertsTimeLineRoutesTests
 
         Dim items = ModMain.DClass.GetSchedulesByDate("20250531").ScheduleItem.Where(Function(r) r.ScheduleID = 1).ToList
         Assert.Equal(stops + 1, items.Count)
-        Assert.Equal(reference, items.Single(Function(r) r.SequenceID = stops).Reference)
+        Dim added = items.Single(Function(r) r.SequenceID = stops)
+        Assert.Equal(reference, added.Reference)
+        ' With no delay reason, its planned stop and the schedule's Size counting it.
+        Assert.Equal("Sem atraso/Sem atraso", added.ArrivalDelayReason & "/" & added.DepartureDelayReason)
+        Assert.Equal("00:25", added.FixedStoppedTime)
+        Assert.Equal(stops + 1, ModMain.DClass.GetSchedulesByDate("20250531").Schedule.Single(Function(r) r.ScheduleID = 1).Size)
         Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
         frm.Close()
     End Sub

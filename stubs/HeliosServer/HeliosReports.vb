@@ -191,7 +191,8 @@ Public Module HeliosReports
     End Sub
 
     ''' <summary>
-    ''' A stop put into a schedule at a sequence: the stops from that sequence on move one place down.
+    ''' A stop put into a schedule at a sequence: the stops from that sequence on move one place down,
+    ''' and the schedule's Size counts its stops.
     ''' </summary>
     Private Function NewScheduleItem(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String)) As DataSet
         Dim sid = CInt(HeliosStore.Conv(P_(p, "ScheduleID"), GetType(Integer)))
@@ -206,9 +207,13 @@ Public Module HeliosReports
         nr("ReferenceID") = HeliosStore.Conv(P_(p, "ReferenceID"), sitem.Columns("ReferenceID").DataType)
         nr("FixedArrivalTime") = HeliosStore.ParseDate(P_(p, "ArrivalTime"))
         nr("FixedDepartureTime") = HeliosStore.ParseDate(P_(p, "DepartureTime"))
+        nr("FixedStoppedTime") = CInt((CDate(nr("FixedDepartureTime")) - CDate(nr("FixedArrivalTime"))).TotalMinutes)
         nr("Distance") = HeliosStore.Conv(P_(p, "Distance"), sitem.Columns("Distance").DataType)
+        nr("ArrivalDelayReasonID") = 0
+        nr("DepartureDelayReasonID") = 0
         nr("SequenceStatus") = 0
         sitem.Rows.Add(nr)
+        S.Table("Schedule").Select("ScheduleID = " & sid)(0)("Size") = sitem.Select("ScheduleID = " & sid).Length
         Return Answer(spec, {Row("ScheduleID", sid)})
     End Function
 
