@@ -55,6 +55,8 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal("Lista de Cronogramas do dia 02/06/2025", frm.GridViewSchedule.GroupPanelText)
         ' The by-time view holds every stop of the day (it shows those near the current hour).
         Assert.Equal(day.ScheduleItem.Count, frm.DSHelios.Schedule2.Count)
+        ' Each stop's Situação reads as the program rates its times.
+        Assert.All(frm.DSTimeLine.ScheduleItem, Sub(r) Assert.Equal(r.ArrivalStatus, r.SequenceStatus))
 
         ' A delay reason picked in a stop's arrival cell, as the user picks it, is saved.
         Dim late As DSTimeLine.ScheduleItemRow = day.ScheduleItem.First(Function(r) r.IsRealArrivalTimeNull AndAlso r.ArrivalDelayReasonID = 0)

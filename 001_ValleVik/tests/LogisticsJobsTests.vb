@@ -360,9 +360,14 @@ Public Class ScheduleReportsTests
 
     <Fact>
     Public Sub EstatisticaReferencias_AllRoutesOrTheChosenOnes()
+        ' A stop not reached that is given reason 3 counts as cancelled, not pending (schedule 7's first, at reference 1).
+        Assert.True(DClass.SetScheduleArrivalDelayReason(7, 1, 3))
         Dim frm = Run(6, Sub(w) w.RadioGroupRotas.SelectedIndex = 0)
+        DClass.SetScheduleArrivalDelayReason(7, 1, 0)
         Dim all = frm.DSHelios.LogisticsScheduleReferencesStatistics.Select(Function(r) r.ReferenceID).OrderBy(Function(x) x).ToList
         Assert.Equal({1, 2, 3, 4, 5, 6, 7}, all)
+        Dim ref1 = frm.DSHelios.LogisticsScheduleReferencesStatistics.Single(Function(r) r.ReferenceID = 1)
+        Assert.Equal({0, 1}, {ref1.Pending, ref1.Cancelled})
         frm = Run(6, Sub(w)
                          w.RadioGroupRotas.SelectedIndex = 1
                          Focus(w.GridViewRoutes2, "RouteID", 3)

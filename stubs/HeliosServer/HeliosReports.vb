@@ -375,7 +375,7 @@ Public Module HeliosReports
     End Function
 
     ' Per stop: arrivals and departures on time (up to 5 minutes after the planned time) or late,
-    ' stops not yet reached, and stops of cancelled schedules (SequenceStatus 3).
+    ' stops not yet reached, and stops cancelled (arrival delay reason 3).
     Private Function ReferencesStatistics(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession) As DataSet
         Dim onTime = Function(r As VRow, real As String, fixed As String) CDate(r.Get(real)) <= CDate(r.Get(fixed)).AddMinutes(5)
         Return Answer(spec, Base(spec, p, sess).GroupBy(Function(r) CInt(r.Get("ReferenceID"))).Select(Function(g) Row(
@@ -384,8 +384,8 @@ Public Module HeliosReports
             "ArrivalLate", g.Count(Function(r) r.HasValue("RealArrivalTime") AndAlso Not onTime(r, "RealArrivalTime", "FixedArrivalTime")),
             "DepartureOnTime", g.Count(Function(r) r.HasValue("RealDepartureTime") AndAlso onTime(r, "RealDepartureTime", "FixedDepartureTime")),
             "DepartureLate", g.Count(Function(r) r.HasValue("RealDepartureTime") AndAlso Not onTime(r, "RealDepartureTime", "FixedDepartureTime")),
-            "Pending", g.Count(Function(r) Not r.HasValue("RealArrivalTime") AndAlso Num(r.Get("SequenceStatus")) <> 3),
-            "Cancelled", g.Count(Function(r) Num(r.Get("SequenceStatus")) = 3))))
+            "Pending", g.Count(Function(r) Not r.HasValue("RealArrivalTime") AndAlso Num(r.Get("ArrivalDelayReasonID")) <> 3),
+            "Cancelled", g.Count(Function(r) Num(r.Get("ArrivalDelayReasonID")) = 3))))
     End Function
 
     ' Speeds of a unit (its UnitID or its vehicle's RepositoryID) and the limits of its rules.
