@@ -45,6 +45,12 @@ Public Class ControlJobsTests
                 Assert.Equal("Item excluído.", Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir)).Last)
                 Assert.DoesNotContain(DClass.GetVehiclesBrands, Function(r) r.BrandID = id)
                 Assert.DoesNotContain("Scania AB", Items(frm.LVMarcas))
+
+                ' A brand a vehicle uses is refused with the service's answer, and kept.
+                Pick(frm.LVMarcas, "Volvo")
+                Assert.Contains("Erro#: 4", Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir)).Last)
+                Assert.Contains(DClass.GetVehiclesBrands, Function(r) r.Brand = "Volvo")
+                Assert.Contains("Volvo", Items(frm.LVMarcas))
                 frm.Close()
             End Sub)
     End Sub

@@ -130,8 +130,10 @@ Public Class UnitJobsTests
         rh = frm.GridViewAtrib.LocateByValue("UnitID", "TK1007")
         Assert.True(IsDBNull(frm.GridViewAtrib.GetRowCellValue(rh, "RepositoryID")))
 
-        ' With nothing selected (grids filtered to nothing), the service's answer is shown and no unit changes.
+        ' With no vehicle or nothing selected (grids filtered to nothing), the service's answer is shown and no unit changes.
         Dim before = ModMain.DClass.GetAllUnits().Select(Function(r) r.UnitID & "=" & If(r.IsRepositoryIDNull, "", CStr(r.RepositoryID))).ToList
+        frm.GridViewRep.ActiveFilterString = "RepositoryID = 0"
+        Assert.Contains("Erro#: 3", Answer(DialogResult.Yes, Sub() Click(frm.BtnAdicionar)).Last)
         frm.GridViewUnit.ActiveFilterString = "UnitID = 'NENHUMA'"
         Assert.Contains("Erro#: 3", Answer(DialogResult.Yes, Sub() Click(frm.BtnAdicionar)).Last)
         frm.GridViewAtrib.ActiveFilterString = "UnitID = 'NENHUMA'"

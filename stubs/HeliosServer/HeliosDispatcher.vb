@@ -17,7 +17,8 @@
 '           For inserts and updates the tokens are assignments made after the parameters of the call
 '           have been copied to the columns of the same name: Col=@Param, Col=$Var ($NewID, $NewGuid
 '           too), Col=text, Col=null; and -Table.Col deletes the rows of Table whose Col matches one of
-'           the rows changed (kept in step with them).
+'           the rows changed (kept in step with them); &Table.Col refuses an update whose Col names no
+'           row of Table, and a delete while rows of Table hold the Col of the row.
 '   Result  [Name:]Out[=Src],... the columns answered, in order; for inserts read from the new row.
 '   Nullable  columns answered as DBNull when empty; any other empty column gets 0, "", False.
 Public Class OpSpec
@@ -450,6 +451,7 @@ Public Class HeliosDispatcher
             Cascade(spec.Joins, r.Src)
             CopyParams(r.Src, p, keyParams)
             Assign(r.Src, spec.Joins, p, sess)
+            Refs(spec.Joins, r.Src, False)
         Next
         Return Nothing
     End Function
@@ -458,6 +460,7 @@ Public Class HeliosDispatcher
         Dim targets = Me.Targets(spec, p, sess)
         If targets Is Nothing OrElse (targets.Count = 0 AndAlso Keys(spec).Count > 0) Then Throw New HeliosError(3, "Registro não encontrado.")
         For Each r In targets
+            Refs(spec.Joins, r.Src, True)
             Cascade(spec.Joins, r.Src)
             r.Src.Delete()
         Next
@@ -484,6 +487,16 @@ Public Class HeliosDispatcher
         Next
     End Sub
 
+    ' &Table.Col: the row's Col must name a row of Table (an update), or be held by none (a delete).
+    Private Sub Refs(ByVal joins As String, ByVal row As DataRow, ByVal deleting As Boolean)
+        For Each tok In Tokens(joins).Where(Function(j) j.StartsWith("&"))
+            Dim a = tok.Substring(1).Split("."c)
+            Dim held = Program.Store.Table(a(0)).Rows.Cast(Of DataRow)().Any(Function(r) r.RowState <> DataRowState.Deleted AndAlso HeliosStore.SameKey(r(a(1)), row(a(1))))
+            If deleting AndAlso held Then Throw New HeliosError(4, "Registro em uso.")
+            If Not deleting AndAlso Not held Then Throw New HeliosError(3, "Registro não encontrado.")
+        Next
+    End Sub
+
     ' Parameters of the call go to the columns of the same name.
     Private Shared Sub CopyParams(ByVal row As DataRow, ByVal p As Dictionary(Of String, String), ByVal except As List(Of String))
         For Each kv In p
@@ -495,7 +508,7 @@ Public Class HeliosDispatcher
     End Sub
 
     Private Shared Sub Assign(ByVal row As DataRow, ByVal sets As String, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession)
-        For Each tok In Tokens(sets).Where(Function(j) Not j.StartsWith("-"))
+        For Each tok In Tokens(sets).Where(Function(j) Not j.StartsWith("-") AndAlso Not j.StartsWith("&"))
             Dim i = tok.IndexOf("="c)
             Dim col = tok.Substring(0, i), rhs = tok.Substring(i + 1)
             Dim c = row.Table.Columns(col)
