@@ -56,6 +56,8 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal("Lista de Cronogramas do dia 02/06/2025", frm.GridViewSchedule.GroupPanelText)
         ' The by-time view holds every stop of the day (it shows those near the current hour).
         Assert.Equal(day.ScheduleItem.Count, frm.DSHelios.Schedule2.Count)
+        ' Each stop's Situação reads as the program rates its times.
+        Assert.All(frm.DSTimeLine.ScheduleItem, Sub(r) Assert.Equal(r.ArrivalStatus, r.SequenceStatus))
 
         ' A delay reason picked in a stop's arrival cell, as the user picks it, is saved.
         Dim late As DSTimeLine.ScheduleItemRow = day.ScheduleItem.First(Function(r) r.IsRealArrivalTimeNull AndAlso r.ArrivalDelayReasonID = 0)
@@ -98,6 +100,8 @@ Public Class AlertsTimeLineRoutesTests
                                                        Next
                                                        d.lvPDR.Items(0).Selected = True
                                                        reference = d.lvPDR.Items(0).SubItems(1).Text
+                                                       d.DateEditChegada.EditValue = New Date(2025, 5, 31, 9, 40, 0)
+                                                       d.DateEditPartida.EditValue = New Date(2025, 5, 31, 10, 5, 0)
                                                        Click(d.BtnSelecionar)
                                                    End Sub)
                 Press(frm.ToolBar1, frm.tbbNovo)
@@ -106,7 +110,12 @@ Public Class AlertsTimeLineRoutesTests
 
         Dim items = ModMain.DClass.GetSchedulesByDate("20250531").ScheduleItem.Where(Function(r) r.ScheduleID = 1).ToList
         Assert.Equal(stops + 1, items.Count)
-        Assert.Equal(reference, items.Single(Function(r) r.SequenceID = stops).Reference)
+        Dim added = items.Single(Function(r) r.SequenceID = stops)
+        Assert.Equal(reference, added.Reference)
+        ' With no delay reason, its planned stop and the schedule's Size counting it.
+        Assert.Equal("Sem atraso/Sem atraso", added.ArrivalDelayReason & "/" & added.DepartureDelayReason)
+        Assert.Equal("00:25", added.FixedStoppedTime)
+        Assert.Equal(stops + 1, ModMain.DClass.GetSchedulesByDate("20250531").Schedule.Single(Function(r) r.ScheduleID = 1).Size)
         Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
         frm.Close()
     End Sub

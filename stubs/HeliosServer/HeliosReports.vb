@@ -191,7 +191,8 @@ Public Module HeliosReports
     End Sub
 
     ''' <summary>
-    ''' A stop put into a schedule at a sequence: the stops from that sequence on move one place down.
+    ''' A stop put into a schedule at a sequence: the stops from that sequence on move one place down,
+    ''' and the schedule's Size counts its stops.
     ''' </summary>
     Private Function NewScheduleItem(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String)) As DataSet
         Dim sid = CInt(HeliosStore.Conv(P_(p, "ScheduleID"), GetType(Integer)))
@@ -206,9 +207,13 @@ Public Module HeliosReports
         nr("ReferenceID") = HeliosStore.Conv(P_(p, "ReferenceID"), sitem.Columns("ReferenceID").DataType)
         nr("FixedArrivalTime") = HeliosStore.ParseDate(P_(p, "ArrivalTime"))
         nr("FixedDepartureTime") = HeliosStore.ParseDate(P_(p, "DepartureTime"))
+        nr("FixedStoppedTime") = CInt((CDate(nr("FixedDepartureTime")) - CDate(nr("FixedArrivalTime"))).TotalMinutes)
         nr("Distance") = HeliosStore.Conv(P_(p, "Distance"), sitem.Columns("Distance").DataType)
+        nr("ArrivalDelayReasonID") = 0
+        nr("DepartureDelayReasonID") = 0
         nr("SequenceStatus") = 0
         sitem.Rows.Add(nr)
+        S.Table("Schedule").Select("ScheduleID = " & sid)(0)("Size") = sitem.Select("ScheduleID = " & sid).Length
         Return Answer(spec, {Row("ScheduleID", sid)})
     End Function
 
@@ -370,7 +375,7 @@ Public Module HeliosReports
     End Function
 
     ' Per stop: arrivals and departures on time (up to 5 minutes after the planned time) or late,
-    ' stops not yet reached, and stops of cancelled schedules (SequenceStatus 3).
+    ' stops not yet reached, and stops cancelled (arrival delay reason 3).
     Private Function ReferencesStatistics(ByVal spec As OpSpec, ByVal p As Dictionary(Of String, String), ByVal sess As HeliosSession) As DataSet
         Dim onTime = Function(r As VRow, real As String, fixed As String) CDate(r.Get(real)) <= CDate(r.Get(fixed)).AddMinutes(5)
         Return Answer(spec, Base(spec, p, sess).GroupBy(Function(r) CInt(r.Get("ReferenceID"))).Select(Function(g) Row(
@@ -379,8 +384,8 @@ Public Module HeliosReports
             "ArrivalLate", g.Count(Function(r) r.HasValue("RealArrivalTime") AndAlso Not onTime(r, "RealArrivalTime", "FixedArrivalTime")),
             "DepartureOnTime", g.Count(Function(r) r.HasValue("RealDepartureTime") AndAlso onTime(r, "RealDepartureTime", "FixedDepartureTime")),
             "DepartureLate", g.Count(Function(r) r.HasValue("RealDepartureTime") AndAlso Not onTime(r, "RealDepartureTime", "FixedDepartureTime")),
-            "Pending", g.Count(Function(r) Not r.HasValue("RealArrivalTime") AndAlso Num(r.Get("SequenceStatus")) <> 3),
-            "Cancelled", g.Count(Function(r) Num(r.Get("SequenceStatus")) = 3))))
+            "Pending", g.Count(Function(r) Not r.HasValue("RealArrivalTime") AndAlso Num(r.Get("ArrivalDelayReasonID")) <> 3),
+            "Cancelled", g.Count(Function(r) Num(r.Get("ArrivalDelayReasonID")) = 3))))
     End Function
 
     ' Speeds of a unit (its UnitID or its vehicle's RepositoryID) and the limits of its rules.
