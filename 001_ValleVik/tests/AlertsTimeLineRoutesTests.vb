@@ -61,6 +61,10 @@ Public Class AlertsTimeLineRoutesTests
         Focus(frm.GridViewSchedule, "ScheduleID", late.ScheduleID)
         frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageDetail
         Application.DoEvents()
+        ' The details show the schedule's unit and route, each label wide enough for its text.
+        Dim sch As DSTimeLine.ScheduleRow = day.Schedule.Single(Function(r) r.ScheduleID = late.ScheduleID)
+        Assert.Equal({sch.Repository, sch.Route}, {frm.LblUnidade.Text, frm.LblRota.Text})
+        Assert.All({frm.LblUnidade, frm.LblRota}, Sub(l) Assert.True(l.Width >= l.PreferredWidth, l.Name & " hides its text"))
         ClickCell(frm.GridViewScheduleItem, frm.GridViewScheduleItem.LocateByValue("SequenceID", late.SequenceID), "ArrivalDelayReason")
         Dim cbo = GridOf(frm.GridViewScheduleItem).Controls.OfType(Of DevExpress.XtraEditors.ComboBoxEdit).Single()
         cbo.SelectedIndex = cbo.Properties.Items.Cast(Of ArrivalDelayReasonClass).ToList.FindIndex(Function(x) x.ArrivalDelayReasonID = 2)

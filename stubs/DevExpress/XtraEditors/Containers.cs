@@ -69,7 +69,15 @@ namespace DevExpress.XtraEditors
         public LabelControlAppearanceObject Appearance { get; } = new LabelControlAppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel(null);
         LabelAutoSizeMode autoSizeMode = LabelAutoSizeMode.Default;
-        public new LabelAutoSizeMode AutoSizeMode { get => autoSizeMode; set { autoSizeMode = value; AutoSize = value == LabelAutoSizeMode.Default || value == LabelAutoSizeMode.Horizontal; } }
+        public new LabelAutoSizeMode AutoSizeMode { get => autoSizeMode; set { autoSizeMode = value; var s = asked; AutoSize = value == LabelAutoSizeMode.Default || value == LabelAutoSizeMode.Horizontal; if (!AutoSize) Size = s; } }
+        // Mono's auto-sized label takes its text's size in place of one set while it has a parent
+        // (the designer sets Size before AutoSizeMode); the size asked is kept for when it stops.
+        Size asked;
+        protected override void SetBoundsCore(int x, int y, int width, int height, BoundsSpecified specified)
+        {
+            if ((specified & BoundsSpecified.Size) != 0) asked = new Size(width, height);
+            base.SetBoundsCore(x, y, width, height, specified);
+        }
         public LabelLineOrientation LineOrientation { get; set; }
         public bool LineVisible { get; set; }
         BorderStyles borderStyle;
