@@ -101,9 +101,12 @@ Public Class ControlJobsTests
             Sub(reg)
                 reg.GridLookUpEditUnidades.EditValue = 2
                 reg.DateEdit.EditValue = day
-                reg.SpnOdometer.EditValue = 84300D
                 reg.SpnLiters.EditValue = 50.5D
                 reg.SpnValue.EditValue = 290D
+                ' The odometer typed into its empty box, then Salvar clicked.
+                reg.SpnOdometer.Focus()
+                reg.SpnOdometer.Controls.OfType(Of NumericUpDown).Single().Controls.OfType(Of TextBox).Single().Text = "84300"
+                reg.BtnSalvar.Focus()
                 Click(reg.BtnSalvar)
                 Assert.False(reg.Visible)
             End Sub)
@@ -113,6 +116,7 @@ Public Class ControlJobsTests
         Dim saved = DClass.GetFuelSupply(newId)(0)
         Assert.Equal(day, saved.FSDate)
         Assert.Equal(50.5, CDbl(saved.FSLiters), 3)
+        Assert.Equal(84300, saved.FSOdometer)
 
         ' Edit keeps the stored date and changes the liters.
         Focus(frm.GridViewFuel, "FSID", newId)

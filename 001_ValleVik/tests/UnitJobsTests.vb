@@ -84,7 +84,12 @@ Public Class UnitJobsTests
         Click(frm.BtnGravarEventos)
         Dim par As Integer = CInt(frm.GridViewPar.GetRowCellValue(0, "ParID"))
         frm.GridViewPar.SetRowCellValue(0, "ParLabel", "Tensão ")
-        frm.GridViewPar.SetRowCellValue(0, "ParDefault", "12")
+        ' The default typed into its cell, then Gravar Parâmetros clicked.
+        frm.XtraTabControl1.SelectedTabPageIndex = 2
+        ClickCell(frm.GridViewPar, 0, "ParDefault")
+        Dim spin = GridOf(frm.GridViewPar).Controls.OfType(Of DevExpress.XtraEditors.SpinEdit).Single()
+        spin.Controls.OfType(Of NumericUpDown).Single().Controls.OfType(Of TextBox).Single().Text = "1"
+        frm.BtnGravarParametros.Focus()
         Click(frm.BtnGravarParametros)
 
         Dim c = ModMain.DClass.GetProtocolCommandsProfile(protocol).Single(Function(r) r.CmdID = cmd)
@@ -95,7 +100,7 @@ Public Class UnitJobsTests
         Assert.Equal(3, e.SeverityID)
         Dim p = ModMain.DClass.GetProtocolParametersProfile(protocol).Single(Function(r) r.ParID = par)
         Assert.Equal("Tensão", p.ParLabel)
-        Assert.Equal("12", CStr(p.ParDefault))
+        Assert.Equal("1", CStr(p.ParDefault))
 
         ' Another protocol's profile is untouched.
         frm.cboEquipamento.Text = "TK"

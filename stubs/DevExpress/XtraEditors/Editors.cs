@@ -559,6 +559,8 @@ namespace DevExpress.XtraEditors
         {
             var n = new SpinBox(this) { Minimum = decimal.MinValue, Maximum = decimal.MaxValue, DecimalPlaces = 0 };
             n.ValueChanged += (s, e) => { if (updating == 0) SetValueFromInner(n.Value); };
+            // What is typed is the value at once: Mono takes it only on leaving the box, and not while it is empty
+            n.TextChanged += (s, e) => { if (updating == 0 && decimal.TryParse(n.Text, out var d)) SetValueFromInner(Math.Min(Math.Max(d, n.Minimum), n.Maximum)); };
             return n;
         }
 

@@ -583,7 +583,8 @@ namespace DevExpress.XtraGrid.Views.Base
             ed.Leave += (s, e) =>
             {
                 if (inplaceEditor != ed) return;
-                if (g.IsHandleCreated) g.BeginInvoke((MethodInvoker)(() => { if (inplaceEditor == ed) CloseInplaceEditor(true); }));
+                // the value is posted at once (a button clicked out of the grid reads it), the editor goes after its Leave
+                if (g.IsHandleCreated) { g.BeginInvoke((MethodInvoker)(() => { if (inplaceEditor == ed) CloseInplaceEditor(true); })); PostInplaceEditor(ed); }
                 else CloseInplaceEditor(true);
             };
             ed.KeyDown += (s, e) =>
@@ -598,19 +599,24 @@ namespace DevExpress.XtraGrid.Views.Base
             var ed = inplaceEditor as BaseEdit;
             inplaceEditor = null;
             if (ed == null) return;
-            var key = (KeyValuePair<int, GridColumn>)ed.Tag;
             try
             {
-                var old = GetRowCellValue(key.Key, key.Value);
-                var now = ed.EditValue;
-                if (post && !Equals(old, now) && !((old == null || old is DBNull) && (now == null || now is DBNull)))
-                    SetRowCellValue(key.Key, key.Value, now);
+                if (post) PostInplaceEditor(ed);
             }
             finally
             {
                 ed.Parent?.Controls.Remove(ed);
                 ed.Dispose();
             }
+        }
+
+        void PostInplaceEditor(BaseEdit ed)
+        {
+            var key = (KeyValuePair<int, GridColumn>)ed.Tag;
+            var old = GetRowCellValue(key.Key, key.Value);
+            var now = ed.EditValue;
+            if (!Equals(old, now) && !((old == null || old is DBNull) && (now == null || now is DBNull)))
+                SetRowCellValue(key.Key, key.Value, now);
         }
 
         void OnGridMouseUp(object sender, MouseEventArgs e) => RaiseMouseUp(e);
