@@ -618,7 +618,8 @@ namespace DevExpress.XtraEditors
         sealed class SpinBox : NumericUpDown
         {
             readonly SpinEdit owner;
-            internal SpinBox(SpinEdit owner) { this.owner = owner; }
+            // Mono docks the text box before the arrows, under them: a number aligned right hid its last digits
+            internal SpinBox(SpinEdit owner) { this.owner = owner; Controls[0].SendToBack(); }
             protected override void UpdateEditText()
             {
                 if (owner != null && owner.EditValue == null) { ChangingText = true; Text = ""; }
