@@ -559,6 +559,8 @@ namespace DevExpress.XtraEditors
         {
             var n = new SpinBox(this) { Minimum = decimal.MinValue, Maximum = decimal.MaxValue, DecimalPlaces = 0 };
             n.ValueChanged += (s, e) => { if (updating == 0) SetValueFromInner(n.Value); };
+            // What is typed is the value at once: Mono takes it only on leaving the box, and not while it is empty
+            n.TextChanged += (s, e) => { if (updating == 0 && decimal.TryParse(n.Text, out var d)) SetValueFromInner(Math.Min(Math.Max(d, n.Minimum), n.Maximum)); };
             return n;
         }
 
@@ -616,7 +618,8 @@ namespace DevExpress.XtraEditors
         sealed class SpinBox : NumericUpDown
         {
             readonly SpinEdit owner;
-            internal SpinBox(SpinEdit owner) { this.owner = owner; }
+            // Mono docks the text box before the arrows, under them: a number aligned right hid its last digits
+            internal SpinBox(SpinEdit owner) { this.owner = owner; Controls[0].SendToBack(); }
             protected override void UpdateEditText()
             {
                 if (owner != null && owner.EditValue == null) { ChangingText = true; Text = ""; }
