@@ -33,6 +33,8 @@ Public Class AlertsTimeLineRoutesTests
         ' A pending alert (the seed's 1112) ticked in its box, as the user ticks it, moves to the ongoing list
         ' at once, under the name the service gives its severity, and a finished one leaves it, with no Atualizar.
         Dim started As Integer = 1112
+        Dim threads As New List(Of Integer)
+        AddHandler frm.GridViewAlerts2.RowCountChanged, Sub() threads.Add(Thread.CurrentThread.ManagedThreadId)
         WaitFor(Function() frm.GridViewAlerts.LocateByValue("MsgID", started) >= 0, "pending alert listed")
         ClickCell(frm.GridViewAlerts, frm.GridViewAlerts.LocateByValue("MsgID", started), "Selected")
         Click(frm.BtnAtendimento)
@@ -41,6 +43,8 @@ Public Class AlertsTimeLineRoutesTests
         frm.GridViewAlerts2.SetRowCellValue(frm.GridViewAlerts2.LocateByValue("MsgID", started), "Selected", True)
         Click(frm.BtnFinalizar)
         WaitFor(Function() frm.GridViewAlerts2.LocateByValue("MsgID", started) < 0, "finished alert off the ongoing list")
+        ' Both moves on the window's thread (the worker fetching the alert had changed the lists itself, as the grids painted).
+        Assert.All(threads, Sub(t) Assert.Equal(Thread.CurrentThread.ManagedThreadId, t))
         frm.Close()
     End Sub
 

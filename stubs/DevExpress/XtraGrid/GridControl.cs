@@ -120,6 +120,11 @@ namespace DevExpress.XtraGrid
 
         internal bool Initializing => initLevel > 0;
 
+        /// <summary>Whether the caller is off the thread of the grid's window or, before it is made (a tab page
+        /// not shown yet), of its nearest parent's, as .NET answers (Mono answers No until the grid's own window
+        /// is made, and a worker thread then changed its rows itself).</summary>
+        public new bool InvokeRequired { get { Control c = this; while (!c.IsHandleCreated && c.Parent != null) c = c.Parent; return c.InvokeRequired; } }
+
         void Rebind()
         {
             if (initLevel > 0) return;
