@@ -179,15 +179,18 @@ Public Module TestUI
     ''' <summary>
     ''' While alive, answers every message box from inside its modal loop with the button of the
     ''' result given (None closes it), keeping their texts and count; the error
-    ''' window is closed likewise.
+    ''' window is closed likewise. Of nested answerers only the latest answers.
     ''' </summary>
     Public Class Answerer
         Implements IDisposable
         Public ReadOnly Texts As New List(Of String)
         Private ReadOnly T As New System.Windows.Forms.Timer With {.Interval = 100}
+        Private Shared ReadOnly Live As New List(Of Answerer)
 
         Public Sub New(Optional ByVal result As DialogResult = DialogResult.Yes)
+            Live.Add(Me)
             AddHandler T.Tick, Sub()
+                                   If Live.LastOrDefault IsNot Me Then Exit Sub
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
                                        If f.GetType.Name.Contains("MessageBox") AndAlso f.Visible Then
                                            ' Mono draws the text itself and keeps it in a private field.
@@ -210,6 +213,7 @@ Public Module TestUI
 
         Public Sub Dispose() Implements IDisposable.Dispose
             T.Dispose()
+            Live.Remove(Me)
         End Sub
     End Class
 
