@@ -44,16 +44,7 @@ Public Class HeliosServerFixture
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        LeaveSession()
-        ' A poll of the live feed still under way ends before the stand-in stops: left waiting on
-        ' the closed port, it kept Mono from unloading the tests' domain at the end of the run.
-        Dim busy As FieldInfo = GetType(MsgClass).GetField("Busy", BindingFlags.Instance Or BindingFlags.NonPublic)
-        Dim until As Date = Now.AddSeconds(20)
-        Thread.Sleep(200)
-        While ModMain.MClass IsNot Nothing AndAlso CInt(busy.GetValue(ModMain.MClass)) = 1 AndAlso Now < until
-            Application.DoEvents()
-            Thread.Sleep(20)
-        End While
+        EndLiveFeed()
         Try
             If Not Server.HasExited Then Server.Kill()
             Server.WaitForExit(5000)

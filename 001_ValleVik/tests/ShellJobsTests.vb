@@ -331,7 +331,7 @@ Public Class ShellJobsTests
             Assert.NotEqual(session, ModMain.SClass.SessionID)
             Assert.True(ModMain.DClass.KeepSessionAlive())
         Finally
-            ModMain.MClass.StopUpdateTcp()
+            EndLiveFeed()
             If Not server.HasExited Then server.Kill()
             server.WaitForExit()
             File.Delete(data)

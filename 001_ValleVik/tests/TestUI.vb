@@ -45,6 +45,23 @@ Public Module TestUI
     End Sub
 
     ''' <summary>
+    ''' Leaves the session and lets a poll of the live feed still under way end (one reconnecting
+    ''' waits for the window's thread) before the caller stops its stand-in: a poll that met the
+    ''' closed port retried it for ever, got stuck in Mono's web client and kept Mono from unloading
+    ''' the tests' domain at the end of the run.
+    ''' </summary>
+    Public Sub EndLiveFeed()
+        LeaveSession()
+        Dim busy As FieldInfo = GetType(MsgClass).GetField("Busy", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim until As Date = Now.AddSeconds(20)
+        Thread.Sleep(200)
+        While ModMain.MClass IsNot Nothing AndAlso CInt(busy.GetValue(ModMain.MClass)) = 1 AndAlso Now < until
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>
     ''' The main window, shown as the program shows it; its sign-in dialog is closed at once (the
     ''' session is already open).
     ''' </summary>
