@@ -295,18 +295,30 @@ Partial Public Class FrmMain
 
     End Sub
 
+    ' Both panels are told also from other threads (the live feed's, the pool thread ending a window's
+    ' worker), so their texts are set on this form's thread.
+    Private Delegate Sub ShowPanelCallBack(ByVal value As String)
+
     Private Sub ShowSystemPanel(ByVal value As String)
         ' Errors are swallowed so a status-bar update never interrupts the caller. The same holds
         ' for the other panel setters.
         Try
-            SystemPanel.Text = value
+            If Me.InvokeRequired Then
+                Me.BeginInvoke(New ShowPanelCallBack(AddressOf ShowSystemPanel), New Object() {value})
+            Else
+                SystemPanel.Text = value
+            End If
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ShowWindowPanel(ByVal value As String)
         Try
-            WindowPanel.Text = value
+            If Me.InvokeRequired Then
+                Me.BeginInvoke(New ShowPanelCallBack(AddressOf ShowWindowPanel), New Object() {value})
+            Else
+                WindowPanel.Text = value
+            End If
         Catch ex As Exception
         End Try
     End Sub

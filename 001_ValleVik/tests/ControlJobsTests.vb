@@ -314,6 +314,9 @@ Public Class ControlJobsTests
         Assert.Equal(DClass.GetReferencesTypes.Sum(Function(t) DClass.GetReferencesByType(t.TypeID).Rows.Count), markers.Count)
 
         ' A new position of the unit arrives: listed, and the trail grows.
+        Dim threads As New List(Of Integer)
+        MainWindow().WindowPanel.Text = ""
+        AddHandler MainWindow().WindowPanel.TextChanged, Sub() threads.Add(Thread.CurrentThread.ManagedThreadId)
         Dim ev = DClass.GetEventByMsgID(track.MsgID)(0)
         ev.MsgID += 100000
         ev.GPSDate = track.GPSDate.AddMinutes(1)
@@ -327,6 +330,10 @@ Public Class ControlJobsTests
         other.MsgID += 100000
         Deliver(other, Function() False, 1)
         Assert.Equal(1, frm.ViewEvents.DataRowCount)
+        ' The worker's end is told in the main window's status bar on its thread (the pool thread ending
+        ' the worker had set it, invalidating the bar as the window painted: Mono crashed in libgdiplus).
+        Assert.NotEmpty(threads)
+        Assert.All(threads, Sub(t) Assert.Equal(Thread.CurrentThread.ManagedThreadId, t))
         frm.Close()
     End Sub
 

@@ -364,6 +364,18 @@ Public Class ShellJobsTests
         Assert.Equal("", main.SystemPanel.Text)
         Assert.NotEqual("sessao-vencida", ModMain.SClass.SessionID)
         Assert.Contains("demo-sul", Column(ModMain.fDominio.GridViewDomain, "Domain").Select(Function(x) CStr(x)))
+
+        ' Renewed by the live feed, it is told on the window's thread too (the feed's thread had set it).
+        Dim threads As New List(Of Integer)
+        AddHandler main.SystemPanel.TextChanged, Sub() threads.Add(Thread.CurrentThread.ManagedThreadId)
+        ModMain.SClass.SessionID = "sessao-vencida"
+        ModMain.MClass.StartUpdateTcp()
+        Try
+            WaitFor(Function() threads.Count >= 2, "feed's renewal told")
+        Finally
+            ModMain.MClass.StopUpdateTcp()
+        End Try
+        Assert.All(threads, Sub(t) Assert.Equal(Thread.CurrentThread.ManagedThreadId, t))
     End Sub
 
     <Fact>
