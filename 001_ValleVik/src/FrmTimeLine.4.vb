@@ -153,7 +153,7 @@ Partial Public Class FrmTimeLine
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "GetDaySchedule", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            HideProgressWindow()
+            If Not Me.InvokeRequired Then HideProgressWindow()
             Cursor.Current = Cursors.Default
         End Try
     End Sub
