@@ -82,6 +82,12 @@ Public Class ControlJobsTests
                 Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir))
                 Assert.DoesNotContain(DClass.GetVehiclesModels(3), Function(r) r.ModelID = id)
                 Assert.Equal(before, Items(frm.LVModelos).OrderBy(Function(x) x))
+
+                ' A model a vehicle uses is refused with the service's answer, and kept.
+                Pick(frm.LVModelos, "Strada")
+                Assert.Contains("Erro#: 4", Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir)).Last)
+                Assert.Contains(DClass.GetVehiclesModels(3), Function(r) r.Model = "Strada")
+                Assert.Equal(before, Items(frm.LVModelos).OrderBy(Function(x) x))
                 frm.Close()
             End Sub)
     End Sub
