@@ -148,8 +148,8 @@ Public Class FrmTimeLineNewPDR
                 End If
                 If ExistePosterior() Then
                     LblSeqDepois.Text = XView.FocusedRowHandle + 1
-                    LblDataChegadaDepois.Text = String.Format("{0:dd/MM/yy HH:mm}", XView.GetRowCellValue(XView.FocusedRowHandle + 1, "FixedArrivalTime"))
-                    LblDataPartidaDepois.Text = String.Format("{0:dd/MM/yy HH:mm}", XView.GetRowCellValue(XView.FocusedRowHandle + 1, "FixedDepartureTime"))
+                    LblDataChegadaDepois.Text = String.Format("{0:dd/MM/yy HH:mm}", XView.GetRowCellValue(XView.FocusedRowHandle, "FixedArrivalTime"))
+                    LblDataPartidaDepois.Text = String.Format("{0:dd/MM/yy HH:mm}", XView.GetRowCellValue(XView.FocusedRowHandle, "FixedDepartureTime"))
                     BtnAbaixo.Enabled = True
                 Else
                     LblSeqDepois.Text = "--"
@@ -161,13 +161,13 @@ Public Class FrmTimeLineNewPDR
                     ' The defaults fill the gap between the neighbours: one minute after the
                     ' previous departure and one minute before the following arrival.
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
-                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID, "FixedArrivalTime")))
+                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")))
                 ElseIf ExisteAnterior() And Not ExistePosterior() Then
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, 10, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedArrivalTime")))
                 ElseIf Not ExisteAnterior() And ExistePosterior() Then
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, -10, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
-                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID, "FixedArrivalTime")))
+                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")))
                 End If
             End If
         Catch ex As Exception
@@ -501,7 +501,7 @@ Public Class FrmTimeLineNewPDR
                     NewRow = frm.DSTimeLine.ScheduleItem.NewScheduleItemRow
                     NewRow.FixedArrivalTime = ConvertScheduleDateTime(CType(DateEditChegada.EditValue, DateTime))
                     NewRow.FixedDepartureTime = ConvertScheduleDateTime(CType(DateEditPartida.EditValue, DateTime))
-                    NewRow.FixedStoppedTime = DateDiff(DateInterval.Minute, NewRow.FixedDepartureTime, NewRow.FixedArrivalTime)
+                    NewRow.FixedStoppedTime = DateDiff(DateInterval.Minute, NewRow.FixedArrivalTime, NewRow.FixedDepartureTime)
                     NewRow.Reference = drr.Reference
                     NewRow.ReferenceID = drr.ReferenceID
                     NewRow.ScheduleID = ScheduleID

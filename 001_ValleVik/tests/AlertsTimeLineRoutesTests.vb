@@ -82,7 +82,8 @@ Public Class AlertsTimeLineRoutesTests
 
     ''' <summary>
     ''' Novo on the stops tab of a schedule (31 May 2025, schedule 1) opens the new-stop dialog; a
-    ''' reference saved there between the last two stops is stored and listed with the schedule.
+    ''' reference saved there between the last two stops is stored and listed with the schedule. The
+    ''' dialog takes the focused stop as the following one, with the second or the last stop focused.
     ''' </summary>
     <Fact>
     Public Sub TimeLine_NewStopAddedToSchedule()
@@ -96,7 +97,14 @@ Public Class AlertsTimeLineRoutesTests
         frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageDetail
         Application.DoEvents()
         Assert.Equal(stops, frm.GridViewScheduleItem.DataRowCount)
-        frm.GridViewScheduleItem.FocusedRowHandle = stops - 1
+        Dim v = frm.GridViewScheduleItem
+        Dim following As Action(Of FrmTimeLineNewPDR) = Sub(d)
+                                                            Assert.Equal(String.Format("{0:dd/MM/yy HH:mm}", v.GetRowCellValue(v.FocusedRowHandle, "FixedArrivalTime")), d.LblDataChegadaDepois.Text)
+                                                            Assert.Equal(CDate(v.GetRowCellValue(v.FocusedRowHandle, "FixedArrivalTime")).AddMinutes(-1), d.DateEditPartida.EditValue)
+                                                        End Sub
+        v.FocusedRowHandle = 1
+        Modal(Of FrmTimeLineNewPDR)(Sub() Press(frm.ToolBar1, frm.tbbNovo), following)
+        v.FocusedRowHandle = stops - 1
 
         Dim reference As String = Nothing
         Using New Answerer
@@ -106,10 +114,11 @@ Public Class AlertsTimeLineRoutesTests
                                                            Application.DoEvents()
                                                            If d.lvPDR.Items.Count > 0 Then Exit For
                                                        Next
+                                                       following(d)
                                                        d.lvPDR.Items(0).Selected = True
                                                        reference = d.lvPDR.Items(0).SubItems(1).Text
-                                                       d.DateEditChegada.EditValue = New Date(2025, 5, 31, 9, 40, 0)
-                                                       d.DateEditPartida.EditValue = New Date(2025, 5, 31, 10, 5, 0)
+                                                       d.DateEditChegada.EditValue = New Date(2025, 5, 31, 9, 45, 0)
+                                                       d.DateEditPartida.EditValue = New Date(2025, 5, 31, 10, 14, 39)
                                                        Click(d.BtnSelecionar)
                                                    End Sub)
                 Press(frm.ToolBar1, frm.tbbNovo)
@@ -120,9 +129,10 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal(stops + 1, items.Count)
         Dim added = items.Single(Function(r) r.SequenceID = stops)
         Assert.Equal(reference, added.Reference)
-        ' With no delay reason, its planned stop and the schedule's Size counting it.
+        ' With no delay reason, its planned stop in whole minutes (also in the window before a reload) and the schedule's Size counting it.
         Assert.Equal("Sem atraso/Sem atraso", added.ArrivalDelayReason & "/" & added.DepartureDelayReason)
-        Assert.Equal("00:25", added.FixedStoppedTime)
+        Assert.Equal("00:29", added.FixedStoppedTime)
+        Assert.Equal("29", frm.DSTimeLine.ScheduleItem.Last(Function(r) r.ScheduleID = 1).FixedStoppedTime)
         Assert.Equal(stops + 1, ModMain.DClass.GetSchedulesByDate("20250531").Schedule.Single(Function(r) r.ScheduleID = 1).Size)
         Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
         frm.Close()

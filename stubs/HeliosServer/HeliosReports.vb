@@ -207,7 +207,7 @@ Public Module HeliosReports
         nr("ReferenceID") = HeliosStore.Conv(P_(p, "ReferenceID"), sitem.Columns("ReferenceID").DataType)
         nr("FixedArrivalTime") = HeliosStore.ParseDate(P_(p, "ArrivalTime"))
         nr("FixedDepartureTime") = HeliosStore.ParseDate(P_(p, "DepartureTime"))
-        nr("FixedStoppedTime") = CInt((CDate(nr("FixedDepartureTime")) - CDate(nr("FixedArrivalTime"))).TotalMinutes)
+        nr("FixedStoppedTime") = DateDiff(DateInterval.Minute, CDate(nr("FixedArrivalTime")), CDate(nr("FixedDepartureTime")))
         nr("Distance") = HeliosStore.Conv(P_(p, "Distance"), sitem.Columns("Distance").DataType)
         nr("ArrivalDelayReasonID") = 0
         nr("DepartureDelayReasonID") = 0
