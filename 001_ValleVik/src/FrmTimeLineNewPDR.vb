@@ -501,7 +501,7 @@ Public Class FrmTimeLineNewPDR
                     NewRow = frm.DSTimeLine.ScheduleItem.NewScheduleItemRow
                     NewRow.FixedArrivalTime = ConvertScheduleDateTime(CType(DateEditChegada.EditValue, DateTime))
                     NewRow.FixedDepartureTime = ConvertScheduleDateTime(CType(DateEditPartida.EditValue, DateTime))
-                    NewRow.FixedStoppedTime = DateDiff(DateInterval.Minute, NewRow.FixedArrivalTime, NewRow.FixedDepartureTime)
+                    NewRow.FixedStoppedTime = ConvertMinToHourMin(DateDiff(DateInterval.Minute, NewRow.FixedArrivalTime, NewRow.FixedDepartureTime))
                     NewRow.Reference = drr.Reference
                     NewRow.ReferenceID = drr.ReferenceID
                     NewRow.ScheduleID = ScheduleID

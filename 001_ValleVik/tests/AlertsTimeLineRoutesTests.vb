@@ -132,7 +132,7 @@ Public Class AlertsTimeLineRoutesTests
         ' With no delay reason, its planned stop in whole minutes (also in the window before a reload) and the schedule's Size counting it.
         Assert.Equal("Sem atraso/Sem atraso", added.ArrivalDelayReason & "/" & added.DepartureDelayReason)
         Assert.Equal("00:29", added.FixedStoppedTime)
-        Assert.Equal("29", frm.DSTimeLine.ScheduleItem.Last(Function(r) r.ScheduleID = 1).FixedStoppedTime)
+        Assert.Equal("00:29", frm.DSTimeLine.ScheduleItem.Last(Function(r) r.ScheduleID = 1).FixedStoppedTime)
         Assert.Equal(stops + 1, ModMain.DClass.GetSchedulesByDate("20250531").Schedule.Single(Function(r) r.ScheduleID = 1).Size)
         Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
         frm.Close()
