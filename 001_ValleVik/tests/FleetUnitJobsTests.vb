@@ -88,11 +88,15 @@ Public Class FleetUnitJobsTests
         Assert.Equal("Utilitário", v.SubType)
         Assert.Equal("Maria Souza", v.Driver)
 
-        ' Edit: found by plate in the list.
+        ' Edit: found by plate in the list (after Listar focused another vehicle on the same row), opened with a double click.
+        frm.XtraTabControl1.SelectedTabPage = frm.TabLista
+        Click(frm.BtnListar)
         frm.TxtBuscaPlaca.Text = "QWE1D13"
         Click(frm.BtnBuscar)
         Assert.Equal(1, frm.ViewVehicles.DataRowCount)
-        Focus(frm.ViewVehicles, "RepositoryID", rid)
+        Raise(GridOf(frm.ViewVehicles), "OnDoubleClick")
+        Assert.Same(frm.TabRegistro, frm.XtraTabControl1.SelectedTabPage)
+        Assert.Equal(CStr(rid), frm.TxtRID.Text)
         Answer(DialogResult.Yes, Sub()
                                      frm.TxtChassi.Text = "9BWZZZ377VT004251"
                                      Tool(frm.ToolBar1, "Gravar")

@@ -333,6 +333,7 @@ namespace DevExpress.XtraGrid.Views.Base
             {
                 if (hooked != null) Unhook(hooked);
                 hooked = s;
+                lastFocused = InvalidRowHandle; // a new data source focuses its row anew, though on the same handle
                 if (s != null) { s.PositionChanged += OnPosition; s.ListChanged += OnList; }
             }
             if (Columns.Count == 0 && s != null)
