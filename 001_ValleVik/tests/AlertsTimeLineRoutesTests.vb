@@ -129,6 +129,8 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal(stops + 1, items.Count)
         Dim added = items.Single(Function(r) r.SequenceID = stops)
         Assert.Equal(reference, added.Reference)
+        ' Its Situação as the program rates a stop not reached past its time: Atrasado.
+        Assert.Equal(3, added.SequenceStatus)
         ' With no delay reason, its planned stop in whole minutes (also in the window before a reload) and the schedule's Size counting it.
         Assert.Equal("Sem atraso/Sem atraso", added.ArrivalDelayReason & "/" & added.DepartureDelayReason)
         Assert.Equal("00:29", added.FixedStoppedTime)

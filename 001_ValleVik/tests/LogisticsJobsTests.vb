@@ -41,6 +41,8 @@ Public Class LogisticsJobsTests
             End Sub)
         Assert.Equal({"MXT3003:3", "ST2002:1", "TK1001:2"}, Embedded(frm))
         Assert.Single(DClass.GetSchedulesByDate("20250605").Schedule.Where(Function(r) r.RepositoryID = 3 AndAlso r.RouteID = 3))
+        ' Its stops, past and not reached, read Atrasado as the program rates them.
+        Assert.All(DClass.GetSchedulesByDate("20250605").ScheduleItem, Sub(r) Assert.Equal(3, r.SequenceStatus))
 
         ' Removed from the unit by its command.
         Focus(frm.GridViewRotas, "UnitID", "MXT3003")
@@ -361,9 +363,12 @@ Public Class ScheduleReportsTests
     <Fact>
     Public Sub EstatisticaReferencias_AllRoutesOrTheChosenOnes()
         ' A stop not reached that is given reason 3 counts as cancelled, not pending (schedule 7's first, at reference 1).
+        ' Its Situação reads Cancelado, and Atrasado again once the reason leaves 3.
         Assert.True(DClass.SetScheduleArrivalDelayReason(7, 1, 3))
+        Assert.Equal(4, DClass.GetScheduleItem(7, 1)(0).SequenceStatus)
         Dim frm = Run(6, Sub(w) w.RadioGroupRotas.SelectedIndex = 0)
         DClass.SetScheduleArrivalDelayReason(7, 1, 0)
+        Assert.Equal(3, DClass.GetScheduleItem(7, 1)(0).SequenceStatus)
         Dim all = frm.DSHelios.LogisticsScheduleReferencesStatistics.Select(Function(r) r.ReferenceID).OrderBy(Function(x) x).ToList
         Assert.Equal({1, 2, 3, 4, 5, 6, 7}, all)
         Dim ref1 = frm.DSHelios.LogisticsScheduleReferencesStatistics.Single(Function(r) r.ReferenceID = 1)

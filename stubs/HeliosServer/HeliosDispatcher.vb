@@ -451,6 +451,7 @@ Public Class HeliosDispatcher
             Cascade(spec.Joins, r.Src)
             CopyParams(r.Src, p, keyParams)
             Assign(r.Src, spec.Joins, p, sess)
+            If spec.Table = "ScheduleItem" Then HeliosReports.RateStop(r.Src)
             Refs(spec.Joins, r.Src, False)
         Next
         Return Nothing

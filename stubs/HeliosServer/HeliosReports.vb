@@ -211,11 +211,18 @@ Public Module HeliosReports
         nr("Distance") = HeliosStore.Conv(P_(p, "Distance"), sitem.Columns("Distance").DataType)
         nr("ArrivalDelayReasonID") = 0
         nr("DepartureDelayReasonID") = 0
-        nr("SequenceStatus") = 0
+        RateStop(nr)
         sitem.Rows.Add(nr)
         S.Table("Schedule").Select("ScheduleID = " & sid)(0)("Size") = sitem.Select("ScheduleID = " & sid).Length
         Return Answer(spec, {Row("ScheduleID", sid)})
     End Function
+
+    ' A stop's SequenceStatus as the program rates its arrival: 4 Cancelado while its arrival reason is 3,
+    ' else 3 Atrasado from a minute past the planned arrival (reached then or not yet), else 1 Pontual.
+    Public Sub RateStop(ByVal r As DataRow)
+        Dim arrived = If(IsDBNull(r("RealArrivalTime")), DateTime.Now, CDate(r("RealArrivalTime")))
+        r("SequenceStatus") = If(Num(r("ArrivalDelayReasonID")) = 3, 4, If((arrived - CDate(r("FixedArrivalTime"))).TotalMinutes >= 1, 3, 1))
+    End Sub
 
     ' One schedule per day of StartDate..EndDate whose weekday is set in WeekDays (bit 128 Sunday ...
     ' bit 2 Saturday), each with the route's items at their planned times.
@@ -235,8 +242,8 @@ Public Module HeliosReports
                 If firstID < 0 Then firstID = sid
                 sched.Rows.Add(sid, day, HeliosStore.Conv(P_(p, "RepositoryID"), GetType(Integer)), routeID, If(P_(p, "Route") = "", route("Route"), P_(p, "Route")), route("TypeID"), route("Length"), route("Size"), route("Time"), days)
                 For Each it In items
-                    sitem.Rows.Add(sid, it("Sequence"), it("ReferenceID"), day.AddMinutes(Num(it("ArrivalTime"))), DBNull.Value, it("StoppedTime"), DBNull.Value,
-                                   day.AddMinutes(Num(it("DepartureTime"))), DBNull.Value, it("Distance"), it("DrivingTime"), 0, 0, 0)
+                    RateStop(sitem.Rows.Add(sid, it("Sequence"), it("ReferenceID"), day.AddMinutes(Num(it("ArrivalTime"))), DBNull.Value, it("StoppedTime"), DBNull.Value,
+                                   day.AddMinutes(Num(it("DepartureTime"))), DBNull.Value, it("Distance"), it("DrivingTime"), 0, 0, 0))
                 Next
             End If
             day = day.AddDays(1)
