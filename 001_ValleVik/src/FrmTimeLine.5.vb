@@ -366,6 +366,8 @@ Partial Public Class FrmTimeLine
                                 End If
                             End If
                         End If
+                        ' Situação, the service's, follows a stop cancelled here or leaving it, and one it has not rated, until the next load.
+                        If rows(i).ArrivalDelayReasonID = 3 OrElse rows(i).SequenceStatus = Status.Cancelado OrElse rows(i).SequenceStatus = Status.Desconhecido Then rows(i).SequenceStatus = rows(i).ArrivalStatus
                         rows(i).AcceptChanges()
                     Next
                     ' Only completed departures and cancelled stops count as done. A stop that has

@@ -516,6 +516,7 @@ Public Class FrmTimeLineNewPDR
                     NewRow.DepartureDelayReason = frm.dtd.FindByDepartureDelayReasonID(NewRow.DepartureDelayReasonID).DepartureDelayReason
                     NewRow.ArrivalStatus = 0
                     NewRow.DepartureStatus = 0
+                    NewRow.SequenceStatus = 0
                     frm.DSTimeLine.ScheduleItem.AddScheduleItemRow(NewRow)
                     ' AcceptChanges right after the add leaves the new row in the Unchanged state.
                     frm.DSTimeLine.ScheduleItem.AcceptChanges()

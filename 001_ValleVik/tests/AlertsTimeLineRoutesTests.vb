@@ -72,11 +72,20 @@ Public Class AlertsTimeLineRoutesTests
         Dim sch As DSTimeLine.ScheduleRow = day.Schedule.Single(Function(r) r.ScheduleID = late.ScheduleID)
         Assert.Equal({sch.Repository, sch.Route}, {frm.LblUnidade.Text, frm.LblRota.Text})
         Assert.All({frm.LblUnidade, frm.LblRota}, Sub(l) Assert.True(l.Width >= l.PreferredWidth, l.Name & " hides its text"))
-        ClickCell(frm.GridViewScheduleItem, frm.GridViewScheduleItem.LocateByValue("SequenceID", late.SequenceID), "ArrivalDelayReason")
-        Dim cbo = GridOf(frm.GridViewScheduleItem).Controls.OfType(Of DevExpress.XtraEditors.ComboBoxEdit).Single()
-        cbo.SelectedIndex = cbo.Properties.Items.Cast(Of ArrivalDelayReasonClass).ToList.FindIndex(Function(x) x.ArrivalDelayReasonID = 2)
-        frm.GridViewScheduleItem.PostEditor()
+        Dim pick = Sub(reason As Integer)
+                       ClickCell(frm.GridViewScheduleItem, frm.GridViewScheduleItem.LocateByValue("SequenceID", late.SequenceID), "ArrivalDelayReason")
+                       Dim cbo = GridOf(frm.GridViewScheduleItem).Controls.OfType(Of DevExpress.XtraEditors.ComboBoxEdit).Single()
+                       cbo.SelectedIndex = cbo.Properties.Items.Cast(Of ArrivalDelayReasonClass).ToList.FindIndex(Function(x) x.ArrivalDelayReasonID = reason)
+                       frm.GridViewScheduleItem.PostEditor()
+                   End Sub
+        pick(2)
         Assert.Equal(2, ModMain.DClass.GetSchedulesByDate("20250602").ScheduleItem.Single(Function(r) r.ScheduleID = late.ScheduleID AndAlso r.SequenceID = late.SequenceID).ArrivalDelayReasonID)
+        ' Reason 3 cancels it: Situação reads Cancelado with its arrival, then Atrasado with it once the reason leaves 3, before a reload.
+        Dim row = frm.DSTimeLine.ScheduleItem.Single(Function(r) r.ScheduleID = late.ScheduleID AndAlso r.SequenceID = late.SequenceID)
+        For Each reason In {3, 0}
+            pick(reason)
+            WaitFor(Function() row.ArrivalStatus = If(reason = 3, 4, 3) AndAlso row.SequenceStatus = row.ArrivalStatus, "Situação after reason " & reason)
+        Next
         frm.Close()
     End Sub
 
@@ -134,7 +143,8 @@ Public Class AlertsTimeLineRoutesTests
         ' With no delay reason, its planned stop in whole minutes (also in the window before a reload) and the schedule's Size counting it.
         Assert.Equal("Sem atraso/Sem atraso", added.ArrivalDelayReason & "/" & added.DepartureDelayReason)
         Assert.Equal("00:29", added.FixedStoppedTime)
-        Assert.Equal("00:29", frm.DSTimeLine.ScheduleItem.Last(Function(r) r.ScheduleID = 1).FixedStoppedTime)
+        Dim local = frm.DSTimeLine.ScheduleItem.Last(Function(r) r.ScheduleID = 1)
+        Assert.Equal({"00:29", local.ArrivalStatus.ToString}, {local.FixedStoppedTime, local.SequenceStatus.ToString})
         Assert.Equal(stops + 1, ModMain.DClass.GetSchedulesByDate("20250531").Schedule.Single(Function(r) r.ScheduleID = 1).Size)
         Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
         frm.Close()
