@@ -1173,18 +1173,18 @@ Partial Class FrmTimeLine
         'LabelControl4
         '
         Me.LabelControl4.Text = "Hora:"
-        Me.LabelControl4.Location = New System.Drawing.Point(400, 10)
+        Me.LabelControl4.Location = New System.Drawing.Point(364, 10)
         Me.LabelControl4.Name = "LabelControl4"
         '
         'LblHora
         '
         Me.LblHora.Text = "00:00:00"
-        Me.LblHora.Location = New System.Drawing.Point(440, 10)
+        Me.LblHora.Location = New System.Drawing.Point(400, 10)
         Me.LblHora.Name = "LblHora"
         '
         'PnlTime
         '
-        Me.PnlTime.Location = New System.Drawing.Point(520, 2)
+        Me.PnlTime.Location = New System.Drawing.Point(448, 2)
         Me.PnlTime.Size = New System.Drawing.Size(420, 32)
         Me.PnlTime.Visible = False
         Me.PnlTime.Name = "PnlTime"

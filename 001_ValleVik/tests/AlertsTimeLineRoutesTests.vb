@@ -77,6 +77,9 @@ Public Class AlertsTimeLineRoutesTests
         cbo.SelectedIndex = cbo.Properties.Items.Cast(Of ArrivalDelayReasonClass).ToList.FindIndex(Function(x) x.ArrivalDelayReasonID = 2)
         frm.GridViewScheduleItem.PostEditor()
         Assert.Equal(2, ModMain.DClass.GetSchedulesByDate("20250602").ScheduleItem.Single(Function(r) r.ScheduleID = late.ScheduleID AndAlso r.SequenceID = late.SequenceID).ArrivalDelayReasonID)
+        ' The by-time filter's hours after lie within the tab.
+        frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageTime
+        Assert.True(Shown(frm.SpinEdit2))
         frm.Close()
     End Sub
 

@@ -131,6 +131,17 @@ Public Module TestUI
         Return Not r.IsEmpty AndAlso tab.RectangleToScreen(tab.ClientRectangle).Contains(g.RectangleToScreen(New Drawing.Rectangle(0, 0, 1, r.Bottom)))
     End Function
 
+    ''' <summary>
+    ''' Whether a control (or a part of it, such as a toolbar's button) is shown whole within the
+    ''' control and its window's tab, as the main window shows it at its size.
+    ''' </summary>
+    Public Function Shown(ByVal c As Control, Optional ByVal part As Drawing.Rectangle = Nothing) As Boolean
+        WaitFor(Function() MainWindow().DateTimePanel.Text <> "", "the main window's clock")
+        If part.IsEmpty Then part = c.ClientRectangle
+        Dim tab As Control = c.FindForm.Parent
+        Return c.Visible AndAlso c.ClientRectangle.Contains(part) AndAlso tab.RectangleToScreen(tab.ClientRectangle).Contains(c.RectangleToScreen(part))
+    End Function
+
     ''' <summary>Clicks a row's cell of the field given, or its indicator when no field is given.</summary>
     Public Sub ClickCell(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView, ByVal rowHandle As Integer, Optional ByVal field As String = Nothing)
         Dim g As DataGridView = GridOf(v)
