@@ -112,14 +112,14 @@ Partial Class FrmEventosRegiao
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(632, 12)
+        Me.Label5.Location = New System.Drawing.Point(470, 42)
         Me.Label5.Name = "Label5"
         Me.Label5.AutoSize = True
         Me.Label5.Text = "Até"
         '
         'DateEdit2
         '
-        Me.DateEdit2.Location = New System.Drawing.Point(660, 8)
+        Me.DateEdit2.Location = New System.Drawing.Point(494, 38)
         Me.DateEdit2.Size = New System.Drawing.Size(130, 20)
         Me.DateEdit2.Name = "DateEdit2"
         '
@@ -213,9 +213,9 @@ Partial Class FrmEventosRegiao
         Me.ToolBar1.Buttons.AddRange(New System.Windows.Forms.ToolBarButton() {Me.tbbImprimir, Me.tbbSair})
         Me.ToolBar1.Divider = False
         Me.ToolBar1.Dock = System.Windows.Forms.DockStyle.None
-        Me.ToolBar1.Location = New System.Drawing.Point(800, 2)
+        Me.ToolBar1.Location = New System.Drawing.Point(766, 2)
         Me.ToolBar1.Name = "ToolBar1"
-        Me.ToolBar1.Size = New System.Drawing.Size(96, 30)
+        Me.ToolBar1.Size = New System.Drawing.Size(130, 30)
         Me.ToolBar1.TextAlign = System.Windows.Forms.ToolBarTextAlign.Right
         Me.ToolBar1.Wrappable = False
         Me.tbbImprimir.Name = "tbbImprimir"

@@ -138,6 +138,9 @@ Public Class MonitoringEventsCommandsReplayTests
         frm.SpinRaio.EditValue = 300D
         frm.DateEdit1.EditValue = Inicio
         frm.DateEdit2.EditValue = Fim
+        ' Até and the toolbar's last button, Sair, lie within the tab.
+        Assert.True(Shown(frm.DateEdit2))
+        Assert.True(Shown(frm.ToolBar1, frm.tbbSair.Rectangle))
         Click(frm.BtnListar)
 
         Dim expected = Seeded("Event", "GPSDate").Where(Function(r) CStr(r("MsgSource")) = "UNIT" AndAlso
