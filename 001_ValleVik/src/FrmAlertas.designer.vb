@@ -2250,7 +2250,7 @@ Partial Class FrmAlertas
         'GroupControl2
         '
         Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.GroupControl2.Size = New System.Drawing.Size(990, 60)
+        Me.GroupControl2.Size = New System.Drawing.Size(990, 92)
         Me.GroupControl2.Text = "Alertas em atendimento"
         Me.GroupControl2.Name = "GroupControl2"
         Me.GroupControl2.Controls.Add(Me.BtnImprimir2)
@@ -2306,7 +2306,7 @@ Partial Class FrmAlertas
         'BtnImprimir2
         '
         Me.BtnImprimir2.Text = "Imprimir"
-        Me.BtnImprimir2.Location = New System.Drawing.Point(724, 26)
+        Me.BtnImprimir2.Location = New System.Drawing.Point(8, 58)
         Me.BtnImprimir2.Size = New System.Drawing.Size(100, 26)
         Me.BtnImprimir2.Name = "BtnImprimir2"
         Me.SplitContainerControl2.Panel2.Controls.Add(Me.XtraTabCtrlAtend)

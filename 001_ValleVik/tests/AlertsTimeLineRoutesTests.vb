@@ -19,6 +19,8 @@ Public Class AlertsTimeLineRoutesTests
         Request("FrmAlertas")
         Dim frm As FrmAlertas = ModMain.fAlertas
         WaitFor(Function() frm.GridViewAlerts2.DataRowCount = ongoing.Events.Count, "ongoing alerts")
+        frm.XtraTabCtrlMain.SelectedTabPage = frm.XtraTabPage2
+        Assert.True(Shown(frm.BtnImprimir2))
 
         frm.GridViewAlerts2.FocusedRowHandle = 0
         Dim msgID As Integer = CInt(frm.GridViewAlerts2.GetRowCellValue(0, "MsgID"))
