@@ -19,6 +19,8 @@ Public Class AlertsTimeLineRoutesTests
         Request("FrmAlertas")
         Dim frm As FrmAlertas = ModMain.fAlertas
         WaitFor(Function() frm.GridViewAlerts2.DataRowCount = ongoing.Events.Count, "ongoing alerts")
+        frm.XtraTabCtrlMain.SelectedTabPage = frm.XtraTabPage2
+        Assert.True(Shown(frm.BtnImprimir2))
 
         frm.GridViewAlerts2.FocusedRowHandle = 0
         Dim msgID As Integer = CInt(frm.GridViewAlerts2.GetRowCellValue(0, "MsgID"))
@@ -86,6 +88,9 @@ Public Class AlertsTimeLineRoutesTests
             pick(reason)
             WaitFor(Function() row.ArrivalStatus = If(reason = 3, 4, 3) AndAlso row.SequenceStatus = row.ArrivalStatus, "Situação after reason " & reason)
         Next
+        ' The by-time filter's hours after lie within the tab.
+        frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageTime
+        Assert.True(Shown(frm.SpinEdit2))
         frm.Close()
     End Sub
 
