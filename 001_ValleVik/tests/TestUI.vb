@@ -124,11 +124,9 @@ Public Module TestUI
     ''' main window shows them at its size (its clock, in the status bar, taking its room).
     ''' </summary>
     Public Function FirstRowShown(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView) As Boolean
-        WaitFor(Function() MainWindow().DateTimePanel.Text <> "", "the main window's clock")
         Dim g As DataGridView = GridOf(v)
         Dim r As Drawing.Rectangle = g.GetRowDisplayRectangle(0, False)
-        Dim tab As Control = g.FindForm.Parent
-        Return Not r.IsEmpty AndAlso tab.RectangleToScreen(tab.ClientRectangle).Contains(g.RectangleToScreen(New Drawing.Rectangle(0, 0, 1, r.Bottom)))
+        Return Not r.IsEmpty AndAlso Shown(g, New Drawing.Rectangle(0, 0, 1, r.Bottom))
     End Function
 
     ''' <summary>
