@@ -21,6 +21,10 @@ Public Module TestUI
         Next
         Main = Nothing
         Application.DoEvents()
+        ' The closed windows' GDI+ objects are freed now, while nothing draws: libgdiplus aborted
+        ' (heap corruption in GdipDeleteFont) when the finalizer thread freed them during drawing.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
 
         ModMain.StartApplication()
         ModMain.SClass.Domains = HeliosServerFixture.Domain & "@" & fx.Host
