@@ -18,6 +18,9 @@ Public Class HeliosServerFixture
     Public Sub New()
         ' The program's saved settings (proxy, domains...) start from their defaults in every class.
         ValleVik.My.MySettings.Default.Reset()
+        ' Connections are never closed as idle: Mono times that with a timer which, firing as the run
+        ' ends, could meet the unloading of the tests' domain and hang it.
+        ServicePointManager.MaxServicePointIdleTime = Timeout.Infinite
         Dim l As New TcpListener(IPAddress.Loopback, 0)
         l.Start()
         Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
