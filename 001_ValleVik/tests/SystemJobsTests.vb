@@ -107,15 +107,25 @@ Public Class SystemJobsTests
         Assert.Equal("UTILITARIOS", frm.TxtGrupo.Text)
         Assert.Equal(zone.TimeZone, frm.CboFuso.Text)
 
+        ' A filter that leaves the group on the row of the one focused (Frota leve) shows it, and Salvar
+        ' and Excluir act on it.
+        Focus(frm.ViewGroup, "RepositoryGroupID", 1)
+        frm.ViewGroup.ActiveFilterString = "[RepositoryGroup] LIKE '%UTILITARIOS%'"
+        Assert.Equal(CStr(id), frm.TxtID.Text)
         frm.TxtGrupo.Text = "UTILITARIOS LEVES"
         frm.CboFuso.SelectedIndex = 1
         Assert.Single(Boxes(Sub() Press(frm.ToolBar1, frm.tbbGravar)))
+        frm.ViewGroup.ActiveFilterString = ""
         Click(frm.BtnAtualizar)
+        Assert.Equal("Frota leve", frm.TxtGrupo.Text)
         Focus(frm.ViewGroup, "RepositoryGroupID", id)
         Assert.Equal("UTILITARIOS LEVES", frm.TxtGrupo.Text)
         Assert.Equal(DirectCast(frm.CboFuso.Items(1), TimeZonesClass).TimeZone, frm.CboFuso.Text)
 
+        Focus(frm.ViewGroup, "RepositoryGroupID", 1)
+        frm.ViewGroup.ActiveFilterString = "[RepositoryGroup] LIKE '%UTILITARIOS%'"
         Answer(DialogResult.Yes, Sub() Press(frm.ToolBar1, frm.tbbExcluir))
+        frm.ViewGroup.ActiveFilterString = ""
         Click(frm.BtnAtualizar)
         Assert.Equal(before, frm.ViewGroup.DataRowCount)
         Assert.True(frm.ViewGroup.LocateByValue("RepositoryGroupID", id) < 0)

@@ -656,7 +656,13 @@ namespace DevExpress.XtraGrid.Views.Base
             {
                 var c = (GridColumn)dc.Tag;
                 var tb = new TextBox { Tag = c, Name = "Filtro" + dc.Name, Enabled = c.OptionsFilter.AllowFilter && c.OptionsFilter.AllowAutoFilter };
-                tb.TextChanged += (s, e) => OnFilterText(c, tb.Text);
+                tb.TextChanged += (s, e) =>
+                {
+                    bool typing = tb.Focused; int at = tb.SelectionStart;
+                    OnFilterText(c, tb.Text);
+                    // the cell being typed in keeps the keyboard, though a FocusedRowChanged handler took it
+                    if (typing && !tb.Focused) { tb.Focus(); tb.Select(at, 0); }
+                };
                 gc.FilterPanel.Controls.Add(tb);
             }
             LayoutFilterRow();
