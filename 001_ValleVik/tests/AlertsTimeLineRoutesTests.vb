@@ -96,7 +96,7 @@ Public Class AlertsTimeLineRoutesTests
 
     ''' <summary>
     ''' Novo on the stops tab of a schedule (31 May 2025, schedule 1) opens the new-stop dialog; a
-    ''' reference saved there between the last two stops is stored and listed with the schedule. The
+    ''' reference saved there between the last two stops, due now, is stored and listed with the schedule. The
     ''' dialog takes the focused stop as the following one, with the second or the last stop focused.
     ''' </summary>
     <Fact>
@@ -121,6 +121,7 @@ Public Class AlertsTimeLineRoutesTests
         v.FocusedRowHandle = stops - 1
 
         Dim reference As String = Nothing
+        Dim due As Date = Now.AddSeconds(-45)
         Using New Answerer
             Using New Driver(Of FrmTimeLineNewPDR)(Sub(d)
                                                        For i As Integer = 1 To d.lstTipo.Items.Count - 1
@@ -131,8 +132,8 @@ Public Class AlertsTimeLineRoutesTests
                                                        following(d)
                                                        d.lvPDR.Items(0).Selected = True
                                                        reference = d.lvPDR.Items(0).SubItems(1).Text
-                                                       d.DateEditChegada.EditValue = New Date(2025, 5, 31, 9, 45, 0)
-                                                       d.DateEditPartida.EditValue = New Date(2025, 5, 31, 10, 14, 39)
+                                                       d.DateEditChegada.EditValue = due
+                                                       d.DateEditPartida.EditValue = due.AddMinutes(29).AddSeconds(39)
                                                        Click(d.BtnSelecionar)
                                                    End Sub)
                 Press(frm.ToolBar1, frm.tbbNovo)
@@ -143,8 +144,8 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal(stops + 1, items.Count)
         Dim added = items.Single(Function(r) r.SequenceID = stops)
         Assert.Equal(reference, added.Reference)
-        ' Its Situação as the program rates a stop not reached past its time: Atrasado.
-        Assert.Equal(3, added.SequenceStatus)
+        ' Its Situação as the program rates a stop not reached, under a minute past its arrival: Pontual.
+        Assert.Equal(1, added.SequenceStatus)
         ' With no delay reason, its planned stop in whole minutes (also in the window before a reload) and the schedule's Size counting it.
         Assert.Equal("Sem atraso/Sem atraso", added.ArrivalDelayReason & "/" & added.DepartureDelayReason)
         Assert.Equal("00:29", added.FixedStoppedTime)
@@ -152,6 +153,13 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal({"00:29", local.ArrivalStatus.ToString}, {local.FixedStoppedTime, local.SequenceStatus.ToString})
         Assert.Equal(stops + 1, ModMain.DClass.GetSchedulesByDate("20250531").Schedule.Single(Function(r) r.ScheduleID = 1).Size)
         Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
+        ' Once the minute has passed with no arrival, Atualizar shows Situação Atrasado beside its arrival and departure.
+        Dim shown = frm.DSTimeLine
+        Thread.Sleep(due.AddMinutes(1) - Now)
+        Click(frm.BtnAtualizar)
+        WaitFor(Function() frm.DSTimeLine IsNot shown AndAlso frm.BtnAtualizar.Enabled, "stops reloaded")
+        Dim late = frm.DSTimeLine.ScheduleItem.Single(Function(r) r.ScheduleID = 1 AndAlso r.SequenceID = stops)
+        Assert.Equal({3, 3, 3}, {late.ArrivalStatus, late.DepartureStatus, late.SequenceStatus})
         frm.Close()
     End Sub
 

@@ -206,6 +206,7 @@ Public Class HeliosDispatcher
         For Each r As DataRow In Program.Store.Table(table).Rows
             If r.RowState <> DataRowState.Deleted Then rows.Add(New VRow(r))
         Next
+        If table = "ScheduleItem" Then rows.ForEach(Sub(v) v.Vals("SequenceStatus") = HeliosReports.Rating(v.Src))
         For Each tok In Tokens(joins)
             rows = ApplyJoin(rows, tok)
         Next

@@ -219,10 +219,15 @@ Public Module HeliosReports
 
     ' A stop's SequenceStatus as the program rates its arrival: 4 Cancelado while its arrival reason is 3,
     ' else 3 Atrasado from a minute past the planned arrival (reached then or not yet), else 1 Pontual.
+    ' Stored when a stop is written; a stop not yet reached follows the clock, so every read rates it anew.
     Public Sub RateStop(ByVal r As DataRow)
-        Dim arrived = If(IsDBNull(r("RealArrivalTime")), DateTime.Now, CDate(r("RealArrivalTime")))
-        r("SequenceStatus") = If(Num(r("ArrivalDelayReasonID")) = 3, 4, If((arrived - CDate(r("FixedArrivalTime"))).TotalMinutes >= 1, 3, 1))
+        r("SequenceStatus") = Rating(r)
     End Sub
+
+    Public Function Rating(ByVal r As DataRow) As Integer
+        Dim arrived = If(IsDBNull(r("RealArrivalTime")), DateTime.Now, CDate(r("RealArrivalTime")))
+        Return If(Num(r("ArrivalDelayReasonID")) = 3, 4, If((arrived - CDate(r("FixedArrivalTime"))).TotalMinutes >= 1, 3, 1))
+    End Function
 
     ' One schedule per day of StartDate..EndDate whose weekday is set in WeekDays (bit 128 Sunday ...
     ' bit 2 Saturday), each with the route's items at their planned times.
