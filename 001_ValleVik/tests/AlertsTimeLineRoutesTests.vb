@@ -32,14 +32,16 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Contains(ModMain.DClass.GetAlertsOngoing().EventNote.Cast(Of DSAlerts.EventNoteRow),
                         Function(n) n.MsgID = msgID AndAlso n.Note = "Motorista contatado por telefone")
 
-        ' A pending alert (the seed's 1112) ticked in its box, as the user ticks it, moves to the ongoing list
+        ' A pending alert (the seed's 1108, between two others) ticked in its box, as the user ticks it, moves to the ongoing list
         ' at once, under the name the service gives its severity, and a finished one leaves it, with no Atualizar.
-        Dim started As Integer = 1112
+        Dim started As Integer = 1108
         Dim threads As New List(Of Integer)
         AddHandler frm.GridViewAlerts2.RowCountChanged, Sub() threads.Add(Thread.CurrentThread.ManagedThreadId)
         WaitFor(Function() frm.GridViewAlerts.LocateByValue("MsgID", started) >= 0, "pending alert listed")
         ClickCell(frm.GridViewAlerts, frm.GridViewAlerts.LocateByValue("MsgID", started), "Selected")
         Click(frm.BtnAtendimento)
+        ' The details show the alert moved up into its place, now focused.
+        Assert.Equal(frm.GridViewAlerts.GetFocusedRowCellValue("MsgID"), CType(frm.AlertsBindingSource1.Current, DataRowView)("MsgID"))
         WaitFor(Function() frm.GridViewAlerts2.LocateByValue("MsgID", started) >= 0, "started alert in the ongoing list")
         Assert.Equal(CStr(frm.GridViewAlerts2.GetRowCellValue(frm.GridViewAlerts2.LocateByValue("MsgID", started), "Severity")), frm.RepAlerta.GetDisplayText(2))
         frm.GridViewAlerts2.SetRowCellValue(frm.GridViewAlerts2.LocateByValue("MsgID", started), "Selected", True)

@@ -381,6 +381,8 @@ namespace DevExpress.XtraGrid.Views.Base
                 if (!sortApplied) ApplySort();
                 if (Shape(Source?.GetItemProperties(null)) != builtShape) BuildColumns();
             }
+            // the next row moved up onto the focused handle of a row deleted is focused anew
+            if (e.ListChangedType == ListChangedType.ItemDeleted && e.NewIndex == FocusedRowHandle) lastFocused = InvalidRowHandle;
             CheckFocus();
             int n = DataRowCount;
             if (n != lastCount) { lastCount = n; RowCountChanged?.Invoke(this, EventArgs.Empty); }
