@@ -123,7 +123,7 @@ Public Class AlertsTimeLineRoutesTests
         v.FocusedRowHandle = stops - 1
 
         Dim reference As String = Nothing
-        Dim due As Date = Now.AddSeconds(-45)
+        Dim due As Date = Now.AddSeconds(-41)
         Using New Answerer
             Using New Driver(Of FrmTimeLineNewPDR)(Sub(d)
                                                        For i As Integer = 1 To d.lstTipo.Items.Count - 1
@@ -157,7 +157,7 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
         ' Once the minute has passed with no arrival, Atualizar shows Situação Atrasado beside its arrival and departure.
         Dim shown = frm.DSTimeLine
-        Thread.Sleep(due.AddMinutes(1) - Now)
+        WaitFor(Function() Now >= due.AddMinutes(1), "a minute past its arrival")
         Click(frm.BtnAtualizar)
         WaitFor(Function() frm.DSTimeLine IsNot shown AndAlso frm.BtnAtualizar.Enabled, "stops reloaded")
         Dim late = frm.DSTimeLine.ScheduleItem.Single(Function(r) r.ScheduleID = 1 AndAlso r.SequenceID = stops)
