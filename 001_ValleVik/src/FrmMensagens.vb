@@ -123,8 +123,8 @@ Public Class FrmMensagens
             End If
             If MessageBox.Show(Me, My.Resources.Resource.FrmCadMensagens_excluir_req, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
             If DClass.DelMacroTx(CInt(TxtMacroID.Text)) Then
-                GetMacros()
                 Limpar()
+                GetMacros()
                 MessageBox.Show(Me, My.Resources.Resource.FrmCadMensagens_Excluir_rv1, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception

@@ -204,6 +204,15 @@ Public Class MonitoringEventsCommandsReplayTests
         Assert.Equal("Item excluído.", Answer(DialogResult.Yes, Sub() Press(frm.ToolBar1, frm.tbbExcluir)).Last)
         Assert.DoesNotContain(CObj(id), Column(frm.ViewMacros, "MacroTxID"))
         Assert.Equal(0, ModMain.DClass.GetMacroTx(id).Rows.Count)
+
+        ' The record shows the macro the list focuses; Gravar changes it, adding none.
+        Dim focused As Integer = CInt(frm.ViewMacros.GetFocusedRowCellValue("MacroTxID"))
+        Assert.Equal(CStr(focused), frm.TxtMacroID.Text)
+        Dim count As Integer = frm.ViewMacros.DataRowCount
+        frm.TxtMacro.Text = "Retornar à base agora"
+        Answer(DialogResult.Yes, Sub() Press(frm.ToolBar1, frm.tbbGravar))
+        Assert.Equal("Retornar à base agora", ModMain.DClass.GetMacroTx(focused)(0).MacroTx)
+        Assert.Equal(count, frm.ViewMacros.DataRowCount)
     End Sub
 
     <Fact>
