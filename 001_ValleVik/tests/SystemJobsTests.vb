@@ -133,7 +133,7 @@ Public Class SystemJobsTests
     End Sub
 
     <Fact>
-    Public Sub VeiculosGrupos_ShortNameRefused_DeleteAnsweredNoKeepsGroup()
+    Public Sub VeiculosGrupos_ShortNameRefused_DeleteAnsweredNoOrInUseKeepsGroup()
         Request("FrmVeiculosGrupos")
         Dim frm As FrmVeiculosGrupos = ModMain.fVeiculosGrupo
         Dim before As Integer = frm.ViewGroup.DataRowCount
@@ -147,6 +147,17 @@ Public Class SystemJobsTests
         Answer(DialogResult.No, Sub() Press(frm.ToolBar1, frm.tbbExcluir))
         Click(frm.BtnAtualizar)
         Assert.Equal(before, frm.ViewGroup.DataRowCount)
+
+        ' Frota leve holds vehicles: Excluir answered Yes is refused and the vehicles keep it.
+        Dim inGroup = Function() DClass.GetVehicles.Where(Function(v) Not v.IsRepositoryGroupIDNull AndAlso v.RepositoryGroupID = 1).Count
+        Dim vehicles As Integer = inGroup()
+        Assert.True(vehicles > 0)
+        Focus(frm.ViewGroup, "RepositoryGroupID", 1)
+        Assert.Contains(Answer(DialogResult.Yes, Sub() Press(frm.ToolBar1, frm.tbbExcluir)), Function(t) t.Contains("Registro em uso."))
+        Click(frm.BtnAtualizar)
+        Assert.Equal(before, frm.ViewGroup.DataRowCount)
+        Assert.True(frm.ViewGroup.LocateByValue("RepositoryGroupID", 1) >= 0)
+        Assert.Equal(vehicles, inGroup())
         frm.Close()
     End Sub
 
