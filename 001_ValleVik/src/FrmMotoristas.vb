@@ -111,8 +111,8 @@ Public Class FrmMotoristas
             Exit Sub
         End If
         If DClass.DelDriver(CInt(TxtID.Text)) Then
-            FillDrivers()
             LimpaCampos()
+            FillDrivers()
             MessageBox.Show(Me, "Motorista excluído com sucesso.", My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub

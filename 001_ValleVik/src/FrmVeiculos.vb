@@ -114,8 +114,8 @@ Public Class FrmVeiculos
             Exit Sub
         End If
         If DClass.DelVehicle(CInt(TxtRID.Text)) Then
-            FillVehicles()
             LimpaCampos()
+            FillVehicles()
             MessageBox.Show(Me, "Veículo excluído com sucesso.", My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub

@@ -47,8 +47,12 @@ Public Class FleetUnitJobsTests
                                  End Sub)
         Assert.Equal("(11) 98888-0000", ModMain.DClass.GetDriver(id)(0).Phone)
 
+        ' Delete from the full list: the record then shows the driver the list focuses.
+        Click(frm.BtnListar)
+        Focus(frm.ViewDrivers, "DriverID", id)
         Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir"))
         Assert.DoesNotContain(ModMain.DClass.GetDrivers().Cast(Of DSHelios.DriverRow), Function(r) r.DriverID = id)
+        Assert.Equal(CStr(frm.ViewDrivers.GetFocusedRowCellValue("DriverID")), frm.TxtID.Text)
     End Sub
 
     <Fact>
@@ -103,8 +107,12 @@ Public Class FleetUnitJobsTests
                                  End Sub)
         Assert.Equal("9BWZZZ377VT004251", ModMain.DClass.GetVehicle(rid)(0).Chassis)
 
+        ' Delete from the full list: the record then shows the vehicle the list focuses.
+        Click(frm.BtnListar)
+        Focus(frm.ViewVehicles, "RepositoryID", rid)
         Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir"))
         Assert.DoesNotContain(ModMain.DClass.GetVehicles().Cast(Of DSHelios.VehicleRow), Function(r) r.RepositoryID = rid)
+        Assert.Equal(CStr(frm.ViewVehicles.GetFocusedRowCellValue("RepositoryID")), frm.TxtRID.Text)
     End Sub
 
     <Fact>
