@@ -82,6 +82,10 @@ Public Class LogisticsJobsTests
         Assert.Equal("0111110", saved.Weekdays)
         Assert.Equal(360, CInt(saved.TimeIni))
 
+        ' A filter typed in the Cerca cell stays shown and in force as Salvar and Excluir list the fences anew.
+        Dim cell = Function() frm.GridCtrlCercas.Controls.Find("FiltrocolCFence", True).Single
+        cell().Text = "Nova"
+
         ' A new fence on a reference picked from the list.
         Press(frm.ToolBar, frm.tbbNovo)
         Assert.Equal("", frm.TxtCercaID.Text)
@@ -104,11 +108,15 @@ Public Class LogisticsJobsTests
         Dim id As Integer = CInt(frm.TxtCercaID.Text)
         Dim created = DClass.GetSystemFence(id)(0)
         Assert.Equal({"Cerca Nova", 2, 6, 2}, New Object() {created.Fence, created.AccountID, created.ReferenceID, created.Operator})
-        Assert.Contains(id, Column(frm.GridViewCercas, "FenceID").Select(Function(x) CInt(x)))
+        Assert.Equal({id}, Column(frm.GridViewCercas, "FenceID").Select(Function(x) CInt(x)))
+        Assert.Equal("Nova", cell().Text)
 
         Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir))
         Assert.DoesNotContain("Cerca Nova", Fences())
-        Assert.DoesNotContain(id, Column(frm.GridViewCercas, "FenceID").Select(Function(x) CInt(x)))
+        Assert.Equal("Nova", cell().Text)
+        Assert.Empty(Column(frm.GridViewCercas, "FenceID"))
+        cell().Text = ""
+        Assert.Equal({1, 2}, Column(frm.GridViewCercas, "FenceID").Select(Function(x) CInt(x)).OrderBy(Function(x) x))
         frm.Close()
     End Sub
 

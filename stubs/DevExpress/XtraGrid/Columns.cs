@@ -94,6 +94,8 @@ namespace DevExpress.XtraGrid.Columns
     public class ColumnFilterInfo
     {
         public string FilterString { get; internal set; } = "";
+        /// <summary>The text typed in the column's filter cell, shown again when the cells are built anew.</summary>
+        internal string Text { get; set; } = "";
     }
 
     public class GridColumnSummaryItemCollection : System.Collections.ObjectModel.Collection<GridSummaryItem>

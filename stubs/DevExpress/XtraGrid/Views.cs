@@ -657,7 +657,7 @@ namespace DevExpress.XtraGrid.Views.Base
             foreach (DataGridViewColumn dc in gc.Grid.Columns)
             {
                 var c = (GridColumn)dc.Tag;
-                var tb = new TextBox { Tag = c, Name = "Filtro" + dc.Name, Enabled = c.OptionsFilter.AllowFilter && c.OptionsFilter.AllowAutoFilter };
+                var tb = new TextBox { Tag = c, Name = "Filtro" + dc.Name, Text = c.FilterInfo.Text, Enabled = c.OptionsFilter.AllowFilter && c.OptionsFilter.AllowAutoFilter };
                 tb.TextChanged += (s, e) =>
                 {
                     bool typing = tb.Focused; int at = tb.SelectionStart;
@@ -687,6 +687,7 @@ namespace DevExpress.XtraGrid.Views.Base
 
         void OnFilterText(GridColumn c, string text)
         {
+            c.FilterInfo.Text = text;
             text = (text ?? "").Trim();
             if (text.Length == 0) c.FilterInfo.FilterString = "";
             else
