@@ -660,10 +660,11 @@ namespace DevExpress.XtraGrid.Views.Base
                 var tb = new TextBox { Tag = c, Name = "Filtro" + dc.Name, Text = c.FilterInfo.Text, Enabled = c.OptionsFilter.AllowFilter && c.OptionsFilter.AllowAutoFilter };
                 tb.TextChanged += (s, e) =>
                 {
-                    bool typing = tb.Focused; int at = tb.SelectionStart;
+                    bool typing = tb.Focused; int tail = tb.TextLength - tb.SelectionStart;
                     OnFilterText(c, tb.Text);
-                    // the cell being typed in keeps the keyboard, though a FocusedRowChanged handler took it
-                    if (typing && !tb.Focused) { tb.Focus(); tb.Select(at, 0); }
+                    // the cell being typed in keeps the keyboard, though a FocusedRowChanged handler took it;
+                    // the caret stays before the same tail, after keys typed meanwhile (a handler's DoEvents)
+                    if (typing && !tb.Focused) { tb.Focus(); tb.Select(tb.TextLength - tail, 0); }
                 };
                 gc.FilterPanel.Controls.Add(tb);
             }
