@@ -206,6 +206,7 @@ Partial Public Class FrmMain
             ShowFormInControl(fVeiculos)
             AddHandler fVeiculos.ShowWindowPanel, AddressOf ShowWindowPanel
             AddHandler fVeiculos.ShowAccountWindow, Sub() OpenContas()
+            AddHandler fVeiculos.ShowDriver, AddressOf OpenMotoristas
         End If
     End Sub
 
@@ -219,8 +220,6 @@ Partial Public Class FrmMain
             ShowFormInControl(fVeiculos)
             AddHandler fVeiculos.ShowWindowPanel, AddressOf ShowWindowPanel
             AddHandler fVeiculos.ShowAccountWindow, Sub() OpenContas()
-            ' Only this entry point wires ShowDriver. A vehicle window first opened through
-            ' OpenVeiculosTab0 never raises a driver request to this form.
             AddHandler fVeiculos.ShowDriver, AddressOf OpenMotoristas
         End If
     End Sub
@@ -293,12 +292,11 @@ Partial Public Class FrmMain
             fMotoristas = New FrmMotoristas
             fMotoristas.MyTab = 1
             ShowFormInControl(fMotoristas)
-            ' DriverID is loaded only when this call creates the window; if the driver window is
-            ' already open, the requested driver is ignored. GetData runs after ShowFormInControl,
-            ' so the form is already placed before its data loads.
-            fMotoristas.GetData(DriverID)
             AddHandler fMotoristas.ShowWindowPanel, AddressOf ShowWindowPanel
         End If
+        ' DriverID is loaded whether this call creates the window or finds it open. GetData runs
+        ' after ShowFormInControl, so the form is already placed before its data loads.
+        fMotoristas.GetData(DriverID)
     End Sub
 
 #End Region

@@ -143,6 +143,15 @@ Public Class FleetUnitJobsTests
         Assert.NotNull(ModMain.fMotoristas)
         Assert.Equal("Pedro Santos", ModMain.fMotoristas.TxtMotorista.Text)
         Assert.Same(ModMain.fMotoristas.TabRegistro, ModMain.fMotoristas.XtraTabControl1.SelectedTabPage)
+
+        ' Opened as "Lista de Veículos" opens it, with Motoristas still open on Pedro Santos.
+        CloseWindow(ModMain.fVeiculos)
+        Request("FrmVeiculos<Tab0>")
+        frm = ModMain.fVeiculos
+        Focus(frm.ViewVehicles, "RepositoryID", 2)
+        Click(frm.BtnMotorista)
+        Assert.Equal("Maria Souza", ModMain.fMotoristas.TxtMotorista.Text)
+        Assert.Same(ModMain.fMotoristas, MainWindow().ActiveMdiChild)
     End Sub
 
     <Fact>
