@@ -129,6 +129,12 @@ Public Class SystemJobsTests
         Click(frm.BtnAtualizar)
         Assert.Equal(before, frm.ViewGroup.DataRowCount)
         Assert.True(frm.ViewGroup.LocateByValue("RepositoryGroupID", id) < 0)
+        ' The deleted group had the largest ID: the next one created never takes it again.
+        Press(frm.ToolBar1, frm.tbbNovo)
+        frm.TxtGrupo.Text = "UTILITARIOS"
+        frm.CboFuso.SelectedIndex = 2
+        Assert.Single(Boxes(Sub() Press(frm.ToolBar1, frm.tbbGravar)))
+        Assert.True(CInt(frm.TxtID.Text) > id, frm.TxtID.Text & " <= " & id)
         frm.Close()
     End Sub
 

@@ -42,12 +42,14 @@ Public Class HeliosStore
         Return ""
     End Function
 
-    ' Next value of an integer key column: one more than the largest stored.
+    ' Next value of an integer key column: one more than the largest it ever gave (kept with the column's
+    ' schema in the data file as LastID) or than the largest stored, so a deleted row's ID is never given again.
     Public Function NewID(ByVal t As DataTable, ByVal col As String) As Integer
-        Dim max As Integer = 0
+        Dim max As Integer = CInt(If(t.Columns(col).ExtendedProperties("LastID"), 0))
         For Each r As DataRow In t.Rows
             If r.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(r(col)) Then max = Math.Max(max, CInt(r(col)))
         Next
+        t.Columns(col).ExtendedProperties("LastID") = max + 1
         Return max + 1
     End Function
 
