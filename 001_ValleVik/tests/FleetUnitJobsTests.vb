@@ -47,8 +47,14 @@ Public Class FleetUnitJobsTests
                                  End Sub)
         Assert.Equal("(11) 98888-0000", ModMain.DClass.GetDriver(id)(0).Phone)
 
-        ' Delete from the full list: the record then shows the driver the list focuses.
+        ' João da Silva drives a vehicle: Excluir answered Yes is refused and the driver stays.
         Click(frm.BtnListar)
+        Focus(frm.ViewDrivers, "DriverID", 1)
+        Assert.Contains(Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir")), Function(t) t.Contains("Registro em uso."))
+        Assert.Equal(1, ModMain.DClass.GetDriver(1).Count)
+        Assert.True(frm.ViewDrivers.LocateByValue("DriverID", 1) >= 0)
+
+        ' Delete from the full list: the record then shows the driver the list focuses.
         Focus(frm.ViewDrivers, "DriverID", id)
         Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir"))
         Assert.DoesNotContain(ModMain.DClass.GetDrivers().Cast(Of DSHelios.DriverRow), Function(r) r.DriverID = id)
