@@ -109,6 +109,11 @@ Public Class FleetUnitJobsTests
 
         ' Delete from the full list: the record then shows the vehicle the list focuses.
         Click(frm.BtnListar)
+        ' Caminhão 01 holds unit TK1001: Excluir answered Yes is refused, the vehicle stays listed and shown.
+        Focus(frm.ViewVehicles, "RepositoryID", 1)
+        Assert.Contains(Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir")), Function(t) t.Contains("Registro em uso."))
+        Assert.Contains(ModMain.DClass.GetVehicles().Cast(Of DSHelios.VehicleRow), Function(r) r.RepositoryID = 1)
+        Assert.True(frm.ViewVehicles.LocateByValue("RepositoryID", 1) >= 0 AndAlso frm.TxtRID.Text = "1")
         Focus(frm.ViewVehicles, "RepositoryID", rid)
         Answer(DialogResult.Yes, Sub() Tool(frm.ToolBar1, "Excluir"))
         Assert.DoesNotContain(ModMain.DClass.GetVehicles().Cast(Of DSHelios.VehicleRow), Function(r) r.RepositoryID = rid)
