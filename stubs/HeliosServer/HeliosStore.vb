@@ -19,6 +19,13 @@ Public Class HeliosStore
         fileName = file
         Data.ReadXml(file, XmlReadMode.ReadSchema)
         Data.AcceptChanges()
+        ' An integer column that has no LastID yet starts from its largest stored value, so that no ID of
+        ' the data as read is given again once its row is deleted.
+        For Each t As DataTable In Data.Tables
+            For Each c As DataColumn In t.Columns
+                If c.DataType Is GetType(Integer) AndAlso Not c.ExtendedProperties.Contains("LastID") Then c.ExtendedProperties("LastID") = NewID(t, c.ColumnName) - 1
+            Next
+        Next
     End Sub
 
     Public Function Table(ByVal name As String) As DataTable
@@ -42,8 +49,8 @@ Public Class HeliosStore
         Return ""
     End Function
 
-    ' Next value of an integer key column: one more than the largest it ever gave (kept with the column's
-    ' schema in the data file as LastID) or than the largest stored, so a deleted row's ID is never given again.
+    ' Next value of an integer key column: one more than the largest it ever held (kept with the column's
+    ' schema in the data file as LastID, from the data as first read on), so a deleted row's ID is never given again.
     Public Function NewID(ByVal t As DataTable, ByVal col As String) As Integer
         Dim max As Integer = CInt(If(t.Columns(col).ExtendedProperties("LastID"), 0))
         For Each r As DataRow In t.Rows
