@@ -76,6 +76,18 @@ Public Class FleetUnitJobsTests
 
     <Fact>
     Public Sub Veiculos_RegistersEditsAndDeletesAVehicle()
+        ' Carro 06, of the largest starting ID, freed of its unit in Atribuições de Equipamentos and deleted:
+        ' the vehicle registered next must not take its ID (nor its messages and events).
+        Request("FrmAtribEquipamentos")
+        Focus(ModMain.fAtribEquip.GridViewAtrib, "UnitID", "HM6006")
+        Answer(DialogResult.Yes, Sub() Click(ModMain.fAtribEquip.BtnRemover))
+        ModMain.fAtribEquip.Close()
+        CloseWindow(ModMain.fVeiculos)
+        Request("FrmVeiculos<Tab0>")
+        Focus(ModMain.fVeiculos.ViewVehicles, "RepositoryID", 6)
+        Answer(DialogResult.Yes, Sub() Tool(ModMain.fVeiculos.ToolBar1, "Excluir"))
+        Assert.DoesNotContain(ModMain.DClass.GetVehicles().Cast(Of DSHelios.VehicleRow), Function(r) r.RepositoryID = 6)
+
         CloseWindow(ModMain.fVeiculos)
         Request("FrmVeiculos<Tab1>")
         Dim frm As FrmVeiculos = ModMain.fVeiculos
@@ -93,6 +105,7 @@ Public Class FleetUnitJobsTests
                                  End Sub)
         Assert.True(IsNumeric(frm.TxtRID.Text))
         Dim rid As Integer = CInt(frm.TxtRID.Text)
+        Assert.True(rid > 6)
         Dim v As DSHelios.VehicleRow = ModMain.DClass.GetVehicle(rid)(0)
         Assert.Equal("VAN-13", v.Repository)
         Assert.Equal("Utilitário", v.SubType)
