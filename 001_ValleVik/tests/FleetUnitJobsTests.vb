@@ -154,6 +154,7 @@ Public Class FleetUnitJobsTests
         Assert.NotNull(ModMain.fMotoristas)
         Assert.Equal("Pedro Santos", ModMain.fMotoristas.TxtMotorista.Text)
         Assert.Same(ModMain.fMotoristas.TabRegistro, ModMain.fMotoristas.XtraTabControl1.SelectedTabPage)
+        Assert.Equal(3, CInt(ModMain.fMotoristas.ViewDrivers.GetFocusedRowCellValue("DriverID")))
 
         ' Opened as "Lista de Veículos" opens it, with Motoristas still open on Pedro Santos.
         CloseWindow(ModMain.fVeiculos)
@@ -162,6 +163,7 @@ Public Class FleetUnitJobsTests
         Focus(frm.ViewVehicles, "RepositoryID", 2)
         Click(frm.BtnMotorista)
         Assert.Equal("Maria Souza", ModMain.fMotoristas.TxtMotorista.Text)
+        Assert.Equal(2, CInt(ModMain.fMotoristas.ViewDrivers.GetFocusedRowCellValue("DriverID")))
         Assert.Same(ModMain.fMotoristas, MainWindow().ActiveMdiChild)
     End Sub
 
