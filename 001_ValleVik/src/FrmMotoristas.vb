@@ -29,13 +29,15 @@ Public Class FrmMotoristas
     End Sub
 
     ''' <summary>
-    ''' Loads one driver into the Registro tab, focuses its row in the list and shows it.
+    ''' Loads one driver into the Registro tab, focuses its row in the list (cleared of a search
+    ''' that hides it) and shows it.
     ''' </summary>
     Public Sub GetData(ByVal DriverID As Integer)
         Try
             Cursor.Current = Cursors.WaitCursor
             Dim dt As DSHelios.DriverDataTable = DClass.GetDriver(DriverID)
             If dt Is Nothing OrElse dt.Rows.Count = 0 Then Exit Sub
+            If ViewDrivers.LocateByValue("DriverID", DriverID) < 0 Then BtnListar_Click(BtnListar, EventArgs.Empty)
             ViewDrivers.FocusedRowHandle = ViewDrivers.LocateByValue("DriverID", DriverID)
             FillDriver(dt(0))
             XtraTabControl1.SelectedTabPage = TabRegistro

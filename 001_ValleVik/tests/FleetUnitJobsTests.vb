@@ -23,6 +23,7 @@ Public Class FleetUnitJobsTests
         Dim frm As FrmMotoristas = ModMain.fMotoristas
         Assert.Same(frm.TabRegistro, frm.XtraTabControl1.SelectedTabPage)
         Dim id As Integer
+        frm.TxtBusca.Text = "SILVA"
         Answer(DialogResult.Yes, Sub()
                                      frm.TxtMotorista.Text = "Carlos Teste"
                                      frm.TxtCNH1.Text = "99887766554"
@@ -32,6 +33,8 @@ Public Class FleetUnitJobsTests
                                  End Sub)
         Assert.True(IsNumeric(frm.TxtID.Text))
         id = CInt(frm.TxtID.Text)
+        ' Saved while a search that does not hold the name is in force: listed and focused.
+        Assert.Equal(id, CInt(frm.ViewDrivers.GetFocusedRowCellValue("DriverID")))
         Dim drv As DSHelios.DriverRow = ModMain.DClass.GetDriver(id)(0)
         Assert.Equal("Carlos Teste", drv.Driver)
         Assert.Equal(New Date(2030, 4, 5), drv.Expires.Date)
@@ -169,7 +172,10 @@ Public Class FleetUnitJobsTests
         Assert.Same(ModMain.fMotoristas.TabRegistro, ModMain.fMotoristas.XtraTabControl1.SelectedTabPage)
         Assert.Equal(3, CInt(ModMain.fMotoristas.ViewDrivers.GetFocusedRowCellValue("DriverID")))
 
-        ' Opened as "Lista de Veículos" opens it, with Motoristas still open on Pedro Santos.
+        ' Opened as "Lista de Veículos" opens it, with Motoristas still open, searched by a name
+        ' that hides Maria Souza: the list is reloaded so that it shows and focuses her.
+        ModMain.fMotoristas.TxtBusca.Text = "SILVA"
+        Click(ModMain.fMotoristas.BtnBuscar)
         CloseWindow(ModMain.fVeiculos)
         Request("FrmVeiculos<Tab0>")
         frm = ModMain.fVeiculos
