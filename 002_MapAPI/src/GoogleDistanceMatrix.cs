@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Globalization;
 using System.IO;
 using System.Linq;
 using System.Net;
@@ -36,11 +37,11 @@ namespace MapAPI
                 string wCoord = "";
                 int k = 0;
 
-                wDestination = string.Format("{0:#0.00000},{1:#0.00000}", destination.Lat, destination.Lng);
+                wDestination = string.Format(CultureInfo.InvariantCulture, "{0:#0.00000},{1:#0.00000}", destination.Lat, destination.Lng);
 
                 foreach (LatLng coord in origins.Values)
                 {
-                    wCoord = (wOrigins.Length > 0 ? "|" : "") + string.Format("{0:#0.00000},{1:#0.00000}", coord.Lat, coord.Lng);
+                    wCoord = (wOrigins.Length > 0 ? "|" : "") + string.Format(CultureInfo.InvariantCulture, "{0:#0.00000},{1:#0.00000}", coord.Lat, coord.Lng);
 
                     // Checks the whole URL with the candidate origin added against maxLength, and
                     // checks whether the batch already holds maxCoords origins. If either limit is
@@ -56,7 +57,7 @@ namespace MapAPI
                         lResponse.Add(string.Format(googleWebAddress, wOrigins, wDestination, (DistanceMatrix.Mode)mode, language));
                         // A new batch starts with this origin alone, so it has no leading "|"
                         // separator.
-                        wOrigins = string.Format("{0:#0.00000},{1:#0.00000}", coord.Lat, coord.Lng);
+                        wOrigins = string.Format(CultureInfo.InvariantCulture, "{0:#0.00000},{1:#0.00000}", coord.Lat, coord.Lng);
                         // batchNum counts the origins in the current batch, so the origin just
                         // placed here counts as 1.
                         batchNum = 1;
@@ -96,6 +97,11 @@ namespace MapAPI
                                 // merge result
                                 for (k = 0; k < lGoogleResponse.rows.Count; k++)
                                 {
+                                    if (lGoogleResponse.rows[k].elements[0].status != "OK")
+                                    {
+                                        index++;
+                                        continue;
+                                    }
                                     DistanceMatrixRow lNewRow = new DistanceMatrixRow();
                                     // index runs across all batches, so each returned row is
                                     // matched to an origin key by position. This needs the API to
