@@ -2,6 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.IO;
 using System.Net;
+using System.Globalization;
 using System.Threading.Tasks;
 using MapAPI;
 using System.Runtime.Serialization.Json;
@@ -90,7 +91,7 @@ namespace MapAPI
                 {
                     // country is used twice: as part of the address text and as the region
                     // parameter.
-                    byte[] lJson = await web.DownloadDataTaskAsync(string.Format(googleWebAddressByAddress, wSearchStr, country));
+                    byte[] lJson = await web.DownloadDataTaskAsync(string.Format(googleWebAddressByAddress, Uri.EscapeDataString(wSearchStr), Uri.EscapeDataString(country)));
                     using (MemoryStream ms = new MemoryStream(lJson))
                     {
                         GoogleGeocoderResponse lGoogleResponse = (GoogleGeocoderResponse)new DataContractJsonSerializer(typeof(GoogleGeocoderResponse)).ReadObject(ms);
@@ -99,20 +100,19 @@ namespace MapAPI
                         // case. Any other status is returned with an empty address list.
                         if (lGoogleResponse.status.Equals(Geocoder.StatusCode.OK, StringComparison.InvariantCultureIgnoreCase))
                         {
-                            // These fields are declared outside the result loop, so each result
-                            // writes its values over the previous ones.
-                            string wStreet = "";
-                            string wStreetNumber = "";
-                            string wRegion = "";
-                            string wCode = "";
-                            string wCity = "";
-                            string wState = "";
-                            string wCountry = "";
-                            string wLatitude = "";
-                            string wLongitude = "";
-
                             foreach (results result in lGoogleResponse.results)
                             {
+                                // These fields are declared inside the result loop, so each result
+                                // starts from empty values.
+                                string wStreet = "";
+                                string wStreetNumber = "";
+                                string wRegion = "";
+                                string wCode = "";
+                                string wCity = "";
+                                string wState = "";
+                                string wCountry = "";
+                                string wLatitude = "";
+                                string wLongitude = "";
                                 foreach (address_component addr in result.address_components)
                                 {
                                     // Only a component's first type is checked. If several
@@ -183,8 +183,8 @@ namespace MapAPI
             {
                 using (WebClient web = new WebClient())
                 {
-                    // Coordinates are formatted with their default ToString.
-                    byte[] lJson = await web.DownloadDataTaskAsync(string.Format(googleWebAddress, latitude, longitude));
+                    // Coordinates are formatted with the invariant culture.
+                    byte[] lJson = await web.DownloadDataTaskAsync(string.Format(CultureInfo.InvariantCulture, googleWebAddress, latitude, longitude));
                     using (MemoryStream ms = new MemoryStream(lJson))
                     {
                         GoogleGeocoderResponse lGoogleResponse = (GoogleGeocoderResponse)new DataContractJsonSerializer(typeof(GoogleGeocoderResponse)).ReadObject(ms);
