@@ -77,23 +77,16 @@ namespace MapAPI
 
                         using (var routeProx = new RouteProximitySoapClient())
                         {
-                            try
-                            {
-                                // Reset before each call so a failed call leaves an empty list and
-                                // falls into the zero-filled branch below.
-                                response = new List<RouteTotals>();
-                                // If the call faults, reading Result inside the continuation
-                                // throws, and that surfaces at this await.
-                                await Task<List<RouteTotals>>.Factory.FromAsync(routeProx.BeginGetRouteProximityTotalsBatch, routeProx.EndGetRouteProximityTotalsBatch, routeArrayList, ropts, token, null).
-                                    ContinueWith((completedTask) =>
-                                    {
-                                        response = completedTask.Result;
-                                    });
-                            }
-                            catch (Exception e)
-                            {
-                                var exc = e.InnerException.Message;
-                            }
+                            // Reset before each call so an empty answer falls into the
+                            // zero-filled branch below.
+                            response = new List<RouteTotals>();
+                            // If the call faults, reading Result inside the continuation
+                            // throws, and that surfaces at this await: the whole call gives null.
+                            await Task<List<RouteTotals>>.Factory.FromAsync(routeProx.BeginGetRouteProximityTotalsBatch, routeProx.EndGetRouteProximityTotalsBatch, routeArrayList, ropts, token, null).
+                                ContinueWith((completedTask) =>
+                                {
+                                    response = completedTask.Result;
+                                });
 
                             // Rows are matched to origins by position: total walks the dictionary
                             // in the same order the requests were built, so the service must
@@ -111,7 +104,7 @@ namespace MapAPI
                             }
                             else
                             {
-                                // A failed or empty batch still emits one row per queued origin
+                                // An empty batch still emits one row per queued origin
                                 // with zero distance and duration, keeping total aligned with
                                 // later batches; such rows sort first in the ranking.
                                 for (int x = 0; x < routeArrayList.Count; x++)

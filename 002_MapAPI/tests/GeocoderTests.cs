@@ -78,6 +78,14 @@ namespace MapAPI.Tests
                 // 40 km/h when the vehicle gives no speed: 2.6 km take about 234 s.
                 Assert.InRange(rows[1].Duration, 220, 250);
             });
+
+            // A failed service call gives no ranking: the origin is not listed as the nearest.
+            using (var down = new MapLinkFixture())
+            {
+                down.StopService();
+                down.Run(() => Assert.Null(DistanceMatrix.GetDistanceMatrix(new Dictionary<int, LatLng> { { 1, new LatLng(-23.5503f, -46.6339f) } },
+                    new LatLng(-23.5614f, -46.6559f), DistanceMatrix.Mode.driving, "pt-BR").Result));
+            }
         }
     }
 }

@@ -47,6 +47,14 @@ namespace MapAPI.Tests
         }
 
         /// <summary>
+        /// Stops the stand-in, so the clients' calls fail.
+        /// </summary>
+        public void StopService()
+        {
+            service.Stop();
+        }
+
+        /// <summary>
         /// Assertion exceptions do not cross application domains: a failure comes back as its text.
         /// </summary>
         [Serializable]
