@@ -47,14 +47,14 @@ namespace MapAPI
                     // checks whether the batch already holds maxCoords origins. If either limit is
                     // hit, the current batch is sent without the candidate, and the candidate
                     // starts the next batch.
-                    if (string.Format(googleWebAddress, wOrigins + wCoord, wDestination, (DistanceMatrix.Mode)mode, language).Length >= maxLength || batchNum >= maxCoords)
+                    if (string.Format(googleWebAddress, wOrigins + wCoord, wDestination, mode, language).Length >= maxLength || batchNum >= maxCoords)
                     {
                         // the string of web-address is too long! the webadress is limited...
                         // or
                         // the order of the points is maximum 100 points!
                         // ---------------------------------------------------------------
 
-                        lResponse.Add(string.Format(googleWebAddress, wOrigins, wDestination, (DistanceMatrix.Mode)mode, language));
+                        lResponse.Add(string.Format(googleWebAddress, wOrigins, wDestination, mode, language));
                         // A new batch starts with this origin alone, so it has no leading "|"
                         // separator.
                         wOrigins = string.Format(CultureInfo.InvariantCulture, "{0:#0.00000},{1:#0.00000}", coord.Lat, coord.Lng);
@@ -71,7 +71,7 @@ namespace MapAPI
 
                 // finalize the string of the web-address
                 if (wOrigins.Length > 0)
-                    lResponse.Add(string.Format(googleWebAddress, wOrigins, wDestination, (DistanceMatrix.Mode)mode, language));
+                    lResponse.Add(string.Format(googleWebAddress, wOrigins, wDestination, mode, language));
 
                 // submit the string of the web-address
                 if (lResponse.Count > 0)
