@@ -27,7 +27,7 @@ namespace MapAPI
         {
             try
             {
-                List<string> lResponse = new List<string>();
+                List<string> lRequestUrls = new List<string>();
                 List<DistanceMatrixRow> lRows = new List<DistanceMatrixRow>();
                 int index = 0;
                 int batchNum = 0;
@@ -54,7 +54,7 @@ namespace MapAPI
                         // the order of the points is maximum 100 points!
                         // ---------------------------------------------------------------
 
-                        lResponse.Add(string.Format(googleWebAddress, wOrigins, wDestination, mode, language));
+                        lRequestUrls.Add(string.Format(googleWebAddress, wOrigins, wDestination, mode, language));
                         // A new batch starts with this origin alone, so it has no leading "|"
                         // separator.
                         wOrigins = string.Format(CultureInfo.InvariantCulture, "{0:#0.00000},{1:#0.00000}", coord.Lat, coord.Lng);
@@ -71,19 +71,19 @@ namespace MapAPI
 
                 // finalize the string of the web-address
                 if (wOrigins.Length > 0)
-                    lResponse.Add(string.Format(googleWebAddress, wOrigins, wDestination, mode, language));
+                    lRequestUrls.Add(string.Format(googleWebAddress, wOrigins, wDestination, mode, language));
 
                 // submit the string of the web-address
-                if (lResponse.Count > 0)
+                if (lRequestUrls.Count > 0)
                 {
                     // batchNum now counts requests sent, not origins per batch.
                     index = 0;
                     batchNum = 0;
-                    foreach (string response in lResponse)
+                    foreach (string requestUrl in lRequestUrls)
                     {
                         using (WebClient web = new WebClient())
                         {
-                            byte[] lJson = await web.DownloadDataTaskAsync(response);
+                            byte[] lJson = await web.DownloadDataTaskAsync(requestUrl);
                             using (MemoryStream ms = new MemoryStream(lJson))
                             {
                                 DistanceMatrixResponse lGoogleResponse = (DistanceMatrixResponse)new DataContractJsonSerializer(typeof(DistanceMatrixResponse)).ReadObject(ms);
@@ -125,7 +125,7 @@ namespace MapAPI
 
                         // Pauses only between requests, not after the last one. For example, three
                         // batches add 10 seconds of waiting.
-                        if (batchNum < lResponse.Count)
+                        if (batchNum < lRequestUrls.Count)
                         {
                             Thread.Sleep(waitSec * 1000);
                         }

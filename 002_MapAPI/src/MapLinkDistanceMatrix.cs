@@ -43,7 +43,7 @@ namespace MapAPI
                 List<RouteTotals> response = null;
       
                 int counter = 0;
-                int increment = 100;
+                int waitMs = 100;
                 int total = 0;
                 int i = 0;
                 // The service takes a language name rather than a culture code; only pt-BR is
@@ -93,11 +93,11 @@ namespace MapAPI
                             // answer in request order and with one total per request.
                             if (response.Count > 0)
                             {
-                                foreach (var row2 in response)
+                                foreach (var routeTotals in response)
                                 {
                                     // totalDistance is multiplied by 1000 to give meters, e.g.
                                     // 12.345 becomes 12345.
-                                    row = new DistanceMatrixRow() { Id = origins.ElementAt(total).Key, Distance = Convert.ToInt32(row2.totalDistance*1000), Duration = ConvertToTime(row2.totalTime), Rank = 0 };
+                                    row = new DistanceMatrixRow() { Id = origins.ElementAt(total).Key, Distance = Convert.ToInt32(routeTotals.totalDistance*1000), Duration = ConvertToTime(routeTotals.totalTime), Rank = 0 };
                                     result.Add(row);
                                     total++;
                                 }
@@ -120,7 +120,7 @@ namespace MapAPI
                         // Pauses 100 ms between calls but not after the last one; this blocks the
                         // thread even inside the async method.
                         if (counter < origins.Count)
-                            System.Threading.Thread.Sleep(increment);
+                            System.Threading.Thread.Sleep(waitMs);
                     }                    
                 }
       

@@ -190,21 +190,21 @@ namespace MapControl
         {
             try
             {
-                object[] oNewZoom = new object[1];
+                object[] oProfile = new object[1];
                 // There is no Route case, so MapProfile.Route sends null to setProfile.
                 switch (Profile)
                 {
                     case MapProfile.Main:
-                        oNewZoom[0] = 1;
+                        oProfile[0] = 1;
                         break;
                     case MapProfile.Circle:
-                        oNewZoom[0] = 2;
+                        oProfile[0] = 2;
                         break;
                     case MapProfile.Polygon:
-                        oNewZoom[0] = 3;
+                        oProfile[0] = 3;
                         break;
                 }
-                webBrowser.Document.InvokeScript("setProfile", oNewZoom);
+                webBrowser.Document.InvokeScript("setProfile", oProfile);
             }
             catch (Exception e) { Error = e.ToString(); }
         }
@@ -848,10 +848,10 @@ namespace MapControl
             {
                 // IDs come from the local list only, so references drawn on the page without
                 // AddReferenceMarker are not touched.
-                foreach (var _ReferenceInfo in ReferencesMarkers.Where(r => r.TypeID == TypeID).Select(r => r.ReferenceID))
+                foreach (var refId in ReferencesMarkers.Where(r => r.TypeID == TypeID).Select(r => r.ReferenceID))
                 {
                     object[] ReferenceMarker = new object[1];
-                    ReferenceMarker[0] = _ReferenceInfo;
+                    ReferenceMarker[0] = refId;
 
                     webBrowser.Document.InvokeScript("removeReferenceMarker", ReferenceMarker);
                 }
