@@ -24,7 +24,7 @@ namespace MapAPI
         /// <param name="Country">Two character ISO Code.</param>
         public static async Task<GeocoderResponse> Geocode(string Street, string StreetNum, string City, string Code, string State, string Country)
         {
-            var status = "ERROR";
+            var status = Geocoder.StatusCode.ERROR;
             var addressList = new List<Address>();
             GeocoderResponse wsGeoCode = new GeocoderResponse();
             wsGeoCode.Status = status;
@@ -61,7 +61,7 @@ namespace MapAPI
                         ContinueWith((completedTask) =>
                         {
                             response = completedTask.Result;
-                            status = "OK";
+                            status = Geocoder.StatusCode.OK;
                         });
 
                     if (response.recordCount > 0)
@@ -105,7 +105,7 @@ namespace MapAPI
         /// </summary>
         public static async Task<ReverseGeocoderResponse> ReverseGeocode(double latitude, double longitude)
         {
-            string status = "ERROR";
+            string status = Geocoder.StatusCode.ERROR;
             Address address = new Address();
             ReverseGeocoderResponse wsGeoCode = new ReverseGeocoderResponse();
             wsGeoCode.Status = status;
@@ -128,7 +128,7 @@ namespace MapAPI
                         ContinueWith((completedTask) =>
                         {
                             response = completedTask.Result;
-                            status = "OK";
+                            status = Geocoder.StatusCode.OK;
                         });
 
                     address.Street = response.address.street;
