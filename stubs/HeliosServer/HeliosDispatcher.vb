@@ -303,8 +303,7 @@ Public Class HeliosDispatcher
             End If
             Dim value = Resolve(rhs, p, sess)
             If value Is Nothing OrElse value = "" Then Continue For
-            Dim v = value, o = oper
-            result = result.Where(Function(r) Test(r, col, o, v)).ToList()
+            result = result.Where(Function(r) Test(r, col, oper, value)).ToList()
         Next
         Return result.ToList()
     End Function

@@ -83,7 +83,7 @@ namespace DevExpress.XtraBars
 
         public void HidePopup()
         {
-            if (dropDown != null) { var d = dropDown; d.Close(); dropDown = null; }
+            if (dropDown != null) { dropDown.Close(); dropDown = null; }
         }
     }
 }

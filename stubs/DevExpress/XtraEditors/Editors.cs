@@ -247,8 +247,7 @@ namespace DevExpress.XtraEditors
             {
                 if (!eb.Visible) continue;
                 var b = new Button { Text = eb.DisplayText, Image = eb.Image, Width = 22, Height = Math.Max(18, Height - 2), Margin = Padding.Empty, Enabled = eb.Enabled, FlatStyle = FlatStyle.System, Tag = eb };
-                var btn = eb;
-                b.Click += (s, e) => PerformClick(btn);
+                b.Click += (s, e) => PerformClick(eb);
                 buttonPanel.Controls.Add(b);
             }
         }
@@ -393,7 +392,7 @@ namespace DevExpress.XtraEditors
         public object SelectedItem
         {
             get { int i = Combo.SelectedIndex; return i >= 0 && i < SourceItems.Count ? SourceItems[i] : (Combo.DropDownStyle == ComboBoxStyle.DropDownList ? null : EditValue); }
-            set { int i = SourceItems.IndexOf(value); SelectedIndex = i; }
+            set { SelectedIndex = SourceItems.IndexOf(value); }
         }
 
         public override bool ReadOnly { get => base.ReadOnly; set { base.ReadOnly = value; } }
@@ -821,8 +820,7 @@ namespace DevExpress.XtraEditors
 
         protected override void UpdateInnerCore()
         {
-            string s = !string.IsNullOrEmpty(Properties.Caption) ? Properties.Caption : Properties.GetDisplayText(EditValue);
-            Link.Text = s;
+            Link.Text = !string.IsNullOrEmpty(Properties.Caption) ? Properties.Caption : Properties.GetDisplayText(EditValue);
         }
 
         public override string Text { get => Link?.Text; set => EditValue = value; }
@@ -866,8 +864,7 @@ namespace DevExpress.XtraEditors
 
         protected override void UpdateInnerCore()
         {
-            int v = Value;
-            Bar.Value = Math.Max(Bar.Minimum, Math.Min(Bar.Maximum, v));
+            Bar.Value = Math.Max(Bar.Minimum, Math.Min(Bar.Maximum, Value));
         }
 
         protected override void OnEditValueChanged()

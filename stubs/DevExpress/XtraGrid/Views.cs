@@ -210,8 +210,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public int LocateByValue(int startRowHandle, GridColumn column, object value)
         {
             if (column == null) return InvalidRowHandle;
-            int h = LocateByValue(column.FieldName, value, Math.Max(0, startRowHandle));
-            return h;
+            return LocateByValue(column.FieldName, value, Math.Max(0, startRowHandle));
         }
 
         static object ConvertLike(object value, object sample)

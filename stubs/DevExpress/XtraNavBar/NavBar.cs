@@ -165,8 +165,7 @@ namespace DevExpress.XtraNavBar
                 if (!g.Visible) continue;
                 g.NavBar = this;
                 var header = new Button { Text = g.Shown, Width = w, Height = 24, TextAlign = ContentAlignment.MiddleLeft, FlatStyle = FlatStyle.Flat, Margin = new Padding(0, 1, 0, 0), Font = new Font(Font, FontStyle.Bold), BackColor = SystemColors.ControlLight };
-                var grp = g;
-                header.Click += (s, e) => { grp.Expanded = !grp.Expanded; };
+                header.Click += (s, e) => { g.Expanded = !g.Expanded; };
                 flow.Controls.Add(header);
                 if (!g.Expanded) continue;
                 foreach (NavBarItemLink link in g.ItemLinks)
@@ -174,8 +173,7 @@ namespace DevExpress.XtraNavBar
                     if (!link.Item.Visible) continue;
                     link.Item.NavBar = this;
                     var l = new LinkLabel { Text = link.Item.Shown, AutoSize = false, Width = w - 12, Height = 20, Margin = new Padding(12, 0, 0, 0), TextAlign = ContentAlignment.MiddleLeft, Enabled = link.Item.Enabled, Image = link.Item.SmallImage, ImageAlign = ContentAlignment.MiddleLeft };
-                    var lk = link;
-                    l.LinkClicked += (s, e) => lk.Item.RaiseLinkClicked(lk);
+                    l.LinkClicked += (s, e) => link.Item.RaiseLinkClicked(link);
                     flow.Controls.Add(l);
                 }
             }

@@ -317,7 +317,6 @@ namespace DevExpress.XtraReports.UI
         {
             pageItems = new List<PageDrawer>();
             pages.Add(pageItems);
-            float saved = y;
             foreach (var b in report.Bands.OfType<TopMarginBand>()) { y = Math.Max(0, top - b.HeightF); Place(b); }
             y = top;
             foreach (var b in report.Bands.OfType<PageHeaderBand>()) Place(b);
@@ -354,8 +353,7 @@ namespace DevExpress.XtraReports.UI
         {
             if (!band.Visible) return;
             if (prepare && !Prepare(band)) return;
-            float x0 = left;
-            foreach (var c in band.Controls) Emit(c, x0, y);
+            foreach (var c in band.Controls) Emit(c, left, y);
             y += band.HeightF;
         }
 
