@@ -88,7 +88,7 @@ namespace DevExpress.Data
 
         public static object ConvertTo(object value, Type type)
         {
-            if (value == null || value is DBNull) return type.IsValueType && Nullable.GetUnderlyingType(type) == null ? (object)DBNull.Value : null;
+            if (value == null || value is DBNull) return type.IsValueType && Nullable.GetUnderlyingType(type) == null ? DBNull.Value : null;
             var t = Nullable.GetUnderlyingType(type) ?? type;
             if (t.IsInstanceOfType(value)) return value;
             if (value is string s && s.Length == 0 && t != typeof(string)) return DBNull.Value;

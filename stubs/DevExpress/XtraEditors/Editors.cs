@@ -525,7 +525,7 @@ namespace DevExpress.XtraEditors
             set => EditValue = value == DateTime.MinValue ? (object)null : value;
         }
 
-        public override string Text { get => EditValue == null ? "" : DateTime.ToString(FormatString); set => EditValue = string.IsNullOrEmpty(value) ? null : (object)value; }
+        public override string Text { get => EditValue == null ? "" : DateTime.ToString(FormatString); set => EditValue = string.IsNullOrEmpty(value) ? null : value; }
         public void ShowPopup() { }
         public void ClosePopup() { }
     }
@@ -637,7 +637,7 @@ namespace DevExpress.XtraEditors
             get { var v = EditValue; if (v == null) return 0; try { return Convert.ToDecimal(v); } catch (Exception) { return 0; } }
             set => EditValue = value;
         }
-        public override string Text { get => Spin?.Text; set => EditValue = string.IsNullOrEmpty(value) ? 0m : (object)Convert.ToDecimal(value); }
+        public override string Text { get => Spin?.Text; set => EditValue = string.IsNullOrEmpty(value) ? 0m : Convert.ToDecimal(value); }
     }
 
     /// <summary>A check box editor: Checked, CheckState, EditValue (ValueChecked/ValueUnchecked).</summary>

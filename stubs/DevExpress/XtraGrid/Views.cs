@@ -284,11 +284,11 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             var s = Source;
             if (s == null || !s.SupportsFiltering) return;
-            var row = (object)GetDataRow(FocusedRowHandle) ?? GetRow(FocusedRowHandle);
+            var row = GetDataRow(FocusedRowHandle) ?? GetRow(FocusedRowHandle);
             try { s.Filter = activeFilter.Length == 0 ? null : activeFilter; }
             catch (Exception) { }
             // another row left focused on the same handle is focused anew, as with a new data source
-            if (!ReferenceEquals(row, (object)GetDataRow(FocusedRowHandle) ?? GetRow(FocusedRowHandle))) lastFocused = InvalidRowHandle;
+            if (!ReferenceEquals(row, GetDataRow(FocusedRowHandle) ?? GetRow(FocusedRowHandle))) lastFocused = InvalidRowHandle;
             CheckFocus();
         }
 
