@@ -1,6 +1,6 @@
 ''' <summary>
-''' Alerts (J30), schedules of a day and a new stop in one (J53), a year's statistics (J54), units
-''' nearest to a unit (J51), device rules (J25) and routes (J49), each through its window as the main
+''' Alerts, schedules of a day and a new stop in one, a year's statistics, units
+''' nearest to a unit, device rules and routes, each through its window as the main
 ''' window opens it (FrmMain.FormRequest with the menu's key), against the Helios stand-in (and the
 ''' MapLink stand-in for the distances).
 ''' </summary>
@@ -180,7 +180,7 @@ Public Class AlertsTimeLineRoutesTests
     End Sub
 
     ''' <summary>
-    ''' The route page (J54): route 1 in June 2025 shows its seeded schedules per day (1 June 2025 is a
+    ''' The route page: route 1 in June 2025 shows its seeded schedules per day (1 June 2025 is a
     ''' Sunday, the first cell) and BtnImprimirRota opens the route report's preview.
     ''' </summary>
     <Fact>

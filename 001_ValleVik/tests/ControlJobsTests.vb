@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Control jobs through their windows as the main window opens them, against the Helios stand-in:
-''' vehicle brands and models (J19), fuel supplies (J28), consumption (J29), tracking (J38), video
-''' (J40), odometer (J41).
+''' vehicle brands and models, fuel supplies, consumption, tracking,
+''' video, odometer.
 ''' </summary>
 Public Class ControlJobsTests
     Implements IClassFixture(Of HeliosServerFixture)

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Fleet and unit jobs through their windows as the main window opens them, against the Helios
-''' stand-in: drivers (J17), vehicles (J18), the unit list (J21), unit configuration (J24) and unit
-''' personalization (J27).
+''' stand-in: drivers, vehicles, the unit list, unit configuration and unit
+''' personalization.
 ''' </summary>
 Public Class FleetUnitJobsTests
     Implements IClassFixture(Of HeliosServerFixture)

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Logistics jobs through their windows as the main window opens them, against the Helios
-''' stand-in: routes embedded in units (J50), geofences (J52), deleting schedules (J55), delay
-''' reasons (J56), the schedule reports (J57), the speed profile (J60).
+''' stand-in: routes embedded in units, geofences, deleting schedules, delay
+''' reasons, the schedule reports, the speed profile.
 ''' </summary>
 Public Class LogisticsJobsTests
     Implements IClassFixture(Of HeliosServerFixture)
@@ -274,7 +274,7 @@ Public Class LogisticsJobsTests
 End Class
 
 ''' <summary>
-''' The schedule reports wizard (J57), each of its eight reports from the main window through to its
+''' The schedule reports wizard, each of its eight reports from the main window through to its
 ''' preview, on the stand-in's schedules of 31 May to 3 June.
 ''' </summary>
 Public Class ScheduleReportsTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Monitoring (J36, J37), events (J33, J34), commands (J32), text messages (J35) and replay (J39),
+''' Monitoring, events, commands, text messages and replay,
 ''' each through its window as the main window opens it, against the Helios stand-in and its seed.
 ''' </summary>
 Public Class MonitoringEventsCommandsReplayTests

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Reference points (J48), course analysis (J58), stopped times (J59), distance travelled (J61)
-''' and telemetry weights (J64), each through its window as the main window opens it, against the
+''' Reference points, course analysis, stopped times, distance travelled
+''' and telemetry weights, each through its window as the main window opens it, against the
 ''' Helios stand-in (and the MapLink stand-in for the address search). What is expected is read in
 ''' the stand-in's seed.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The reports (J42-J47): alerts, commands, events, positions, parameters and text messages, each
+''' The reports: alerts, commands, events, positions, parameters and text messages, each
 ''' through its window as the main window opens it, against the Helios stand-in. The rows expected
 ''' are counted in the stand-in's seed for the same period.
 ''' </summary>

@@ -1,9 +1,9 @@
 Imports DevExpress.LookAndFeel
 
 ''' <summary>
-''' Shell jobs run from the main window against the Helios stand-in: settings (J3), update (J4),
-''' message monitor (J5), error window (J6), alert panel (J7), reconnect overlay (J8), status bar
-''' (J9), exit (J10), and every link of the menu tab reaching its window.
+''' Shell jobs run from the main window against the Helios stand-in: settings, update,
+''' message monitor, error window, alert panel, reconnect overlay,
+''' status bar, exit, and every link of the menu tab reaching its window.
 ''' </summary>
 Public Class ShellJobsTests
     Implements IClassFixture(Of HeliosServerFixture)

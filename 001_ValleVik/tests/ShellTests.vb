@@ -1,5 +1,5 @@
 ''' <summary>
-''' Start path: sign-in (J1) and the live feed. The program's objects are built as
+''' Start path: sign-in and the live feed. The program's objects are built as
 ''' ModMain.StartApplication builds them, with the domain list pointing at the stand-in.
 ''' </summary>
 Public Class ShellTests

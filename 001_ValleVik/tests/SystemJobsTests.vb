@@ -1,6 +1,6 @@
 ''' <summary>
 ''' System jobs through their windows as the main window opens them, against the Helios stand-in:
-''' sub-domains (J11), the user activity log (J16), vehicle groups (J20).
+''' sub-domains, the user activity log, vehicle groups.
 ''' </summary>
 Public Class SystemJobsTests
     Implements IClassFixture(Of HeliosServerFixture)

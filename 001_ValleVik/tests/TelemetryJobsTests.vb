@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Telemetry jobs through their windows as the main window opens them, against the Helios
-''' stand-in: a driver's history (J62), the comparison (J63), the classification limits (J65).
+''' stand-in: a driver's history, the comparison, the classification limits.
 ''' </summary>
 Public Class TelemetryJobsTests
     Implements IClassFixture(Of HeliosServerFixture)

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Unit jobs through their windows as the main window opens them, against the Helios stand-in:
-''' bulk register and protocol profiles (J22), attach and detach (J23), move to a sub-domain (J26).
+''' bulk register and protocol profiles, attach and detach, move to a sub-domain.
 ''' </summary>
 Public Class UnitJobsTests
     Implements IClassFixture(Of HeliosServerFixture)

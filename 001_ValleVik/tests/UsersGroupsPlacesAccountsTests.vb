@@ -1,5 +1,5 @@
 ''' <summary>
-''' Users (J14), groups (J15), places (J12), accounts (J13) and monitoring attributions (J31),
+''' Users, groups, places, accounts and monitoring attributions,
 ''' each through its window as the main window opens it, against the Helios stand-in.
 ''' </summary>
 Public Class UsersGroupsPlacesAccountsTests
