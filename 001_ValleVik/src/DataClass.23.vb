@@ -385,7 +385,7 @@ Partial Public Class DataClass
 
                             Row.ScheduleID = CInt(tmpRow("ScheduleID"))
                             Row.Size = CInt(tmpRow("Size"))
-                            Row.TaskNumber = CStr("0")
+                            Row.TaskNumber = "0"
                             Row.Time = CStr(tmpRow("Time"))
                             Row.Type = CStr(tmpRow("Type"))
                             Row.TypeID = CInt(tmpRow("TypeID"))

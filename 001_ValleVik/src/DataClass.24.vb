@@ -29,7 +29,7 @@ Partial Public Class DataClass
             LastMsg = Date.Now
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     'Não se faz nada
@@ -77,7 +77,7 @@ Partial Public Class DataClass
             Dim rInfo As HeliosWCF.ReturnInfo = HWS.hwsDelSchedule(SClass.SessionID, ScheduleID)
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     Return True
@@ -144,7 +144,7 @@ Partial Public Class DataClass
             Dim rInfo As HeliosWCF.ReturnInfo = HWS.hwsDelSchedulesByDate(SClass.SessionID, strStartDate, strEndDate)
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     Return True
@@ -203,7 +203,7 @@ Partial Public Class DataClass
             rInfo = HWS.hwsDelSchedulesByRepository(SClass.SessionID, RepositoryID, strStartDate, strEndDate)
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     Return True
@@ -253,7 +253,7 @@ Partial Public Class DataClass
             Dim rInfo As HeliosWCF.ReturnInfo = HWS.hwsGetSchedulesDelaysByDate(SClass.SessionID, ScheduleDate)
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     'Prepara o resultado
@@ -348,7 +348,7 @@ Partial Public Class DataClass
             Dim rInfo As HeliosWCF.ReturnInfo = HWS.hwsGetSchedulesArrivalDelayReasons(SClass.SessionID)
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     'Prepara o resultado
@@ -417,7 +417,7 @@ Partial Public Class DataClass
             Dim rInfo As HeliosWCF.ReturnInfo = HWS.hwsGetSchedulesDepartureDelayReasons(SClass.SessionID)
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     'Prepara o resultado
@@ -490,7 +490,7 @@ Partial Public Class DataClass
             Dim rInfo As HeliosWCF.ReturnInfo = HWS.hwsSetScheduleArrivalDelayReason(SClass.SessionID, CStr(ScheduleID), CStr(Sequence), CStr(ArrivalDelayReasonID))
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     Return True
@@ -542,7 +542,7 @@ Partial Public Class DataClass
             Dim rInfo As HeliosWCF.ReturnInfo = HWS.hwsSetScheduleDepartureDelayReason(SClass.SessionID, CStr(ScheduleID), CStr(Sequence), CStr(DepartureDelayReasonID))
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     Return True
@@ -595,7 +595,7 @@ Partial Public Class DataClass
             Dim rInfo As HeliosWCF.ReturnInfo = HWS.hwsSetScheduleDelayReasons(SClass.SessionID, CStr(ScheduleID), CStr(SequenceID), CStr(ArrivalDelayReasonID), CStr(DepartureDelayReasonID))
 
             'Analiza o resultado do acesso
-            Select Case CInt(rInfo.ID)
+            Select Case rInfo.ID
                 'Espera os erros possíveis
                 Case 0
                     Return True

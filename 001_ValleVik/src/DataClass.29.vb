@@ -387,7 +387,7 @@ Partial Public Class DataClass
                 Case 0
                     ' rInfo.ID is always 0 in this branch, so success returns 0, not an identifier
                     ' for the new link.
-                    Return CInt(rInfo.ID)
+                    Return rInfo.ID
                 Case 10
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then

@@ -38,7 +38,7 @@ Partial Public Class FrmRastreamento
             row = dtu.FindByRepositoryID(RepositoryID_)
             ' This overload looks only in dtu, so GetRepositoriesList must have run first. An
             ' unknown ID does nothing.
-            If Not row Is Nothing Then SetUnit(CInt(row.RepositoryID), row.Repository)
+            If Not row Is Nothing Then SetUnit(row.RepositoryID, row.Repository)
         Catch ex As System.Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "SetUnit", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -65,7 +65,7 @@ Partial Public Class FrmRastreamento
                 ' and longitude are present.
                 If Not (row.IsLatitudeNull OrElse row.IsLongitudeNull) Then
                     MapCtrl.SetCenter(CType(row.Latitude, Single), CType(row.Longitude, Single), 16)
-                    MapCtrl.AddMarker(row.RepositoryID, String.Format("<p><b>Unidade:</b> {0}</p><p><b>Conta:</b> {1}</p>", row.Repository, row.Account), CType(row.Latitude, Single), CType(row.Longitude, Single), CType(row.Heading, Integer), 0)
+                    MapCtrl.AddMarker(row.RepositoryID, String.Format("<p><b>Unidade:</b> {0}</p><p><b>Conta:</b> {1}</p>", row.Repository, row.Account), CType(row.Latitude, Single), CType(row.Longitude, Single), row.Heading, 0)
                     MapCtrl.ShowMarker(row.RepositoryID)
                     MapCtrl.ShowInfoWindow(row.RepositoryID)
                     GetRepositoryParamsState(RepositoryID)
@@ -86,14 +86,14 @@ Partial Public Class FrmRastreamento
         Try
             Dim rowr As DSHelios.RepositoriesRow
             Dim rowrt As DSHelios.RoutesRow
-            rowr = dtu.FindByRepositoryID(CInt(RepositoryID_))
-            rowrt = dtr.FindByRouteID(CInt(RouteID_))
+            rowr = dtu.FindByRepositoryID(RepositoryID_)
+            rowrt = dtr.FindByRouteID(RouteID_)
             ' Both the unit and the route must exist in the loaded tables, or nothing changes.
             If Not rowr Is Nothing Then
                 If Not rowrt Is Nothing Then
                     ' SetUnit has to run before LoadRoute. Its ClearEvents call empties LatLngList
                     ' and the polyline, so a route loaded first would be wiped straight away.
-                    SetUnit(CInt(rowr.RepositoryID), rowr.Repository)
+                    SetUnit(rowr.RepositoryID, rowr.Repository)
                     RouteID = RouteID_
                     LoadRoute(RouteID)
 
@@ -140,7 +140,7 @@ Partial Public Class FrmRastreamento
                 ' parameters that way.
                 BeginInvoke(hr, New Object() {RID})
             Else
-                dtdevstate = DClass.GetRepositoryParamsState(CInt(RID))
+                dtdevstate = DClass.GetRepositoryParamsState(RID)
                 RepositoryParamsStateBindingSource.DataSource = dtdevstate
                 GridDevices.RefreshDataSource()
             End If
@@ -160,7 +160,7 @@ Partial Public Class FrmRastreamento
                 hr = New GetRepositoryCommandsDelegate(AddressOf GetRepositoryCommands)
                 BeginInvoke(hr, New Object() {RID})
             Else
-                dtCmds = DClass.GetRepositoryCommands(CInt(RID))
+                dtCmds = DClass.GetRepositoryCommands(RID)
                 RepositoryCommandsBindingSource.DataSource = dtCmds
                 GridUnidCmd.RefreshDataSource()
 
@@ -179,7 +179,7 @@ Partial Public Class FrmRastreamento
             ' Negative handles skip the unit change, but the dropdown is still closed.
             If i > -1 Then
                 row = CType(Me.ViewUnidades.GetDataRow(i), DSHelios.RepositoriesRow)
-                SetUnit(CInt(row.RepositoryID), row.Repository)
+                SetUnit(row.RepositoryID, row.Repository)
             End If
             DropDownButtonUnits.HideDropDown()
         Catch ex As System.Exception
@@ -256,7 +256,7 @@ Partial Public Class FrmRastreamento
                     row = CType(Me.ViewUnidCmd.GetDataRow(index), DSHelios.RepositoryCommandsRow)
                     ' Only the row's CmdID and UnitID carry data. Every other parameter is an
                     ' empty string.
-                    nis = DClass.NewCommand(CInt(row.CmdID), row.UnitID, "", "", "", "", "", "", "", "", "", "", "")
+                    nis = DClass.NewCommand(row.CmdID, row.UnitID, "", "", "", "", "", "", "", "", "", "", "")
 
                 End If
             End If
@@ -336,7 +336,7 @@ Partial Public Class FrmRastreamento
         Try
             ' An empty tracking table skips the lookup.
             If dtv.Rows.Count > 0 Then
-                row = dtv.FindByRepositoryID(CType(RepID, Integer))
+                row = dtv.FindByRepositoryID(RepID)
                 If Not row Is Nothing Then
                     If Not (row.IsLatitudeNull OrElse row.IsLongitudeNull) Then
                         ' Only events for the unit on screen move the map. Other units' rows are
@@ -347,7 +347,7 @@ Partial Public Class FrmRastreamento
                             MapCtrl.SetCenter(CType(row.Latitude, Single), CType(row.Longitude, Single), MapCtrl.GetZoom)
                             ' This popup shows only the unit, without the account line that
                             ' SetUnit's marker has.
-                            MapCtrl.MoveMarker(row.RepositoryID, String.Format("<p><b>Unidade:</b> {0}</p>", row.Repository), CType(row.Latitude, Single), CType(row.Longitude, Single), CType(row.Heading, Integer), 0)
+                            MapCtrl.MoveMarker(row.RepositoryID, String.Format("<p><b>Unidade:</b> {0}</p>", row.Repository), CType(row.Latitude, Single), CType(row.Longitude, Single), row.Heading, 0)
                             ' Every event appends a point and the whole list is redrawn. The route
                             ' grows until the next ClearEvents.
                             LatLngList.Add(New Global.MapControl.LatLng(CType(row.Latitude, Single), CType(row.Longitude, Single)))
@@ -367,10 +367,10 @@ Partial Public Class FrmRastreamento
             Select Case refState
                 Case False
                     ' Removing clears every reference marker of this type from the map.
-                    MapCtrl.RemoveReferenceMarkers(CType(refType, Integer))
+                    MapCtrl.RemoveReferenceMarkers(refType)
                 Case True
-                    For Each dr In DClass.GetReferencesByType(CType(refType, Integer)).Rows
-                        MapCtrl.AddReferenceMarker(CType(dr.ReferenceID, Integer), dr.Reference, CType(dr.TypeID, Integer), dr.Type, CType(dr.Icon, Integer), dr.AreaType, CType(dr.Latitude, Single), CType(dr.Longitude, Single), dr.Radius, dr.Polygon, CInt(IIf(IsDBNull(dr.RiskID), 1, dr.RiskID)))
+                    For Each dr In DClass.GetReferencesByType(refType).Rows
+                        MapCtrl.AddReferenceMarker(dr.ReferenceID, dr.Reference, dr.TypeID, dr.Type, dr.Icon, dr.AreaType, CType(dr.Latitude, Single), CType(dr.Longitude, Single), dr.Radius, dr.Polygon, CInt(IIf(IsDBNull(dr.RiskID), 1, dr.RiskID)))
                     Next
             End Select
         Catch ex As System.Exception
@@ -423,7 +423,7 @@ Partial Public Class FrmRastreamento
                 ' types are not applied.
                 id = CType(lvLista.Items(row).SubItems(2).Text, Integer)
                 state = lvLista.Items(row).Checked
-                LoadPDRType(CType(id, Integer), CType(state, Boolean))
+                LoadPDRType(id, state)
             Next
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "LinkAll_LinkClicked", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -16,7 +16,7 @@ Partial Public Class FrmRastreamento
             ' below then sorts the list, and later calls re-sort with Sort().
             If ColumnSorter Is Nothing Then
                 ColumnSorter = New ListViewItemSorterClass
-                CType(sender, ListView).ListViewItemSorter = Nothing
+                sender.ListViewItemSorter = Nothing
             End If
             ColumnSorter.CultureInfoName = SClass.CultureUI.ToString()
             ColumnSorter.Column = column
@@ -28,10 +28,10 @@ Partial Public Class FrmRastreamento
 
             ' Perform the sort with these new sort options.
 
-            If CType(sender, ListView).ListViewItemSorter Is Nothing Then
-                CType(sender, ListView).ListViewItemSorter = ColumnSorter
+            If sender.ListViewItemSorter Is Nothing Then
+                sender.ListViewItemSorter = ColumnSorter
             Else
-                CType(sender, ListView).Sort()
+                sender.Sort()
             End If
 
         Catch ex As Exception

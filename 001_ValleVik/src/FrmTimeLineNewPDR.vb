@@ -411,7 +411,7 @@ Public Class FrmTimeLineNewPDR
                                 ' and the later local rows are shifted only when NewScheduleItem
                                 ' returns 0.
                                 If MessageBox.Show(Me, "A data de partida é posterior à data de chegada do próximo item. Deseja que o sistema ajuste os horários posteriores automaticamente?", "Mensagem ao usuário", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                                    RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, CStr(partida), CStr(ndist))
+                                    RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, partida, CStr(ndist))
                                     If RetVal = 0 Then
                                         ' difft is in whole minutes and is positive here because
                                         ' the departure is later than the next arrival. A
@@ -436,7 +436,7 @@ Public Class FrmTimeLineNewPDR
                                     Exit Sub
                                 End If
                             Else
-                                RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, CStr(partida), CStr(ndist))
+                                RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, partida, CStr(ndist))
                             End If
                         ElseIf SequenceID > 1 And SequenceID <= XView.DataRowCount Then
                             ' Row handle SequenceID - 2 is the stop before the insert position.
@@ -451,7 +451,7 @@ Public Class FrmTimeLineNewPDR
                                 prevticks = Convert.ToDateTime(DateEditPartida.EditValue)
                                 If prevticks.Ticks > nexttick.Ticks Then
                                     If MessageBox.Show(Me, "A data de partida é posterior à data de chegada do próximo item. Deseja que o sistema ajuste os horários posteriores automaticamente?", "Mensagem ao usuário", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                                        RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, CStr(partida), CStr(ndist))
+                                        RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, partida, CStr(ndist))
                                         If RetVal = 0 Then
                                             ' Same shift as the first-position case, with difft
                                             ' equal to the new departure minus the arrival of the
@@ -468,7 +468,7 @@ Public Class FrmTimeLineNewPDR
                                         Exit Sub
                                     End If
                                 Else
-                                    RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, CStr(partida), CStr(ndist))
+                                    RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, partida, CStr(ndist))
                                 End If
                             End If
                         ElseIf SequenceID > XView.DataRowCount Then
@@ -478,7 +478,7 @@ Public Class FrmTimeLineNewPDR
                                 MessageBox.Show(Me, "A data de chegada é anterior à data de partida do item anterior", "Mensagem ao usuário", MessageBoxButtons.OK)
                                 Exit Sub
                             Else
-                                RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, CStr(partida), CStr(ndist))
+                                RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, partida, CStr(ndist))
                             End If
                         End If
                     End If
