@@ -112,11 +112,11 @@ Partial Public Class FrmTimeLine
                         ScheduleItemRow.DepartureDelayReason = SelectedDepartureDelayReason.DepartureDelayReason
                         result = True
                     ElseIf SelectedArrivalDelayReason.ArrivalDelayReasonID = 3 Then
-                        ScheduleItemRow.ArrivalStatus = 4
+                        ScheduleItemRow.ArrivalStatus = Status.Cancelado
                         ScheduleItemRow.ArrivalDelayReasonID = SelectedArrivalDelayReason.ArrivalDelayReasonID
                         ScheduleItemRow.ArrivalDelayReason = SelectedArrivalDelayReason.ArrivalDelayReason
 
-                        ScheduleItemRow.DepartureStatus = 4
+                        ScheduleItemRow.DepartureStatus = Status.Cancelado
                         ScheduleItemRow.DepartureDelayReasonID = SelectedArrivalDelayReason.ArrivalDelayReasonID
                         ScheduleItemRow.DepartureDelayReason = SelectedArrivalDelayReason.ArrivalDelayReason
                         result = True
@@ -151,7 +151,7 @@ Partial Public Class FrmTimeLine
                         ' Less than one minute late, or early, means the selection is ignored. The
                         ' reason becomes combo item 0, whatever the user picked.
                         Dim NewArrivalDelayReason As ArrivalDelayReasonClass = CType(RepositoryItemCboArrival.Items(0), ArrivalDelayReasonClass)
-                        ScheduleItemRow.DepartureStatus = 1
+                        ScheduleItemRow.DepartureStatus = Status.Pontual
                         ScheduleItemRow.ArrivalDelayReasonID = NewArrivalDelayReason.ArrivalDelayReasonID
                         ScheduleItemRow.ArrivalDelayReason = NewArrivalDelayReason.ArrivalDelayReason
                     End If
@@ -211,11 +211,11 @@ Partial Public Class FrmTimeLine
                         result = True
                     ElseIf SelectedDepartureDelayReason.DepartureDelayReasonID = 3 Then
 
-                        ScheduleItemRow.ArrivalStatus = 4
+                        ScheduleItemRow.ArrivalStatus = Status.Cancelado
                         ScheduleItemRow.ArrivalDelayReasonID = SelectedDepartureDelayReason.DepartureDelayReasonID
                         ScheduleItemRow.ArrivalDelayReason = SelectedDepartureDelayReason.DepartureDelayReason
 
-                        ScheduleItemRow.DepartureStatus = 4
+                        ScheduleItemRow.DepartureStatus = Status.Cancelado
                         ScheduleItemRow.DepartureDelayReasonID = SelectedDepartureDelayReason.DepartureDelayReasonID
                         ScheduleItemRow.DepartureDelayReason = SelectedDepartureDelayReason.DepartureDelayReason
                         result = True
@@ -248,7 +248,7 @@ Partial Public Class FrmTimeLine
                         ' Under one minute late, the departure reason is forced to combo item 0
                         ' and the status to 1.
                         Dim NewDepartureDelayReason As DepartureDelayReasonClass = CType(RepositoryItemCboDeparture.Items(0), DepartureDelayReasonClass)
-                        ScheduleItemRow.DepartureStatus = 1
+                        ScheduleItemRow.DepartureStatus = Status.Pontual
                         ScheduleItemRow.DepartureDelayReasonID = NewDepartureDelayReason.DepartureDelayReasonID
                         ScheduleItemRow.DepartureDelayReason = NewDepartureDelayReason.DepartureDelayReason
                     End If
@@ -303,11 +303,11 @@ Partial Public Class FrmTimeLine
                         ScheduleItemRow.DepartureDelayReason = SelectedDepartureDelayReason.DepartureDelayReason
                         result = True
                     ElseIf SelectedArrivalDelayReason.ArrivalDelayReasonID = 3 Then
-                        ScheduleItemRow.ArrivalStatus = 4
+                        ScheduleItemRow.ArrivalStatus = Status.Cancelado
                         ScheduleItemRow.ArrivalDelayReasonID = SelectedArrivalDelayReason.ArrivalDelayReasonID
                         ScheduleItemRow.ArrivalDelayReason = SelectedArrivalDelayReason.ArrivalDelayReason
 
-                        ScheduleItemRow.DepartureStatus = 4
+                        ScheduleItemRow.DepartureStatus = Status.Cancelado
                         ScheduleItemRow.DepartureDelayReasonID = SelectedArrivalDelayReason.ArrivalDelayReasonID
                         ScheduleItemRow.DepartureDelayReason = SelectedArrivalDelayReason.ArrivalDelayReason
                         result = True
@@ -336,7 +336,7 @@ Partial Public Class FrmTimeLine
 
                     Else
                         Dim NewArrivalDelayReason As ArrivalDelayReasonClass = CType(RepositoryItemCboArrival2.Items(0), ArrivalDelayReasonClass)
-                        ScheduleItemRow.DepartureStatus = 1
+                        ScheduleItemRow.DepartureStatus = Status.Pontual
                         ScheduleItemRow.ArrivalDelayReasonID = NewArrivalDelayReason.ArrivalDelayReasonID
                         ScheduleItemRow.ArrivalDelayReason = NewArrivalDelayReason.ArrivalDelayReason
                     End If
@@ -388,11 +388,11 @@ Partial Public Class FrmTimeLine
                         result = True
                     ElseIf SelectedDepartureDelayReason.DepartureDelayReasonID = 3 Then
 
-                        ScheduleItemRow.ArrivalStatus = 4
+                        ScheduleItemRow.ArrivalStatus = Status.Cancelado
                         ScheduleItemRow.ArrivalDelayReasonID = SelectedDepartureDelayReason.DepartureDelayReasonID
                         ScheduleItemRow.ArrivalDelayReason = SelectedDepartureDelayReason.DepartureDelayReason
 
-                        ScheduleItemRow.DepartureStatus = 4
+                        ScheduleItemRow.DepartureStatus = Status.Cancelado
                         ScheduleItemRow.DepartureDelayReasonID = SelectedDepartureDelayReason.DepartureDelayReasonID
                         ScheduleItemRow.DepartureDelayReason = SelectedDepartureDelayReason.DepartureDelayReason
                         result = True
@@ -423,7 +423,7 @@ Partial Public Class FrmTimeLine
                         ' Under one minute late, the reason falls back to item 0 of the second
                         ' departure combo.
                         Dim NewDepartureDelayReason As DepartureDelayReasonClass = CType(RepositoryItemCboDeparture2.Items(0), DepartureDelayReasonClass)
-                        ScheduleItemRow.DepartureStatus = 1
+                        ScheduleItemRow.DepartureStatus = Status.Pontual
                         ScheduleItemRow.DepartureDelayReasonID = NewDepartureDelayReason.DepartureDelayReasonID
                         ScheduleItemRow.DepartureDelayReason = NewDepartureDelayReason.DepartureDelayReason
                     End If

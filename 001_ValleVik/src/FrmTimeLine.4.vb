@@ -126,13 +126,13 @@ Partial Public Class FrmTimeLine
                 Dim d1 As Date = Convert.ToDateTime(DateEditDay.EditValue)
                 Dim d2 As New Date(Now.Year, Now.Month, Now.Day)
                 If d1 = d2 Then
-                    Periodo = 2
+                    Periodo = PeriodoEnum.Hoje
                     TmrRecalculo.Enabled = True
                 ElseIf d1 < d2 Then
-                    Periodo = 1
+                    Periodo = PeriodoEnum.Anterior
                     TmrRecalculo.Enabled = False
                 ElseIf d1 > d2 Then
-                    Periodo = 3
+                    Periodo = PeriodoEnum.Posterior
                     TmrRecalculo.Enabled = False
                 End If
 

@@ -318,7 +318,7 @@ Public Class FrmUnidadesConfigE3
                 ' before sending. For example, 1234.5 becomes 1234500.0. As a string it keeps the
                 ' decimal place and uses the current culture's separator.
                 Par1 = NudHodometro.Value * 1000
-                rvs = ModMain.DClass.NewCommand(522, UnitID, "", Par1, "", "", "", "", "", "", "", "", "") 'hodômetro
+                rvs = ModMain.DClass.NewCommand(CommandID.SetOdometer, UnitID, "", Par1, "", "", "", "", "", "", "", "", "") 'hodômetro
                 If rvs.ErrID = 0 Then
                 End If
             End If

@@ -349,7 +349,7 @@ Partial Public Class FrmUnidadesConfigTK
             iVal = CInt(SpinTrkOdometro.Value)
 
             ' Enviar Comando
-            rvs = DClass.NewCommand(522, UnitID, "", iVal, "", "", "", "", "", "", "", "", "")
+            rvs = DClass.NewCommand(CommandID.SetOdometer, UnitID, "", iVal, "", "", "", "", "", "", "", "", "")
 
             ' Verificar Retorno
             If rvs.ErrID = 0 Then
@@ -383,7 +383,7 @@ Partial Public Class FrmUnidadesConfigTK
         Try
 
             ' Zera o valor no campo de tempo real
-            rvs = DClass.NewCommand(523, UnitID, "", "", "", "", "", "", "", "", "", "", "")
+            rvs = DClass.NewCommand(CommandID.ResetTripOdometer, UnitID, "", "", "", "", "", "", "", "", "", "", "")
 
             ' Verifica retorno
             Select Case rvs.ErrID
