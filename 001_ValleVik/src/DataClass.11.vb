@@ -287,6 +287,9 @@ Partial Public Class DataClass
                     RaiseEvent ShowSystemPanel(RI.Description + " Reautenticando...")
                     ' The retry sends the same vehicle data again as a fresh create call.
                     If ReAuthenticate() Then Return NewVehicle(VehicleID, TypeID, AccountID, GroupID, SubTypeID, Plate, Chassis, Number, ManufacturedYear, ModelYear, Note, CountryID, StateID, CityID, DriverID, StatusID, FuelID, ColorID, BrandID, ModelID, PlateTypeID)
+                    NewItemInfo.ErrID = -1
+                    NewItemInfo.NewID = -1
+                    Return NewItemInfo
 
                 Case Else
                     MessageBox.Show("Erro#: " + RI.ID.ToString + vbNewLine + "Descrição: " + RI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -365,6 +368,9 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RI.Description + " Reautenticando...")
                     If ReAuthenticate() Then Return NewVehicleBrand(Brand)
+                    NewItemInfo.ErrID = -1
+                    NewItemInfo.NewID = -1
+                    Return NewItemInfo
 
                 Case Else
                     MessageBox.Show("Erro#: " + RI.ID.ToString + vbNewLine + "Descrição: " + RI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -439,6 +445,9 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RI.Description + " Reautenticando...")
                     If ReAuthenticate() Then Return NewVehicleModel(BrandID, Model)
+                    NewItemInfo.ErrID = -1
+                    NewItemInfo.NewID = -1
+                    Return NewItemInfo
 
                 Case Else
                     MessageBox.Show("Erro#: " + RI.ID.ToString + vbNewLine + "Descrição: " + RI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
