@@ -71,7 +71,7 @@ Partial Public Class DataClass
                 Case 10 'trabalhar aqui para reautenticar
                     RaiseEvent ShowSystemPanel(_RType.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetShortTrackingGrid()
+                        Return GetShortTrackingGrid()
                     End If
                     Exit Function
                 Case Else
@@ -181,7 +181,7 @@ Partial Public Class DataClass
                 Case 10 'trabalhar aqui para reautenticar
                     RaiseEvent ShowSystemPanel(_RType.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetEventsByCoordinates(DateTimeStart, DateTimeEnd, Latitude, Longitude, Radius)
+                        Return GetEventsByCoordinates(DateTimeStart, DateTimeEnd, Latitude, Longitude, Radius)
                     End If
                     Exit Function
                 Case Else
@@ -394,7 +394,7 @@ Partial Public Class DataClass
                 Case 10 'trabalhar aqui para reautenticar
                     RaiseEvent ShowSystemPanel(_RType.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetEventByMsgID(MsrID)
+                        Return GetEventByMsgID(MsrID)
                     End If
                     Exit Function
                 Case Else
