@@ -22,7 +22,7 @@ Partial Public Class DataClass
 
     ''' <summary>
     ''' Events between the two dates for the given repositories. Returns a new table on code 0;
-    ''' otherwise returns Nothing after reporting or reauthenticating.
+    ''' otherwise returns Nothing after reporting, or the repeated call's result after reauthenticating.
     ''' </summary>
     Public Function GetEventsReport1(DateTimeStart As String, DateTimeEnd As String, RepositoriesList As String) As DSHelios.EventsDataTable
 
@@ -120,7 +120,7 @@ Partial Public Class DataClass
                     ' Once a new session is in place, the same request is repeated with the same
                     ' arguments. If reauthentication fails, nothing is retried.
                     If ReAuthenticate() Then
-                        GetEventsReport1(DateTimeStart, DateTimeEnd, RepositoriesList)
+                        Return GetEventsReport1(DateTimeStart, DateTimeEnd, RepositoriesList)
                     End If
 
                 Case Else
@@ -240,7 +240,7 @@ Partial Public Class DataClass
                     RaiseEvent ShowSystemPanel(ri.Description & " Reautenticando...")
 
                     If ReAuthenticate() Then
-                        GetEventsReport2(DateTimeStart, DateTimeEnd, RepositoriesList, EventsList)
+                        Return GetEventsReport2(DateTimeStart, DateTimeEnd, RepositoriesList, EventsList)
                     End If
 
                 Case Else
@@ -353,7 +353,7 @@ Partial Public Class DataClass
                     RaiseEvent ShowSystemPanel(ri.Description & " Reautenticando...")
 
                     If ReAuthenticate() Then
-                        GetEventsReport3(DateTimeStart, DateTimeEnd, RepositoriesList, EventsList, SeveritiesList)
+                        Return GetEventsReport3(DateTimeStart, DateTimeEnd, RepositoriesList, EventsList, SeveritiesList)
                     End If
 
                 Case Else
