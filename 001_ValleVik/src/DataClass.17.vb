@@ -105,7 +105,7 @@ Partial Public Class DataClass
                     ' arguments.
                     RaiseEvent ShowSystemPanel(result.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        Call GetReference(ReferenceID)
+                        Return GetReference(ReferenceID)
                     End If
 
                 Case Else
@@ -214,7 +214,7 @@ Partial Public Class DataClass
 
                     RaiseEvent ShowSystemPanel(result.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        Call GetReferences()
+                        Return GetReferences()
                     End If
 
                 Case Else
@@ -260,7 +260,7 @@ Partial Public Class DataClass
 
                     RaiseEvent ShowSystemPanel(result.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        SetReference(ReferenceID, Reference, Street, StreeNum, Region, Code, Phone, EMail, Note, AreaType, Latitude, Longitude, Radius, Polygon, CountryID, StateID, CityID, TypeID, RiskID, AccountID)
+                        Return SetReference(ReferenceID, Reference, Street, StreeNum, Region, Code, Phone, EMail, Note, AreaType, Latitude, Longitude, Radius, Polygon, CountryID, StateID, CityID, TypeID, RiskID, AccountID)
                     End If
 
                 Case Else
@@ -310,8 +310,9 @@ Partial Public Class DataClass
                 Case ReturnID.ExpiredSession
                     RaiseEvent ShowSystemPanel(result.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        NewReference(Reference, Street, StreeNum, Region, Code, Phone, EMail, Note, AreaType, Latitude, Longitude, Radius, Polygon, CountryID, StateID, CityID, TypeID, RiskID, AccountID)
+                        Return NewReference(Reference, Street, StreeNum, Region, Code, Phone, EMail, Note, AreaType, Latitude, Longitude, Radius, Polygon, CountryID, StateID, CityID, TypeID, RiskID, AccountID)
                     End If
+                    Return New NewItemStruct With {.ErrID = -1, .NewID = -1}
                 Case Else
                     MessageBox.Show("Erro#: " & result.ID.ToString & ControlChars.NewLine & "Descrição: " & result.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     ' -1 in both fields marks failure. On success ErrID holds ReturnID.OK and
@@ -359,7 +360,7 @@ Partial Public Class DataClass
 
                     RaiseEvent ShowSystemPanel(result.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        DelReference(ReferenceID)
+                        Return DelReference(ReferenceID)
                     End If
 
                 Case Else
