@@ -45,14 +45,17 @@ Partial Public Class DataClass
                     Return NewID
                 Case 10
                     RaiseEvent ShowSystemPanel(ReturnVal.Description & " Reautenticando...")
-                    ' If ReAuthenticate returns False, control leaves the Select and the function
-                    ' returns the default value of its return type, with no message shown.
+                    ' If ReAuthenticate returns False, the function returns -1/-1 with no message
+                    ' shown.
                     If ReAuthenticate() Then
                         ' The retry re-enters the whole method, so SessionID is read again from
                         ' ModMain.SClass. A repeated code 10 repeats reauthentication until
                         ' ReAuthenticate returns False.
                         Return NewReferenceType(Type, Icon)
                     End If
+                    NewID.ErrID = -1
+                    NewID.NewID = -1
+                    Return NewID
                 Case Else
                     MessageBox.Show("Erro#: " & ReturnVal.ID.ToString & ControlChars.CrLf & "Descrição: " & ReturnVal.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     NewID.ErrID = -1
