@@ -292,6 +292,9 @@ Partial Public Class DataClass
                     If ReAuthenticate() Then
                         Return NewCountry(Country, CountryCode)
                     End If
+                    ret.ErrID = -1
+                    ret.NewID = -1
+                    Return ret
 
                 Case Else
                     ' error display
@@ -498,6 +501,9 @@ Partial Public Class DataClass
                     If ReAuthenticate() Then
                         Return NewState(CountryID, State, StateCode)
                     End If
+                    ret.ErrID = -1
+                    ret.NewID = -1
+                    Return ret
 
                 Case Else
                     ' error display
