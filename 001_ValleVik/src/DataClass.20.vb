@@ -37,8 +37,8 @@ Partial Public Class DataClass
                     A = tmp
                 ' Re-authenticates and then calls the method again with the same arguments.
                 ' Each further ID 10 recurses again as long as ReAuthenticate succeeds. If it
-                ' fails, A is returned as declared, without the -1 markers.
-                Case 10 : RaiseEvent ShowSystemPanel(E.Description & " Reautenticando...") : If ReAuthenticate() Then A = NewRoute([Route], [Description], Mode, Time, Size, Length, Coordinates, RiskID, TypeID)
+                ' fails, A is returned with the -1 markers.
+                Case 10 : RaiseEvent ShowSystemPanel(E.Description & " Reautenticando...") : If ReAuthenticate() Then A = NewRoute([Route], [Description], Mode, Time, Size, Length, Coordinates, RiskID, TypeID) Else A.ErrID = -1 : A.NewID = -1
                 Case Else
                     MessageBox.Show("Erro#: " & E.ID.ToString & ControlChars.NewLine & "Descrição: " & E.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     A.ErrID = -1
@@ -83,7 +83,7 @@ Partial Public Class DataClass
             Select Case E.ID
                 Case 0
                     Return E.ID
-                Case 10 : RaiseEvent ShowSystemPanel(E.Description & " Reautenticando...") : If ReAuthenticate() Then Return NewRouteItem(RouteID, Sequence, ReferenceID, ArrivalTime, StoppedTime, DepartureTime, Distance, DrivingTime)
+                Case 10 : RaiseEvent ShowSystemPanel(E.Description & " Reautenticando...") : If ReAuthenticate() Then Return NewRouteItem(RouteID, Sequence, ReferenceID, ArrivalTime, StoppedTime, DepartureTime, Distance, DrivingTime) Else Return -1
                 Case Else
                     MessageBox.Show("Erro#: " & E.ID.ToString & ControlChars.NewLine & "Descrição: " & E.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return -1
