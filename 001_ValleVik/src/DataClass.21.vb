@@ -45,7 +45,7 @@ Partial Public Class DataClass
                     RaiseEvent ShowSystemPanel(rUL.Description & " Reautenticando...")
                     ' Runs the same call again only if re-authentication succeeds. If the retry
                     ' also gets code 10, it re-authenticates again.
-                    If ReAuthenticate() Then SetTelemetryLimits(Limit1, Limit2, Limit3)
+                    If ReAuthenticate() Then Return SetTelemetryLimits(Limit1, Limit2, Limit3)
 
                 Case Else
                     MessageBox.Show("Erro#: " & rUL.ID.ToString() & vbNewLine & "Descrição: " & rUL.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -90,7 +90,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(rUL.Description & " Reautenticando...")
-                    If ReAuthenticate() Then SetTelemetryWeight(BrandID, ModelID, Par1, Par2, Par3, Par4, Par5, Par6, Par7, Par8, Par9, Par10, Par11, Par12, Par13, Par14, Par15, Par16, Par17, Par18, Par19, Par20)
+                    If ReAuthenticate() Then Return SetTelemetryWeight(BrandID, ModelID, Par1, Par2, Par3, Par4, Par5, Par6, Par7, Par8, Par9, Par10, Par11, Par12, Par13, Par14, Par15, Par16, Par17, Par18, Par19, Par20)
 
                 Case Else
                     MessageBox.Show("Erro#: " & rUL.ID.ToString() & vbNewLine & "Descrição: " & rUL.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -219,7 +219,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(rUL.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetAlert(MsrID)
+                    If ReAuthenticate() Then Return GetAlert(MsrID)
                 Case Else
                     MessageBox.Show("Erro#: " & rUL.ID.ToString() & vbNewLine & "Descrição: " & rUL.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
@@ -341,7 +341,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(rUL.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetAlertsOngoing()
+                    If ReAuthenticate() Then Return GetAlertsOngoing()
                 Case Else
                     MessageBox.Show("Erro#: " & rUL.ID.ToString() & vbNewLine & "Descrição: " & rUL.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
