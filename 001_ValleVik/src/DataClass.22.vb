@@ -97,7 +97,7 @@ Partial Public Class DataClass
                     ' is attempted.
                     RaiseEvent ShowSystemPanel(transResult.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetAlertsPending()
+                        Return GetAlertsPending()
                     End If
                 Case Else
                     ' Service-side errors are reported here with a modal box, so callers only see
@@ -257,7 +257,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(transResult.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetAlertsReport(DateTimeStart, DateTimeEnd, RepositoriesList, EventsList, SeveritiesList)
+                        Return GetAlertsReport(DateTimeStart, DateTimeEnd, RepositoriesList, EventsList, SeveritiesList)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & transResult.ID.ToString & ControlChars.NewLine & _
@@ -301,8 +301,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(transResult.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        NewAlertNote(MsgID, Note)
-                        Return False
+                        Return NewAlertNote(MsgID, Note)
                     End If
 
                 Case Else
@@ -343,7 +342,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(transResult.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        SetAlertFinalized(MsrID)
+                        Return SetAlertFinalized(MsrID)
                     End If
                     Return False
                 Case Else
@@ -384,7 +383,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(transResult.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        SetAlertOngoing(MsrID)
+                        Return SetAlertOngoing(MsrID)
                     End If
                     Return False
                 Case Else
@@ -491,7 +490,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(transResult.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetCourseAnalysisReport(ScheduleID)
+                        Return GetCourseAnalysisReport(ScheduleID)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & transResult.ID.ToString & ControlChars.NewLine & _
