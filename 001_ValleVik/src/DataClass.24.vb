@@ -89,7 +89,7 @@ Partial Public Class DataClass
                     If ReAuthenticate() Then
                         ' Once re-authentication succeeds, the same call is made again with the
                         ' same arguments.
-                        DelSchedule(ScheduleID)
+                        Return DelSchedule(ScheduleID)
                     End If
                 Case Else
                     'Qualquer outro resultado
@@ -152,7 +152,7 @@ Partial Public Class DataClass
                     'Sessão expirada
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        DelSchedulesByDate(StartDate, EndDate)
+                        Return DelSchedulesByDate(StartDate, EndDate)
                     End If
                 Case Else
                     'Qualquer outro resultado
@@ -305,7 +305,7 @@ Partial Public Class DataClass
                     ' The retry uses the same ScheduleDate under the session left by
                     ' ReAuthenticate.
                     If ReAuthenticate() Then
-                        GetSchedulesDelaysByDate(ScheduleDate)
+                        Return GetSchedulesDelaysByDate(ScheduleDate)
                     End If
                 Case Else
                     'Qualquer outro resultado
@@ -376,7 +376,7 @@ Partial Public Class DataClass
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     ' The reason list is requested again once re-authentication succeeds.
                     If ReAuthenticate() Then
-                        GetSchedulesArrivalDelayReasons()
+                        Return GetSchedulesArrivalDelayReasons()
                     End If
                 Case Else
                     'Qualquer outro resultado
@@ -446,7 +446,7 @@ Partial Public Class DataClass
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     ' The reason list is requested again once re-authentication succeeds.
                     If ReAuthenticate() Then
-                        GetSchedulesDepartureDelayReasons()
+                        Return GetSchedulesDepartureDelayReasons()
                     End If
                 Case Else
                     'Qualquer outro resultado
@@ -498,7 +498,7 @@ Partial Public Class DataClass
                     'Sessão expirada
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        SetScheduleArrivalDelayReason(ScheduleID, Sequence, ArrivalDelayReasonID)
+                        Return SetScheduleArrivalDelayReason(ScheduleID, Sequence, ArrivalDelayReasonID)
                     End If
                 Case Else
                     'Qualquer outro resultado
@@ -550,7 +550,7 @@ Partial Public Class DataClass
                     'Sessão expirada
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        SetScheduleDepartureDelayReason(ScheduleID, Sequence, DepartureDelayReasonID)
+                        Return SetScheduleDepartureDelayReason(ScheduleID, Sequence, DepartureDelayReasonID)
                     End If
                 Case Else
                     'Qualquer outro resultado
@@ -603,7 +603,7 @@ Partial Public Class DataClass
                     'Sessão expirada
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        SetScheduleDelayReasons(ScheduleID, SequenceID, ArrivalDelayReasonID, DepartureDelayReasonID)
+                        Return SetScheduleDelayReasons(ScheduleID, SequenceID, ArrivalDelayReasonID, DepartureDelayReasonID)
                     End If
                 Case Else
                     'Qualquer outro resultado
