@@ -44,7 +44,7 @@ Partial Public Class DataClass
                     Return ResDT
                 Case 10 ' Error: Session Not Found
                     RaiseEvent ShowSystemPanel(res.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetSchedulesDelaysStatistics(StartDate, EndDate)
+                    If ReAuthenticate() Then Return GetSchedulesDelaysStatistics(StartDate, EndDate)
                 Case Else
                     ' Any non-zero code other than 10 is shown to the user and gives Nothing. No
                     ' retry is made.
@@ -95,7 +95,7 @@ Partial Public Class DataClass
                     Return ResDT
                 Case 10 ' Error: Session Not Found
                     RaiseEvent ShowSystemPanel(res.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetSchedulesArrivalDelays(ArrivalDelayReasonID, StartDate, EndDate)
+                    If ReAuthenticate() Then Return GetSchedulesArrivalDelays(ArrivalDelayReasonID, StartDate, EndDate)
                 Case Else
                     MessageBox.Show("Erro#: " + res.ID.ToString + ControlChars.NewLine + "Descrição: " + res.Description, "Mensagem de erro", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return Nothing
@@ -141,7 +141,7 @@ Partial Public Class DataClass
                     Return ResDT
                 Case 10 ' Error: Session Not Found
                     RaiseEvent ShowSystemPanel(res.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetSchedulesDepartureDelays(DepartureDelayReasonID, StartDate, EndDate)
+                    If ReAuthenticate() Then Return GetSchedulesDepartureDelays(DepartureDelayReasonID, StartDate, EndDate)
                 Case Else
                     MessageBox.Show("Erro#: " + res.ID.ToString + ControlChars.NewLine + "Descrição: " + res.Description, "Mensagem de erro", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return Nothing
@@ -191,7 +191,7 @@ Partial Public Class DataClass
                     Return ResDT
                 Case 10 ' Error: Session Not Found
                     RaiseEvent ShowSystemPanel(res.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetSchedulesReferencesStatistics(StartDate, EndDate)
+                    If ReAuthenticate() Then Return GetSchedulesReferencesStatistics(StartDate, EndDate)
                 Case Else
                     MessageBox.Show("Erro#: " + res.ID.ToString + ControlChars.NewLine + "Descrição: " + res.Description, "Mensagem de erro", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return Nothing
@@ -242,7 +242,7 @@ Partial Public Class DataClass
                     Return ResDT
                 Case 10 ' Error: Session Not Found
                     RaiseEvent ShowSystemPanel(res.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetSchedulesReferencesStatistics(StartDate, EndDate)
+                    If ReAuthenticate() Then Return GetSchedulesReferencesStatistics2(StartDate, EndDate, RoutesList)
                 Case Else
                     MessageBox.Show("Erro#: " + res.ID.ToString + ControlChars.NewLine + "Descrição: " + res.Description, "Mensagem de erro", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return Nothing
@@ -295,7 +295,7 @@ Partial Public Class DataClass
                     Return ResDT
                 Case 10 ' Error: Session Not Found
                     RaiseEvent ShowSystemPanel(res.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetSchedulesReferenceDelaysStatistics(ReferenceID, StartDate, EndDate)
+                    If ReAuthenticate() Then Return GetSchedulesReferenceDelaysStatistics(ReferenceID, StartDate, EndDate)
                 Case Else
                     MessageBox.Show("Erro#: " + res.ID.ToString + ControlChars.NewLine + "Descrição: " + res.Description, "Mensagem de erro", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return Nothing
@@ -368,7 +368,7 @@ Partial Public Class DataClass
                     Return ResDT
                 Case 10 ' Error: Session Not Found
                     RaiseEvent ShowSystemPanel(res.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetSchedulesReferenceReport(ReferenceID, StartDate, EndDate)
+                    If ReAuthenticate() Then Return GetSchedulesReferenceReport(ReferenceID, StartDate, EndDate)
                 Case Else
                     MessageBox.Show("Erro#: " + res.ID.ToString + ControlChars.NewLine + "Descrição: " + res.Description, "Mensagem de erro", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return Nothing
