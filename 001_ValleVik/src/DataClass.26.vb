@@ -37,7 +37,7 @@ Partial Public Class DataClass
                 ' ReAuthenticate returns True.
                 Case 10
                     RaiseEvent ShowSystemPanel(myReturnInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() Then SetAddress(MsgID, Address)
+                    If ReAuthenticate() Then Return SetAddress(MsgID, Address)
                 Case Else
                     MessageBox.Show("Erro#: " & myReturnInfo.ID.ToString & vbNewLine & "Descrição: " & myReturnInfo.Description,
                                    "Mensagem de erro",
@@ -96,7 +96,7 @@ Partial Public Class DataClass
                     Return dt
                 Case 10
                     RaiseEvent ShowSystemPanel(myReturnInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetRisks()
+                    If ReAuthenticate() Then Return GetRisks()
                 Case Else
                     MessageBox.Show("Erro#: " & myReturnInfo.ID.ToString & vbNewLine & "Descrição: " & myReturnInfo.Description,
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -177,7 +177,7 @@ Partial Public Class DataClass
                     Return dt
                 Case 10
                     RaiseEvent ShowSystemPanel(myReturnInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetUsersByStatus(StatusID)
+                    If ReAuthenticate() Then Return GetUsersByStatus(StatusID)
                 Case Else
                     MessageBox.Show("Erro#: " & myReturnInfo.ID.ToString & vbNewLine & "Descrição: " & myReturnInfo.Description,
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -228,7 +228,7 @@ Partial Public Class DataClass
                     Return dt
                 Case 10
                     RaiseEvent ShowSystemPanel(myReturnInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetRights()
+                    If ReAuthenticate() Then Return GetRights()
                 Case Else
                     MessageBox.Show("Erro#: " & myReturnInfo.ID.ToString & vbNewLine & "Descrição: " & myReturnInfo.Description,
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -275,7 +275,7 @@ Partial Public Class DataClass
                     Return dt
                 Case 10
                     RaiseEvent ShowSystemPanel(myReturnInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetGroupRights(GroupID)
+                    If ReAuthenticate() Then Return GetGroupRights(GroupID)
                 Case Else
                     MessageBox.Show("Erro#: " & myReturnInfo.ID.ToString & vbNewLine & "Descrição: " & myReturnInfo.Description,
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -322,7 +322,7 @@ Partial Public Class DataClass
                     Return dt
                 Case 10
                     RaiseEvent ShowSystemPanel(myReturnInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetUserGroups(UserID)
+                    If ReAuthenticate() Then Return GetUserGroups(UserID)
                 Case Else
                     MessageBox.Show("Erro#: " & myReturnInfo.ID.ToString & vbNewLine & "Descrição: " & myReturnInfo.Description,
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -376,7 +376,7 @@ Partial Public Class DataClass
                     Return dt
                 Case 10
                     RaiseEvent ShowSystemPanel(myReturnInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetGroup(GroupID)
+                    If ReAuthenticate() Then Return GetGroup(GroupID)
                 Case Else
                     MessageBox.Show("Erro#: " & myReturnInfo.ID.ToString & vbNewLine & "Descrição: " & myReturnInfo.Description,
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -422,7 +422,7 @@ Partial Public Class DataClass
                     Return dt
                 Case 10
                     RaiseEvent ShowSystemPanel(myReturnInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() Then GetGroups()
+                    If ReAuthenticate() Then Return GetGroups()
                 Case Else
                     MessageBox.Show("Erro#: " & myReturnInfo.ID.ToString & vbNewLine & "Descrição: " & myReturnInfo.Description,
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
