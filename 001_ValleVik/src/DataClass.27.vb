@@ -88,7 +88,7 @@ Partial Public Class DataClass
                     If ReAuthenticate() Then
                         ' The same request is sent again only when ReAuthenticate succeeds. If it
                         ' fails, no second call is made.
-                        GetUser(UserID)
+                        Return GetUser(UserID)
                     End If
 
                 Case Else
@@ -140,7 +140,7 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        SetUser(UserID, User, Name, Phone, Address, EMail, Notes, StatusID, _
+                        Return SetUser(UserID, User, Name, Phone, Address, EMail, Notes, StatusID, _
                                 CountryID, StateID, CityID, AccountID)
                     End If
 
@@ -181,7 +181,7 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        SetGroup(GroupID, Group, Description, Type)
+                        Return SetGroup(GroupID, Group, Description, Type)
                     End If
                     Return False
 
@@ -233,9 +233,13 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        NewUser(User, Name, Phone, Address, EMail, Notes, StatusID, _
+                        Return NewUser(User, Name, Phone, Address, EMail, Notes, StatusID, _
                                 CountryID, StateID, CityID, AccountID)
                     End If
+                    Dim NewItem As NewItemStruct
+                    NewItem.ErrID = -1
+                    NewItem.NewID = -1
+                    Return NewItem
 
                 Case Else
                     MessageBox.Show("Erro#: " + ri.ID.ToString + vbNewLine + "Descrição: " + ri.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -292,17 +296,18 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        NewUserGroup(UserID, GroupID)
+                        Return NewUserGroup(UserID, GroupID)
                     End If
+                    Return ri.ID
 
                 Case Else
                     MessageBox.Show("Erro#: " + ri.ID.ToString + vbNewLine + "Descrição: " + ri.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    Return 0
+                    Return ri.ID
             End Select
         Catch ex As Exception
             ShowErrorWindow(My.Resources.Resource.msgBoxCaptionError, My.Resources.Resource.webservices_exception, ex.Message, ex.ToString)
             HandleConnection(True)
-            Return 0
+            Return -1
         End Try
     End Function
 
@@ -330,8 +335,12 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        NewGroup(Group, Description, Type)
+                        Return NewGroup(Group, Description, Type)
                     End If
+                    Dim NewItem As NewItemStruct
+                    NewItem.ErrID = -1
+                    NewItem.NewID = -1
+                    Return NewItem
 
                 Case Else
                     MessageBox.Show("Erro#: " + ri.ID.ToString + vbNewLine + "Descrição: " + ri.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -388,7 +397,7 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        NewGroupRight(GroupID, RightID)
+                        Return NewGroupRight(GroupID, RightID)
                     End If
 
                 Case Else
@@ -428,7 +437,7 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        DelUser(UserID)
+                        Return DelUser(UserID)
                     End If
 
                 Case Else
@@ -467,7 +476,7 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        DelUserGroup(UserID, GroupID)
+                        Return DelUserGroup(UserID, GroupID)
                     End If
 
                 Case Else
@@ -504,7 +513,7 @@ Partial Public Class DataClass
                 Case 10  're-autenticacion necesaria
                     RaiseEvent ShowSystemPanel(ri.Description + " Reautenticando...")
                     If ReAuthenticate() Then
-                        DelGroup(GroupID)
+                        Return DelGroup(GroupID)
                     End If
 
                 Case Else

@@ -131,8 +131,7 @@ Public Class FrmUsuarios
             MessageBox.Show(Me, "Selecione um grupo.", My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
-        ' NewUserGroup answers 0 both on success and on a reported error, so the list is reloaded
-        ' to show the result.
+        ' NewUserGroup's answer is not checked; the list is reloaded to show the result.
         DClass.NewUserGroup(CInt(txtCod.Text), CInt(CboGrupo.SelectedValue))
         FillUserGroups(CInt(txtCod.Text))
     End Sub
