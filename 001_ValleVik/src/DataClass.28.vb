@@ -340,15 +340,18 @@ Partial Public Class DataClass
                     Return nris
                 Case ReturnCode.ReAuthenticate
                     RaiseEvent ShowSystemPanel(hwsRet.Description & " Reautenticando...")
-                    ' If ReAuthenticate returns False, the function ends without a Return. The
-                    ' caller then gets a NewItemStruct with ErrID and NewID both at their default
-                    ' of 0, not -1.
+                    ' If ReAuthenticate returns False, the caller gets -1 in both fields, the
+                    ' same as a service-reported error.
                     If ReAuthenticate() Then
                         Return NewRule(Rule, Status, MainPower, GPRS, InputMask, InputControl, ReferenceID, ZoneControl, MinSpeed, MaxSpeed, _
                             Tolerance, ScheduleControl, DaysOfWeek, StartTime, EndTime, _
                             ActionMask, TimeInterval, OutputMask, Output1State, Output1ActiveTime, Output1InactiveTime, Output1ToggleTimes, Output2State, Output2ActiveTime, Output2InactiveTime, Output2ToggleTimes, Output3State, Output3ActiveTime, Output3InactiveTime, Output3ToggleTimes, _
                             Output4State, Output4ActiveTime, Output4InactiveTime, Output4ToggleTimes, VoiceCall, SMS)
                     End If
+                    Dim nris As NewItemStruct
+                    nris.ErrID = -1
+                    nris.NewID = -1
+                    Return nris
                 Case Else
                     MessageBox.Show("Erro#: " + hwsRet.ID.ToString + vbCrLf + "Descrição: " + hwsRet.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Dim nris As NewItemStruct
