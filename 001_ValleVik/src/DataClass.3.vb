@@ -202,6 +202,9 @@ Partial Public Class DataClass
                     If ReAuthenticate() Then
                         Return NewCity(StateID, City)
                     End If
+                    NewItem.ErrID = -1
+                    NewItem.NewID = -1
+                    Return NewItem
                 Case Else
                     MessageBox.Show("Erro#: " + objret.ID.ToString() + vbCrLf + "Descrição: " + objret.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     ' Service error codes are replaced by -1, so the caller sees only that the
