@@ -331,6 +331,9 @@ Partial Public Class DataClass
                     If ReAuthenticate() Then
                         Return NewTrip(Trip, StartDate, EndDate, UnitID, Note)
                     End If
+                    res.ErrID = -1
+                    res.NewID = -1
+                    Return res
                 Case Else
                     MessageBox.Show("Erro#: " & rInfo.ID.ToString _
                                     & ControlChars.CrLf & "Descrição: " & rInfo.Description, "Mensagem de erro",
