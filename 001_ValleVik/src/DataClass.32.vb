@@ -58,7 +58,7 @@ Partial Public Class DataClass
                     ' when ReAuthenticate returns True, with the same arguments.
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        GetMacroTx(MacroTxID)
+                        Return GetMacroTx(MacroTxID)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -106,7 +106,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        GetMacrosTx()
+                        Return GetMacrosTx()
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -151,8 +151,13 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        NewMacroTx(MacroTx)
+                        Return NewMacroTx(MacroTx)
                     End If
+                    With NewMacroTx
+                        .ErrID = -1
+                        .NewID = -1
+                    End With
+                    Return NewMacroTx
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     With NewMacroTx
@@ -211,7 +216,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        SetMacroTx(MacroTxID, MacroTx)
+                        Return SetMacroTx(MacroTxID, MacroTx)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -267,7 +272,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        GetMessagesTx(DateTimeStart, DateTimeEnd, RepositoryID)
+                        Return GetMessagesTx(DateTimeStart, DateTimeEnd, RepositoryID)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -302,7 +307,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        SetRepositoryNote(RepositoryID, Note)
+                        Return SetRepositoryNote(RepositoryID, Note)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -337,10 +342,9 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        ' On this path the method returns False whatever the re-issued call
+                        ' On this path the method returns whatever the re-issued call
                         ' returns.
-                        NewException(Source, Description, Message, Details)
-                        Return False
+                        Return NewException(Source, Description, Message, Details)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -390,7 +394,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        GetSchedulesStatYear(Ano)
+                        Return GetSchedulesStatYear(Ano)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -438,7 +442,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(retInfo.Description & " Reautenticando...")
                     If ReAuthenticate() = True Then
-                        GetSchedulesStatMonth(Ano, Mes)
+                        Return GetSchedulesStatMonth(Ano, Mes)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & retInfo.ID.ToString & vbCrLf & "Descrição: " & retInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
