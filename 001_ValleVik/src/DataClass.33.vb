@@ -366,6 +366,9 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(ri.Description & " Reautenticando...")
                     If ReAuthenticate() Then Return NewFuelSupply(FSDate, FSOdometer, FSLiters, FSValue, FSOrigin, RepositoryID)
+                    nStruct.ErrID = -1
+                    nStruct.NewID = -1
+                    Return nStruct
                 Case Else
                     MessageBox.Show("Erro#: " & ri.ID.ToString & vbNewLine & "Descrição: " & ri.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     ' -1 is the failure sentinel for both fields. Callers test ErrID or NewID
