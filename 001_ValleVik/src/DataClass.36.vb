@@ -154,6 +154,9 @@ Partial Public Class DataClass
                     If ReAuthenticate() Then
                         Return NewRepositoryGroup(Group, Icon, Notes, TimeZoneID)
                     End If
+                    msgError.ErrID = -1
+                    msgError.NewID = -1
+                    Return msgError
                 Case Else
                     MessageBox.Show(String.Concat("Erro#: ", mResult.ID.ToString(), vbNewLine, "Descrição: ", mResult.Description), "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     msgError.ErrID = -1
