@@ -29,7 +29,7 @@ Partial Public Class DataClass
                     RaiseEvent ShowSystemPanel(iRI.Description + " Reautenticando...")
                     ' The call is repeated with the same arguments only when ReAuthenticate
                     ' succeeds.
-                    If ReAuthenticate() Then DelRepositoryUnit(RepositoryID, UnitID)
+                    If ReAuthenticate() Then Return DelRepositoryUnit(RepositoryID, UnitID)
 
                 Case Else
                     ' Any nonzero ID other than 10, negatives included, is shown with its code and
@@ -77,7 +77,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(iRI.Description + " Reautenticando...")
-                    If ReAuthenticate() Then DelUnit(UnitID)
+                    If ReAuthenticate() Then Return DelUnit(UnitID)
 
                 Case Else
                     MessageBox.Show("Erro#: " + iRI.ID.ToString + vbCrLf + "Descrição: " + iRI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -139,7 +139,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(iRI.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetProtocolCommandsProfile(ProtocolID)
+                    If ReAuthenticate() Then Return GetProtocolCommandsProfile(ProtocolID)
 
                 Case Else
                     MessageBox.Show("Erro#: " + iRI.ID.ToString + vbCrLf + "Descrição: " + iRI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -202,7 +202,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(iRI.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetProtocolEventsProfile(ProtocolID)
+                    If ReAuthenticate() Then Return GetProtocolEventsProfile(ProtocolID)
 
                 Case Else
                     MessageBox.Show("Erro#: " + iRI.ID.ToString + vbCrLf + "Descrição: " + iRI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -261,7 +261,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(iRI.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetProtocolParametersProfile(ProtocolID)
+                    If ReAuthenticate() Then Return GetProtocolParametersProfile(ProtocolID)
 
                 Case Else
                     MessageBox.Show("Erro#: " + iRI.ID.ToString + vbCrLf + "Descrição: " + iRI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -321,7 +321,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(iRI.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetUnitEventsProfile(UnitID)
+                    If ReAuthenticate() Then Return GetUnitEventsProfile(UnitID)
 
                 Case Else
                     MessageBox.Show("Erro#: " + iRI.ID.ToString + vbCrLf + "Descrição: " + iRI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -383,7 +383,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(iRI.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetRepositoryParamsState(RepositoryID)
+                    If ReAuthenticate() Then Return GetRepositoryParamsState(RepositoryID)
 
                 Case Else
                     MessageBox.Show("Erro#: " + iRI.ID.ToString + vbCrLf + "Descrição: " + iRI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -440,7 +440,7 @@ Partial Public Class DataClass
 
                 Case 10
                     RaiseEvent ShowSystemPanel(iRI.Description + " Reautenticando...")
-                    If ReAuthenticate() Then GetUnitCommandsProfile(UnitID)
+                    If ReAuthenticate() Then Return GetUnitCommandsProfile(UnitID)
 
                 Case Else
                     MessageBox.Show("Erro#: " + iRI.ID.ToString + vbCrLf + "Descrição: " + iRI.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
