@@ -54,7 +54,7 @@ Partial Public Class DataClass
                     ' arguments only when ReAuthenticate returns True.
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then GetUnitConfig(UnitID)
+                    If ReAuthenticate() = True Then Return GetUnitConfig(UnitID)
                 Case Else
                     ' Any other nonzero code blocks on a modal warning showing the code and the
                     ' server's description before returning.
@@ -112,7 +112,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then GetUnitParametersProfile(UnitID)
+                    If ReAuthenticate() = True Then Return GetUnitParametersProfile(UnitID)
                 Case Else
                     MessageBox.Show("Erro#: " & RTN.ID.ToString & vbCrLf & "Descrição: " & RTN.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return Nothing
@@ -150,7 +150,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then NewRepositoryUnit(RepositoryID, UnitID)
+                    If ReAuthenticate() = True Then Return NewRepositoryUnit(RepositoryID, UnitID)
                 Case Else
                     MessageBox.Show("Erro#: " & RTN.ID.ToString & vbCrLf & "Descrição: " & RTN.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
@@ -193,7 +193,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then NewUnit(DomainID, HardwareID, UnitID, UnitStatusID)
+                    If ReAuthenticate() = True Then Return NewUnit(DomainID, HardwareID, UnitID, UnitStatusID)
 
                     Return False
                 Case Else
@@ -235,7 +235,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then SetProtocolCommandProfile(ProtocolID, CmdID, CmdLabel, CmdVisible)
+                    If ReAuthenticate() = True Then Return SetProtocolCommandProfile(ProtocolID, CmdID, CmdLabel, CmdVisible)
                 Case Else
                     MessageBox.Show("Erro#: " & RTN.ID.ToString & vbCrLf & "Descrição: " & RTN.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
@@ -274,7 +274,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then SetProtocolEventProfile(ProtocolID, EventID, SeverityID, EventLabel)
+                    If ReAuthenticate() = True Then Return SetProtocolEventProfile(ProtocolID, EventID, SeverityID, EventLabel)
                 Case Else
                     MessageBox.Show("Erro#: " & RTN.ID.ToString & vbCrLf & "Descrição: " & RTN.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
@@ -318,7 +318,7 @@ Partial Public Class DataClass
 
                     ' The retry passes the original Double, so it is formatted again under the
                     ' same culture.
-                    If ReAuthenticate() = True Then SetProtocolParameterProfile(ProtocolID, ParID, ParDefault, ParLabel, ParVisible)
+                    If ReAuthenticate() = True Then Return SetProtocolParameterProfile(ProtocolID, ParID, ParDefault, ParLabel, ParVisible)
                 Case Else
                     MessageBox.Show("Erro#: " & RTN.ID.ToString & vbCrLf & "Descrição: " & RTN.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
@@ -357,7 +357,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then SetUnitCommandProfile(UnitID, CmdID, CmdLabel, CmdVisible)
+                    If ReAuthenticate() = True Then Return SetUnitCommandProfile(UnitID, CmdID, CmdLabel, CmdVisible)
                 Case Else
                     MessageBox.Show("Erro#: " & RTN.ID.ToString & vbCrLf & "Descrição: " & RTN.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
@@ -396,7 +396,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then SetUnitDomain(DomainID, UnitID)
+                    If ReAuthenticate() = True Then Return SetUnitDomain(DomainID, UnitID)
                 Case Else
                     MessageBox.Show("Erro#: " & RTN.ID.ToString & vbCrLf & "Descrição: " & RTN.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
@@ -437,7 +437,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RTN.Description & " Reautenticando...")
 
-                    If ReAuthenticate() = True Then SetUnitEventProfile(UnitID, EventID, SeverityID, EventLabel)
+                    If ReAuthenticate() = True Then Return SetUnitEventProfile(UnitID, EventID, SeverityID, EventLabel)
                 Case Else
                     MessageBox.Show("Erro#: " & RTN.ID.ToString & vbCrLf & "Descrição: " & RTN.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
