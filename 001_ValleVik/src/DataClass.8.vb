@@ -256,6 +256,9 @@ Partial Public Class DataClass
                         ' converted again in the new call.
                         Return NewSystemFence(Fence, Operador, HasWeekdays, Weekdays, HasTime, TimeIni, TimeEnd, HasDelay, Delay, HasEMails, EMails, AccountID, ReferenceID, SeverityID)
                     End If
+                    NFS.ErrID = -1
+                    NFS.NewID = -1
+                    Return NFS
                 Case Else
                     MessageBox.Show("Erro#: " & Info.ID.ToString() & vbCrLf & "Descrição: " & Info.Description, _
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -376,6 +379,9 @@ Partial Public Class DataClass
                     If ReAuthenticate() Then
                         Return NewSystemRule(Rule, AccountID, RepositoryID, SeverityID, RuleConditions, RuleActions)
                     End If
+                    NFS.ErrID = -1
+                    NFS.NewID = -1
+                    Return NFS
                 Case Else
                     MessageBox.Show("Erro#: " & Info.ID.ToString() & vbCrLf & "Descrição: " & Info.Description, _
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
