@@ -319,6 +319,9 @@ Partial Public Class DataClass
             ' hwsNewSchedule.
             Return NewSchedule(RepositoryID, RouteID, Route, StartDate, EndDate, WeekDays)
           End If
+          newItem.ErrID = -1
+          newItem.NewID = -1
+          Return newItem
         Case Else
           MessageBox.Show(String.Format("Erro#: {0}{1}Descrição: {2}", ri.ID, vbCrLf, ri.Description), "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
           newItem.ErrID = -1
