@@ -47,7 +47,8 @@ Partial Public Class DataClass
 
                 ' Each attempt waits 10 seconds, and count numbers the attempts shown to the user.
                 ' A failed attempt calls this method again, so the wait repeats and count keeps
-                ' growing until one attempt succeeds.
+                ' growing until one attempt succeeds or tries attempts have failed; then the
+                ' update polls start again, so their next failed call retries.
                 If Faulted Then
                     'A seguir será feito um loop de tentativas de reconexão
                     'com intervalo de 10 segundos.
@@ -74,10 +75,10 @@ Partial Public Class DataClass
                             End If
                         End If
                     Catch ex As ServiceModel.CommunicationException
-                        HandleConnection(True)
+                        If count < tries Then HandleConnection(True) Else count = 0 : MClass.StartUpdateTcp()
                     Catch ex As Exception
                         'Esperar
-                        HandleConnection(True)
+                        If count < tries Then HandleConnection(True) Else count = 0 : MClass.StartUpdateTcp()
                     End Try
                 End If
             ElseIf IsAppClosing Then
@@ -124,13 +125,13 @@ Partial Public Class DataClass
                 HWS.ClientCredentials.UserName.Password = SClass.ProxyPwd
             End If
         Catch ex As ServiceModel.FaultException
-            HWS.Abort()
+            If HWS IsNot Nothing Then HWS.Abort()
         Catch ex As ServiceModel.CommunicationException
-            HWS.Abort()
+            If HWS IsNot Nothing Then HWS.Abort()
         Catch ex As TimeoutException
-            HWS.Abort()
+            If HWS IsNot Nothing Then HWS.Abort()
         Catch ex As Exception
-            HWS.Abort()
+            If HWS IsNot Nothing Then HWS.Abort()
         End Try
     End Sub
 
@@ -197,8 +198,8 @@ Partial Public Class DataClass
             Return Nothing
 
         Catch ex As ServiceModel.FaultException
-            ' A communication failure runs the reconnect loop, which blocks until it succeeds, and
-            ' this call still returns Nothing. The caller must ask again.
+            ' A communication failure runs the reconnect loop, which blocks until it succeeds or gives
+            ' up, and this call still returns Nothing. The caller must ask again.
             Me.HandleConnection(True)
             Return Nothing
         Catch ex As TimeoutException
