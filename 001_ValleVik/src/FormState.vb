@@ -29,16 +29,16 @@ Public Class FormState
             winState = targetForm.WindowState
             brdStyle = targetForm.FormBorderStyle
             topMost = targetForm.TopMost
-            ' Of the saved values, Restore reads only bounds.
+            ' Restore reads all of the saved values.
             bounds = targetForm.Bounds
         Catch ex As Exception
         End Try
     End Sub
     Public Sub Restore(ByVal targetForm As Form)
         Try
-            targetForm.WindowState = FormWindowState.Maximized
-            targetForm.FormBorderStyle = FormBorderStyle.Sizable
-            targetForm.TopMost = False
+            targetForm.WindowState = winState
+            targetForm.FormBorderStyle = brdStyle
+            targetForm.TopMost = topMost
             targetForm.Bounds = bounds
             IsMaximized = False
         Catch ex As Exception
