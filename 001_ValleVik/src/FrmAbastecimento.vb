@@ -54,6 +54,7 @@ Public Class FrmAbastecimento
                     AddHandler frm.DataChanged, AddressOf Listar
                     frm.ShowDialog()
                     RemoveHandler frm.DataChanged, AddressOf Listar
+                    frm.Dispose()
 
                 Case tbbEditar.Name
 
@@ -69,6 +70,7 @@ Public Class FrmAbastecimento
                         AddHandler frm.DataChanged, AddressOf Listar
                         frm.ShowDialog()
                         RemoveHandler frm.DataChanged, AddressOf Listar
+                        frm.Dispose()
 
                     End If
 
@@ -100,7 +102,7 @@ Public Class FrmAbastecimento
             End Select
 
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, "Mensagem ao Usuário", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -147,7 +149,7 @@ Public Class FrmAbastecimento
             Me.FuelSupplyBindingSource.DataSource = dt
 
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, "Mensagem ao Usuário", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
