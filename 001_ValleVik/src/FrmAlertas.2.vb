@@ -238,7 +238,8 @@ Partial Public Class FrmAlertas
     Private Sub PicGoogle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicGoogle.Click
         ' Only messages from the unit carry GPS fields, as ShowInPanel2 shows by copying them only
         ' for that source.
-        If dta2.Rows.Count > 0 AndAlso dta2(GridViewAlerts2.FocusedRowHandle).MsgSource = "UNIT" Then ShowGoogle()
+        Dim drf As DSAlerts.EventsRow = TryCast(GridViewAlerts2.GetDataRow(GridViewAlerts2.FocusedRowHandle), DSAlerts.EventsRow)
+        If dta2.Rows.Count > 0 AndAlso drf IsNot Nothing AndAlso drf.MsgSource = "UNIT" Then ShowGoogle()
     End Sub
 
 #End Region
@@ -678,8 +679,8 @@ Partial Public Class FrmAlertas
     ''' <summary>
     ''' Collects the selected MsgIDs first and only then deletes rows, because deleting from dta
     ''' while enumerating it would break the For Each. Each alert is marked ongoing on the server
-    ''' one at a time. If a call throws, the remaining IDs are skipped and AcceptChanges is not
-    ''' reached, so rows already deleted stay marked Deleted.
+    ''' one at a time. If a call throws, the remaining IDs are skipped and stay selected, the rows
+    ''' already processed are accepted, and the error is shown.
     ''' </summary>
     Private Sub IniciarAtendimento()
         Dim lstAlertsSelected As New ArrayList()
@@ -706,6 +707,11 @@ Partial Public Class FrmAlertas
             End If
 
         Catch ex As Exception
+            If dta IsNot Nothing Then
+                dta.AcceptChanges()
+                HandleAlertPanel()
+            End If
+            MessageBox.Show(Me, ex.Message, "IniciarAtendimento", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             lstAlertsSelected.Clear()
         End Try
