@@ -29,7 +29,7 @@ Partial Public Class FrmAlertas
 
     ''' <summary>
     ''' Selected MsgIDs are collected first and then finalized one by one. An exception stops
-    ''' the remaining IDs and is not reported.
+    ''' the remaining IDs and is reported to the user.
     ''' </summary>
     Private Sub FinalizarAtendimento()
         Dim t As New ArrayList
@@ -48,7 +48,7 @@ Partial Public Class FrmAlertas
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, "FinalizarAtendimento", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             t.Clear()
         End Try
@@ -70,15 +70,15 @@ Partial Public Class FrmAlertas
 
             Application.DoEvents()
 
-            ' The focused row handle is used directly as an index into dta2, so this relies on
-            ' grid row order matching table order.
-            Dim n As Integer = GridViewAlerts2.FocusedRowHandle
+            ' The focused row is taken from the grid view, so sorting or filtering does not
+            ' change which alert is used.
+            Dim dr As DSAlerts.EventsRow = TryCast(GridViewAlerts2.GetDataRow(GridViewAlerts2.FocusedRowHandle), DSAlerts.EventsRow)
 
             ' The map is centred and marked only when both coordinates are set; zoom 17 is
             ' fixed.
-            If Not dta2(n).IsLatitudeNull AndAlso Not dta2(n).IsLongitudeNull Then
-                MapCtrl.SetCenter(dta2(n).Latitude, dta2(n).Longitude, 17)
-                MapCtrl.AddMarker(dta2(n).RepositoryID, String.Format("<p><b>Unidade:</b> {0}</p>", dta2(n).Repository), dta2(n).Latitude, dta2(n).Longitude, dta2(n).Heading, 0)
+            If dr IsNot Nothing AndAlso Not dr.IsLatitudeNull AndAlso Not dr.IsLongitudeNull Then
+                MapCtrl.SetCenter(dr.Latitude, dr.Longitude, 17)
+                MapCtrl.AddMarker(dr.RepositoryID, String.Format("<p><b>Unidade:</b> {0}</p>", dr.Repository), dr.Latitude, dr.Longitude, dr.Heading, 0)
             End If
 
         Catch ex As Exception
@@ -162,6 +162,9 @@ Partial Public Class FrmAlertas
                 RaiseEvent ShowWindowPanel("Cancelado pelo usuário.")
             Else
                 RaiseEvent ShowWindowPanel("OK")
+            End If
+            If Tasks.Count > 0 AndAlso Not StopWorker AndAlso Not BWorker.IsBusy Then
+                BWorker.RunWorkerAsync()
             End If
         Catch ex As Exception
         End Try
@@ -524,6 +527,7 @@ Partial Public Class FrmAlertas
 
                     ' After Await the method resumes on the UI thread, so the text box and
                     ' dta2 can be updated directly below.
+                    Dim AlertMsgID As Integer = dta2(n).MsgID
                     Dim r As ReverseGeocoderResponse = Await Geocoder.ReverseGeocode(dta2(n).Latitude, dta2(n).Longitude)
 
                     If r.Status = "OK" Then
@@ -535,7 +539,7 @@ Partial Public Class FrmAlertas
                             ' The row is fetched again by MsgID, and the edit is accepted so
                             ' the local change is not left pending. It is then saved to the
                             ' server, whose result is ignored.
-                            dra2 = dta2.FindByMsgID(dta2(n).MsgID)
+                            dra2 = dta2.FindByMsgID(AlertMsgID)
 
                             If dra2 IsNot Nothing Then
                                 dra2.Address = address
@@ -544,7 +548,7 @@ Partial Public Class FrmAlertas
                                 TxtEndereco.Text += vbCrLf + address
                                 EditorRow20.Properties.Value = address
                                 Application.DoEvents()
-                                SaveAddress(dta2(n).MsgID, address)
+                                SaveAddress(AlertMsgID, address)
                             End If
 
                         End If
