@@ -183,7 +183,8 @@ Public Class FrmAtribEquipamentos
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.ToString, "NewAttribution",
+                            MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -217,7 +218,8 @@ Public Class FrmAtribEquipamentos
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.ToString, "DelAttribution",
+                            MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
