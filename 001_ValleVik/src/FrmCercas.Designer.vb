@@ -1069,6 +1069,7 @@ Partial Class FrmCercas
         Me.GridViewAtrib.GroupPanelText = "Lista de Veículos"
         Me.GridViewAtrib.Name = "GridViewAtrib"
         Me.GridViewAtrib.OptionsBehavior.Editable = False
+        Me.GridViewAtrib.OptionsSelection.MultiSelect = True
         Me.GridViewAtrib.OptionsView.ShowAutoFilterRow = True
         Me.GridViewAtrib.OptionsView.ShowFooter = True
         Me.GridViewAtrib.OptionsView.ShowGroupPanel = False
