@@ -188,8 +188,8 @@ Public Class FrmCercas
         Try
             ShowProgressWindow("Aguarde", "Obtendo dados...")
             ' The default interval is the previous whole hour up to the current one. For example,
-            ' at 14:37 the pickers show 13:00 and 14:00.
-            DtpHorarioIni.Value = New Date(Now.Year, Now.Month, Now.Day, DateAdd(DateInterval.Hour, -1, Date.Now).Hour, 0, 0)
+            ' at 14:37 the pickers show 13:00 and 14:00; at 00:37 both show 00:00, on the same day.
+            DtpHorarioIni.Value = New Date(Now.Year, Now.Month, Now.Day, Math.Max(Now.Hour - 1, 0), 0, 0)
             DtpHorarioFim.Value = New Date(Now.Year, Now.Month, Now.Day, Now.Hour, 0, 0)
             ' This overrides the designer default, so new fences start with severity Alerta.
             RadAlerta.Checked = True
@@ -204,6 +204,7 @@ Public Class FrmCercas
 
     Private Sub Limpar()
         Try
+            CboConta.DataSource = Nothing
             CboConta.Items.Clear()
             ChkDom.Checked = False
             ChkEMail.Checked = False
@@ -223,7 +224,7 @@ Public Class FrmCercas
             TxtPDR.Clear()
             TxtPdrID.Clear()
             MapCtrl.ClearMap()
-            DtpHorarioIni.Value = New Date(Now.Year, Now.Month, Now.Day, DateAdd(DateInterval.Hour, -1, Date.Now).Hour, 0, 0)
+            DtpHorarioIni.Value = New Date(Now.Year, Now.Month, Now.Day, Math.Max(Now.Hour - 1, 0), 0, 0)
             DtpHorarioFim.Value = New Date(Now.Year, Now.Month, Now.Day, Now.Hour, 0, 0)
             TxtCerca.Focus()
         Catch ex As Exception
@@ -274,6 +275,7 @@ Public Class FrmCercas
             dtf = DClass.GetSystemFences
             GridCtrlCercas.DataSource = dtf
         Catch Err As Exception
+            MessageBox.Show(Me, Err.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         End Try
     End Sub
@@ -400,7 +402,7 @@ Public Class FrmCercas
             End If
             Dim cerca As String = TxtCerca.Text.Trim
             ' A BasicClass item must be selected in CboConta. With none selected, this cast throws
-            ' and the save ends in the empty Catch without a message.
+            ' and the save ends in the Catch, which shows the error.
             Dim accountID As Integer = DirectCast(CboConta.SelectedItem, BasicClass).ID
             Dim nSeveridade As Integer = 0
             ' Severity codes must stay in step with GetFence: 0 Normal, 1 Alerta, 2 Gerenciado.
@@ -492,6 +494,7 @@ Public Class FrmCercas
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         End Try
     End Sub
