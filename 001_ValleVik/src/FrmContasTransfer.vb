@@ -214,6 +214,7 @@ Public Class FrmContasTransfer
 
                 Dim RepositoryID As String
                 Dim RepositoryName As String
+                Dim Transferidos As New System.Collections.Generic.List(Of Integer)
                 Cursor.Current = Cursors.WaitCursor
                 LVUnidades.Enabled = False
                 LVUnidades2.Enabled = False
@@ -231,12 +232,13 @@ Public Class FrmContasTransfer
                         LItem.SubItems.Add(LVUnidades.Items(item).SubItems(2).Text)
                         LVUnidades2.Items.Add(LItem)
                         RaiseEvent AddUnit(AccountID2, RepositoryID, RepositoryName)
+                        Transferidos.Add(item)
                     End If
                 Next
                 ' Walks backwards so RemoveAt(i) only shifts rows already visited; a forward walk
                 ' would skip the row that moves into slot i.
                 For i As Integer = LVUnidades.Items.Count - 1 To 0 Step -1
-                    If LVUnidades.Items.Item(i).Checked Then
+                    If LVUnidades.Items.Item(i).Checked AndAlso Transferidos.Contains(i) Then
                         RepositoryID = LVUnidades.Items(i).SubItems(1).Text
                         RaiseEvent RemoveUnit(AccountID, RepositoryID)
                         LVUnidades.Items.RemoveAt(i)
