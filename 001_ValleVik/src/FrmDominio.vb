@@ -44,6 +44,7 @@ Public Class FrmDominio
             GridCtrlDomain.DataSource = dt
             GridCtrlDomain.RefreshDataSource()
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -58,6 +59,7 @@ Public Class FrmDominio
                 GetSubDomains()
             End If
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
