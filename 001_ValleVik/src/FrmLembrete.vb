@@ -39,7 +39,7 @@ Public Class FrmLembrete
             Note = Me.TxtLembrete.Text
 
             ' CInt parses the label text. If it is not a number, CInt throws, the exception is
-            ' swallowed, nothing is saved and the window stays open.
+            ' reported, nothing is saved and the window stays open.
             If DClass.SetRepositoryNote(CInt(RepositoryID), Note) Then
                 ' NoteChanged is raised only after the store reports success, and before Close.
                 RaiseEvent NoteChanged(CInt(RepositoryID), Note)
@@ -47,7 +47,7 @@ Public Class FrmLembrete
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.ToString, "BtnGravar_Click", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
