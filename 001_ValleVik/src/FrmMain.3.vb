@@ -27,6 +27,7 @@ Partial Public Class FrmMain
 
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            Try
             ' The default skin is set before the login form is created, so the login opens with
             ' the same look.
             UserLookAndFeel.Default.SkinName = SClass.SkinName 'Aplica o skin default da aplicação para o desktop
@@ -39,6 +40,9 @@ Partial Public Class FrmMain
             AddHandler fLogin.NewUser, AddressOf NewUser
             fLogin.ShowDialog(Me)
             RemoveHandler fLogin.NewUser, AddressOf NewUser
+            Catch ex As Exception
+                System.Diagnostics.Trace.WriteLine(ex.ToString())
+            End Try
 
             ' Connection events are subscribed only after the login returns, so reconnect messages
             ' raised during login never reach this form.
@@ -49,8 +53,8 @@ Partial Public Class FrmMain
             AddHandler DClass.Reconnecting, AddressOf Me.Reconnecting
             AddHandler DClass.Reconnected, AddressOf Me.HideProgressWindow
 
-            ' If any earlier step throws, the empty Catch skips the rest, and the clock timer
-            ' stays off.
+            ' If any earlier step throws, it is caught and traced above, so the handlers and the
+            ' clock timer are still set up.
             TimerDateTime.Enabled = True
         Catch ex As Exception
 
