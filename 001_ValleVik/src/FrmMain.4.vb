@@ -517,6 +517,7 @@ Partial Public Class FrmMain
     Private Sub OpenConfiguracoes()
         Try
             ' Opened modally instead of as a tab, so the main window is blocked until it closes.
+            If Not IsNothing(fSettings) Then fSettings.Dispose()
             fSettings = New FrmSettings()
             fSettings.ShowDialog()
         Catch ex As Exception
@@ -526,8 +527,9 @@ Partial Public Class FrmMain
     Private Sub OpenLocalidades()
         Try
             ' Also modal and a fresh instance on every call.
-            Dim frm As New FrmLocalidades()
-            frm.ShowDialog()
+            Using frm As New FrmLocalidades()
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
         End Try
     End Sub
