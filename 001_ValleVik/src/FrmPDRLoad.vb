@@ -96,6 +96,8 @@ Public Class FrmPDRLoad
     Private Sub LinkNew_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkNew.LinkClicked
         Try
 
+            If fPDIType IsNot Nothing Then TypeClosed()
+
             fPDIType = New FrmPDRType
 
             AddHandler fPDIType.TypeInserted, AddressOf TypeInserted
@@ -159,7 +161,13 @@ Public Class FrmPDRLoad
             lvLista.Items.Add(oListViewItem)
 
             ' A new type is appended and the list is then re-sorted by the Type column.
-            ListViewItemSort(lvLista, 1)
+            If cy Is Nothing Then
+                ListViewItemSort(lvLista, 1)
+            Else
+                cy.Column = 1
+                cy.ColumnType = cy.DetectColumnType(lvLista, 1)
+                lvLista.Sort()
+            End If
 
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "ShowAllItems", MessageBoxButtons.OK, MessageBoxIcon.Error)
