@@ -115,6 +115,7 @@ Public Class FrmPDRType
                 ' Only ErrID = 0 counts as success; on any other value nothing changes on screen.
                 If cItemStruct.ErrID = 0 Then
                     ID = CStr(cItemStruct.NewID)
+                    txtID.Text = ID
                     TypeInsert(ID, Tipo, Index)
                     RaiseEvent TypeInserted(ID, Tipo, Index)
                     MessageBox.Show(Me, My.Resources.Resource.msgRecorded, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -193,9 +194,12 @@ Public Class FrmPDRType
             lvItem.SubItems.Add(ID)
             lvLista.Items.Add(lvItem)
 
-            ' Each sort call flips the direction, so the order after an insert alternates between
-            ' ascending and descending.
-            ListViewItemSort(lvLista, 1)
+            ' Once a sort order is set, the list is re-sorted with it; otherwise it is sorted by type.
+            If lvLista.ListViewItemSorter Is Nothing Then
+                ListViewItemSort(lvLista, 1)
+            Else
+                lvLista.Sort()
+            End If
 
         Catch ex As Exception
             If ModMain.bShowError Then MessageBox.Show(Me, ex.ToString, "ShowAllItems", MessageBoxButtons.OK, MessageBoxIcon.Error)
