@@ -104,6 +104,7 @@ Public Class FrmPersonalizacao
             ' this typed table.
             GridCtrlCmd.DataSource = cdt
         Catch ex As Exception
+            GridCtrlCmd.DataSource = Nothing
 
         End Try
     End Sub
@@ -113,6 +114,7 @@ Public Class FrmPersonalizacao
             edt = DClass.GetProtocolEventsProfile(ProtocolID)
             GridCtrlEvt.DataSource = edt
         Catch ex As Exception
+            GridCtrlEvt.DataSource = Nothing
 
         End Try
     End Sub
@@ -122,6 +124,7 @@ Public Class FrmPersonalizacao
             pdt = DClass.GetProtocolParametersProfile(ProtocolID)
             GridCtrlPar.DataSource = pdt
         Catch ex As Exception
+            GridCtrlPar.DataSource = Nothing
 
         End Try
     End Sub
@@ -142,11 +145,12 @@ Public Class FrmPersonalizacao
                                             dtr.CmdVisible)
                 End If
             Next
-        Catch ex As Exception
-        Finally
-            ' Cleared whether or not every call succeeded, so a later click sends only rows edited
+            ' Cleared only once every call succeeded, so a later click sends only rows edited
             ' after this one.
             CmdChanged.Clear()
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString, "GravarComandos", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
             HideProgressWindow()
         End Try
     End Sub
@@ -166,9 +170,10 @@ Public Class FrmPersonalizacao
 
                 End If
             Next
-        Catch ex As Exception
-        Finally
             EvtChanged.Clear()
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString, "GravarEventos", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
             HideProgressWindow()
         End Try
     End Sub
@@ -188,9 +193,10 @@ Public Class FrmPersonalizacao
                                                     dtr.ParVisible)
                 End If
             Next
-        Catch ex As Exception
-        Finally
             ParChanged.Clear()
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString, "GravarParametros", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
             HideProgressWindow()
         End Try
     End Sub
