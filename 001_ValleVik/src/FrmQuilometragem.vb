@@ -23,6 +23,10 @@ Public Class FrmQuilometragem
 
     End Sub
 
+    Private Sub FrmQuilometragem_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        RemoveHandler ModMain.DClass.NewEventReceived, AddressOf OnEventReceived
+    End Sub
+
     ''' <summary>
     ''' Data is loaded before unpausing and subscribing, so incoming events always find dt filled.
     ''' </summary>
@@ -59,6 +63,8 @@ Public Class FrmQuilometragem
                         Dim f As New FrmQuilometragemOdom()
                         AddHandler f.OdometerChanged, AddressOf OdometerChanged
                         f.ShowDialog()
+                        RemoveHandler f.OdometerChanged, AddressOf OdometerChanged
+                        f.Dispose()
 
                     End If
                 End If
@@ -89,7 +95,7 @@ Public Class FrmQuilometragem
 
                     ' Only the result of the last unit's command decides whether the row is
                     ' updated. Results for earlier units of the same repository are not checked.
-                    If ni.ErrID = 0 Then
+                    If OdomUnits.Rows.Count > 0 AndAlso ni.ErrID = 0 Then
                         dr.Selected = False
                         ' The local row mirrors the command. The odometer takes the new value, the
                         ' trip distance restarts at 0, and the row is unchecked so a later
@@ -101,7 +107,7 @@ Public Class FrmQuilometragem
                 End If
             Next
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, "OdometerChanged", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
@@ -133,7 +139,7 @@ Public Class FrmQuilometragem
 
                             ' A row is unchecked and its trip zeroed only if the last unit's reset
                             ' succeeded. Failed rows stay checked so they can be retried.
-                            If ni.ErrID = 0 Then
+                            If OdomUnits.Rows.Count > 0 AndAlso ni.ErrID = 0 Then
                                 dr.Selected = False
                                 dr.Odometer2 = 0
                                 dr.AcceptChanges()
@@ -202,13 +208,15 @@ Public Class FrmQuilometragem
 
     Private Sub OnEventReceived(ByVal drEv As DSHelios.EventsRow)
         Try
-            Tasks.Enqueue(drEv)
-            ' A new run starts only when the worker is idle. Otherwise the running loop picks up
-            ' the queued event.
-            If Not BWorker.IsBusy Then
-                BWorker.WorkerReportsProgress = True
-                BWorker.RunWorkerAsync()
-            End If
+            SyncLock Tasks.SyncRoot
+                Tasks.Enqueue(drEv)
+                ' A new run starts only when the worker is idle. Otherwise the running loop, or
+                ' the restart when it completes, picks up the queued event.
+                If Not BWorker.IsBusy Then
+                    BWorker.WorkerReportsProgress = True
+                    BWorker.RunWorkerAsync()
+                End If
+            End SyncLock
 
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "OnEventReceived", MessageBoxButtons.OK, _
@@ -255,6 +263,9 @@ Public Class FrmQuilometragem
         Else
             RaiseEvent ShowWindowPanel("OK")
         End If
+        SyncLock Tasks.SyncRoot
+            If Tasks.Count > 0 AndAlso Not BWorker.IsBusy Then BWorker.RunWorkerAsync()
+        End SyncLock
     End Sub
 
     Public Delegate Sub UpdateGridControlCallBack(ByVal drEv As DSHelios.EventsRow)
