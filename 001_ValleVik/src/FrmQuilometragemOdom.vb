@@ -8,7 +8,7 @@ Public Class FrmQuilometragemOdom
             RaiseEvent OdometerChanged(NudNovo.Value)
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
