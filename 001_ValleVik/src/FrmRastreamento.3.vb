@@ -90,10 +90,14 @@ Partial Public Class FrmRastreamento
 
             For Each drRF As DSHelios.ReferenceRow In DClass.GetReferencesByRoute(RouteID_).Rows
                 ' A missing RiskID is passed as 1.
-                MapCtrl.AddReferenceMarker(drRF.ReferenceID, drRF.Reference, drRF.TypeID, drRF.Type, drRF.Icon, drRF.AreaType, drRF.Latitude, drRF.Longitude, drRF.Radius, drRF.Polygon, IIf(IsDBNull(drRF.RiskID), 1, drRF.RiskID))
+                MapCtrl.AddReferenceMarker(drRF.ReferenceID, drRF.Reference, drRF.TypeID, drRF.Type, drRF.Icon, drRF.AreaType, drRF.Latitude, drRF.Longitude, drRF.Radius, drRF.Polygon, If(IsDBNull(drRF("RiskID")), 1, drRF.RiskID))
             Next
 
         Catch ex As Exception
+
+            If ModMain.bShowError Then
+                MessageBox.Show(Me, ex.ToString, My.Resources.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End If
 
         End Try
 
@@ -373,6 +377,11 @@ Partial Public Class FrmRastreamento
                     drUnit.Odometer2 = drEv.Odometer2
                     drUnit.Address = drEv.Address
 
+                    ' Added before the geocoding await, so a repeated delivery finds this row.
+                    If drUnit.RowState = DataRowState.Detached Then
+                        dte.Rows.Add(drUnit)
+                    End If
+
                     If Not drEv.IsLatitudeNull AndAlso Not drEv.IsLongitudeNull Then
 
                         Dim Address As String = ""
@@ -401,9 +410,8 @@ Partial Public Class FrmRastreamento
 
                 End If
 
-                ' A row from NewEventsRow stays detached until it is added here, after the
-                ' geocoding await has finished. Existing rows are accepted so the table holds no
-                ' pending changes.
+                ' A row from NewEventsRow that is still detached is added here. Existing rows are
+                ' accepted so the table holds no pending changes.
                 Select Case drUnit.RowState
 
                     Case DataRowState.Added
