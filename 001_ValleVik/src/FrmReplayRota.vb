@@ -40,6 +40,7 @@ Public Class FrmReplayRota
                 CboRisco.DataSource = Ris.Lista(False)
                 CboRisco.SelectedIndex = 0
             Catch ex As Exception
+                If bShowError Then Windows.Forms.MessageBox.Show(Me, ex.ToString, "frmReplayRoute_Load", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
 
             TxtRota.Focus()
@@ -102,7 +103,11 @@ Public Class FrmReplayRota
             Size = 0
             Length = 0
             ' Risk ID comes from list position: the first entry (index 0) gives 1. If the risk
-            ' list failed to load, SelectedIndex is -1 and RiskID becomes 0.
+            ' list failed to load, SelectedIndex is -1 and the route is not saved.
+            If CboRisco.SelectedIndex < 0 Then
+                MessageBox.Show(Me, My.Resources.Resource.frmRoteiros_gravar_erro, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
             RiskID = CboRisco.SelectedIndex + 1
             TypeID = 0
 
