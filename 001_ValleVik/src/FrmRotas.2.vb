@@ -57,9 +57,15 @@ Partial Public Class FrmRotas
     End Sub
 
     Private Sub frmRoteiros_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        RemoveHandler Me.FormClosed, AddressOf frmRoteiros_Closed
+        AddHandler Me.FormClosed, AddressOf frmRoteiros_Closed
+    End Sub
+
+    Private Sub frmRoteiros_Closed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
         Try
             MyBase.Dispose()
         Catch ex As Exception
+            If bShowError Then MessageBox.Show(ex.ToString, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 #End Region
@@ -217,7 +223,10 @@ Partial Public Class FrmRotas
 
             tbbImprimir.Enabled = True
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Finally
+            tbbImprimir.Enabled = True
         End Try
     End Sub
     Private Sub mItemPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mItemPrint.Click
@@ -238,7 +247,10 @@ Partial Public Class FrmRotas
 
             tbbImprimir.Enabled = True
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Finally
+            tbbImprimir.Enabled = True
         End Try
     End Sub
 #End Region
