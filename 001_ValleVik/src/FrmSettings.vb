@@ -186,8 +186,8 @@ Public Class FrmSettings
             ' Escreve as Configurações de Proxy
             If chbEnable.Checked Then
                 ' Four dot-separated groups of one to three digits, where a three-digit group must
-                ' start with 1 or 2. IsMatch passes if such a run appears anywhere in the text.
-                Dim exp As New Regex("[1-2]?\d{1,2}\.[1-2]?\d{1,2}\.[1-2]?\d{1,2}\.[1-2]?\d{1,2}")
+                ' start with 1 or 2. IsMatch passes only if the whole text is such an address.
+                Dim exp As New Regex("^[1-2]?\d{1,2}\.[1-2]?\d{1,2}\.[1-2]?\d{1,2}\.[1-2]?\d{1,2}$")
                 ' The culture is already assigned to SClass above, so leaving here keeps it there
                 ' without writing the settings.
                 If Not exp.IsMatch(txtIP.Text) Then
