@@ -47,6 +47,7 @@ Public Class FrmTelemetriaComparativo
             GridControlTlm.DataSource = dt
 
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, "GetReport", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
 
