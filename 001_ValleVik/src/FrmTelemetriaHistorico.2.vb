@@ -69,6 +69,7 @@ Partial Public Class FrmTelemetriaHistorico
             GridControlMot.DataSource = dtm
             GridControlMot.RefreshDataSource()
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "GetDrivers", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             HideProgressWindow()
         End Try
@@ -86,6 +87,7 @@ Partial Public Class FrmTelemetriaHistorico
             GridControlTlm.DataSource = dtt
             DrawChart()
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "GetTelemetry", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             HideProgressWindow()
         End Try
