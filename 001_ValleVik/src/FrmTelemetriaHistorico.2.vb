@@ -104,6 +104,9 @@ Partial Public Class FrmTelemetriaHistorico
             ' Cleared before the checks so the last selection's markers never stay behind when the
             ' new row has no position.
             MapCtrl.ClearMap()
+            ' The last reading's address goes too, and a lookup still under way for it is ignored.
+            LblAddress.Text = ""
+            AddressRequestId += 1
             Dim row As DSHelios.TelemetryRow, previousRow As DSHelios.TelemetryRow, currentRow As DSHelios.TelemetryRow
             If rowHandle = 0 Then
                 ShowProgressWindow("Aguarde", My.Resources.Resource.frmHistorico_relatorio_dados)

@@ -132,10 +132,15 @@ Partial Public Class FrmTelemetriaHistorico
 
 #Region "Endereços"
 
+    ' Number of the latest address lookup; an older lookup that finishes later is ignored.
+    Private AddressRequestId As Integer = 0
+
     ''' <summary>Obtém o endereço correspondente às coordenadas e o exibe</summary>
     ''' <param name="lat">The lat.</param>
     ''' <param name="lon">The lon.</param>
     Private Async Sub GetAddress(lat As Single, lon As Single)
+        AddressRequestId += 1
+        Dim RequestId As Integer = AddressRequestId
         'Busca de endereço
         Try
             'Vars diversas
@@ -144,8 +149,9 @@ Partial Public Class FrmTelemetriaHistorico
 
             ' The Await resumes on the UI thread, so LblAddress can be set directly below.
             ReverseGeocodeResponse = Await MapAPI.Geocoder.ReverseGeocode(lat, lon)
+            If RequestId <> AddressRequestId Then Exit Sub
 
-            ' Any status other than "OK" is reported, and the label keeps its previous text.
+            ' Any status other than "OK" is reported, and the label stays empty.
             If ReverseGeocodeResponse.Status = "OK" Then
                 Address = ReverseGeocodeResponse.Address.FullAddress
             Else
@@ -157,6 +163,9 @@ Partial Public Class FrmTelemetriaHistorico
             End If
 
         Catch ex As Exception
+            If RequestId = AddressRequestId Then
+                MessageBox.Show("Falha na obtenção de endereço: " & ex.Message)
+            End If
         End Try
     End Sub
 
