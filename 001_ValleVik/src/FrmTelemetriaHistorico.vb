@@ -93,13 +93,13 @@ Partial Public Class FrmTelemetriaHistorico
     ''' Alpha 100 of 255 is about 39 percent opacity, so shapes drawn underneath stay visible
     ''' through the 3 pixel line.
     ''' </summary>
-    Dim Pen1 As New Pen(New SolidBrush(Color.FromArgb(100, Color.Green)), 3)
-    Dim Pen2 As New Pen(New SolidBrush(Color.FromArgb(100, Color.Red)), 3)
+    Dim Pen1 As New Pen(Color.FromArgb(100, Color.Green), 3)
+    Dim Pen2 As New Pen(Color.FromArgb(100, Color.Red), 3)
     ''' <summary>
     ''' Alpha 200 is about 78 percent opacity at width 5. This pen draws heavier and more solid than
     ''' the green and red ones.
     ''' </summary>
-    Dim Pen3 As New Pen(New SolidBrush(Color.FromArgb(200, Color.RoyalBlue)), 5)
+    Dim Pen3 As New Pen(Color.FromArgb(200, Color.RoyalBlue), 5)
     ''' <summary>
     ''' Alpha 20 is about 8 percent opacity. Fills made with these brushes only tint the area, so
     ''' the map detail under them stays readable.
@@ -129,6 +129,13 @@ Partial Public Class FrmTelemetriaHistorico
         ' be Nothing when no designer component needed one.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
+        End If
+        If disposing Then
+            Pen1.Dispose()
+            Pen2.Dispose()
+            Pen3.Dispose()
+            Brush1.Dispose()
+            Brush2.Dispose()
         End If
         ' The base call disposes the child controls and the window handle. It must run on both
         ' paths.
