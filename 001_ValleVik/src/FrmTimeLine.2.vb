@@ -54,12 +54,12 @@ Partial Public Class FrmTimeLine
             ' The module-level event holds a reference to this form until RemoveHandler in
             ' FormClosing runs. Tasks and dte are created first, so they already exist when the
             ' first event arrives.
+            If IsDisposed Then Return
             AddHandler ModMain.DClass.NewEventReceived, AddressOf OnEventReceived
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, Text)
         Finally
-            ' This restores the cursor whether or not loading failed, since errors are swallowed
-            ' above.
+            ' This restores the cursor whether or not loading failed.
             Cursor.Current = System.Windows.Forms.Cursors.Default
         End Try
     End Sub
