@@ -387,6 +387,7 @@ Partial Public Class FrmTimeLine
                     ' follows the current culture.
                     Dim hor1 As String = DateAdd(DateInterval.Hour, Convert.ToDouble(-SpinEdit1.Value), da)
                     Dim hor2 As String = DateAdd(DateInterval.Hour, Convert.ToDouble(SpinEdit2.Value), da)
+                    If sFilter.Length > 0 Then sFilter &= " AND "
                     sFilter &= String.Format("[FixedArrivalTime] >= '{0}' AND [FixedArrivalTime] <= '{1}'", hor1, hor2)
                 ElseIf cCol.FilterInfo.FilterString <> "" Then
                     If sFilter.Length > 0 Then sFilter &= " AND "
@@ -407,7 +408,9 @@ Partial Public Class FrmTimeLine
     ''' </summary>
     Private Sub OnEventReceived(ByVal dr As DSHelios.EventsRow)
         Try
-            Tasks.Enqueue(dr)
+            SyncLock Tasks.SyncRoot
+                Tasks.Enqueue(dr)
+            End SyncLock
             If BWorker.IsBusy = False Then
                 BWorker.WorkerReportsProgress = True
                 BWorker.RunWorkerAsync()
@@ -433,10 +436,14 @@ Partial Public Class FrmTimeLine
                     End SyncLock
                     UpdateInfo(dre)
                 Catch ex As Exception
-                    If bShowError Then MessageBox.Show(Me, ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If bShowError Then MessageBox.Show(ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End While
         End SyncLock
+    End Sub
+
+    Private Sub BWorker_RestartIfPending(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWorker.RunWorkerCompleted
+        If Tasks.Count > 0 AndAlso BWorker.IsBusy = False Then BWorker.RunWorkerAsync()
     End Sub
 
 #End Region
