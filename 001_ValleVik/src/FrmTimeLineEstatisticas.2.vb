@@ -20,7 +20,7 @@ Partial Public Class FrmTimeLineEstatisticas
         ' case where neither index changed, since no event fires then. The year lookup passes an
         ' Integer, so it matches only if the year items are stored as Integer, not as text; with
         ' no match the index becomes -1. Exceptions from the triggered handlers surface here and
-        ' the empty Catch swallows them, so nothing is shown to the user. Index 4 is May, passed
+        ' the Catch shows their message to the user. Index 4 is May, passed
         ' on as month 5.
         Try
             '* Muda para o separador com o filtro mensal
@@ -35,7 +35,7 @@ Partial Public Class FrmTimeLineEstatisticas
             GetMonthStatistics(CInt(CboF2Ano.Text), CboF2Mes.SelectedIndex + 1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
