@@ -19,7 +19,7 @@ Partial Public Class FrmTimeLineEstatisticas
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             ' Runs even when the load throws, so the wait state is always undone.
@@ -84,6 +84,7 @@ Partial Public Class FrmTimeLineEstatisticas
             LblF1Total.Text = TotalAno
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             ' Runs even when the load throws, so the progress window and wait cursor never stay up
@@ -225,6 +226,7 @@ Partial Public Class FrmTimeLineEstatisticas
             LblF2Total.Text = TotalMes
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             ' Runs even when the load throws, so the progress window and wait cursor never stay up
