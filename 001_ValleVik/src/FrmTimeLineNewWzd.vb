@@ -441,9 +441,9 @@ Public Class FrmTimeLineNewWzd
 
     Private Function Executar() As Boolean
         Try
-            ' RotIx is checked in both modes, including the new-route path where RotIx is
-            ' otherwise unused.
-            If Me.RotIx < 0 Then
+            ' RotIx is checked only in the existing-route mode. The new-route path does not use
+            ' RotIx.
+            If Me.MenuIndex = 0 AndAlso Me.RotIx < 0 Then
                 MessageBox.Show(Me, My.Resources.Resource.frmRotaObc_select_route, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
                 Return True
             End If
