@@ -161,13 +161,13 @@ Public Class FrmTimeLineReason
                     End If
                 End If
 
-                ' The row is marked unchanged because the database is written by
-                ' SetScheduleDelayReasons below, not through the dataset.
-                dr.AcceptChanges()
-                DSHelios.AcceptChanges()
-
                 ' Both IDs are sent, since a change on one side may also have changed the other.
                 DClass.SetScheduleDelayReasons(dr.ScheduleID, dr.SequenceID, dr.ArrivalDelayReasonID, dr.DepartureDelayReasonID)
+
+                ' The row is marked unchanged because the database is written by
+                ' SetScheduleDelayReasons above, not through the dataset.
+                dr.AcceptChanges()
+                DSHelios.AcceptChanges()
 
 
                 Dim DRH As Integer = GridViewSchedule.FocusedRowHandle
@@ -178,8 +178,9 @@ Public Class FrmTimeLineReason
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(Me, If(bShowError, ex.ToString, ex.Message), "RepositoryCboArrival_EditValueChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            GridControlSchedule.Enabled = True
             HideProgressWindow()
         End Try
     End Sub
@@ -248,10 +249,10 @@ Public Class FrmTimeLineReason
                 End If
 
 
+                DClass.SetScheduleDelayReasons(dr.ScheduleID, dr.SequenceID, dr.ArrivalDelayReasonID, dr.DepartureDelayReasonID)
+
                 dr.AcceptChanges()
                 DSHelios.AcceptChanges()
-
-                DClass.SetScheduleDelayReasons(dr.ScheduleID, dr.SequenceID, dr.ArrivalDelayReasonID, dr.DepartureDelayReasonID)
 
 
                 Dim DRH As Integer = GridViewSchedule.FocusedRowHandle
@@ -261,8 +262,9 @@ Public Class FrmTimeLineReason
                 GridControlSchedule.Enabled = True
             End If
         Catch ex As Exception
-
+            MessageBox.Show(Me, If(bShowError, ex.ToString, ex.Message), "RepositoryCboDeparture_EditValueChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            GridControlSchedule.Enabled = True
             HideProgressWindow()
         End Try
     End Sub
@@ -316,15 +318,16 @@ Public Class FrmTimeLineReason
                 DSHelios.Merge(DClass.GetSchedulesDelaysByDate(ScheduleDate))
                 GridControlSchedule.RefreshDataSource()
                 GridControlSchedule.ForceInitialize()
-
+            End If
+        Catch ex As Exception
+            MessageBox.Show(Me, If(bShowError, ex.ToString, ex.Message), "GetDaySchedule", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If Not InvokeRequired Then
                 BtnOntem.Enabled = True
                 BtnAmanha.Enabled = True
                 DateEditDay.Enabled = True
                 BtnAtualizar.Enabled = True
             End If
-        Catch ex As Exception
-            If bShowError Then MessageBox.Show(Me, ex.ToString, "GetDaySchedule", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Finally
             HideProgressWindow()
             Cursor.Current = Cursors.Default
         End Try
@@ -349,6 +352,7 @@ Public Class FrmTimeLineReason
                 RepositoryCboDeparture.Items.Add(New DepartureDelayReasonClass(drd.DepartureDelayReasonID, drd.DepartureDelayReason))
             Next
         Catch ex As Exception
+            MessageBox.Show(Me, If(bShowError, ex.ToString, ex.Message), "GetDelayReasons", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
