@@ -297,6 +297,7 @@ Public Class FrmTimeLineRptWizard
             Me.Routes2BindingSource.DataSource = dt2
 
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             Me.HideProgressWindow()
         End Try
@@ -449,6 +450,7 @@ Public Class FrmTimeLineRptWizard
             Report.ShowPreview()
 
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             System.Windows.Forms.Cursor.Current = Cursors.Default
         End Try
@@ -646,6 +648,7 @@ Public Class FrmTimeLineRptWizard
             Report.ShowPreview()
 
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             System.Windows.Forms.Cursor.Current = Cursors.Default
         End Try
@@ -727,11 +730,10 @@ Public Class FrmTimeLineRptWizard
                     ' Checked route IDs are joined with "|" and no trailing separator; routes 4, 7
                     ' and 12 give "4|7|12".
                     Dim ordemServicoIDs As String = ""
-                    ' The loop variable is the field dr2, so after the loop it refers to the last
-                    ' row of dt2 until the focus moves again.
-                    For Each dr2 In Me.dt2
-                        If dr2.Selected = True Then
-                            ordemServicoIDs &= IIf(ordemServicoIDs.Length > 0, "|", "") & dr2.RouteID
+                    ' The loop variable is local, so the field dr2 keeps following the focused row.
+                    For Each dr As DSHelios.Routes2Row In Me.dt2
+                        If dr.Selected = True Then
+                            ordemServicoIDs &= IIf(ordemServicoIDs.Length > 0, "|", "") & dr.RouteID
                         End If
                     Next
                     ' With no route checked, the report is not built and the user is asked to
