@@ -151,11 +151,12 @@ Public Class FrmUnidadesCadastrar
     ''' </summary>
     Private Sub Gravar()
 
+        Dim listDone As ArrayList = New ArrayList
+
         Try
 
-            ' Text made only of blanks passes this check. Every line is then skipped and the
-            ' success message still shows.
-            If Me.txtUnidades.Text.Length = 0 Then
+            ' Text made only of blanks is treated as empty.
+            If Me.txtUnidades.Text.Trim.Length = 0 Then
                 MessageBox.Show("Preencha a lista de unidades antes de prosseguir!",
                                 My.Resources.Resource.msgBoxCaptionError,
                                 MessageBoxButtons.OK)
@@ -201,6 +202,7 @@ Public Class FrmUnidadesCadastrar
                 If item.Length <> 0 Then
                     If DClass.NewUnit(domain, hdr, item, status) Then
                         it += 1
+                        listDone.Add(item)
                     Else
                         listError.Add(item)
                     End If
@@ -232,6 +234,17 @@ Public Class FrmUnidadesCadastrar
             End If
 
         Catch ex As Exception
+            If listDone.Count > 0 Then
+                Dim rest As New List(Of String)
+                For Each line As String In Me.txtUnidades.Text.Split(ControlChars.Cr)
+                    If line.Trim.Length <> 0 AndAlso Not listDone.Contains(line.Trim) Then rest.Add(line.Trim)
+                Next
+                Me.txtUnidades.Text = String.Join(vbCrLf, rest)
+            End If
+            MessageBox.Show(ex.Message,
+                            My.Resources.Resource.msgBoxCaptionError,
+                            MessageBoxButtons.OK,
+                            MessageBoxIcon.Error)
         End Try
     End Sub
 
