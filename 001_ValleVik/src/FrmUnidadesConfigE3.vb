@@ -134,12 +134,11 @@ Public Class FrmUnidadesConfigE3
                         NudHibAcordar.Value = CDec(dru.Value)
                     Case 132 'hibernacao sensib de movimento
                         Select Case dru.Value
-                            ' "0" means motion sensing is off. The track bar is moved away from
-                            ' the real levels, which start at 1, and ClearUnitSettings uses 4
-                            ' instead.
+                            ' "0" means motion sensing is off. The track bar is set to the same
+                            ' level ClearUnitSettings uses, 4.
                             Case "0"
                                 ChkHibMovDesabilitado.Checked = True
-                                TbcHibSensibilidade.Value = 15
+                                TbcHibSensibilidade.Value = 4
                             Case Else
                                 ChkHibMovDesabilitado.Checked = False
                                 TbcHibSensibilidade.Value = CInt(dru.Value)
@@ -422,7 +421,9 @@ Public Class FrmUnidadesConfigE3
     Private Sub OnEventReceived(ByVal dr As DSHelios.EventsRow)
         Try
             If dr Is Nothing Then Return
-            Tasks.Enqueue(dr)
+            SyncLock Tasks.SyncRoot
+                Tasks.Enqueue(dr)
+            End SyncLock
             If Not BWorker.IsBusy Then
                 ' ReportProgress throws InvalidOperationException unless this is True. The
                 ' designer already sets it; this keeps it so before each run.
@@ -440,7 +441,7 @@ Public Class FrmUnidadesConfigE3
     ''' </summary>
     Private Sub BWorker_DoWork(sender As Object, e As DoWorkEventArgs) Handles BWorker.DoWork
         SyncLock obj
-            While (Tasks.Count > 0 And e.Cancel = False)
+            While (Tasks.Count > 0 And Not BWorker.CancellationPending)
                 Try
                     BWorker.ReportProgress(Tasks.Count)
                     SyncLock Tasks.SyncRoot
@@ -453,6 +454,7 @@ Public Class FrmUnidadesConfigE3
                     If bShowError Then MessageBox.Show(Me, ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End While
+            e.Cancel = BWorker.CancellationPending
         End SyncLock
     End Sub
 
