@@ -303,7 +303,7 @@ Partial Class FrmUnidadesConfigEasy
         'NudSrvPorta
         '
         Me.NudSrvPorta.Location = New System.Drawing.Point(226, 229)
-        Me.NudSrvPorta.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NudSrvPorta.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.NudSrvPorta.Name = "NudSrvPorta"
         Me.NudSrvPorta.Size = New System.Drawing.Size(64, 21)
         Me.NudSrvPorta.TabIndex = 23
