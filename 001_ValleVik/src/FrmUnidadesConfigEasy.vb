@@ -130,8 +130,7 @@ Public Class FrmUnidadesConfigEasy
 
                         Case 72 ' Servidor Porta
                             Me.NudSrvPorta.Minimum = dru.Minimum
-                            ' Replaces the designer limit of 255 with the unit's own limit, so
-                            ' real port numbers fit.
+                            ' Replaces the designer limit with the unit's own limit.
                             Me.NudSrvPorta.Maximum = dru.Maximum
                             Me.NudSrvPorta.Value = dru.Value
 
@@ -284,11 +283,11 @@ Public Class FrmUnidadesConfigEasy
     Private Sub BtnSetRastreamento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSetRastreamento.Click
         Try
             If MessageBox.Show(Me, "Confirma envio desse comando?", "Pedido de Confirmação", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
-                ' The three intervals go in this order: movement, emergency, sync. The Disabled
-                ' checkboxes are not read here; the spinner values are sent.
-                Par1 = NudMovimento.Value
-                Par2 = NudEmergencia.Value
-                Par3 = NudSincronismo.Value
+                ' The three intervals go in this order: movement, emergency, sync. A ticked
+                ' Disabled checkbox sends 0 in place of the spinner value.
+                Par1 = If(ChkMovimento.Checked, 0D, NudMovimento.Value)
+                Par2 = If(ChkEmergencia.Checked, 0D, NudEmergencia.Value)
+                Par3 = If(ChkSincronismo.Checked, 0D, NudSincronismo.Value)
 
                 rvs = ModMain.DClass.NewCommand(557, UnitID, "", Par1, Par2, Par3, "", "", "", "", "", "", "")
                 If rvs.ErrID = 0 Then
@@ -318,7 +317,7 @@ Public Class FrmUnidadesConfigEasy
     Private Sub BtnSetVelocidade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSetVelocidade.Click
         Try
             If MessageBox.Show(Me, "Confirma envio desse comando?", "Pedido de Confirmação", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
-                Par1 = NudVelocidade.Value
+                Par1 = If(ChkVelocidade.Checked, 0D, NudVelocidade.Value)
                 rvs = ModMain.DClass.NewCommand(519, UnitID, "", Par1, "", "", "", "", "", "", "", "", "")
                 If rvs.ErrID = 0 Then
                 End If
@@ -352,15 +351,17 @@ Public Class FrmUnidadesConfigEasy
     Private Sub OnEventReceived(dr As DSHelios.EventsRow)
         Try
             If (dr IsNot Nothing) Then
-                Tasks.Enqueue(dr)
+                SyncLock (Tasks.SyncRoot)
+                    Tasks.Enqueue(dr)
 
-                ' A worker that is already running keeps draining the queue, so the new item is
-                ' picked up without a second start.
-                If Not BWorker.IsBusy Then
-                    ' ReportProgress throws InvalidOperationException unless this flag is True.
-                    BWorker.WorkerReportsProgress = True
-                    BWorker.RunWorkerAsync()
-                End If
+                    ' A worker that is already running keeps draining the queue, so the new item is
+                    ' picked up without a second start.
+                    If Not BWorker.IsBusy Then
+                        ' ReportProgress throws InvalidOperationException unless this flag is True.
+                        BWorker.WorkerReportsProgress = True
+                        BWorker.RunWorkerAsync()
+                    End If
+                End SyncLock
             End If
         Catch ex As Exception
             If ModMain.bShowError Then
@@ -372,7 +373,7 @@ Public Class FrmUnidadesConfigEasy
     Private Sub BWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BWorker.DoWork
         ' Serialises runs of the loop so two passes never process the queue at once.
         SyncLock (obj)
-            While Me.Tasks.Count > 0 And Not e.Cancel
+            While Me.Tasks.Count > 0 And Not BWorker.CancellationPending
                 Try
                     ' Reports the count still queued, including the item about to be taken. For 3
                     ' queued items it reports 3, then 2, then 1.
@@ -389,10 +390,11 @@ Public Class FrmUnidadesConfigEasy
                     Me.UpdateInterface(dr)
                 Catch ex As Exception
                     If ModMain.bShowError Then
-                        MessageBox.Show(Me, ex.ToString(), "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(ex.ToString(), "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 End Try
             End While
+            e.Cancel = BWorker.CancellationPending
         End SyncLock
     End Sub
 
@@ -412,6 +414,11 @@ Public Class FrmUnidadesConfigEasy
         Else
             RaiseEvent ShowWindowPanel("OK")
         End If
+        SyncLock (Tasks.SyncRoot)
+            If Not MeClosing AndAlso Tasks.Count > 0 AndAlso Not BWorker.IsBusy Then
+                BWorker.RunWorkerAsync()
+            End If
+        End SyncLock
     End Sub
 
     Private Sub UpdateInterface(dr As DSHelios.EventsRow)
