@@ -99,6 +99,10 @@ Public Class FrmUnidadesConfigHM
 
     Private Sub ClearUnitSettings()
         Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New MethodInvoker(AddressOf ClearUnitSettings))
+                Return
+            End If
             RadGpsDesabilitado.Checked = False
             RadGpsLocation.Checked = False
             RadGpsNmea.Checked = False
@@ -191,14 +195,16 @@ Public Class FrmUnidadesConfigHM
             ' Null rows are dropped so the worker never dequeues Nothing.
             If Not dr Is Nothing Then
 
-                Me.Tasks.Enqueue(dr)
+                SyncLock Me.Tasks.SyncRoot
+                    Me.Tasks.Enqueue(dr)
 
-                ' A run already in progress picks up the new row from the queue, so a second
-                ' RunWorkerAsync is needed only when the worker is idle.
-                If Not Me.BWorker.IsBusy Then
-                    BWorker.WorkerReportsProgress = True
-                    BWorker.RunWorkerAsync()
-                End If
+                    ' A run already in progress picks up the new row from the queue, so a second
+                    ' RunWorkerAsync is needed only when the worker is idle.
+                    If Not Me.BWorker.IsBusy Then
+                        BWorker.WorkerReportsProgress = True
+                        BWorker.RunWorkerAsync()
+                    End If
+                End SyncLock
             End If
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "onEventReceived", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -211,9 +217,9 @@ Public Class FrmUnidadesConfigHM
         ' Serializes whole DoWork runs; the inner SyncLock on Tasks.SyncRoot guards only the
         ' dequeue.
         SyncLock obj
-            ' Drains every queued event in one run and stops when the queue is empty or e.Cancel
-            ' is set.
-            While Tasks.Count > 0 And Not e.Cancel
+            ' Drains every queued event in one run and stops when the queue is empty or
+            ' cancellation is requested.
+            While Tasks.Count > 0 And Not BWorker.CancellationPending
                 Try
                     ' Reports the count still queued, including the row about to be taken.
                     BWorker.ReportProgress(Tasks.Count)
@@ -228,6 +234,7 @@ Public Class FrmUnidadesConfigHM
                     If bShowError Then MessageBox.Show(Me, ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End While
+            If BWorker.CancellationPending Then e.Cancel = True
         End SyncLock
     End Sub
     Private Sub BWorker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BWorker.ProgressChanged
@@ -242,6 +249,12 @@ Public Class FrmUnidadesConfigHM
         Else
             RaiseEvent ShowWindowPanel("OK")
         End If
+        ' Rows queued after the last loop check are picked up by a new run.
+        SyncLock Tasks.SyncRoot
+            If Not MeClosing AndAlso Tasks.Count > 0 AndAlso Not BWorker.IsBusy Then
+                BWorker.RunWorkerAsync()
+            End If
+        End SyncLock
     End Sub
 
     Private Sub UpdateInterface(ByVal dr As DSHelios.EventsRow)
