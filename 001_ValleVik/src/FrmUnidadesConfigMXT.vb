@@ -78,6 +78,7 @@ Public Class FrmUnidadesConfigMXT
             Dim cbe As New RepositoryItemComboBox
 
             dt = DClass.GetUnitConfig(UnID)
+            VGridControl1.Rows.Clear()
 
             ' Only rows with CategoryID 8 produce grid rows. The other category branches are
             ' empty.
@@ -168,13 +169,15 @@ Public Class FrmUnidadesConfigMXT
             ' Nothing rows are ignored, not queued.
             If dr Is Nothing Then Exit Sub
 
-            Tasks.Enqueue(dr)
-            ' A worker that is already running picks up the new item in its loop, so one is
-            ' started only when idle.
-            If Not BWorker.IsBusy() Then
-                BWorker.WorkerReportsProgress = True
-                BWorker.RunWorkerAsync()
-            End If
+            SyncLock Tasks.SyncRoot
+                Tasks.Enqueue(dr)
+                ' A worker that is already running picks up the new item in its loop, so one is
+                ' started only when idle.
+                If Not BWorker.IsBusy() Then
+                    BWorker.WorkerReportsProgress = True
+                    BWorker.RunWorkerAsync()
+                End If
+            End SyncLock
         Catch ex As Exception
             If bShowError Then
                 MessageBox.Show(Me, ex.ToString, "onEventReceived", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -185,7 +188,7 @@ Public Class FrmUnidadesConfigMXT
     Private Sub BWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BWorker.DoWork
         ' Holding obj for the whole loop lets only one drain run at a time.
         SyncLock obj
-            While Tasks.Count > 0 And e.Cancel = False
+            While Tasks.Count > 0 And BWorker.CancellationPending = False
                 Try
                     ' Reports the count that still includes the item about to be taken. With 3
                     ' queued, it reports 3 before the first dequeue.
@@ -199,7 +202,7 @@ Public Class FrmUnidadesConfigMXT
                     UpdateInterface(dr)
                 Catch ex As Exception
                     If bShowError Then
-                        MessageBox.Show(Me, ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 End Try
             End While
@@ -217,6 +220,9 @@ Public Class FrmUnidadesConfigMXT
         Else
             RaiseEvent ShowWindowPanel("OK")
         End If
+        SyncLock Tasks.SyncRoot
+            If Not MeClosing AndAlso Tasks.Count > 0 AndAlso Not BWorker.IsBusy() Then BWorker.RunWorkerAsync()
+        End SyncLock
     End Sub
 
     Private Sub UpdateInterface(ByVal dr As DSHelios.EventsRow)
