@@ -40,15 +40,17 @@ Partial Public Class FrmUnidadesConfigST
             ' Nothing rows are ignored and never reach the queue.
             If dr IsNot Nothing Then
                 'Manda Processar a mensagem
-                Tasks.Enqueue(dr)
-                ' When the worker is already busy, the running DoWork loop rechecks Count and
-                ' picks up the new row in the same pass.
-                If Not BWorker.IsBusy Then
-                    ' ReportProgress throws unless WorkerReportsProgress is True, so it is set
-                    ' before every start.
-                    BWorker.WorkerReportsProgress = True
-                    BWorker.RunWorkerAsync()
-                End If
+                SyncLock Tasks.SyncRoot
+                    Tasks.Enqueue(dr)
+                    ' When the worker is already busy, the running DoWork loop rechecks Count and
+                    ' picks up the new row, or RunWorkerCompleted starts a new run for it.
+                    If Not BWorker.IsBusy Then
+                        ' ReportProgress throws unless WorkerReportsProgress is True, so it is set
+                        ' before every start.
+                        BWorker.WorkerReportsProgress = True
+                        BWorker.RunWorkerAsync()
+                    End If
+                End SyncLock
             End If
         Catch ex As Exception
             If bShowError Then
@@ -60,9 +62,9 @@ Partial Public Class FrmUnidadesConfigST
 
     Private Sub BWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWorker.DoWork
         SyncLock obj
-            ' Drains the queue until it is empty or e.Cancel is set, so rows queued during the run
+            ' Drains the queue until it is empty or cancellation is requested, so rows queued during the run
             ' are handled without a restart.
-            While (Me.Tasks.Count > 0 And (e.Cancel = False))
+            While (Me.Tasks.Count > 0 And Not BWorker.CancellationPending)
                 Try
                     ' The count is taken before the dequeue, so three queued rows report 3, then
                     ' 2, then 1; it is an item count, not a percentage.
@@ -80,6 +82,7 @@ Partial Public Class FrmUnidadesConfigST
                     End If
                 End Try
             End While
+            e.Cancel = BWorker.CancellationPending
         End SyncLock
     End Sub
 
@@ -96,6 +99,12 @@ Partial Public Class FrmUnidadesConfigST
         Else
             RaiseEvent ShowWindowPanel("OK")
         End If
+        SyncLock Me.Tasks.SyncRoot
+            If Not e.Cancelled AndAlso Not BWorker.CancellationPending AndAlso Me.Tasks.Count > 0 AndAlso Not BWorker.IsBusy Then
+                BWorker.WorkerReportsProgress = True
+                BWorker.RunWorkerAsync()
+            End If
+        End SyncLock
     End Sub
 
     Private Sub UpdateInterface(ByVal dr As DSHelios.EventsRow)
