@@ -435,9 +435,9 @@ Partial Public Class FrmUnidadesConfigTK
         TxtVidNome.Text = TxtVidNome.Text.Trim
         TxtVidEndereco.Text = TxtVidEndereco.Text.Trim
 
-        ' Only name and address are checked here; the channel is taken from the current combo text
-        ' as it stands.
-        If TxtVidNome.Text.Length = 0 Or TxtVidEndereco.Text.Length = 0 Then
+        ' Name and address must be filled in, and the current combo text must be numeric before
+        ' it is taken as the channel.
+        If TxtVidNome.Text.Length = 0 Or TxtVidEndereco.Text.Length = 0 Or Not IsNumeric(CboVidCanal.Text) Then
             MessageBox.Show(My.Resources.Resource.parametro, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
