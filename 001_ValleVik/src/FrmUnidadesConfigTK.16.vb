@@ -138,7 +138,7 @@ Partial Public Class FrmUnidadesConfigTK
     Private Sub OnEventReceived(ByVal dr As DSHelios.EventsRow)
         Try
             ' A running worker keeps looping while Tasks has items, so it also picks up this new
-            ' row without a restart.
+            ' row; one that comes after its loop ended is taken by the restart in RunWorkerCompleted.
             If dr IsNot Nothing Then
                 'insere no fim da fila
                 Tasks.Enqueue(dr)
@@ -175,7 +175,7 @@ Partial Public Class FrmUnidadesConfigTK
 
                     UpdateInterface(dr)
                 Catch ex As Exception
-                    If ModMain.bShowError = True Then MessageBox.Show(Me, ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If ModMain.bShowError = True Then MessageBox.Show(ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             Loop
         End SyncLock
@@ -195,6 +195,12 @@ Partial Public Class FrmUnidadesConfigTK
             RaiseEvent ShowWindowPanel("Cancelado pelo usuário.")
         Else
             RaiseEvent ShowWindowPanel("OK")
+        End If
+
+        'Reinicia se chegaram eventos enquanto o worker terminava
+        If Not MeClosing AndAlso Tasks.Count > 0 AndAlso Not BWorker.IsBusy Then
+            BWorker.WorkerReportsProgress = True
+            BWorker.RunWorkerAsync()
         End If
     End Sub
 #End Region
