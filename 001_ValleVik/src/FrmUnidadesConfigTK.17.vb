@@ -88,11 +88,12 @@ Partial Public Class FrmUnidadesConfigTK
                     Case 908
                         ' Event 908 carries many settings in one string: pairs separated by '|',
                         ' each written as ID=value, for example "TLTM=60|TLTRK=E". The pairs are
-                        ' applied in order and have no Try of their own. The first pair that
-                        ' throws jumps to the outer Catch, and every pair after it is skipped.
-                        ' Controls already set by earlier pairs keep their new values.
+                        ' applied in order, each in its own Try. A pair that throws is shown
+                        ' when bShowError is on and skipped, and the pairs after it are still
+                        ' applied. Controls already set by earlier pairs keep their new values.
                         Dim params() As String = dr.Parameters.Split("|")
                         For i As Integer = 0 To params.GetUpperBound(0)
+                            Try
                             ' A pair without '=' leaves param with a single element, so param(1)
                             ' throws IndexOutOfRangeException. This includes the empty entry
                             ' produced by a trailing '|'. A value that itself contains '=' keeps
@@ -101,7 +102,7 @@ Partial Public Class FrmUnidadesConfigTK
                             Dim varID As String = param(0).Trim
                             ' Both parts are trimmed, so " E " matches "E". Numeric settings go
                             ' through Convert.ToInt32, CInt, CDbl or CDec. These throw on empty or
-                            ' non-numeric text, which ends the loop.
+                            ' non-numeric text, which skips that pair.
                             Dim varvalor As String = param(1).Trim
 
                             Select Case varID
@@ -342,7 +343,7 @@ Partial Public Class FrmUnidadesConfigTK
                                 Case "PWGSM"
                                     ' PWGSM is the only coded radio setting parsed as a number
                                     ' first. "01" still selects code 1, while non-numeric text
-                                    ' throws and ends the loop. The other coded settings compare
+                                    ' throws and skips this pair. The other coded settings compare
                                     ' the raw text, so "00" does not match "0" there.
                                     Dim sw As Integer = Convert.ToInt32(varvalor)
                                     Select Case sw
@@ -1463,8 +1464,8 @@ Partial Public Class FrmUnidadesConfigTK
                                     CboSisVelocidade.SelectedIndex = Convert.ToInt32(varvalor)
 
                                 Case "UPTIME"
-                                    ' A non-numeric UPTIME value throws here and ends the
-                                    ' remaining pairs.
+                                    ' A non-numeric UPTIME value throws here and skips this
+                                    ' pair.
                                     Dim fuso As Integer = Convert.ToInt32(varvalor)
 
                                     ' UPTIME is a code, not a signed offset. 0 stays 0, 1–12
@@ -1616,6 +1617,11 @@ Partial Public Class FrmUnidadesConfigTK
                                 Case "ODPPK2", "OD07"
                                     SpinTrkPulsosTacRed.Value = CDec(varvalor)
                             End Select
+                            Catch ex As Exception
+                                If bShowError Then
+                                    MessageBox.Show(Me, ex.ToString, "UpdateInterface", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                End If
+                            End Try
 
                         Next
 
@@ -1624,8 +1630,8 @@ Partial Public Class FrmUnidadesConfigTK
             End If
 
         Catch ex As Exception
-            ' Any exception not caught inside a case ends up here, including the first failing
-            ' pair of a 908 event. With bShowError off it is dropped without any trace.
+            ' Any exception not caught inside a case or a 908 pair ends up here. With bShowError
+            ' off it is dropped without any trace.
             If bShowError Then
                 MessageBox.Show(Me, ex.ToString, "UpdateInterface", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
