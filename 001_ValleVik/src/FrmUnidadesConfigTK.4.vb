@@ -5,7 +5,7 @@ Partial Public Class FrmUnidadesConfigTK
 #Region "LOAD"
 
     Private Sub FrmUnidadesConfigTK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' If any step throws, the later steps are skipped silently: a failure in GetRules leaves
+        ' If any step throws, the later steps are skipped and the error is shown: a failure in GetRules leaves
         ' Tasks as Nothing and no event handler attached.
         Try
             XtraTabControl1.SelectedTabPage = TP_START
@@ -17,7 +17,7 @@ Partial Public Class FrmUnidadesConfigTK
             ' Tasks is created first, so it is already set when events start arriving.
             AddHandler DClass.NewEventReceived, AddressOf OnEventReceived
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
