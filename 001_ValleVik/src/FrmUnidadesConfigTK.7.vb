@@ -462,7 +462,7 @@ Partial Public Class FrmUnidadesConfigTK
     Private Sub BtnINPSetTrabalho3_Click(sender As Object, e As EventArgs) Handles BtnINPSetTrabalho3.Click
         Try
             Dim vES As Integer = 0
-            Select Case CboINPTrabalho1.SelectedIndex
+            Select Case CboINPTrabalho3.SelectedIndex
                 Case 0
                     vES = 267
                 Case 1
