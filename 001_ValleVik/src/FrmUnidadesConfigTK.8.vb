@@ -454,13 +454,13 @@ Partial Public Class FrmUnidadesConfigTK
     End Sub
 
     ''' <summary>
-    ''' Maps the selected index of CboINPTrabalho1 to command 270 or 271. Any other index, including
+    ''' Maps the selected index of CboINPTrabalho4 to command 270 or 271. Any other index, including
     ''' -1 for no selection, leaves vCod at 0, and 0 is what gets sent on confirmation.
     ''' </summary>
     Private Sub BtnINPSetTrabalho4_Click(sender As Object, e As EventArgs) Handles BtnINPSetTrabalho4.Click
         Try
             Dim vCod As Integer = 0
-            Select Case CboINPTrabalho1.SelectedIndex
+            Select Case CboINPTrabalho4.SelectedIndex
                 Case 0 : vCod = 270
                 Case 1 : vCod = 271
             End Select
