@@ -396,9 +396,13 @@ Partial Public Class FrmUnidadesRegras
             End If
 
         Catch ex As Exception
-            ' With bShowError off, any exception ends the save silently. The database and the list
+            ' With bShowError off, only the exception message is shown. The database and the list
             ' may then not reflect the attempt.
-            If bShowError = True Then MessageBox.Show(Me, ex.ToString, "SaveRule", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If bShowError = True Then
+                MessageBox.Show(Me, ex.ToString, "SaveRule", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Else
+                MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End Try
     End Sub
 
@@ -415,11 +419,13 @@ Partial Public Class FrmUnidadesRegras
             If LblRuleID.Text = Nothing Then Exit Sub
             Dim id As Integer = Convert.ToInt32(LblRuleID.Text)
             If DClass.DelRule(id) = True Then
-                ' Only the selected row is removed, and only when exactly one row is selected. The
-                ' row is not matched against id.
-                If LVRegras.SelectedIndices.Count = 1 Then
-                    LVRegras.Items(LVRegras.SelectedIndices.Item(0)).Remove()
-                End If
+                ' Only the first row whose text matches id is removed.
+                For aux As Integer = 0 To LVRegras.Items.Count - 1
+                    If LVRegras.Items(aux).Text = id Then
+                        LVRegras.Items(aux).Remove()
+                        Exit For
+                    End If
+                Next
                 ' The same recorded message as for a save is shown after a delete.
                 MessageBox.Show(Me, My.Resources.Resource.msgRecorded, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
