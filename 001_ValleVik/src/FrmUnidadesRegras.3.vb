@@ -460,7 +460,7 @@ Partial Public Class FrmUnidadesRegras
     Private Sub PopupContainerEditReferencia_QueryPopUp(sender As Object, e As CancelEventArgs) Handles PCEditReferencia.QueryPopUp
         Try
             Cursor.Current = Cursors.WaitCursor
-            CboTipo.Items.Clear()
+            If CboTipo.DataSource Is Nothing Then CboTipo.Items.Clear()
 
             ' The type list is rebuilt every time the popup opens.
             Tip = New ReferenciaTipoClass
