@@ -42,7 +42,11 @@ Public Class FrmUnidadesTransfer
                 RadSubdominio.Enabled = False
             End If
         Catch ex As Exception
-
+            RadPrimario.Checked = True
+            RadSubdominio.Enabled = False
+            If bShowError Then
+                MessageBox.Show(Me, ex.ToString, "GetSubDomains", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End Try
 
     End Sub
