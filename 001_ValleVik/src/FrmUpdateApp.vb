@@ -18,6 +18,15 @@ Public Class FrmUpdateApp
 
     End Sub
 
+    Private Sub FrmUpdateApp_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+
+        RemoveHandler ModUpdate.ExtractProgress, AddressOf Me.ExtractProgress
+        RemoveHandler ModUpdate.DownloadProgress, AddressOf Me.DownloadProgress
+        RemoveHandler ModUpdate.SetProgressInfo, AddressOf Me.SetProgressInfo
+        RemoveHandler ModUpdate.Cancelled, AddressOf Me.UpdateCancelled
+
+    End Sub
+
     ''' <summary>
     ''' These handlers have no InvokeRequired check, so ModUpdate must raise its events on the UI
     ''' thread. DoEvents then lets the form repaint between steps.
