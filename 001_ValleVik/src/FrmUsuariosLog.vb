@@ -136,7 +136,7 @@ Public Class FrmUsuariosLog
 
         Try
 
-            ' On failure the exception is swallowed and the grid keeps its previous rows.
+            ' On failure the grid is cleared and the error is shown when bShowError is set.
             Dim dt As DSHelios.UserLogDataTable = DClass.GetUserLogByUser(StartDateTime, EndDateTime, UserID)
 
             ' Only the binding source is swapped, and GridLog stays bound to UserLogBindingSource.
@@ -149,6 +149,12 @@ Public Class FrmUsuariosLog
 
         Catch ex As Exception
 
+            UserLogBindingSource.DataSource = Nothing
+            GridLog.RefreshDataSource()
+
+            If bShowError Then
+                MessageBox.Show(Me, ex.ToString, "GetUserLog", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
 
         End Try
 
@@ -169,6 +175,12 @@ Public Class FrmUsuariosLog
 
         Catch ex As Exception
 
+            UserLogBindingSource.DataSource = Nothing
+            GridLog.RefreshDataSource()
+
+            If bShowError Then
+                MessageBox.Show(Me, ex.ToString, "GetUserLog", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
 
         End Try
 
