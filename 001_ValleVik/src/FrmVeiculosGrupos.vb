@@ -206,6 +206,8 @@ Public Class FrmVeiculosGrupos
             End Select
 
         Catch ex As Exception
+            tbbGravar.Enabled = True
+            tbbExcluir.Enabled = True
             ' Errors are shown only when bShowError is set. Otherwise they are ignored.
             If bShowError Then
                 MessageBox.Show(Me, ex.ToString, "ToolBar1_ButtonClick", MessageBoxButtons.OK, MessageBoxIcon.Warning)
