@@ -320,6 +320,7 @@ Partial Public Class FrmVideo
                 ClearCameras()
                 ClearParamsState()
                 ClearCommands()
+                HideProgressWindow()
             End If
         Catch ex As Exception
             HideProgressWindow()
