@@ -69,7 +69,7 @@ Partial Public Class FrmVideo
 
         End Sub
         ''' <summary>
-        ''' Copies everything except ID, Volume and the player process, so a slot keeps its number
+        ''' Copies everything except ID and Volume, so a slot keeps its number
         ''' while taking another camera's data. The panel is shared by reference; both objects end
         ''' up holding the same Panel.
         ''' </summary>
@@ -81,6 +81,7 @@ Partial Public Class FrmVideo
             Me.Visible = src.Visible
             Me.Playing = src.Playing
             Me.VideoPanel = src.VideoPanel
+            Me.proc = src.proc
         End Sub
         ''' <summary>
         ''' Also copies ID, so ToCam1 can tell which slot the copy came from.
@@ -94,6 +95,7 @@ Partial Public Class FrmVideo
             Me.Visible = src.Visible
             Me.Playing = src.Playing
             Me.VideoPanel = src.VideoPanel
+            Me.proc = src.proc
         End Sub
         ''' <summary>
         ''' Slave-mode commands go to mplayer's standard input, one per line ending in LF. Returns
@@ -121,6 +123,7 @@ Partial Public Class FrmVideo
                     proc.Kill()
                 Catch
                 End Try
+                If proc IsNot Nothing Then proc.Dispose()
                 proc = New Process
                 proc.StartInfo.FileName = "mplayer"
                 proc.StartInfo.UseShellExecute = False
@@ -160,6 +163,7 @@ Partial Public Class FrmVideo
                         proc.StartInfo.Arguments = args & " " & Chr(34) & Me.Url & Chr(34)
                         proc.Start()
                         Me.Playing = True
+                        Return True
                     Catch ex As Exception
                         Dim msg As String = ex.Message
                         Return False
