@@ -129,8 +129,16 @@ Partial Class FrmVideo
                     If dre.MsgSource = "UNIT" Then
 
                         dre.GPSStatus = drEv.GPSStatus
-                        dre.Latitude = drEv.Latitude
-                        dre.Longitude = drEv.Longitude
+                        If drEv.IsLatitudeNull Then
+                            dre.SetLatitudeNull()
+                        Else
+                            dre.Latitude = drEv.Latitude
+                        End If
+                        If drEv.IsLongitudeNull Then
+                            dre.SetLongitudeNull()
+                        Else
+                            dre.Longitude = drEv.Longitude
+                        End If
                         dre.Heading = drEv.Heading
                         dre.Speed = drEv.Speed
                         dre.Ignition = drEv.Ignition
@@ -139,6 +147,10 @@ Partial Class FrmVideo
                         dre.Address = drEv.Address
 
                         If Not drEv.IsLatitudeNull AndAlso Not drEv.IsLongitudeNull Then
+
+                            If dre.RowState = DataRowState.Detached Then
+                                dte.Rows.Add(dre)
+                            End If
 
                             Dim address As String = ""
                             ' After the Await the method resumes on the form's context, so the
@@ -176,7 +188,7 @@ Partial Class FrmVideo
 
                     End If
 
-                    ' A new row is still Detached and is added to the table here. Added and
+                    ' A new row that is still Detached is added to the table here. Added and
                     ' Modified rows are accepted, which clears their pending state.
                     Select Case dre.RowState
 
