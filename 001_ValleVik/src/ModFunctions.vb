@@ -17,7 +17,7 @@ Module ModFunctions
 
     Declare Function PlaySound Lib "WINMM.DLL" Alias _
 "sndPlaySoundA" (ByVal lpszSoundName As String, ByVal _
-uFlags As Long) As Long
+uFlags As Integer) As Integer
 
 
     ''' <summary>
@@ -225,6 +225,7 @@ uFlags As Long) As Long
             Loop
             ' Only a seven-digit result gets a leading zero; e.g. "0A" gives "1010", which stays
             ' four digits long.
+            If binario Is Nothing Then binario = "0"
             If binario.Length = 7 Then binario = "0" & binario
             Return binario
         Catch ex As Exception
