@@ -155,6 +155,7 @@ Module ModMain
             myProcess.Start()
             StopApplication()
         Catch ex As Exception
+            ShowErrorWindow("UpdateApp", "Falha na atualização", ex.Message, ex.ToString)
         End Try
     End Sub
 
