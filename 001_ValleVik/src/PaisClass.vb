@@ -79,11 +79,12 @@ Public Class PaisClass
             Return Paises
 
         Catch ex As Exception
-            ' The Catch has no Return, so on failure the caller gets Nothing rather than a partial
-            ' list.
+            ' On failure the caller gets the list built so far (possibly partial) rather than
+            ' Nothing.
             If bShowError Then
                 MessageBox.Show(ex.ToString, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
+            Return Paises
         End Try
 
     End Function
