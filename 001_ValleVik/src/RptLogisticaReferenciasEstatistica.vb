@@ -7,8 +7,8 @@ Imports DevExpress.XtraReports.UI
 Public Class RptLogisticaReferenciasEstatistica
 
     Private Sub XrCellPercChegPontual_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles XrCellPercChegPontual.BeforePrint
-        ' If a column value cannot be converted, the empty catch leaves this handler without
-        ' writing any text.
+        ' If a column value cannot be converted, the catch clears the cell's text so that no
+        ' value from an earlier row remains.
         Try
             Dim Denominador As Integer = Convert.ToInt32(Me.GetCurrentColumnValue("ArrivalOnTime")) + Convert.ToInt32(Me.GetCurrentColumnValue("ArrivalLate"))
             ' A zero denominator becomes 1, so a reference point with no arrivals prints "0%"
@@ -19,6 +19,7 @@ Public Class RptLogisticaReferenciasEstatistica
             ' 0.777…, which prints as "78%".
             CType(sender, XRTableCell).Text = Percentual.ToString("0%")
         Catch ex As Exception
+            CType(sender, XRTableCell).Text = String.Empty
         End Try
     End Sub
 
