@@ -149,6 +149,7 @@ Partial Public Class FrmRotas
                             Catch ex As Exception
                                 HideProgressWindow()
                                 If bShowError Then MessageBox.Show(Me, ex.ToString, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                MessageBox.Show(Me, My.Resources.Resource.frmRoteiros_editar_erro, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             End Try
                         Else
 
