@@ -103,9 +103,10 @@ Public Class FrmRotasControle
 
         Try
 
-            Dim bkForm As New FrmTimeLineNewWzd
-            ' Modal, so the list reloads only after the wizard closes, whatever its result.
-            bkForm.ShowDialog()
+            Using bkForm As New FrmTimeLineNewWzd
+                ' Modal, so the list reloads only after the wizard closes, whatever its result.
+                bkForm.ShowDialog()
+            End Using
             GetRotasEmbarcadas()
 
         Catch ex As Exception
