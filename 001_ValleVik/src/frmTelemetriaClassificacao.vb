@@ -133,6 +133,7 @@ Partial Public Class FrmTelemetriaClassificacao
             End If
 
         Catch ex As Exception
+            MessageBox.Show(Me, ex.ToString, "GetData", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -141,12 +142,13 @@ Partial Public Class FrmTelemetriaClassificacao
             Dim bRefresh As Boolean
 
             bRefresh = DClass.SetTelemetryLimits(CInt(SpinEditBom.EditValue), CInt(SpinEditMedio.EditValue), CInt(SpinEditRuim.EditValue))
-            ' The confirmation appears only on a True result. False or an exception ends silently.
+            ' The confirmation appears only on a True result. False ends silently; an exception is reported.
             If bRefresh Then
                 MessageBox.Show(Me, My.Resources.Resource.msgRecorded, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
 
         Catch ex As Exception
+            MessageBox.Show(Me, ex.ToString, "SetData", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
