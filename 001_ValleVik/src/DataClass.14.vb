@@ -295,7 +295,7 @@ Partial Public Class DataClass
 
                     If ReAuthenticate() Then
                         'Executa novamente
-                        GetEventsByMsgID()
+                        Return GetEventsByMsgID()
                     End If
 
                     Exit Function

@@ -464,7 +464,7 @@ Partial Public Class DataClass
                     RaiseEvent ShowSystemPanel(ri.Description & " Reautenticando...")
 
                     If ReAuthenticate() Then
-                        GetCommandsByMsgID()
+                        Return GetCommandsByMsgID()
                     End If
 
                 Case Else
