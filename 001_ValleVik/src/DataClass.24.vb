@@ -38,7 +38,8 @@ Partial Public Class DataClass
                     'Sessão expirada
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...") 'Informa do acontecido
 
-                    If ReAuthenticate() = False Then Exit Select 'Reautentica
+                    If ReAuthenticate() Then Return NewScheduleItem(ScheduleID, SequenceID, ReferenceID, ArrivalTime, DepartureTime, Distance) 'Reautentica
+                    Return -1
                 Case Else
                     'Qualquer outro resultado
                     MessageBox.Show("Erro#: " & rInfo.ID & vbCrLf & "Descrição: " & rInfo.Description,
