@@ -63,7 +63,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        SetRule(RuleID, Rule, Status, MainPower, _
+                        Return SetRule(RuleID, Rule, Status, MainPower, _
                                 GPRS, InputMask, InputControl, _
                                 ReferenceID, ZoneControl, _
                                 MinSpeed, MaxSpeed, _
@@ -154,7 +154,7 @@ Partial Public Class DataClass
                     ' the request is not sent again.
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetUnitRules(UnitID)
+                        Return GetUnitRules(UnitID)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & rInfo.ID.ToString & vbNewLine & _
@@ -226,7 +226,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetTrackingAttributions()
+                        Return GetTrackingAttributions()
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & rInfo.ID.ToString & vbNewLine & _
@@ -350,7 +350,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        GetTrackingAttributions()
+                        Return GetTrackingAttributionsByUser(UserID)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & rInfo.ID.ToString & vbNewLine & _
@@ -391,8 +391,9 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        NewTrackingAttribution(UserID, RepID)
+                        Return NewTrackingAttribution(UserID, RepID)
                     End If
+                    Return -1
                 Case Else
                     MessageBox.Show("Erro#: " & rInfo.ID.ToString & vbNewLine & _
                                     "Descrição: " & rInfo.Description, _
@@ -426,7 +427,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
                     If ReAuthenticate() Then
-                        DelTrackingAttribution(UserID, RepID)
+                        Return DelTrackingAttribution(UserID, RepID)
                     End If
                 Case Else
                     MessageBox.Show("Erro#: " & rInfo.ID.ToString & vbNewLine & _
