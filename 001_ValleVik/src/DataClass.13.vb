@@ -205,6 +205,7 @@ Partial Public Class DataClass
                 Case 10
                     RaiseEvent ShowSystemPanel(RetInfo.Description + " Reautenticando...")
                     If ReAuthenticate() Then Return NewDriver(Driver, Address, Region, ZIP, Phone, EMail, Identification1, Identification2, Identification3, DriverLicense1, DriverLicense2, Category, Expires, BirthDate, Note, IButton, StatusID, CountryID, StateID, CityID)
+                    Return New NewItemStruct With {.ErrID = -1, .NewID = -1}
                 Case Else
                     MessageBox.Show("Erro#: " + RetInfo.ID.ToString + vbNewLine & "Descrição: " + RetInfo.Description, _
                                     "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
