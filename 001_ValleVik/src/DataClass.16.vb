@@ -264,11 +264,13 @@ Partial Public Class DataClass
 
                 Case 10 'Re-authenticate
                     RaiseEvent ShowSystemPanel(ri.Description & " Reautenticando...")
-                    ' If re-authentication fails, the Select is left without a Return, so the
-                    ' caller receives a default NewItemStruct rather than the -1 pair.
+                    ' If re-authentication fails, the caller receives the -1 pair.
                     If ReAuthenticate() Then
                         Return NewCommand(CmdID, UnitID, Schedule, Par1, Par2, Par3, Par4, Par5, Par6, Par7, Par8, Par9, Par10)
                     End If
+                    np.ErrID = -1
+                    np.NewID = -1
+                    Return np
                 Case Else
                     MessageBox.Show("Erro#: " & ri.ID.ToString & vbNewLine & "Descrição: " & ri.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     np.ErrID = -1
