@@ -400,6 +400,9 @@ Partial Public Class DataClass
                         ' succeeds.
                         Return NewAccount(Account, Registration, Name, EMail, Phones, Address, Neighborhood, ZipCode, Notes, StatusID, CountryID, StateID, CityID)
                     End If
+                    struNew.ErrID = -1
+                    struNew.NewID = -1
+                    Return struNew
                 Case Else
                     MessageBox.Show("Erro#: " & ret.ID.ToString & vbNewLine & "Descrição: " & ret.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
