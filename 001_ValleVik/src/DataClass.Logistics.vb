@@ -374,6 +374,9 @@ Partial Public Class DataClass
           If ReAuthenticate() Then
             Return NewScheduleHeader(TypeID, RepositoryID, Route, ScheduleDate)
           End If
+          newItem.ErrID = -1
+          newItem.NewID = -1
+          Return newItem
         Case Else
           MessageBox.Show(String.Format("Erro#: {0}{1}Descrição: {2}", ri.ID, vbCrLf, ri.Description), "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
           newItem.ErrID = -1
