@@ -42,8 +42,8 @@ Public Class EstadoClass
 
     ''' <summary>
     ''' Lists the states of country PAI_ID. If FirstEmpty is set, item 0 is a String, not an
-    ''' EstadoClass. Any failure, including a load error, leaves lst unassigned, so Nothing is
-    ''' returned.
+    ''' EstadoClass. On any failure, including a load error, the list built so far is returned
+    ''' rather than Nothing.
     ''' </summary>
     Public Function Lista(ByVal PAI_ID As Integer, Optional ByVal FirstEmpty As Boolean = True) As ArrayList
 
@@ -73,6 +73,7 @@ Public Class EstadoClass
 
         Catch ex As Exception
             If ModMain.bShowError Then MessageBox.Show(ex.ToString, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            lst = ent
         End Try
         Return lst
 

@@ -37,11 +37,11 @@ Public Class MunicipioClass
                 objRes.Add(objItem)
             Next
 
-            ' Assigned only after every row is added, so any failure returns Nothing rather than a
-            ' partial list.
+            ' On any failure the Catch returns the list built so far rather than Nothing.
             Lista = objRes
         Catch Ex As Exception
             If bShowError Then MessageBox.Show(Ex.ToString, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Lista = objRes
         End Try
 
     End Function

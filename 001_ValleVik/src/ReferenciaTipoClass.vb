@@ -54,11 +54,12 @@ Public Class ReferenciaTipoClass
                 objRes.Add(objItem)
             Next
 
-            ' An exception skips this return, so the caller gets Nothing. The message box appears
-            ' only when bShowError is True.
+            ' An exception skips this return; the Catch returns the list built so far. The message
+            ' box appears only when bShowError is True.
             Return objRes
         Catch Ex As Exception
             If bShowError Then MessageBox.Show(Ex.ToString, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return objRes
         End Try
     End Function
 

@@ -42,11 +42,12 @@ Public Class RiscoClass
                 objRes.Add(objItem)
             Next
 
-            ' Skipped on any exception, so the caller receives Nothing after an optional error
-            ' box.
+            ' Skipped on any exception; the Catch returns the list built so far after an optional
+            ' error box.
             Return objRes
         Catch Ex As Exception
             If bShowError Then MessageBox.Show(Ex.ToString, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return objRes
         End Try
     End Function
 
