@@ -464,6 +464,7 @@ Partial Public Class FrmMain
 
     Private Sub OpenLogin()
         Try
+            If Not IsNothing(fLogin) Then fLogin.Dispose()
             fLogin = New FrmLogin()
             ' The handler is attached before ShowDialog because NewUser is raised before it
             ' returns. It is detached afterwards so the next login dialog does not stack a
