@@ -123,6 +123,10 @@ Public Class ShellJobsTests
                                   f.txtIP.Text = "proxy.local"
                                   texts = Boxes(Sub() Click(f.BtnGravar))
                                   Assert.True(f.Visible)
+                                  ' An address with its port after it is refused too.
+                                  f.txtIP.Text = "10.0.0.1:3128"
+                                  texts.AddRange(Boxes(Sub() Click(f.BtnGravar)))
+                                  Assert.True(f.Visible)
                                   ' A domain without its host is refused too.
                                   f.TxtDominio.Text = "outro"
                                   f.TxtHostAddress.Text = ""
@@ -130,7 +134,7 @@ Public Class ShellJobsTests
                                   Assert.Equal(1, f.ListViewDomains.Items.Count)
                                   Click(f.BtnSair)
                               End Sub)
-        Assert.Equal(2, texts.Count)
+        Assert.Equal(3, texts.Count)
         Assert.Equal(before, New SettingsClass().Proxy)
         Assert.False(ModMain.SClass.Proxy)
     End Sub
