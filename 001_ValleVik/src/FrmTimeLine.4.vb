@@ -416,7 +416,7 @@ Partial Public Class FrmTimeLine
                 BWorker.RunWorkerAsync()
             End If
         Catch ex As Exception
-            If bShowError Then MessageBox.Show(Me, ex.ToString, "onEventReceived", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If bShowError Then MessageBox.Show(ex.ToString, "onEventReceived", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
