@@ -57,7 +57,7 @@ Partial Public Class FrmTimeLineEstatisticas
             GetMonthStatistics(CInt(CboF2Ano.Text), CboF2Mes.SelectedIndex + 1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -78,7 +78,7 @@ Partial Public Class FrmTimeLineEstatisticas
             GetMonthStatistics(CInt(CboF2Ano.Text), CboF2Mes.SelectedIndex + 1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -99,7 +99,7 @@ Partial Public Class FrmTimeLineEstatisticas
             GetMonthStatistics(CInt(CboF2Ano.Text), CboF2Mes.SelectedIndex + 1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -120,7 +120,7 @@ Partial Public Class FrmTimeLineEstatisticas
             GetMonthStatistics(CInt(CboF2Ano.Text), CboF2Mes.SelectedIndex + 1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -141,7 +141,7 @@ Partial Public Class FrmTimeLineEstatisticas
             GetMonthStatistics(CInt(CboF2Ano.Text), CboF2Mes.SelectedIndex + 1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class FrmTimeLineEstatisticas
             GetMonthStatistics(CInt(CboF2Ano.Text), CboF2Mes.SelectedIndex + 1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -184,7 +184,7 @@ Partial Public Class FrmTimeLineEstatisticas
             GetMonthStatistics(CInt(CboF2Ano.Text), CboF2Mes.SelectedIndex + 1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
