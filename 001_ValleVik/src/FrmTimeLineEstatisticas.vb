@@ -109,6 +109,7 @@ Partial Public Class FrmTimeLineEstatisticas
             ' Month number is the zero-based index plus one, so January gives 1.
             GetMonthStatistics(CType(CboF2Ano.Text, Integer), CboF2Mes.SelectedIndex + 1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -121,6 +122,7 @@ Partial Public Class FrmTimeLineEstatisticas
             CboF2Mes.SelectedIndex = 1
             GetMonthStatistics(CType(CboF2Ano.Text, Integer), CboF2Mes.SelectedIndex + 1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -133,6 +135,7 @@ Partial Public Class FrmTimeLineEstatisticas
             CboF2Mes.SelectedIndex = 2
             GetMonthStatistics(CType(CboF2Ano.Text, Integer), CboF2Mes.SelectedIndex + 1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -145,6 +148,7 @@ Partial Public Class FrmTimeLineEstatisticas
             CboF2Mes.SelectedIndex = 3
             GetMonthStatistics(CType(CboF2Ano.Text, Integer), CboF2Mes.SelectedIndex + 1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
