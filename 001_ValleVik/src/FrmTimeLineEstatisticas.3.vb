@@ -272,6 +272,7 @@ Partial Public Class FrmTimeLineEstatisticas
             LblF3Total.Text = TotalMes
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             HideProgressWindow()
