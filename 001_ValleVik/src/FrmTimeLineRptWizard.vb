@@ -283,8 +283,7 @@ Public Class FrmTimeLineRptWizard
             Me.RoutesBindingSource.DataSource = dt
 
             ' The checkbox grid gets a fresh table on every load, so a reload resets every
-            ' Selected flag to False. After the loop dr2 holds the last added row until the
-            ' focused row changes.
+            ' Selected flag to False.
             dt2 = New DSHelios.Routes2DataTable
             For Each dr As DSHelios.RoutesRow In dt
                 dr2 = dt2.NewRoutes2Row
@@ -295,6 +294,9 @@ Public Class FrmTimeLineRptWizard
             Next
 
             Me.Routes2BindingSource.DataSource = dt2
+            ' The loop left dr2 on the last row; a reload that keeps the focused handle raises no
+            ' FocusedRowChanged, so dr2 is set to the focused row here.
+            dr2 = CType(Me.GridViewRoutes2.GetFocusedDataRow(), DSHelios.Routes2Row)
 
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
