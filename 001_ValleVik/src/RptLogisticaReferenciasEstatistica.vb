@@ -30,6 +30,7 @@ Public Class RptLogisticaReferenciasEstatistica
             Dim Percentual As Double = Convert.ToInt32(Me.GetCurrentColumnValue("ArrivalLate")) / Denominador
             CType(sender, XRTableCell).Text = Percentual.ToString("0%")
         Catch ex As Exception
+            CType(sender, XRTableCell).Text = String.Empty
         End Try
     End Sub
 
@@ -40,6 +41,7 @@ Public Class RptLogisticaReferenciasEstatistica
             Dim Percentual As Double = Convert.ToInt32(Me.GetCurrentColumnValue("DepartureOnTime")) / Denominador
             CType(sender, XRTableCell).Text = Percentual.ToString("0%")
         Catch ex As Exception
+            CType(sender, XRTableCell).Text = String.Empty
         End Try
     End Sub
 
@@ -50,6 +52,7 @@ Public Class RptLogisticaReferenciasEstatistica
             Dim Percentual As Double = Convert.ToInt32(Me.GetCurrentColumnValue("DepartureLate")) / Denominador
             CType(sender, XRTableCell).Text = Percentual.ToString("0%")
         Catch ex As Exception
+            CType(sender, XRTableCell).Text = String.Empty
         End Try
     End Sub
 
@@ -67,6 +70,8 @@ Public Class RptLogisticaReferenciasEstatistica
             ' own.
             XrCellPercCompletado.Text = Percentual.ToString("0%")
         Catch ex As Exception
+            CType(sender, XRTableCell).Text = String.Empty
+            XrCellPercCompletado.Text = String.Empty
         End Try
     End Sub
 
@@ -77,6 +82,7 @@ Public Class RptLogisticaReferenciasEstatistica
             Dim Percentual As Double = Convert.ToInt32(Me.GetCurrentColumnValue("Pending")) / Denominador
             CType(sender, XRTableCell).Text = Percentual.ToString("0%")
         Catch ex As Exception
+            CType(sender, XRTableCell).Text = String.Empty
         End Try
     End Sub
 
@@ -87,6 +93,7 @@ Public Class RptLogisticaReferenciasEstatistica
             Dim Percentual As Double = Convert.ToInt32(Me.GetCurrentColumnValue("Cancelled")) / Denominador
             CType(sender, XRTableCell).Text = Percentual.ToString("0%")
         Catch ex As Exception
+            CType(sender, XRTableCell).Text = String.Empty
         End Try
     End Sub
 
@@ -97,6 +104,7 @@ Public Class RptLogisticaReferenciasEstatistica
             ' The integer is converted to text implicitly on assignment.
             XrCellTotal.Text = Total
         Catch ex As Exception
+            XrCellTotal.Text = String.Empty
         End Try
     End Sub
 
