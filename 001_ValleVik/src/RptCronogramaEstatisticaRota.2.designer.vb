@@ -935,7 +935,7 @@ Partial Class RptCronogramaEstatisticaRota
         Me.XrCellVlr20.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLblVlr20, Me.XrLblDia20})
         Me.XrCellVlr20.Dpi = 254.0!
         Me.XrCellVlr20.Name = "XrCellVlr20"
-        Me.XrCellVlr20.Text = " r"
+        Me.XrCellVlr20.Text = " "
         Me.XrCellVlr20.Weight = 0.82677172548600898R
         '
         'XrLblVlr20
