@@ -435,6 +435,7 @@ Partial Public Class FrmRastreamento
 
     Private Sub LinkNew_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkNew.LinkClicked
         Try
+            If fPDRType IsNot Nothing Then TypeClosed()
             fPDRType = New FrmPDRType
             ' These handlers keep this list in step with changes made in the type dialog.
             AddHandler fPDRType.TypeInserted, AddressOf Me.TypeInserted
@@ -483,7 +484,13 @@ Partial Public Class FrmRastreamento
             lvItem.SubItems.Add(ID)
             lvLista.Items.Add(lvItem)
             ' The list is re-sorted by the type-name column after each insert.
-            ListViewItemSort(lvLista, 1)
+            If ColumnSorter Is Nothing Then
+                ListViewItemSort(lvLista, 1)
+            Else
+                ColumnSorter.Column = 1
+                ColumnSorter.ColumnType = ColumnSorter.DetectColumnType(lvLista, 1)
+                lvLista.Sort()
+            End If
         Catch ex As System.Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "ShowAllItems", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
