@@ -492,11 +492,12 @@ Partial Public Class FrmVideo
     End Sub
 
     ''' <summary>
-    ''' Each click creates a new FrmPDRType and replaces the one held in fPDRType. Its events are
-    ''' wired to this list so the list stays in sync.
+    ''' Each click creates a new FrmPDRType and replaces the one held in fPDRType, unhooked first. Its
+    ''' events are wired to this list so the list stays in sync.
     ''' </summary>
     Private Sub LinkNew_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkNew.LinkClicked
         Try
+            If fPDRType IsNot Nothing Then TypeClosed()
             fPDRType = New FrmPDRType
             AddHandler fPDRType.TypeInserted, AddressOf TypeInserted
             AddHandler fPDRType.TypeUpdated, AddressOf TypeUpdated
@@ -548,7 +549,13 @@ Partial Public Class FrmVideo
             itmX.SubItems.Add(Tipo)
             itmX.SubItems.Add(ID)
             lvLista.Items.Add(itmX)
-            ListViewItemSort(lvLista, 1)
+            If cv Is Nothing Then
+                ListViewItemSort(lvLista, 1)
+            Else
+                cv.Column = 1
+                cv.ColumnType = cv.DetectColumnType(lvLista, 1)
+                lvLista.Sort()
+            End If
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "Typeinserted", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
