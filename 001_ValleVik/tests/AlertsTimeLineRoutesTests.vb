@@ -97,6 +97,25 @@ Public Class AlertsTimeLineRoutesTests
     End Sub
 
     ''' <summary>
+    ''' The timeline closed as soon as it shows, while it still loads, stops hearing the live feed.
+    ''' </summary>
+    <Fact>
+    Public Sub TimeLine_ClosedWhileLoading_LeavesTheLiveFeed()
+        Dim m As FrmMain = MainWindow()
+        Dim closeIt As EventHandler = Sub()
+                                          Dim f As Form = m.ActiveMdiChild
+                                          If TypeOf f Is FrmTimeLine Then m.BeginInvoke(New Action(AddressOf f.Close))
+                                      End Sub
+        AddHandler m.MdiChildActivate, closeIt
+        Request("FrmTimeLine")
+        RemoveHandler m.MdiChildActivate, closeIt
+        WaitFor(Function() ModMain.fTimeLine.IsDisposed, "timeline closed")
+        Application.DoEvents()
+        Dim feed As [Delegate] = CType(GetType(DataClass).GetField("NewEventReceivedEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(ModMain.DClass), [Delegate])
+        Assert.False(feed IsNot Nothing AndAlso feed.GetInvocationList.Any(Function(d) TypeOf d.Target Is FrmTimeLine), "the closed timeline still hears the live feed")
+    End Sub
+
+    ''' <summary>
     ''' Novo on the stops tab of a schedule (31 May 2025, schedule 1) opens the new-stop dialog; a
     ''' reference saved there between the last two stops, due now, is stored and listed with the schedule. The
     ''' dialog takes the focused stop as the following one, with the second or the last stop focused.
