@@ -423,13 +423,13 @@ Public Class FrmUnidadesConfigE3
             If dr Is Nothing Then Return
             SyncLock Tasks.SyncRoot
                 Tasks.Enqueue(dr)
+                If Not BWorker.IsBusy Then
+                    ' ReportProgress throws InvalidOperationException unless this is True. The
+                    ' designer already sets it; this keeps it so before each run.
+                    BWorker.WorkerReportsProgress = True
+                    BWorker.RunWorkerAsync()
+                End If
             End SyncLock
-            If Not BWorker.IsBusy Then
-                ' ReportProgress throws InvalidOperationException unless this is True. The
-                ' designer already sets it; this keeps it so before each run.
-                BWorker.WorkerReportsProgress = True
-                BWorker.RunWorkerAsync()
-            End If
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "onEventReceived", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -473,6 +473,10 @@ Public Class FrmUnidadesConfigE3
         Else
             RaiseEvent ShowWindowPanel("OK")
         End If
+        ' Rows queued after the last loop check are picked up by a new run.
+        SyncLock Tasks.SyncRoot
+            If Not MeClosing AndAlso Tasks.Count > 0 AndAlso Not BWorker.IsBusy Then BWorker.RunWorkerAsync()
+        End SyncLock
     End Sub
 
     Private Sub UpdateInterface(ByVal dr As DSHelios.EventsRow)
