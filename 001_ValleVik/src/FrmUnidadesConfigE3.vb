@@ -451,7 +451,7 @@ Public Class FrmUnidadesConfigE3
                     ' are therefore applied one at a time, in queue order.
                     UpdateInterface(dr)
                 Catch ex As Exception
-                    If bShowError Then MessageBox.Show(Me, ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If bShowError Then MessageBox.Show(ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End While
             e.Cancel = BWorker.CancellationPending
