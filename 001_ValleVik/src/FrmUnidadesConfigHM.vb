@@ -231,7 +231,7 @@ Public Class FrmUnidadesConfigHM
 
                     UpdateInterface(dr)
                 Catch ex As Exception
-                    If bShowError Then MessageBox.Show(Me, ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If bShowError Then MessageBox.Show(ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End While
             If BWorker.CancellationPending Then e.Cancel = True
@@ -268,7 +268,7 @@ Public Class FrmUnidadesConfigHM
                 End If
             End If
         Catch ex As Exception
-            If bShowError Then MessageBox.Show(Me, ex.ToString, "UpdateInterface", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If bShowError Then MessageBox.Show(ex.ToString, "UpdateInterface", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 #End Region
