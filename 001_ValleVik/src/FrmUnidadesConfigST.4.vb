@@ -78,7 +78,7 @@ Partial Public Class FrmUnidadesConfigST
                     UpdateInterface(dr)
                 Catch ex As Exception
                     If bShowError Then
-                        MessageBox.Show(Me, ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(ex.ToString, "ProcessTasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 End Try
             End While
