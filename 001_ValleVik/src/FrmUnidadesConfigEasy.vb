@@ -432,7 +432,7 @@ Public Class FrmUnidadesConfigEasy
             End If
         Catch ex As Exception
             If ModMain.bShowError Then
-                MessageBox.Show(Me, ex.ToString(), "UpdateInterface", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.ToString(), "UpdateInterface", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         End Try
     End Sub
