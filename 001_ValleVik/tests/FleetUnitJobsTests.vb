@@ -232,6 +232,20 @@ Public Class FleetUnitJobsTests
     End Sub
 
     <Fact>
+    Public Sub UnidadesConfig_EasyUnit_DisabledSpeedLimitIsSentAsZero()
+        ' The EASY unit belongs to a sub-domain, so its window is opened directly.
+        Dim easy As New FrmUnidadesConfigEasy
+        easy.Show()
+        easy.GetUnitConfig("EASY5005")
+        Assert.Equal(60D, easy.NudVelocidade.Value)
+        easy.ChkVelocidade.Checked = True
+        Answer(DialogResult.Yes, Sub() Click(easy.BtnSetVelocidade))
+        Dim sent As DSHelios.CommandsRow = ModMain.DClass.GetCommandsQueue.Last(Function(c) c.UnitID = "EASY5005" AndAlso c.CommandID = 519)
+        Assert.Equal("0", sent.Parameters)
+        easy.Close()
+    End Sub
+
+    <Fact>
     Public Sub UnidadesConfig_TKUnit_OpensItsWindowAndSendsACommand()
         CloseWindow(ModMain.fUnidConfig)
         Request("FrmUnidadesConfig")
