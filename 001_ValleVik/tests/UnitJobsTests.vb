@@ -63,6 +63,19 @@ Public Class UnitJobsTests
     End Sub
 
     <Fact>
+    Public Sub Cadastrar_BlankLinesOnlyAreRefusedAsEmpty()
+        Request("FrmUnidadesCadastrar")
+        Dim frm As FrmUnidadesCadastrar = ModMain.fUnidCadastrar
+        Dim before = Units()
+        frm.txtUnidades.Text = "  " & vbCrLf & " " & vbCrLf
+        Dim texts = Boxes(Sub() Click(frm.btnGravar))
+        Assert.Single(texts)
+        Assert.Contains("Preencha a lista", texts(0))
+        Assert.Equal(before.Count, Units().Count)
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub Personalizacao_EditsCommandEventAndParameterProfilesOfAProtocol()
         Request("FrmUnidadesCadastrar")
         Dim cad As FrmUnidadesCadastrar = ModMain.fUnidCadastrar
