@@ -279,13 +279,15 @@ Partial Public Class FrmRastreamento
         Try
             ' Rows queued while the worker is busy are not lost. The DoWork loop checks
             ' Tasks.Count again after each row and picks them up in arrival order.
-            Tasks.Enqueue(dr)
-            If Not BWorker.IsBusy Then
-                ' ReportProgress throws InvalidOperationException unless WorkerReportsProgress is
-                ' True, so it is set before every start.
-                BWorker.WorkerReportsProgress = True
-                BWorker.RunWorkerAsync()
-            End If
+            SyncLock Tasks.SyncRoot
+                Tasks.Enqueue(dr)
+                If Not BWorker.IsBusy Then
+                    ' ReportProgress throws InvalidOperationException unless WorkerReportsProgress is
+                    ' True, so it is set before every start.
+                    BWorker.WorkerReportsProgress = True
+                    BWorker.RunWorkerAsync()
+                End If
+            End SyncLock
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "OnEventReceived", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -295,7 +297,7 @@ Partial Public Class FrmRastreamento
         ' The worker runs its whole drain under obj.
         SyncLock obj
 
-            While Tasks.Count > 0 And Not e.Cancel
+            While Tasks.Count > 0 And Not BWorker.CancellationPending
                 Try
                     BWorker.ReportProgress(Tasks.Count)
                     Dim row As DSHelios.EventsRow
@@ -305,9 +307,10 @@ Partial Public Class FrmRastreamento
                     End SyncLock
                     UpdateDataSet(row)
                 Catch ex As Exception
-                    If bShowError Then MessageBox.Show(Me, ex.ToString, "BWorker_DoWork", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If bShowError Then MessageBox.Show(ex.ToString, "BWorker_DoWork", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End While
+            e.Cancel = BWorker.CancellationPending
 
         End SyncLock
     End Sub
@@ -328,6 +331,10 @@ Partial Public Class FrmRastreamento
         Else
             RaiseEvent ShowWindowPanel("OK")
         End If
+        ' Rows queued after the last loop check are picked up by a new run.
+        SyncLock Tasks.SyncRoot
+            If Not e.Cancelled AndAlso Tasks.Count > 0 AndAlso Not BWorker.IsBusy Then BWorker.RunWorkerAsync()
+        End SyncLock
     End Sub
 
 
