@@ -341,13 +341,15 @@ Partial Public Class FrmVideo
     Private Sub OnEventReceived(ByVal dr As DSHelios.EventsRow)
         Try
             'Add the event in queue to show in grid
-            Tasks.Enqueue(dr)
-            ' A running worker keeps looping while the queue has items, so a new worker is started
-            ' only when none is busy.
-            If Not BWorker.IsBusy Then
-                BWorker.WorkerReportsProgress = True
-                BWorker.RunWorkerAsync()
-            End If
+            SyncLock Tasks.SyncRoot
+                Tasks.Enqueue(dr)
+                ' A running worker keeps looping while the queue has items, so a new worker is started
+                ' only when none is busy.
+                If Not BWorker.IsBusy Then
+                    BWorker.WorkerReportsProgress = True
+                    BWorker.RunWorkerAsync()
+                End If
+            End SyncLock
         Catch ex As Exception
             If bShowError Then MessageBox.Show(Me, ex.ToString, "OnEventReceived", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -356,7 +358,7 @@ Partial Public Class FrmVideo
     Private Sub BWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWorker.DoWork
         ' Only one drain of the queue runs at a time.
         SyncLock obj
-            While Tasks.Count > 0 And e.Cancel = False
+            While Tasks.Count > 0 And BWorker.CancellationPending = False
                 ' Each event gets its own Try, so one failing event does not stop the rest of the
                 ' queue.
                 Try
@@ -369,9 +371,10 @@ Partial Public Class FrmVideo
                     End SyncLock
                     UpdateDataSet(dr)
                 Catch ex As Exception
-                    If bShowError Then MessageBox.Show(Me, ex.ToString, "BWorker_DoWork", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If bShowError Then MessageBox.Show(ex.ToString, "BWorker_DoWork", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End While
+            e.Cancel = BWorker.CancellationPending
         End SyncLock
     End Sub
 
@@ -391,6 +394,10 @@ Partial Public Class FrmVideo
         Else
             RaiseEvent ShowWindowPanel("OK")
         End If
+        ' Rows queued after the last loop check are picked up by a new run.
+        SyncLock Tasks.SyncRoot
+            If Not e.Cancelled AndAlso Tasks.Count > 0 AndAlso Not BWorker.IsBusy Then BWorker.RunWorkerAsync()
+        End SyncLock
     End Sub
 
     ''' <summary>
