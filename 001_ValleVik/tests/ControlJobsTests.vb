@@ -253,6 +253,16 @@ Public Class ControlJobsTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub Quilometragem_Closed_StopsTakingEvents()
+        Request("FrmQuilometragem")
+        Dim frm As FrmQuilometragem = ModMain.fQuilometragem
+        frm.Close()
+        Application.DoEvents()
+        Dim d = CType(GetType(DataClass).GetField("NewEventReceivedEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(DClass), DataClass.NewEventReceivedEventHandler)
+        Assert.DoesNotContain(frm, If(d Is Nothing, {}, d.GetInvocationList.Select(Function(x) x.Target)))
+    End Sub
+
     ''' <summary>Clicks a row of a grid with the mouse (the view raises MouseUp at that point).</summary>
     Friend Shared Sub ClickRow(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String, ByVal value As Object)
         Dim g As DataGridView = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(v.GridControl), DataGridView)
