@@ -398,6 +398,24 @@ Public Class ControlJobsTests
     End Sub
 
     <Fact>
+    Public Sub Video_EventWithoutPosition_IsListed()
+        Request("FrmVideo")
+        Dim frm As FrmVideo = ModMain.fVideo
+        frm.MapCtrl.MapLoadedEvent()
+        Click(frm.DropDownButtonUnits)
+        ClickRow(frm.ViewUnidades, "RepositoryID", 1)
+        ' A unit's event sent without a GPS fix.
+        Dim ev = DClass.GetEventByMsgID(DClass.GetTrackingGrid.FindByRepositoryID(1).MsgID)(0)
+        ev.MsgID += 300000
+        ev.GPSStatus = 0
+        ev.SetLatitudeNull()
+        ev.SetLongitudeNull()
+        Deliver(ev, Function() frm.GridView.DataRowCount > 0)
+        Assert.Equal({ev.MsgID}, Column(frm.GridView, "MsgID").Select(Function(x) CLng(x)))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub VeiculosModelo_PageChangedByKeyboard_NewClearsTheModel()
         Modal(Of FrmVeiculosModelo)(Sub() MainWindow().MarcasDeVeiculosToolStripMenuItem.PerformClick(),
             Sub(frm)
