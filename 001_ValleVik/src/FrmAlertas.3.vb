@@ -91,7 +91,7 @@ Partial Public Class FrmAlertas
 
     Private Sub ShowGoogle()
         Try
-            Dim n As Integer = GridViewAlerts2.FocusedRowHandle
+            Dim n As Integer = dta2.Rows.IndexOf(GridViewAlerts2.GetDataRow(GridViewAlerts2.FocusedRowHandle))
 
             ' InvariantCulture forces a dot decimal separator, so the query reads
             ' -23.550520,-46.633308 and not -23,550520 under a comma culture, which would
@@ -509,7 +509,7 @@ Partial Public Class FrmAlertas
     Private Async Sub GetAddress()
         Try
 
-            Dim n As Integer = GridViewAlerts2.FocusedRowHandle
+            Dim n As Integer = dta2.Rows.IndexOf(GridViewAlerts2.GetDataRow(GridViewAlerts2.FocusedRowHandle))
 
             ' Only UNIT messages carry a position, so other sources leave the address box
             ' unchanged.
