@@ -302,6 +302,9 @@ Partial Public Class FrmAlertas
             Else
                 RaiseEvent ShowWindowPanel("OK")
             End If
+            If Tasks2.Count > 0 AndAlso Not StopWorker AndAlso Not BWorker2.IsBusy Then
+                BWorker2.RunWorkerAsync()
+            End If
         Catch ex As Exception
         End Try
     End Sub
