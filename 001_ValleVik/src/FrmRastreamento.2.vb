@@ -377,7 +377,7 @@ Partial Public Class FrmRastreamento
                     MapCtrl.RemoveReferenceMarkers(refType)
                 Case True
                     For Each dr In DClass.GetReferencesByType(refType).Rows
-                        MapCtrl.AddReferenceMarker(dr.ReferenceID, dr.Reference, dr.TypeID, dr.Type, dr.Icon, dr.AreaType, CType(dr.Latitude, Single), CType(dr.Longitude, Single), dr.Radius, dr.Polygon, CInt(IIf(IsDBNull(dr.RiskID), 1, dr.RiskID)))
+                        MapCtrl.AddReferenceMarker(dr.ReferenceID, dr.Reference, dr.TypeID, dr.Type, dr.Icon, dr.AreaType, CType(dr.Latitude, Single), CType(dr.Longitude, Single), dr.Radius, dr.Polygon, If(dr.IsRiskIDNull, 1, dr.RiskID))
                     Next
             End Select
         Catch ex As System.Exception
