@@ -433,7 +433,7 @@ Partial Public Class FrmVideo
             Select Case refState
                 Case True
                     For Each dr As DSHelios.ReferenceRow In DClass.GetReferencesByType(refType).Rows
-                        MapCtrl.AddReferenceMarker(dr.ReferenceID, dr.Reference, dr.TypeID, dr.Type, dr.Icon, dr.AreaType, dr.Latitude, dr.Longitude, dr.Radius, dr.Polygon, IIf(IsDBNull(dr.RiskID), 1, dr.RiskID))
+                        MapCtrl.AddReferenceMarker(dr.ReferenceID, dr.Reference, dr.TypeID, dr.Type, dr.Icon, dr.AreaType, dr.Latitude, dr.Longitude, dr.Radius, dr.Polygon, If(dr.IsRiskIDNull, 1, dr.RiskID))
                     Next
                 Case False
                     MapCtrl.RemoveReferenceMarkers(refType)
