@@ -319,7 +319,7 @@ Partial Public Class FrmRotas
                 dlg.ShowDialog(Me)
             End Using
         Catch ex As Exception
-            If bShowError Then MessageBox.Show(Me, ex.ToString, "Preview", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
@@ -327,7 +327,7 @@ Partial Public Class FrmRotas
         Try
             DetalheDocument().Print()
         Catch ex As Exception
-            If bShowError Then MessageBox.Show(Me, ex.ToString, "Print", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
