@@ -53,6 +53,28 @@ Public Class AlertsTimeLineRoutesTests
     End Sub
 
     <Fact>
+    Public Sub Alerts_SortedOngoingList_ShowsFocusedAlertsPosition()
+        ' The seed's pending 1112 (a unit's, after the ongoing 1095) taken on as well.
+        ModMain.DClass.SetAlertOngoing(1112)
+        Request("FrmAlertas")
+        Dim frm As FrmAlertas = ModMain.fAlertas
+        WaitFor(Function() frm.GridViewAlerts2.DataRowCount >= 2, "ongoing alerts")
+        frm.XtraTabCtrlMain.SelectedTabPage = frm.XtraTabPage2
+        frm.XtraTabCtrlAtend.SelectedTabPageIndex = 4
+        ' Sorted by MsgID descending, as the user sorts by a column header: the top row is not the table's first.
+        Dim col = frm.GridViewAlerts2.Columns.First(Function(c) c.FieldName = "MsgID")
+        frm.GridViewAlerts2.SortInfo.AddRange({New DevExpress.XtraGrid.Columns.GridColumnSortInfo(col, DevExpress.Data.ColumnSortOrder.Descending)})
+        Application.DoEvents()
+        Dim top As DSAlerts.EventsRow = CType(frm.GridViewAlerts2.GetDataRow(0), DSAlerts.EventsRow)
+        Assert.NotEqual(CType(frm.DSAlertsBindingSource.DataSource, DSAlerts).Events(0).MsgID, top.MsgID)
+        Focus(frm.GridViewAlerts2, "MsgID", CType(frm.GridViewAlerts2.GetDataRow(1), DSAlerts.EventsRow).MsgID)
+        Focus(frm.GridViewAlerts2, "MsgID", top.MsgID)
+        ' The position tab shows the focused alert's GPS date, not that of the table's first row.
+        Assert.StartsWith(top.GPSDate.ToString(ValleVik.My.Resources.Resource.DateTimeFormatExt), frm.TxtEndereco.Text)
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub TimeLine_DaySchedulesListed()
         Dim day As DSTimeLine = ModMain.DClass.GetSchedulesByDate("20250602")
         Dim expected As Integer = day.Schedule.Count
