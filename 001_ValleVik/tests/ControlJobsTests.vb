@@ -338,7 +338,7 @@ Public Class ControlJobsTests
         ev.GPSDate = track.GPSDate.AddMinutes(1)
         ev.Latitude += 0.01
         ev.GPSStatus = 1
-        Deliver(ev, Function() frm.ViewEvents.DataRowCount > 0)
+        Deliver(ev, Function() frm.ViewEvents.DataRowCount > 0 AndAlso Private_(Of IList)(frm, "LatLngList").Count > 0)
         Assert.Equal({ev.MsgID}, Column(frm.ViewEvents, "MsgID").Select(Function(x) CLng(x)))
         Assert.Single(Private_(Of IList)(frm, "LatLngList"))
         ' Another unit's event is not listed.
