@@ -392,7 +392,7 @@ Public Class ControlJobsTests
         Dim ev = DClass.GetEventByMsgID(track.MsgID)(0)
         ev.MsgID += 200000
         ev.GPSDate = track.GPSDate.AddMinutes(2)
-        Deliver(ev, Function() frm.GridView.DataRowCount > 0)
+        Deliver(ev, Function() frm.GridView.DataRowCount > 0 AndAlso frm.txtEndereco.Text.StartsWith(ev.GPSDate.ToString(ValleVik.My.Resources.Resource.DateTimeFormatExt)))
         Assert.Equal({ev.MsgID}, Column(frm.GridView, "MsgID").Select(Function(x) CLng(x)))
         frm.Close()
     End Sub
