@@ -368,8 +368,16 @@ Partial Public Class FrmRastreamento
                 If drUnit.MsgSource = "UNIT" Then
 
                     drUnit.GPSStatus = drEv.GPSStatus
-                    drUnit.Latitude = drEv.Latitude
-                    drUnit.Longitude = drEv.Longitude
+                    If drEv.IsLatitudeNull Then
+                        drUnit.SetLatitudeNull()
+                    Else
+                        drUnit.Latitude = drEv.Latitude
+                    End If
+                    If drEv.IsLongitudeNull Then
+                        drUnit.SetLongitudeNull()
+                    Else
+                        drUnit.Longitude = drEv.Longitude
+                    End If
                     drUnit.Heading = drEv.Heading
                     drUnit.Speed = drEv.Speed
                     drUnit.Ignition = drEv.Ignition
