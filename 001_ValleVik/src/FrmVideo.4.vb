@@ -283,7 +283,7 @@ Partial Public Class FrmVideo
         Try
             dtRef = DClass.GetReferencesByRoute(RouteID)
             For Each dr As DSHelios.ReferenceRow In dtRef
-                MapCtrl.AddReferenceMarker(dr.ReferenceID, dr.Reference, dr.TypeID, dr.Type, dr.Icon, dr.AreaType, dr.Latitude, dr.Longitude, dr.Radius, dr.Polygon, dr.RiskID)
+                MapCtrl.AddReferenceMarker(dr.ReferenceID, dr.Reference, dr.TypeID, dr.Type, dr.Icon, dr.AreaType, dr.Latitude, dr.Longitude, dr.Radius, dr.Polygon, If(dr.IsRiskIDNull, 1, dr.RiskID))
             Next
             ' Lets the map repaint after a batch of markers before control returns.
             Application.DoEvents()
