@@ -290,7 +290,7 @@ Partial Public Class FrmUnidadesConfigTK
 
 
                 ' Checked maps to 864 and unchecked to 865.
-                Select Case ChkGprsHabilitarDNS1.Checked
+                Select Case ChkGprsHabilitarDNS2.Checked
                     Case True
                         CmdToSend = 864
                     Case False
