@@ -262,6 +262,29 @@ Public Class FleetUnitJobsTests
         tk.Close()
     End Sub
 
+    ''' <summary>Opens the configuration window of unit TK1001 as the unit list does.</summary>
+    Private Shared Function OpenTK1001() As FrmUnidadesConfigTK
+        CloseWindow(ModMain.fUnidConfig)
+        Request("FrmUnidadesConfig")
+        Focus(ModMain.fUnidConfig.ViewUnits, "UnitID", "TK1001")
+        Click(ModMain.fUnidConfig.BtnConfigurar)
+        Return Application.OpenForms.OfType(Of FrmUnidadesConfigTK).Single()
+    End Function
+
+    <Fact>
+    Public Sub UnidadesConfig_TKUnit_InputWorkModeIsSentFromItsOwnCombo()
+        Dim tk As FrmUnidadesConfigTK = OpenTK1001()
+        tk.CboINPTrabalho1.SelectedIndex = 0
+        tk.CboINPTrabalho3.SelectedIndex = 1
+        tk.CboINPTrabalho4.SelectedIndex = 1
+        Dim before3 As Integer = CommandsToday(1, 268), before4 As Integer = CommandsToday(1, 271)
+        Answer(DialogResult.Yes, Sub() Click(tk.BtnINPSetTrabalho3))
+        Answer(DialogResult.Yes, Sub() Click(tk.BtnINPSetTrabalho4))
+        Assert.Equal(before3 + 1, CommandsToday(1, 268))
+        Assert.Equal(before4 + 1, CommandsToday(1, 271))
+        tk.Close()
+    End Sub
+
     <Fact>
     Public Sub UnidadesConfig_Regras_OpensTheRulesWindow()
         CloseWindow(ModMain.fRegras)
