@@ -286,6 +286,18 @@ Public Class FleetUnitJobsTests
     End Sub
 
     <Fact>
+    Public Sub UnidadesConfig_TKUnit_SettingsAfterAnEmptyOneAreShown()
+        Dim tk As FrmUnidadesConfigTK = OpenTK1001()
+        Dim ev As DSHelios.EventsRow = ModMain.DClass.GetEventByMsgID(ModMain.DClass.GetTrackingGrid.FindByRepositoryID(1).MsgID)(0)
+        ev.MsgID += 300000
+        ev.EventID = 908
+        ev.Parameters = "PWGSM=|ODPPK2=37"
+        ControlJobsTests.Deliver(ev, Function() CDec(tk.SpinTrkPulsosTacRed.Value) = 37)
+        Assert.Equal(37D, CDec(tk.SpinTrkPulsosTacRed.Value))
+        tk.Close()
+    End Sub
+
+    <Fact>
     Public Sub UnidadesConfig_Regras_OpensTheRulesWindow()
         CloseWindow(ModMain.fRegras)
         Request("FrmUnidadesConfig")
