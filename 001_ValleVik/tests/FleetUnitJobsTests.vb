@@ -298,6 +298,16 @@ Public Class FleetUnitJobsTests
     End Sub
 
     <Fact>
+    Public Sub UnidadesConfig_TKUnit_CameraWithoutChannelIsRefused()
+        Dim tk As FrmUnidadesConfigTK = OpenTK1001()
+        tk.CboVidCanal.SelectedIndex = 0
+        tk.TxtVidNome.Text = "Cabine"
+        tk.TxtVidEndereco.Text = "http://localhost/camera/TK1001/9"
+        Assert.Contains("Parâmetros inválidos", Assert.Single(Boxes(Sub() Click(tk.BtnVidSet))))
+        tk.Close()
+    End Sub
+
+    <Fact>
     Public Sub UnidadesConfig_Regras_OpensTheRulesWindow()
         CloseWindow(ModMain.fRegras)
         Request("FrmUnidadesConfig")
