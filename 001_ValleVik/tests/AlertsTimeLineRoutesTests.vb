@@ -303,6 +303,25 @@ Public Class AlertsTimeLineRoutesTests
     End Sub
 
     <Fact>
+    Public Sub Rules_DeletedRightAfterSaving_LeavesTheList()
+        Request("FrmRegras")
+        Dim frm As FrmUnidadesRegras = ModMain.fRegras
+        Dim id As Integer
+        Using New Answerer
+            Tool(frm.ToolBar1, "Novo")
+            frm.TxtRule.Text = "Regra apagada"
+            frm.ChkMainPower.Checked = True
+            frm.ChkLogging.Checked = True
+            Tool(frm.ToolBar1, "Gravar")
+            id = CInt(frm.LblRuleID.Text)
+            Tool(frm.ToolBar1, "Excluir")
+        End Using
+        Assert.Equal(0, ModMain.DClass.GetRule(id).Rows.Count)
+        Assert.DoesNotContain(frm.LVRegras.Items.Cast(Of ListViewItem), Function(i) i.Text = CStr(id))
+        Tool(frm.ToolBar1, "Sair")
+    End Sub
+
+    <Fact>
     Public Sub Routes_CreatedWithTwoStops()
         Request("FrmRotas")
         Dim frm As FrmRotas = ModMain.fRotas
