@@ -90,7 +90,7 @@ Partial Public Class FrmRastreamento
 
             For Each drRF As DSHelios.ReferenceRow In DClass.GetReferencesByRoute(RouteID_).Rows
                 ' A missing RiskID is passed as 1.
-                MapCtrl.AddReferenceMarker(drRF.ReferenceID, drRF.Reference, drRF.TypeID, drRF.Type, drRF.Icon, drRF.AreaType, drRF.Latitude, drRF.Longitude, drRF.Radius, drRF.Polygon, If(IsDBNull(drRF("RiskID")), 1, drRF.RiskID))
+                MapCtrl.AddReferenceMarker(drRF.ReferenceID, drRF.Reference, drRF.TypeID, drRF.Type, drRF.Icon, drRF.AreaType, drRF.Latitude, drRF.Longitude, drRF.Radius, drRF.Polygon, If(drRF.IsRiskIDNull, 1, drRF.RiskID))
             Next
 
         Catch ex As Exception
