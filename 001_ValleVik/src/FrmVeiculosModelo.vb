@@ -213,6 +213,7 @@ Public Class FrmVeiculosModelo
                     lvi.Text = MyID
                     lvi.SubItems.Add(MyStr)
                     LVMarcas.Items.Add(lvi)
+                    lvi.Selected = True
                     ' The brand combo is cleared so it is rebuilt from LVMarcas on its next
                     ' drop-down and includes this brand.
                     LimpaModelo(True, True)

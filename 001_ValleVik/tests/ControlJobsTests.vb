@@ -51,6 +51,21 @@ Public Class ControlJobsTests
                 Assert.Contains("Erro#: 4", Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir)).Last)
                 Assert.Contains(DClass.GetVehiclesBrands, Function(r) r.Brand = "Volvo")
                 Assert.Contains("Volvo", Items(frm.LVMarcas))
+
+                ' With a brand selected, a new brand saved is the one then renamed and deleted.
+                Press(frm.ToolBar, frm.tbbNovo)
+                frm.TxtMarca.Text = "DAF"
+                Boxes(Sub() Press(frm.ToolBar, frm.tbbGravar))
+                id = CInt(frm.TxtMarcaID.Text)
+                frm.TxtMarca.Text = "DAF XF"
+                Boxes(Sub() Press(frm.ToolBar, frm.tbbGravar))
+                Assert.Equal("DAF XF", DClass.GetVehiclesBrands.First(Function(r) r.BrandID = id).Brand)
+                Assert.Contains("Volvo", Items(frm.LVMarcas))
+                Assert.Contains("DAF XF", Items(frm.LVMarcas))
+                Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir))
+                Assert.DoesNotContain(DClass.GetVehiclesBrands, Function(r) r.BrandID = id)
+                Assert.DoesNotContain("DAF XF", Items(frm.LVMarcas))
+                Assert.Contains("Volvo", Items(frm.LVMarcas))
                 frm.Close()
             End Sub)
     End Sub
