@@ -405,6 +405,7 @@ Public Class FrmVeiculosModelo
                     lvi.Text = MyID
                     lvi.SubItems.Add(MyStr)
                     LVModelos.Items.Add(lvi)
+                    lvi.Selected = True
                     MessageBox.Show(Me, My.Resources.Resource.msgRecorded, My.Resources.Resource.msgBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
 
                     '// EVENTO

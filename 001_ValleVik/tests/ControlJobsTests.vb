@@ -103,6 +103,20 @@ Public Class ControlJobsTests
                 Assert.Contains("Erro#: 4", Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir)).Last)
                 Assert.Contains(DClass.GetVehiclesModels(3), Function(r) r.Model = "Strada")
                 Assert.Equal(before, Items(frm.LVModelos).OrderBy(Function(x) x))
+
+                ' With a model selected, a new model saved is the one then renamed and deleted.
+                Press(frm.ToolBar, frm.tbbNovo)
+                frm.TxtModelo.Text = "Mobi"
+                Boxes(Sub() Press(frm.ToolBar, frm.tbbGravar))
+                id = CInt(frm.TxtModeloID.Text)
+                frm.TxtModelo.Text = "Mobi Like"
+                Boxes(Sub() Press(frm.ToolBar, frm.tbbGravar))
+                Assert.Equal("Mobi Like", DClass.GetVehiclesModels(3).First(Function(r) r.ModelID = id).Model)
+                Assert.Equal(before.Append("Mobi Like").OrderBy(Function(x) x), Items(frm.LVModelos).OrderBy(Function(x) x))
+                Assert.Contains(frm.LVModelos.Items.Cast(Of ListViewItem), Function(i) i.Text = CStr(id))
+                Answer(DialogResult.Yes, Sub() Press(frm.ToolBar, frm.tbbExcluir))
+                Assert.DoesNotContain(DClass.GetVehiclesModels(3), Function(r) r.ModelID = id)
+                Assert.Equal(before, Items(frm.LVModelos).OrderBy(Function(x) x))
                 frm.Close()
             End Sub)
     End Sub
