@@ -37,11 +37,11 @@ Module ModUpdate
             Dim strXmlFilePath As String = String.Empty
             Dim strXmlFilePath_Reg As String = String.Empty
             RaiseEvent SetProgressInfo("Obtendo informações...", 0)
-            bArquivo = File.Exists(String.Format("{0}\{1}.exe", System.Environment.CurrentDirectory, UpdateID))
+            bArquivo = File.Exists(String.Format("{0}\{1}.exe", System.Windows.Forms.Application.StartupPath, UpdateID))
             'Busca XML no servidor
             strXmlFilePath = String.Format("http://{0}/{1}/{1}.xml", SClass.HostAddress, UpdateID)
             If bArquivo Then
-                strXmlFilePath_Reg = FileVersionInfo.GetVersionInfo(String.Format("{0}\{1}.exe", System.Environment.CurrentDirectory, UpdateID)).ProductVersion()
+                strXmlFilePath_Reg = FileVersionInfo.GetVersionInfo(String.Format("{0}\{1}.exe", System.Windows.Forms.Application.StartupPath, UpdateID)).ProductVersion()
             End If
             Dim request As WebRequest = WebRequest.Create(strXmlFilePath)
             Dim response As WebResponse = request.GetResponse

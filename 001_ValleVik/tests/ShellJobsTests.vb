@@ -156,6 +156,13 @@ Public Class ShellJobsTests
             Assert.Equal(File.ReadAllBytes(package), File.ReadAllBytes(installer))
             Assert.False(File.Exists(Path.Combine(Application.StartupPath, "HeliosUpdate.zip")))
             Assert.Empty(Application.OpenForms.OfType(Of FrmUpdateApp).Where(Function(f) f.Visible))
+
+            ' Started from another folder, the older installer (0.0.0.0) in the program's folder is
+            ' the one checked and replaced, with no error.
+            Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "vv-update-cwd")).FullName
+            File.Copy(GetType(ShellJobsTests).Assembly.Location, installer, True)
+            Assert.Empty(Boxes(Sub() ModUpdate.GetHeliosUpdate()))
+            Assert.Equal(File.ReadAllBytes(package), File.ReadAllBytes(installer))
         Finally
             RemoveHandler ModUpdate.SetProgressInfo, handler
             File.Delete(installer)
