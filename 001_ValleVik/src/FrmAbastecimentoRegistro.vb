@@ -44,7 +44,7 @@ Public Class FrmAbastecimentoRegistro
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, My.Resources.Resource.msgBoxCaptionError, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

@@ -205,6 +205,11 @@ Public Class ControlJobsTests
                 ' Refused with a message; the dialog stays open.
                 Boxes(Sub() Click(reg.BtnSalvar))
                 Assert.True(reg.Visible)
+                ' An odometer beyond what the service takes fails the save: said, not dropped.
+                reg.GridLookUpEditUnidades.EditValue = 2
+                reg.SpnOdometer.Controls.OfType(Of NumericUpDown).Single().Controls.OfType(Of TextBox).Single().Text = "3000000000"
+                Assert.Single(Boxes(Sub() Click(reg.BtnSalvar)))
+                Assert.True(reg.Visible)
                 reg.Close()
             End Sub)
         Assert.Equal(before, DClass.GetFuelSupplyByInterval(New Date(2000, 1, 1), New Date(2100, 1, 1)).Rows.Count)
