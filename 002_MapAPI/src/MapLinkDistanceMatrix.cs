@@ -31,7 +31,8 @@ namespace MapAPI
         /// </summary>
         /// <param name="origins">The list of source latitude/longitude values.</param>
         /// <param name="destination">The destination latitude/longitude value.</param>
-        /// <param name="mode">The mode of transportation. Allowed values are DISTANCE and TIME.</param>
+        /// <param name="mode">The mode of transportation (driving, walking, bicycling). Not sent: the service
+        /// routes every request as the fastest route, its only RouteType.</param>
         /// <returns>A list of distances in meters from each origin to the destination.</returns>
         public static async Task<List<DistanceMatrixRow>> GetDistances(Dictionary<int, LatLng> origins, LatLng destination, DistanceMatrix.Mode mode, string language)
         {
