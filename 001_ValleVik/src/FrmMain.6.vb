@@ -124,8 +124,7 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' The date is applied only when a new timeline is created. An already open timeline keeps its
-    ''' current date.
+    ''' The date is applied to a new timeline and to an already open one alike.
     ''' </summary>
     Private Sub OpenTimeLine(ByVal ano As Integer, ByVal mes As Integer, ByVal dia As Integer)
         If SClass.UsrName = "MASTER" OrElse DClass.UserRight("809") Then
@@ -138,6 +137,8 @@ Partial Public Class FrmMain
                 AddHandler fTimeLine.ShowTrackingWindow, AddressOf OpenRastreamento
                 AddHandler fTimeLine.ShowRankingWindow, AddressOf OpenRanking
                 AddHandler fTimeLine.ShowReplay, AddressOf OpenReplay
+                fTimeLine.ShowScheduleDate(ano, mes, dia)
+            Else
                 fTimeLine.ShowScheduleDate(ano, mes, dia)
             End If
         End If

@@ -221,6 +221,32 @@ Public Class AlertsTimeLineRoutesTests
     End Sub
 
     ''' <summary>
+    ''' A day of the month page (2 June 2025, the second cell) opens the timeline on that day, also
+    ''' when the timeline is already open on another day.
+    ''' </summary>
+    <Fact>
+    Public Sub Statistics_DayOpensTheOpenTimelineOnIt()
+        Request("FrmTimeLine")
+        Dim tl As FrmTimeLine = ModMain.fTimeLine
+        tl.DateEditDay.EditValue = New Date(2025, 5, 31)
+        WaitFor(Function() tl.GridViewSchedule.GroupPanelText.EndsWith("31/05/2025") AndAlso tl.BtnAtualizar.Enabled, "schedules of 31 May 2025")
+        Request("FrmTimeLineEstat")
+        Dim frm As FrmTimeLineEstatisticas = ModMain.fTimeLineStat
+        WaitFor(Function() frm.CboF1Ano.Properties.Items.Count > 0, "year list")
+        frm.CboF1Ano.SelectedIndex = frm.CboF1Ano.Properties.Items.IndexOf(2025)
+        Click(frm.BtnF1Jun)
+        Assert.Equal("2", frm.LblF2D1.Text)
+        Click(frm.BtnF2D1)
+        Assert.Same(tl, ModMain.fTimeLine)
+        Dim expected As Integer = ModMain.DClass.GetSchedulesByDate("20250602").Schedule.Count
+        WaitFor(Function() tl.GridViewSchedule.GroupPanelText = "Lista de Cronogramas do dia 02/06/2025" AndAlso tl.BtnAtualizar.Enabled, "timeline moved to 2 June 2025")
+        Assert.Equal(New Date(2025, 6, 2), CDate(tl.DateEditDay.EditValue))
+        WaitFor(Function() tl.GridViewSchedule.DataRowCount = expected, "schedules of 2 June 2025")
+        frm.Close()
+        tl.Close()
+    End Sub
+
+    ''' <summary>
     ''' The route page: route 1 in June 2025 shows its seeded schedules per day (1 June 2025 is a
     ''' Sunday, the first cell) and BtnImprimirRota opens the route report's preview.
     ''' </summary>
