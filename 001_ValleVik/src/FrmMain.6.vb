@@ -154,6 +154,10 @@ Partial Public Class FrmMain
                 ShowFormInControl(fTimeLineReason)
 
                 AddHandler fTimeLineReason.ShowWindowPanel, AddressOf ShowWindowPanel
+            ElseIf ScheduleDate <> "" Then
+                ' An open window moves to the date asked (the menu asks none); its DateTimeChanged
+                ' reloads the day.
+                fTimeLineReason.DateEditDay.EditValue = New Date(CInt(ScheduleDate.Substring(0, 4)), CInt(ScheduleDate.Substring(4, 2)), CInt(ScheduleDate.Substring(6, 2)))
             End If
         End If
     End Sub

@@ -247,6 +247,34 @@ Public Class AlertsTimeLineRoutesTests
     End Sub
 
     ''' <summary>
+    ''' The timeline's arrival link (on 2 June 2025) opens the delay reasons on its day, also when
+    ''' they are already open on another day; the menu then keeps that day.
+    ''' </summary>
+    <Fact>
+    Public Sub TimeLine_DelayLinkMovesTheOpenReasonsToItsDay()
+        MainWindow().JustificativasDeAtrasoToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Dim rs As FrmTimeLineReason = ModMain.fTimeLineReason
+        rs.DateEditDay.EditValue = New Date(2025, 6, 1)
+        Application.DoEvents()
+        Request("FrmTimeLine")
+        Dim tl As FrmTimeLine = ModMain.fTimeLine
+        tl.DateEditDay.EditValue = New Date(2025, 6, 2)
+        WaitFor(Function() tl.GridViewSchedule.GroupPanelText.EndsWith("02/06/2025") AndAlso tl.BtnAtualizar.Enabled, "schedules of 2 June 2025")
+        tl.HyperLinkChegada.PerformOpenLink()
+        Application.DoEvents()
+        Assert.Same(rs, ModMain.fTimeLineReason)
+        Dim expected As Integer = ModMain.DClass.GetSchedulesDelaysByDate("20250602").Count
+        Assert.Equal(New Date(2025, 6, 2), CDate(rs.DateEditDay.EditValue))
+        Assert.Equal({"Lista de Cronogramas do dia 02/06/2025", CStr(expected)}, {rs.GridViewSchedule.GroupPanelText, CStr(rs.GridViewSchedule.DataRowCount)})
+        MainWindow().JustificativasDeAtrasoToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(New Date(2025, 6, 2), CDate(rs.DateEditDay.EditValue))
+        rs.Close()
+        tl.Close()
+    End Sub
+
+    ''' <summary>
     ''' The route page: route 1 in June 2025 shows its seeded schedules per day (1 June 2025 is a
     ''' Sunday, the first cell) and BtnImprimirRota opens the route report's preview.
     ''' </summary>
