@@ -111,8 +111,12 @@ Public Class FrmLogisticaPerfilVelocidade
             ' Limits are queried by the unit, while the profile below is queried by the
             ' repository.
             dtl = DClass.GetSpeedLimits(UnitID, DateIni, DateEnd)
-            ' The limit fields are set only when exactly one row comes back; otherwise they keep
-            ' the values from the previous run, or zero before any run.
+            ' The limit fields are set only when exactly one row comes back; otherwise they are
+            ' zero, not the values of the previous run.
+            VelMaxima = 0
+            VelMedia = 0
+            VelMinima = 0
+            VelLimite = 0
             If dtl.Rows.Count = 1 Then
                 drl = dtl.Rows(0)
                 VelMaxima = drl.MaxSpeed
