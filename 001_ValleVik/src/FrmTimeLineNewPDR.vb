@@ -422,7 +422,7 @@ Public Class FrmTimeLineNewPDR
                                         ' Starting at the highest sequence means a raised number
                                         ' never equals one not yet raised, as long as the
                                         ' sequences are consecutive.
-                                        For i As Integer = frm.DSTimeLine.ScheduleItem.DefaultView.Count - 1 To SequenceID - 2 Step -1
+                                        For i As Integer = frm.DSTimeLine.ScheduleItem.DefaultView.Count - 1 To SequenceID - 1 Step -1
                                             frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("SequenceID") = Convert.ToInt32(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("SequenceID")) + 1
                                             frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime") = Convert.ToDateTime(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime")).AddMinutes(difft)
                                             frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime") = Convert.ToDateTime(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime")).AddMinutes(difft)
@@ -457,7 +457,7 @@ Public Class FrmTimeLineNewPDR
                                             ' equal to the new departure minus the arrival of the
                                             ' row now at this position.
                                             difft = DateDiff(DateInterval.Minute, nexttick, prevticks)
-                                            For i As Integer = frm.DSTimeLine.ScheduleItem.DefaultView.Count - 1 To SequenceID - 2 Step -1
+                                            For i As Integer = frm.DSTimeLine.ScheduleItem.DefaultView.Count - 1 To SequenceID - 1 Step -1
                                                 frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("SequenceID") = Convert.ToInt32(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("SequenceID")) + 1
                                                 frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime") = Convert.ToDateTime(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedArrivalTime")).AddMinutes(difft)
                                                 frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime") = Convert.ToDateTime(frm.DSTimeLine.ScheduleItem.DefaultView.Item(i)("FixedDepartureTime")).AddMinutes(difft)

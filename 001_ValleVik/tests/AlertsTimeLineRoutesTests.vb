@@ -196,6 +196,8 @@ Public Class AlertsTimeLineRoutesTests
         Assert.Equal({"00:29", local.ArrivalStatus.ToString}, {local.FixedStoppedTime, local.SequenceStatus.ToString})
         Assert.Equal(stops + 1, ModMain.DClass.GetSchedulesByDate("20250531").Schedule.Single(Function(r) r.ScheduleID = 1).Size)
         Assert.Equal(stops + 1, frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Count)
+        ' The stops from its place on moved one down, the stop before it kept its number.
+        Assert.Equal(Enumerable.Range(1, stops + 1), frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = 1).Select(Function(r) r.SequenceID).OrderBy(Function(n) n))
         ' Once the minute has passed with no arrival, Atualizar shows Situação Atrasado beside its arrival and departure.
         Dim shown = frm.DSTimeLine
         WaitFor(Function() Now >= due.AddMinutes(1), "a minute past its arrival")
