@@ -372,7 +372,7 @@ Public Class FrmTimeLineNewPDR
     End Sub
 
     Private Sub Gravar()
-        Dim RetVal As Integer
+        Dim RetVal As Integer = -1
         Try
             If lvPDR.SelectedItems.Count > 0 Then
                 Dim ReferenceID As Integer
