@@ -166,7 +166,7 @@ Public Class FrmTimeLineNewPDR
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, 10, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedArrivalTime")))
                 ElseIf Not ExisteAnterior() And ExistePosterior() Then
-                    DateEditChegada.EditValue = DateAdd(DateInterval.Minute, -10, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
+                    DateEditChegada.EditValue = DateAdd(DateInterval.Minute, -10, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")))
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")))
                 End If
             End If
@@ -252,7 +252,7 @@ Public Class FrmTimeLineNewPDR
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, 10, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedArrivalTime")))
                 ElseIf Not ExisteAnterior() And ExistePosterior() Then
-                    DateEditChegada.EditValue = DateAdd(DateInterval.Minute, -10, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
+                    DateEditChegada.EditValue = DateAdd(DateInterval.Minute, -10, CDate(XView.GetRowCellValue(SequenceID, "FixedArrivalTime")))
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID, "FixedArrivalTime")))
                 End If
             End If
