@@ -398,7 +398,7 @@ Public Class FrmTimeLineNewPDR
                 If Action = ActionEnum.Novo Then
                     ' Sequence 1 checks only the following stop. A middle position checks both
                     ' neighbours. A position after the last row checks only the previous stop.
-                    If XView.DataRowCount > 1 Then
+                    If XView.DataRowCount > 0 Then
                         ' Row handle SequenceID - 1 is the stop now at this position, and the new
                         ' stop is inserted before it.
                         If SequenceID = 1 Then
@@ -481,6 +481,8 @@ Public Class FrmTimeLineNewPDR
                                 RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, partida, CStr(ndist))
                             End If
                         End If
+                    Else
+                        RetVal = DClass.NewScheduleItem(ScheduleID, SequenceID, ReferenceID, chegada, partida, CStr(ndist))
                     End If
                 ElseIf Action = ActionEnum.Editar Then
 

@@ -208,6 +208,80 @@ Public Class AlertsTimeLineRoutesTests
         frm.Close()
     End Sub
 
+    ''' <summary>
+    ''' A schedule without stops (of a route without any, on 10 March 2031) takes its first stop from the
+    ''' new-stop dialog, then a second one at position 1 (offered times before the first one's arrival) whose
+    ''' departure passes that arrival, the first moving down; both are stored. Saved in edit mode (no call
+    ''' updates a stop), nothing is added.
+    ''' </summary>
+    <Fact>
+    Public Sub TimeLine_FirstStopsOfAnEmptySchedule()
+        Dim route As Integer = ModMain.DClass.NewRoute("Rota sem paradas", "", "0", "0", "0", "0", "", "0", "0").NewID
+        Dim sid As Integer = ModMain.DClass.NewSchedule(1, route, "Rota sem paradas", "20310310", "20310310", "254").NewID
+        Dim stored = Function() ModMain.DClass.GetSchedulesByDate("20310310").ScheduleItem.Where(Function(r) r.ScheduleID = sid).OrderBy(Function(r) r.SequenceID).Select(Function(r) r.ReferenceID).ToList
+        Request("FrmTimeLine")
+        Dim frm As FrmTimeLine = ModMain.fTimeLine
+        frm.DateEditDay.EditValue = New Date(2031, 3, 10)
+        WaitFor(Function() frm.GridViewSchedule.DataRowCount = 1 AndAlso frm.BtnAtualizar.Enabled, "schedule of 10 March 2031")
+        Focus(frm.GridViewSchedule, "ScheduleID", sid)
+        frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageDetail
+        Application.DoEvents()
+        Assert.Equal(0, frm.GridViewScheduleItem.DataRowCount)
+        Dim local = Function() frm.DSTimeLine.ScheduleItem.Where(Function(r) r.ScheduleID = sid).OrderBy(Function(r) r.SequenceID).Select(Function(r) r.ReferenceID).ToList
+        Dim refs As New List(Of Integer)
+        ' The first type with two reference points; each stop takes the next of them.
+        Dim fill = Sub(d As FrmTimeLineNewPDR, arrival As Date, departure As Date)
+                       For i As Integer = 1 To d.lstTipo.Items.Count - 1
+                           d.lstTipo.SelectedIndex = i
+                           Application.DoEvents()
+                           If d.lvPDR.Items.Count > 1 Then Exit For
+                       Next
+                       d.lvPDR.Items(refs.Count Mod 2).Selected = True
+                       refs.Add(CInt(d.lvPDR.Items(refs.Count Mod 2).Text))
+                       d.DateEditChegada.EditValue = arrival
+                       d.DateEditPartida.EditValue = departure
+                   End Sub
+        Dim add = Sub(arrival As Date, departure As Date)
+                      Using New Answerer
+                          Using New Driver(Of FrmTimeLineNewPDR)(Sub(d)
+                                                                     fill(d, arrival, departure)
+                                                                     Click(d.BtnSelecionar)
+                                                                 End Sub)
+                              Press(frm.ToolBar1, frm.tbbNovo)
+                          End Using
+                      End Using
+                  End Sub
+
+        add(New Date(2031, 3, 10, 10, 0, 0), New Date(2031, 3, 10, 10, 30, 0))
+        Assert.Equal(refs, stored())
+        Assert.Equal(refs, local())
+        frm.GridViewScheduleItem.FocusedRowHandle = 0
+        ' Before the only stop the times offered lie before its arrival; one leaving after it arrives is saved
+        ' there all the same (the adjustment answered Yes).
+        Dim only As Date = CDate(frm.GridViewScheduleItem.GetRowCellValue(0, "FixedArrivalTime"))
+        Modal(Of FrmTimeLineNewPDR)(Sub() Press(frm.ToolBar1, frm.tbbNovo),
+                                    Sub(d) Assert.Equal({only.AddMinutes(-10), only.AddMinutes(-1)}, {CDate(d.DateEditChegada.EditValue), CDate(d.DateEditPartida.EditValue)}))
+        add(New Date(2031, 3, 10, 9, 0, 0), New Date(2031, 3, 10, 10, 10, 0))
+        refs.Reverse()
+        Assert.Equal(refs, stored())
+        Assert.Equal(refs, local())
+
+        Dim edit As New FrmTimeLineNewPDR
+        edit.SetEdit(frm)
+        edit.Show(frm)
+        Using a As New Answerer
+            fill(edit, New Date(2031, 3, 10, 11, 0, 0), New Date(2031, 3, 10, 11, 20, 0))
+            Click(edit.BtnSelecionar)
+            Application.DoEvents()
+            Assert.Equal(0, a.Count)
+        End Using
+        edit.Close()
+        refs.RemoveAt(2)
+        Assert.Equal(refs, local())
+        Assert.Equal(refs, stored())
+        frm.Close()
+    End Sub
+
     <Fact>
     Public Sub Statistics_YearCountsByMonth()
         Dim stats As DSHelios.ScheduleStatYearDataTable = ModMain.DClass.GetSchedulesStatYear(2025)
