@@ -150,7 +150,7 @@ Module ModMain
             Dim myProcess As Process = New Process
             Dim info As ProcessStartInfo = New ProcessStartInfo
             info.Arguments = "/s /r"
-            info.FileName = String.Format("{0}\{1}.exe", Environment.CurrentDirectory, UpdateID)
+            info.FileName = String.Format("{0}\{1}.exe", System.Windows.Forms.Application.StartupPath, UpdateID)
             myProcess.StartInfo = info
             myProcess.Start()
             StopApplication()
