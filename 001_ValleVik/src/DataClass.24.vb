@@ -211,7 +211,9 @@ Partial Public Class DataClass
                 Case 10
                     'Sessão expirada
                     RaiseEvent ShowSystemPanel(rInfo.Description & " Reautenticando...")
-                    If ReAuthenticate() = False Then Exit Select
+                    If ReAuthenticate() Then
+                        Return DelSchedulesByRepository(RepositoryID, StartDate, EndDate)
+                    End If
                 Case Else
                     'Qualquer outro resultado
                     MessageBox.Show("Erro#: " & rInfo.ID.ToString & vbCrLf & "Descrição: " & rInfo.Description, "Mensagem de erro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

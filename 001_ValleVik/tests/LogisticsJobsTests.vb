@@ -161,6 +161,8 @@ Public Class LogisticsJobsTests
         frm.GridLookUpEditRepositories.EditValue = 2
         frm.MonthCalendar1.SetDate(New Date(2025, 6, 3))
         frm.MonthCalendar2.SetDate(New Date(2025, 6, 3))
+        ' The session has lapsed meanwhile: the deletion signs in again and is done.
+        Assert.True(ModMain.DClass.Logout())
         Dim texts = Answer(DialogResult.Yes, Sub() Click(frm.BtnExcluir))
         Assert.Equal(2, texts.Count)
         Assert.Equal({7}, Schedules("20250603"))
