@@ -137,10 +137,8 @@ Partial Public Class FrmMain
                 AddHandler fTimeLine.ShowTrackingWindow, AddressOf OpenRastreamento
                 AddHandler fTimeLine.ShowRankingWindow, AddressOf OpenRanking
                 AddHandler fTimeLine.ShowReplay, AddressOf OpenReplay
-                fTimeLine.ShowScheduleDate(ano, mes, dia)
-            Else
-                fTimeLine.ShowScheduleDate(ano, mes, dia)
             End If
+            fTimeLine.ShowScheduleDate(ano, mes, dia)
         End If
     End Sub
 
