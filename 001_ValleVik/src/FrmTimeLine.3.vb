@@ -89,7 +89,7 @@ Partial Public Class FrmTimeLine
         Try
             ' Reads the focused row before the cast of SelectedItem. If the combo holds typed text
             ' rather than an ArrivalDelayReasonClass, DirectCast throws, nothing is saved and the
-            ' Catch swallows it.
+            ' Catch shows it only when bShowError is set.
             Dim ScheduleItemRow As DSTimeLine.ScheduleItemRow = CType(GridViewScheduleItem.GetDataRow(GridViewScheduleItem.FocusedRowHandle), DSTimeLine.ScheduleItemRow)
 
             Dim CMBArrival As DevExpress.XtraEditors.ComboBoxEdit = TryCast(sender, DevExpress.XtraEditors.ComboBoxEdit)
@@ -157,14 +157,18 @@ Partial Public Class FrmTimeLine
                     End If
                 End If
 
-                ' The row is accepted locally before the database write. The DataSet keeps no
-                ' pending change, and SetScheduleDelayReasons is the only persistence.
-                ScheduleItemRow.AcceptChanges()
-                dsTimeLine.AcceptChanges()
                 GridViewScheduleItem.UpdateCurrentRow()
                 ' Both reasons are written on every change, including the side this handler did
-                ' not edit.
-                Call DClass.SetScheduleDelayReasons(ScheduleItemRow.ScheduleID, ScheduleItemRow.SequenceID, ScheduleItemRow.ArrivalDelayReasonID, ScheduleItemRow.DepartureDelayReasonID)
+                ' not edit. The row is accepted locally only once the write succeeded, so the
+                ' DataSet keeps no pending change, and SetScheduleDelayReasons is the only
+                ' persistence. A failed write (its error already shown) puts the row back as saved.
+                If DClass.SetScheduleDelayReasons(ScheduleItemRow.ScheduleID, ScheduleItemRow.SequenceID, ScheduleItemRow.ArrivalDelayReasonID, ScheduleItemRow.DepartureDelayReasonID) Then
+                    ScheduleItemRow.AcceptChanges()
+                    dsTimeLine.AcceptChanges()
+                Else
+                    ScheduleItemRow.RejectChanges()
+                    result = False
+                End If
                 ' On the recalculation path the grid stays disabled here. This method never
                 ' re-enables it on that path.
                 If result = True Then
@@ -177,7 +181,8 @@ Partial Public Class FrmTimeLine
                 GridViewScheduleItem.UpdateCurrentRow()
             End If
         Catch ex As Exception
-
+            GridControlSchedule.Enabled = True
+            If bShowError Then MessageBox.Show(Me, ex.ToString, "RepositoryItemCboArrival_EditValueChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Runs on every exit, including when no progress window was shown or the cast failed.
             Call HideProgressWindow()
@@ -253,13 +258,17 @@ Partial Public Class FrmTimeLine
                         ScheduleItemRow.DepartureDelayReason = NewDepartureDelayReason.DepartureDelayReason
                     End If
                 End If
-                ScheduleItemRow.AcceptChanges()
-                dsTimeLine.AcceptChanges()
                 GridViewScheduleItem.UpdateCurrentRow()
 
                 ' Arrival and departure reasons are written together for this ScheduleID and
-                ' SequenceID pair.
-                Call DClass.SetScheduleDelayReasons(ScheduleItemRow.ScheduleID, ScheduleItemRow.SequenceID, ScheduleItemRow.ArrivalDelayReasonID, ScheduleItemRow.DepartureDelayReasonID)
+                ' SequenceID pair; the row is accepted only once written, and put back if not.
+                If DClass.SetScheduleDelayReasons(ScheduleItemRow.ScheduleID, ScheduleItemRow.SequenceID, ScheduleItemRow.ArrivalDelayReasonID, ScheduleItemRow.DepartureDelayReasonID) Then
+                    ScheduleItemRow.AcceptChanges()
+                    dsTimeLine.AcceptChanges()
+                Else
+                    ScheduleItemRow.RejectChanges()
+                    result = False
+                End If
                 If result = True Then
                     Call RunRecalcular()
                 Else
@@ -269,7 +278,8 @@ Partial Public Class FrmTimeLine
                 GridViewScheduleItem.UpdateCurrentRow()
             End If
         Catch ex As Exception
-
+            GridControlSchedule.Enabled = True
+            If bShowError Then MessageBox.Show(Me, ex.ToString, "RepositoryItemCboDeparture_EditValueChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Call HideProgressWindow()
         End Try

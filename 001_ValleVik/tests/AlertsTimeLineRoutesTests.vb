@@ -112,6 +112,18 @@ Public Class AlertsTimeLineRoutesTests
             pick(reason)
             WaitFor(Function() row.ArrivalStatus = If(reason = 3, 4, 3) AndAlso row.SequenceStatus = row.ArrivalStatus, "Situação after reason " & reason)
         Next
+        ' Picked when its write fails (the session lapsed and the password changed meanwhile), the
+        ' failure is said, the stop keeps its saved reason and the grid takes picks again.
+        Dim saved = ModMain.DClass.GetSchedulesByDate("20250602").ScheduleItem.Single(Function(r) r.ScheduleID = late.ScheduleID AndAlso r.SequenceID = late.SequenceID)
+        ModMain.SClass.UsrPwd = "trocada"
+        ModMain.SClass.SessionID = "sessao-vencida"
+        Try
+            Assert.Single(Boxes(Sub() pick(2)))
+        Finally
+            ModMain.SClass.UsrPwd = HeliosServerFixture.Password
+        End Try
+        Assert.Equal({saved.ArrivalDelayReasonID.ToString, saved.ArrivalDelayReason}, {row.ArrivalDelayReasonID.ToString, row.ArrivalDelayReason})
+        Assert.True(frm.GridControlSchedule.Enabled, "the grid stays disabled")
         ' The by-time filter's hours after lie within the tab.
         frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageTime
         Assert.True(Shown(frm.SpinEdit2))
