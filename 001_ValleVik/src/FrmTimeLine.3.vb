@@ -352,10 +352,16 @@ Partial Public Class FrmTimeLine
                     End If
                 End If
 
-                ScheduleItemRow.AcceptChanges()
-                dsHelios.AcceptChanges()
-                GridViewScheduleItem.UpdateCurrentRow()
-                Call DClass.SetScheduleDelayReasons(ScheduleItemRow.ScheduleID, ScheduleItemRow.SequenceID, ScheduleItemRow.ArrivalDelayReasonID, ScheduleItemRow.DepartureDelayReasonID)
+                ' The pick is posted into this grid's row, which is kept once the database has it;
+                ' else (the service's error shown) the row's changes are rejected and the grid enabled.
+                GridViewSchedule2.UpdateCurrentRow()
+                If DClass.SetScheduleDelayReasons(ScheduleItemRow.ScheduleID, ScheduleItemRow.SequenceID, ScheduleItemRow.ArrivalDelayReasonID, ScheduleItemRow.DepartureDelayReasonID) Then
+                    ScheduleItemRow.AcceptChanges()
+                    dsHelios.AcceptChanges()
+                Else
+                    ScheduleItemRow.RejectChanges()
+                    result = False
+                End If
                 If result = True Then
                     Call RunRecalcular()
                 Else
@@ -438,10 +444,16 @@ Partial Public Class FrmTimeLine
                         ScheduleItemRow.DepartureDelayReason = NewDepartureDelayReason.DepartureDelayReason
                     End If
                 End If
-                ScheduleItemRow.AcceptChanges()
-                dsHelios.AcceptChanges()
-                GridViewScheduleItem.UpdateCurrentRow()
-                Call DClass.SetScheduleDelayReasons(ScheduleItemRow.ScheduleID, ScheduleItemRow.SequenceID, ScheduleItemRow.ArrivalDelayReasonID, ScheduleItemRow.DepartureDelayReasonID)
+                ' The pick is posted into this grid's row, which is kept once the database has it;
+                ' else (the service's error shown) the row's changes are rejected and the grid enabled.
+                GridViewSchedule2.UpdateCurrentRow()
+                If DClass.SetScheduleDelayReasons(ScheduleItemRow.ScheduleID, ScheduleItemRow.SequenceID, ScheduleItemRow.ArrivalDelayReasonID, ScheduleItemRow.DepartureDelayReasonID) Then
+                    ScheduleItemRow.AcceptChanges()
+                    dsHelios.AcceptChanges()
+                Else
+                    ScheduleItemRow.RejectChanges()
+                    result = False
+                End If
                 If result = True Then
                     Call RunRecalcular()
                 Else

@@ -213,6 +213,8 @@ Partial Public Class FrmTimeLine
             ' so the table instance the grid binds to stays the same across reloads.
             DSHelios.Schedule2.Clear()
             DSHelios.Schedule2.Merge(dt)
+            ' The loaded rows are the saved ones, which a delay reason the service refuses goes back to.
+            DSHelios.Schedule2.AcceptChanges()
             SetFilter()
             Return DSHelios.Schedule2
 

@@ -131,6 +131,42 @@ Public Class AlertsTimeLineRoutesTests
     End Sub
 
     ''' <summary>
+    ''' A delay reason picked in the by-time grid (a schedule of route 1 on 12 March 2031) whose save the
+    ''' service refuses, the schedule deleted meanwhile: the error is said, the stop keeps its saved reasons
+    ''' and the grid stays usable, for the arrival and then the departure.
+    ''' </summary>
+    <Fact>
+    Public Sub TimeLine_ByTimeReasonNotSaved_KeepsTheSavedReason()
+        Dim sid As Integer = ModMain.DClass.NewSchedule(1, 1, "", "20310312", "20310312", "254").NewID
+        Request("FrmTimeLine")
+        Dim frm As FrmTimeLine = ModMain.fTimeLine
+        frm.DateEditDay.EditValue = New Date(2031, 3, 12)
+        WaitFor(Function() frm.GridViewSchedule.DataRowCount = 1 AndAlso frm.BtnAtualizar.Enabled, "schedule of 12 March 2031")
+        frm.XtraTabControlMain.SelectedTabPage = frm.XtraTabPageTime
+        frm.SpinEdit1.Value = 24
+        frm.SpinEdit2.Value = 24
+        Application.DoEvents()
+        Dim row As DSHelios.Schedule2Row = frm.DSHelios.Schedule2.First(Function(r) r.ScheduleID = sid)
+        Dim saved = Function() String.Join("|", row.ArrivalDelayReasonID, row.ArrivalDelayReason, row.ArrivalStatus, row.DepartureDelayReasonID, row.DepartureDelayReason, row.DepartureStatus)
+        Dim before As String = saved()
+        Assert.True(ModMain.DClass.DelSchedule(CStr(sid)))
+        For Each field In {"ArrivalDelayReason", "DepartureDelayReason"}
+            Focus(frm.GridViewSchedule2, "SequenceID", row.SequenceID)
+            ClickCell(frm.GridViewSchedule2, frm.GridViewSchedule2.FocusedRowHandle, field)
+            Dim cbo = GridOf(frm.GridViewSchedule2).Controls.OfType(Of DevExpress.XtraEditors.ComboBoxEdit).Single()
+            ' Reason 3 (the combos list the reasons by their ID), which cancels a stop not reached.
+            Dim texts = Boxes(Sub()
+                                  cbo.SelectedIndex = 3
+                                  frm.GridViewSchedule2.PostEditor()
+                              End Sub)
+            Assert.Contains("Erro#: 3", String.Join(" ", texts))
+            Assert.Equal(before, saved())
+            Assert.True(frm.GridControlSchedule2.Enabled, field & ": the grid left disabled")
+        Next
+        frm.Close()
+    End Sub
+
+    ''' <summary>
     ''' The timeline closed as soon as it shows, while it still loads, stops hearing the live feed.
     ''' </summary>
     <Fact>
