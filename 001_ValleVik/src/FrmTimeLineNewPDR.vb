@@ -164,7 +164,7 @@ Public Class FrmTimeLineNewPDR
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")))
                 ElseIf ExisteAnterior() And Not ExistePosterior() Then
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
-                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, 10, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedArrivalTime")))
+                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, 10, CDate(DateEditChegada.EditValue))
                 ElseIf Not ExisteAnterior() And ExistePosterior() Then
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, -10, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")))
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")))
@@ -191,9 +191,10 @@ Public Class FrmTimeLineNewPDR
 
     Private Function ExistePosterior() As Boolean
         Try
-            ' True whenever the focused handle is below DataRowCount. On an exception the function
+            ' True when the stop's position is below Maximum: in new mode the focused row follows
+            ' it, in edit mode the row after the focused one. On an exception the function
             ' returns its default, False.
-            If XView.FocusedRowHandle < XView.DataRowCount Then
+            If SequenceID < Maximum Then
                 ExistePosterior = True
             Else
                 ExistePosterior = False
@@ -250,7 +251,7 @@ Public Class FrmTimeLineNewPDR
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID, "FixedArrivalTime")))
                 ElseIf ExisteAnterior() And Not ExistePosterior() Then
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
-                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, 10, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedArrivalTime")))
+                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, 10, CDate(DateEditChegada.EditValue))
                 ElseIf Not ExisteAnterior() And ExistePosterior() Then
                     DateEditChegada.EditValue = DateAdd(DateInterval.Minute, -10, CDate(XView.GetRowCellValue(SequenceID, "FixedArrivalTime")))
                     DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID, "FixedArrivalTime")))

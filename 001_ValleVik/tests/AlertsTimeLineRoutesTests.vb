@@ -188,7 +188,8 @@ Public Class AlertsTimeLineRoutesTests
     ''' <summary>
     ''' Novo on the stops tab of a schedule (31 May 2025, schedule 1) opens the new-stop dialog; a
     ''' reference saved there between the last two stops, due now, is stored and listed with the schedule. The
-    ''' dialog takes the focused stop as the following one, with the second or the last stop focused.
+    ''' dialog takes the focused stop as the following one, with the second or the last stop focused; in edit
+    ''' mode on the last stop it shows no following stop.
     ''' </summary>
     <Fact>
     Public Sub TimeLine_NewStopAddedToSchedule()
@@ -210,6 +211,16 @@ Public Class AlertsTimeLineRoutesTests
         v.FocusedRowHandle = 1
         Modal(Of FrmTimeLineNewPDR)(Sub() Press(frm.ToolBar1, frm.tbbNovo), following)
         v.FocusedRowHandle = stops - 1
+        ' Edit mode on the last stop: no following stop, and the offered times follow the stop before it (stopped
+        ' over nine minutes), the departure 10 minutes after the arrival.
+        Dim before As Date = CDate(v.GetRowCellValue(stops - 2, "FixedDepartureTime"))
+        Assert.True(before > CDate(v.GetRowCellValue(stops - 2, "FixedArrivalTime")).AddMinutes(9))
+        Dim edit As New FrmTimeLineNewPDR
+        edit.SetEdit(frm)
+        edit.Show(frm)
+        Assert.Equal({"--", "False"}, {edit.LblSeqDepois.Text, edit.BtnAbaixo.Enabled.ToString})
+        Assert.Equal({before.AddMinutes(1), before.AddMinutes(11)}, {CDate(edit.DateEditChegada.EditValue), CDate(edit.DateEditPartida.EditValue)})
+        edit.Close()
 
         Dim reference As String = Nothing
         Dim due As Date = Now.AddSeconds(-41)
