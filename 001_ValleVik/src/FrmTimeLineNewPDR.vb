@@ -329,11 +329,11 @@ Public Class FrmTimeLineNewPDR
                         BtnAbaixo.Enabled = True
                     End If
                     LblSequencia.Text = SequenceID
-                    DateEditChegada.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
-                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
-                    LblSeqDepois.Text = SequenceID + 1
-                    LblDataChegadaDepois.Text = XView.GetRowCellValue(SequenceID, "FixedArrivalTime")
-                    LblDataPartidaDepois.Text = XView.GetRowCellValue(SequenceID, "FixedDepartureTime")
+                    DateEditChegada.EditValue = If(SequenceID = Minimum, DateAdd(DateInterval.Minute, -10, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime"))), DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime"))))
+                    DateEditPartida.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")))
+                    LblSeqDepois.Text = SequenceID
+                    LblDataChegadaDepois.Text = XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")
+                    LblDataPartidaDepois.Text = XView.GetRowCellValue(SequenceID - 1, "FixedDepartureTime")
                 End If
             ElseIf Action = ActionEnum.Editar Then
 
@@ -354,18 +354,20 @@ Public Class FrmTimeLineNewPDR
                     LblDataChegadaDepois.Text = "--"
                     LblDataPartidaDepois.Text = "--"
                     BtnAcima.Enabled = True
-                Else
-                    LblSeqDepois.Text = SequenceID + 1
-                    LblDataChegadaDepois.Text = XView.GetRowCellValue(SequenceID, "FixedArrivalTime")
-                    LblDataPartidaDepois.Text = XView.GetRowCellValue(SequenceID, "FixedDepartureTime")
                     BtnAbaixo.Enabled = False
+                Else
+                    LblSeqDepois.Text = SequenceID
+                    LblDataChegadaDepois.Text = XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime")
+                    LblDataPartidaDepois.Text = XView.GetRowCellValue(SequenceID - 1, "FixedDepartureTime")
+                    BtnAcima.Enabled = True
+                    BtnAbaixo.Enabled = True
                 End If
-                LblSeqDepois.Text = SequenceID + 1
+                LblSeqAntes.Text = SequenceID - 1
                 LblSequencia.Text = SequenceID
-                DateEditChegada.EditValue = DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID, "FixedArrivalTime")))
-                LblDataChegadaDepois.Text = XView.GetRowCellValue(SequenceID, "FixedArrivalTime")
-                DateEditPartida.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID, "FixedDepartureTime")))
-                LblDataPartidaDepois.Text = XView.GetRowCellValue(SequenceID, "FixedDepartureTime")
+                DateEditChegada.EditValue = DateAdd(DateInterval.Minute, 1, CDate(XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")))
+                LblDataChegadaAntes.Text = XView.GetRowCellValue(SequenceID - 2, "FixedArrivalTime")
+                DateEditPartida.EditValue = If(SequenceID = Maximum, DateAdd(DateInterval.Minute, 10, CDate(DateEditChegada.EditValue)), DateAdd(DateInterval.Minute, -1, CDate(XView.GetRowCellValue(SequenceID - 1, "FixedArrivalTime"))))
+                LblDataPartidaAntes.Text = XView.GetRowCellValue(SequenceID - 2, "FixedDepartureTime")
             End If
         Catch ex As Exception
 

@@ -188,8 +188,9 @@ Public Class AlertsTimeLineRoutesTests
     ''' <summary>
     ''' Novo on the stops tab of a schedule (31 May 2025, schedule 1) opens the new-stop dialog; a
     ''' reference saved there between the last two stops, due now, is stored and listed with the schedule. The
-    ''' dialog takes the focused stop as the following one, with the second or the last stop focused; in edit
-    ''' mode on the last stop it shows no following stop.
+    ''' dialog takes the focused stop as the following one, with the second or the last stop focused; its up
+    ''' and down arrows move the new stop and offer the times and neighbours it offers opened at that place; in
+    ''' edit mode on the last stop it shows no following stop.
     ''' </summary>
     <Fact>
     Public Sub TimeLine_NewStopAddedToSchedule()
@@ -210,6 +211,30 @@ Public Class AlertsTimeLineRoutesTests
                                                         End Sub
         v.FocusedRowHandle = 1
         Modal(Of FrmTimeLineNewPDR)(Sub() Press(frm.ToolBar1, frm.tbbNovo), following)
+        ' The arrows move the new stop and offer what the dialog offers opened there: up to the first
+        ' place, down to after the last one (arrival a minute after the last departure, leaving 10 minutes
+        ' later) and back; each arrow enabled while it has a place to go.
+        Dim t = Function(h As Integer, f As String) CDate(v.GetRowCellValue(h, f))
+        ' The stop whose time a label shows (as the dialog opened or as an arrow writes it), or the label's text.
+        Dim stopOf = Function(text As String, f As String) Enumerable.Range(0, stops).Where(Function(h) text = CStr(t(h, f)) OrElse text = String.Format("{0:dd/MM/yy HH:mm}", t(h, f))).Select(Function(h) "stop " & (h + 1)).DefaultIfEmpty(text).First
+        Dim offered = Sub(d As FrmTimeLineNewPDR, arrival As Date, departure As Date)
+                          Dim seq As Integer = CInt(d.LblSequencia.Text)
+                          Assert.Equal({CStr(arrival), CStr(departure), CStr(seq > 1), CStr(seq <= stops), If(seq > 1, (seq - 1) & " stop " & (seq - 1), "-- --"), If(seq <= stops, seq & " stop " & seq, "-- --")},
+                                       {CStr(d.DateEditChegada.EditValue), CStr(d.DateEditPartida.EditValue), CStr(d.BtnAcima.Enabled), CStr(d.BtnAbaixo.Enabled), d.LblSeqAntes.Text & " " & stopOf(d.LblDataPartidaAntes.Text, "FixedDepartureTime"), d.LblSeqDepois.Text & " " & stopOf(d.LblDataChegadaDepois.Text, "FixedArrivalTime")})
+                      End Sub
+        Modal(Of FrmTimeLineNewPDR)(Sub() Press(frm.ToolBar1, frm.tbbNovo),
+                                    Sub(d)
+                                        Click(d.BtnAcima)
+                                        offered(d, t(0, "FixedArrivalTime").AddMinutes(-10), t(0, "FixedArrivalTime").AddMinutes(-1))
+                                        Click(d.BtnAbaixo)
+                                        offered(d, t(0, "FixedDepartureTime").AddMinutes(1), t(1, "FixedArrivalTime").AddMinutes(-1))
+                                        For i As Integer = 2 To stops
+                                            Click(d.BtnAbaixo)
+                                        Next
+                                        offered(d, t(stops - 1, "FixedDepartureTime").AddMinutes(1), t(stops - 1, "FixedDepartureTime").AddMinutes(11))
+                                        Click(d.BtnAcima)
+                                        offered(d, t(stops - 2, "FixedDepartureTime").AddMinutes(1), t(stops - 1, "FixedArrivalTime").AddMinutes(-1))
+                                    End Sub)
         v.FocusedRowHandle = stops - 1
         ' Edit mode on the last stop: no following stop, and the offered times follow the stop before it (stopped
         ' over nine minutes), the departure 10 minutes after the arrival.
