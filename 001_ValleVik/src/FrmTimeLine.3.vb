@@ -89,7 +89,7 @@ Partial Public Class FrmTimeLine
         Try
             ' Reads the focused row before the cast of SelectedItem. If the combo holds typed text
             ' rather than an ArrivalDelayReasonClass, DirectCast throws, nothing is saved and the
-            ' Catch shows it only when bShowError is set.
+            ' Catch swallows it.
             Dim ScheduleItemRow As DSTimeLine.ScheduleItemRow = CType(GridViewScheduleItem.GetDataRow(GridViewScheduleItem.FocusedRowHandle), DSTimeLine.ScheduleItemRow)
 
             Dim CMBArrival As DevExpress.XtraEditors.ComboBoxEdit = TryCast(sender, DevExpress.XtraEditors.ComboBoxEdit)
@@ -181,8 +181,7 @@ Partial Public Class FrmTimeLine
                 GridViewScheduleItem.UpdateCurrentRow()
             End If
         Catch ex As Exception
-            GridControlSchedule.Enabled = True
-            If bShowError Then MessageBox.Show(Me, ex.ToString, "RepositoryItemCboArrival_EditValueChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
         Finally
             ' Runs on every exit, including when no progress window was shown or the cast failed.
             Call HideProgressWindow()
@@ -278,8 +277,7 @@ Partial Public Class FrmTimeLine
                 GridViewScheduleItem.UpdateCurrentRow()
             End If
         Catch ex As Exception
-            GridControlSchedule.Enabled = True
-            If bShowError Then MessageBox.Show(Me, ex.ToString, "RepositoryItemCboDeparture_EditValueChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
         Finally
             Call HideProgressWindow()
         End Try
